@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripButton1利润分析 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 自定义费用ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox付款状态 As System.Windows.Forms.ComboBox
+    Friend WithEvents 查看所有订单的商品ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WebBrowser1webtj As System.Windows.Forms.WebBrowser
+    Friend WithEvents Column1入库_单据日期 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库_标识 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库_客户名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库_编号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库_数量 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库_总额 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库_仓管员 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库_进出料人 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库_项目名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库_合同编号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库_备注 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库_ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Button1生成库存表 As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn31 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn32 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn34 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn35 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn38 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn39 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2盘点合计上月库存 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2盘点合计本月出库 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2盘点合计本月入库 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn40盘点合计库存 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn41盘点合计报警数 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn42 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn43盘点单价合计 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn44盘点合计出库价 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn44盘点小计 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn45 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn46 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 查看该客户本月出入库商品ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 打印订单及商品信息ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 好用快递单打印软件快递单打印真方便ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button1打印当前订单及商品信息 As System.Windows.Forms.Button
+    Friend WithEvents TextBox验证油墨 As System.Windows.Forms.TextBox
+    Friend WithEvents Button验证油墨 As System.Windows.Forms.Button
+End Class

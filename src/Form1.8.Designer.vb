@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripStatusLabel小狗 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents PictureBox加密锁 As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer离线判断 As System.Windows.Forms.Timer
+    Friend WithEvents Timer加密锁 As System.Windows.Forms.Timer
+    Friend WithEvents Column1入库商品方式_序号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_标记 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_时间 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_商品图片 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents Column1入库商品方式_商品图片2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_商品名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_助记码 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_商品编码 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_数量 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_价格 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_总额 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_单位 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_规格 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_进出料人 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_项目名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_合同编号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_备注 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_数据库id As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_fuid As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_产品ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_自定义1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_自定义2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_自定义3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_自定义4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_自定义5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1入库商品方式_自定义6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_商品id As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_编号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_助记码 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_分类 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_规格 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_上月库存 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_本月出库 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_本月入库 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_库存 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_报警数 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_单位 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_单价 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_出库价 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_库存小计 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_条码 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_备注 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1盘点_自定义1 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

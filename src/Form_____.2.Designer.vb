@@ -1,0 +1,51 @@
+Partial Class Form_利润分析
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox1支出信息 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents GroupBox1收入信息 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1自定义费用支出 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1进货支出 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1自定义费用收入 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1出货收入 As System.Windows.Forms.GroupBox
+    Friend WithEvents DataGridView1进货支出 As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel1入库工具条上 As System.Windows.Forms.Panel
+    Friend WithEvents Button入库_今天 As System.Windows.Forms.Button
+    Friend WithEvents Button入库_昨天 As System.Windows.Forms.Button
+    Friend WithEvents Button入库_本年 As System.Windows.Forms.Button
+    Friend WithEvents Button入库_本季 As System.Windows.Forms.Button
+    Friend WithEvents Button入库_本月 As System.Windows.Forms.Button
+    Friend WithEvents Button入库_本周 As System.Windows.Forms.Button
+    Friend WithEvents Button1入库_开始查询 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents DateTimePicker1入库_查询时间2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TextBox1入库_查询条件 As System.Windows.Forms.TextBox
+    Friend WithEvents DateTimePicker1入库_查询时间1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Column1进货_单据日期 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1进货_客户名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1进货_编号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1进货_数量 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1进货_总额 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1进货_仓管员 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1进货_进出料人 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1进货_项目名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1进货_合同编号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1进货_备注 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1进货_ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1出货收入 As System.Windows.Forms.DataGridView
+    Friend WithEvents Column1出货_单据日期 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1出货_客户名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1出货_编号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1出货_数量 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1出货_总额 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1出货_仓管员 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1出货_进出料人 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1出货_项目名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1出货_合同编号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1出货_备注 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1出货_ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label利润计算 As System.Windows.Forms.Label
+    Friend WithEvents Label收入计算 As System.Windows.Forms.Label
+End Class

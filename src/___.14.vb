@@ -1,0 +1,177 @@
+Imports System.Drawing.Printing
+Imports tdO7ErHYSpuJpUUZbN
+
+Partial Public Class 入库单
+    Inherits System.Windows.Forms.Form
+
+    Private qvgZ9SWIBS As String
+
+    ''' <summary>
+    ''' Applies saved settings to six remark label/box pairs. Each label shows its saved text,
+    ''' or "备注1".."备注6" when the setting is empty, and is sized to fit that text. An exception
+    ''' in any pair skips all later pairs, while earlier pairs keep their changes.
+    ''' </summary>
+    Sub 设置大小()
+        Try
+            If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "d7y3jvPs3Z3ntHWl", "", qvgZ9SWIBS).ToString() <> "" Then
+                Label1备注1.Text = FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "d7y3jvPs3Z3ntHWl", "", qvgZ9SWIBS).ToString()
+            Else
+                Label1备注1.Text = "备注1"
+            End If
+            ' MeasureString returns a float width and CInt rounds half to even. 37.5 becomes
+            ' 38 and 36.5 becomes 36, so the label can end up one pixel narrower than its
+            ' text.
+            Dim ceshi As SizeF = Label1备注1.CreateGraphics().MeasureString(Label1备注1.Text, Label1备注1.Font)
+            Label1备注1.Width = CInt(ceshi.Width)
+            ' When the width setting is empty, the box keeps its designer position and width.
+            If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "6ybNG49VH/A=", "", qvgZ9SWIBS).ToString() <> "" Then
+                ' This uses the label width set just above, so the box starts flush at the
+                ' label's new right edge. Sizing the label first is required.
+                TextBox1备注1.Location = New Point(Label1备注1.Location.X + Label1备注1.Width, TextBox1备注1.Location.Y)
+                ' CInt throws on non-numeric text, which ends 设置大小 for all later pairs. A
+                ' value of "120" gives a 120-pixel box.
+                TextBox1备注1.Width = CInt(FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "6ybNG49VH/A=", "", qvgZ9SWIBS).ToString())
+            End If
+
+            If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "JSzo79OTcRw=", "", qvgZ9SWIBS).ToString() <> "" Then
+                Label1备注2.Text = FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "JSzo79OTcRw=", "", qvgZ9SWIBS).ToString()
+            Else
+                Label1备注2.Text = "备注2"
+            End If
+            Dim ceshi2 As SizeF = Label1备注2.CreateGraphics().MeasureString(Label1备注2.Text, Label1备注2.Font)
+            Label1备注2.Width = CInt(ceshi2.Width)
+            If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "9Y5g3NKIkBw=", "", qvgZ9SWIBS).ToString() <> "" Then
+                TextBox1备注2.Location = New Point(Label1备注2.Location.X + Label1备注2.Width, TextBox1备注2.Location.Y)
+                TextBox1备注2.Width = CInt(FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "9Y5g3NKIkBw=", "", qvgZ9SWIBS).ToString())
+            End If
+
+            If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "Nd2Y7mZoKcQ=", "", qvgZ9SWIBS).ToString() <> "" Then
+                Label1备注3.Text = FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "Nd2Y7mZoKcQ=", "", qvgZ9SWIBS).ToString()
+            Else
+                Label1备注3.Text = "备注3"
+            End If
+            Dim ceshi3 As SizeF = Label1备注3.CreateGraphics().MeasureString(Label1备注3.Text, Label1备注3.Font)
+            Label1备注3.Width = CInt(ceshi3.Width)
+            If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "xn+58f0D7VU=", "", qvgZ9SWIBS).ToString() <> "" Then
+                TextBox1备注3.Location = New Point(Label1备注3.Location.X + Label1备注3.Width, TextBox1备注3.Location.Y)
+                TextBox1备注3.Width = CInt(FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "xn+58f0D7VU=", "", qvgZ9SWIBS).ToString())
+            End If
+            If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "6QsdcUMBn2o=", "", qvgZ9SWIBS).ToString() <> "" Then
+                Label1备注4.Text = FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "6QsdcUMBn2o=", "", qvgZ9SWIBS).ToString()
+            Else
+                Label1备注4.Text = "备注4"
+            End If
+            Dim ceshi4 As SizeF = Label1备注4.CreateGraphics().MeasureString(Label1备注4.Text, Label1备注4.Font)
+            Label1备注4.Width = CInt(ceshi4.Width)
+            If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "32D2uqf16CI=", "", qvgZ9SWIBS).ToString() <> "" Then
+                TextBox1备注4.Location = New Point(Label1备注4.Location.X + Label1备注4.Width, TextBox1备注4.Location.Y)
+                TextBox1备注4.Width = CInt(FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "32D2uqf16CI=", "", qvgZ9SWIBS).ToString())
+            End If
+
+            If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "BAu/c4SnoYU=", "", qvgZ9SWIBS).ToString() <> "" Then
+                Label1备注5.Text = FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "BAu/c4SnoYU=", "", qvgZ9SWIBS).ToString()
+            Else
+                Label1备注5.Text = "备注5"
+            End If
+            Dim ceshi5 As SizeF = Label1备注5.CreateGraphics().MeasureString(Label1备注5.Text, Label1备注5.Font)
+            Label1备注5.Width = CInt(ceshi5.Width)
+            If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "QgUIhGlsLx4=", "", qvgZ9SWIBS).ToString() <> "" Then
+                TextBox1备注5.Location = New Point(Label1备注5.Location.X + Label1备注5.Width, TextBox1备注5.Location.Y)
+                TextBox1备注5.Width = CInt(FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "QgUIhGlsLx4=", "", qvgZ9SWIBS).ToString())
+            End If
+
+            If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "AhBmWFGEm2U=", "", qvgZ9SWIBS).ToString() <> "" Then
+                Label1备注6.Text = FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "AhBmWFGEm2U=", "", qvgZ9SWIBS).ToString()
+            Else
+                Label1备注6.Text = "备注6"
+            End If
+            Dim ceshi6 As SizeF = Label1备注6.CreateGraphics().MeasureString(Label1备注6.Text, Label1备注6.Font)
+            Label1备注6.Width = CInt(ceshi6.Width)
+            If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "16K2lQXxuFI=", "", qvgZ9SWIBS).ToString() <> "" Then
+                TextBox1备注6.Location = New Point(Label1备注6.Location.X + Label1备注6.Width, TextBox1备注6.Location.Y)
+                TextBox1备注6.Width = CInt(FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "16K2lQXxuFI=", "", qvgZ9SWIBS).ToString())
+            End If
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button1添加客户供应商_Click(sender As Object, e As EventArgs) Handles Button1添加客户供应商.Click
+        Try
+            ' Only 状态 = 2 opens the supplier form in add mode; any other value opens it
+            ' plainly.
+            If 状态 = 2 Then
+                ' The check runs before the form is created. A False result returns without
+                ' opening anything.
+                If Not FGSBO78MqSjO6qYrQI.q0w5HoSETJ(0, FGSBO78MqSjO6qYrQI.nYn7UF1d5j) Then Exit Sub
+                Dim form As New 供应商
+                form.Text = "添加供应商"
+                form.标记文字 = "64aek5MzRd8="
+                form.TextBox1搜索名称.Tag = "807VnonJPY0="
+                form.Button1添加新供应商.Text = "LFN2yIteLXo="
+                ' Every setting is made before ShowDialog, which blocks until the dialog
+                ' closes.
+                form.标记 = 1
+                form.ShowDialog()
+            Else
+                If Not FGSBO78MqSjO6qYrQI.q0w5HoSETJ(0, FGSBO78MqSjO6qYrQI.nYn7UF1d5j) Then Exit Sub
+                Dim form As New 供应商
+                form.ShowDialog()
+                Exit Sub
+            End If
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub 重命名列ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 重命名列ToolStripMenuItem.Click
+        Try
+            ' The column list file is written only when it does not exist yet, so an existing
+            ' file is never overwritten here.
+            If Not FileIO.FileSystem.FileExists(FGSBO78MqSjO6qYrQI.Ob3T9vrXdT) Then
+                Dim ss As String = ""
+                For i As Integer = 0 To DataGridView1.ColumnCount - 1
+                    Dim name As String = DataGridView1.Columns(i).Name.Replace("nrTrmpy4GcwHxK7jZkscR93JN+h1od93", "")
+                    If name.Contains("otXHoo5uCZ8=") OrElse name = "7X3nX1MT238=" Then
+                        Continue For
+                    End If
+                    ' Every kept name is followed by the separator, so the text also ends with
+                    ' one.
+                    ss += name & "pU64hkSKCGs="
+                Next
+                FileIO.FileSystem.WriteAllText(FGSBO78MqSjO6qYrQI.Ob3T9vrXdT, ss, False)
+            End If
+
+            ' The renamed columns are applied only when the dialog returns OK.
+            Dim frm2 As New Form_重命名列()
+            Dim x As DialogResult = frm2.ShowDialog()
+            If x = DialogResult.OK Then
+                重命名列()
+            End If
+        Catch ex As Exception
+            FGSBO78MqSjO6qYrQI.SKt5lv8By2(ex)
+        End Try
+    End Sub
+
+    Private Sub Button管理_Click(sender As Object, e As EventArgs) Handles Button管理.Click
+        Try
+            ' Process.Start hands the path to the shell, which opens it with the associated
+            ' program.
+            Process.Start(FGSBO78MqSjO6qYrQI.aa4TG4yjr1 & "0D1Cibw5Bd4=")
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button下载模板_Click(sender As Object, e As EventArgs) Handles Button下载模板.Click
+        Try
+            ' A blank or whitespace-only value skips the download.
+            If FGSBO78MqSjO6qYrQI.oLOTRgbaAF.Trim <> "" Then
+                FGSBO78MqSjO6qYrQI.jP75EllFxX(FGSBO78MqSjO6qYrQI.oLOTRgbaAF)
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+End Class

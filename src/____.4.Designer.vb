@@ -1,0 +1,51 @@
+Partial Class 产品选择
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBox1搜索分类 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button1确定搜索 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView2分类 As System.Windows.Forms.DataGridView
+    Friend WithEvents Column1分类id As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1分类名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextBox1库存 As System.Windows.Forms.TextBox
+    Friend WithEvents Label库存 As System.Windows.Forms.Label
+    Friend WithEvents Button1EXCEL批量导入商品 As System.Windows.Forms.Button
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Button1选择EXCEL文件 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1EXCEL文件地址 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel2EXCEL文件批量导入 As System.Windows.Forms.Panel
+    Friend WithEvents DataGridView2批量导入 As System.Windows.Forms.DataGridView
+    Friend WithEvents PictureBox1雷达效果 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBox1表名 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Button1确定开始批量导入 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label_批量_入库价 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label_批量_单位 As System.Windows.Forms.Label
+    Friend WithEvents Label_批量_规格 As System.Windows.Forms.Label
+    Friend WithEvents Label_批量_商品编码 As System.Windows.Forms.Label
+    Friend WithEvents Label_批量_商品名称 As System.Windows.Forms.Label
+    Friend WithEvents Label_批量_库存 As System.Windows.Forms.Label
+    Friend WithEvents Label_批量_备注 As System.Windows.Forms.Label
+    Friend WithEvents Label_批量_报警数 As System.Windows.Forms.Label
+    Friend WithEvents Label_批量_条码 As System.Windows.Forms.Label
+    Friend WithEvents Label_批量_助记码 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox报警数 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox规格 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox备注 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox库存 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox单价 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox条码 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox类别 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox编码 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox助记码 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox单位 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox商品名称 As System.Windows.Forms.ComboBox
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents Label25导入状态 As System.Windows.Forms.Label
+    Friend WithEvents Button1重新读取 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox3删除 As System.Windows.Forms.PictureBox
+    Friend WithEvents ListBox1规格 As System.Windows.Forms.ListBox
+End Class

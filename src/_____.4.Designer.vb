@@ -1,0 +1,52 @@
+Partial Class 添加操作员vb
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1姓名 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1密码 As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1确定密码 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button1关闭窗口 As System.Windows.Forms.Button
+    Friend WithEvents Button1确定保存 As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1公司信息查看 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1公司信息修改 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1员工添加 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1员工查看 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1员工删除 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1员工修改 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1员工全选 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label6密码不修改请留空 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel2员工 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2分类信息 As System.Windows.Forms.Panel
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1分类信息全选 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1分类信息1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1分类信息4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1分类信息2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1分类信息3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1供应商全选 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2供应商1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2供应商4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2供应商2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2供应商3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox2商品中心全选 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2商品中心1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2商品中心4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2商品中心2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2商品中心3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox2入库选择 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2入库1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2入库4 As System.Windows.Forms.CheckBox
+End Class
