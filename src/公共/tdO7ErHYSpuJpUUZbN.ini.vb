@@ -1,0 +1,51 @@
+' tdO7ErHYSpuJpUUZbN：错误处理 和 FGSBO78MqSjO6qYrQI 的错误日志、设置文件、路径和格式部分（其他成员在别的文件）。
+Namespace Global.tdO7ErHYSpuJpUUZbN
+    Public Module 错误处理
+        Public Sub 记录异常(ByVal ex As Object)
+            norrivan.写入错误日志(ex)
+        End Sub
+        Public Sub 记录Sql(ByVal sql As String)
+            norrivan.写入错误日志("", sql)
+        End Sub
+    End Module
+
+    Partial Public Module FGSBO78MqSjO6qYrQI
+        Public Sub SKt5lv8By2(ByVal ex As Object)
+            norrivan.写入错误日志(ex)
+        End Sub
+        Public Function Ekv5u2FXxV(ByVal 节 As String, ByVal 键 As String, ByVal 默认值 As String, ByVal 文件 As String) As String
+            Return norrivan.读取INI(节, 键, 默认值, 文件)
+        End Function
+        Public Sub g4f5Ifkvbo(ByVal 节 As String, ByVal 键 As String, ByVal 值 As Object, ByVal 文件 As String)
+            norrivan.写入INI(节, 键, 值, 文件)
+        End Sub
+        Public ReadOnly Property ODLTy0Thr5 As String
+            Get
+                Return norrivan.配置文件路径()
+            End Get
+        End Property
+        Public ReadOnly Property zmQTXgbRN7 As String
+            Get
+                Return Application.StartupPath
+            End Get
+        End Property
+        Public ReadOnly Property Ob3T9vrXdT As String
+            Get
+                Return norrivan.文件重命名列
+            End Get
+        End Property
+        Public ReadOnly Property zvmTSYtMvH As String
+            Get
+                Return norrivan.数字格式模块.金额格式
+            End Get
+        End Property
+        Public ReadOnly Property xlpTANSPKe As String
+            Get
+                Return norrivan.数字格式模块.金额格式
+            End Get
+        End Property
+        Public Function via5RNDgsr(ByVal 数 As Object) As String
+            Return norrivan.格式化金额(数)
+        End Function
+    End Module
+End Namespace
