@@ -359,7 +359,7 @@ dddd:
             PictureBox1雷达效果.Visible = False
             读取分类()
             读取数据("")
-            Button显示产品中心_Click(Button1产品中心, Nothing)
+            Button1产品中心_Click(Button1产品中心, Nothing)
         Catch ex As Exception
             错误提示(ex)
 

@@ -145,7 +145,7 @@ Partial Public Class Form_利润分析
         End Try
     End Sub
 
-    Private Sub 综合查询信息_初始化(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub 综合查询信息_初始化(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
 

@@ -90,14 +90,14 @@ Partial Public Class Form1
             If 父控件 = "客户列表" Then
                 Button1入库信息.Visible = False
                 PictureBox1入库信息关闭.Visible = False
-                入库信息导航(Nothing, Nothing)
+                Button1入库信息_Click(Nothing, Nothing)
             ElseIf 父控件 = "出库信息" Then
                 Button1出库信息.Visible = False
                 PictureBox1入库信息关闭.Visible = False
                 If Button1入库信息.Visible = False Then
-                    入库信息导航(Nothing, Nothing)
+                    Button1入库信息_Click(Nothing, Nothing)
                 Else
-                    出库信息导航(Nothing, Nothing)
+                    Button1出库信息_Click(Nothing, Nothing)
                 End If
             ElseIf 父控件 = "进出汇总" Then
                 Button1进出汇总.Visible = False
@@ -106,9 +106,9 @@ Partial Public Class Form1
                     Button1出库信息_Click(Nothing, Nothing)
                 Else
                     If Button1入库信息.Visible = False Then
-                        入库信息导航(Nothing, Nothing)
+                        Button1入库信息_Click(Nothing, Nothing)
                     Else
-                        出库信息导航(Nothing, Nothing)
+                        Button1出库信息_Click(Nothing, Nothing)
                     End If
                 End If
             ElseIf 父控件 = "库存报警" Then
@@ -123,9 +123,9 @@ Partial Public Class Form1
                         Button1出库信息_Click(Nothing, Nothing)
                     Else
                         If Button1入库信息.Visible = False Then
-                            入库信息导航(Nothing, Nothing)
+                            Button1入库信息_Click(Nothing, Nothing)
                         Else
-                            出库信息导航(Nothing, Nothing)
+                            Button1出库信息_Click(Nothing, Nothing)
                         End If
                     End If
                 End If
@@ -140,9 +140,9 @@ Partial Public Class Form1
                         Button1出库信息_Click(Nothing, Nothing)
                     Else
                         If Button1入库信息.Visible = False Then
-                            入库信息导航(Nothing, Nothing)
+                            Button1入库信息_Click(Nothing, Nothing)
                         Else
-                            出库信息导航(Nothing, Nothing)
+                            Button1出库信息_Click(Nothing, Nothing)
                         End If
                     End If
                 End If

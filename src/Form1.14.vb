@@ -377,7 +377,7 @@ Partial Public Class Form1
                     Dim 商品编号 As String = row("商品编号").ToString
                     ' Invoke adds each row on the UI thread. The 10 ms pause per row means 500
                     ' rows take at least 5 s.
-                    Me.Invoke(New 库存报警行委托(AddressOf 添加库存报警行), cell分类id, 量词, 报警数量, 入库总价, 分类id, 商品简称, CDbl(辅助库存).ToString(数量显示格式), CDbl(单位数量).ToString(数量显示格式), 仓库查询, 数量, 数量2, 附加信息, 商品编号)
+                    Me.Invoke(New 库存报警行委托(AddressOf ky4HjuBijs), cell分类id, 量词, 报警数量, 入库总价, 分类id, 商品简称, CDbl(辅助库存).ToString(数量显示格式), CDbl(单位数量).ToString(数量显示格式), 仓库查询, 数量, 数量2, 附加信息, 商品编号)
                     Thread.Sleep(10)
 
                 Next

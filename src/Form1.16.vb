@@ -228,7 +228,7 @@ Partial Public Class Form1
 
                     End If
 
-                    Me.Invoke(New OutStringValue(AddressOf AddInventoryRow), _
+                    Me.Invoke(New OutStringValue(AddressOf 读取一行数据库存盘点合计), _
                                       shangpingming_is_Cancellation _
                                      , yuandanliangString2 _
                                      , pici_is _

@@ -20,7 +20,7 @@ Partial Public Class Form1
             showerror(ex)
         End Try
     End Sub
-    Private Sub 联系我们_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel1联系我们.Click
+    Private Sub 联系我们_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel1联系我们.Click, ToolStripStatusLabel1振剑软件.Click
         Try
             打开网站(网站)
         Catch ex As Exception

@@ -46,14 +46,14 @@ Partial Public Class Form1
         Try
             ' Enter runs the same search as the button; sender and args are Nothing, so that
             ' handler must not use them.
-            If e.KeyChar = ChrW(13) Then 入库商品方式搜索_Click(Nothing, Nothing)
+            If e.KeyChar = ChrW(13) Then Button1入库商品方式搜索_Click(Nothing, Nothing)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub TextBox1入库_查询条件_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1入库_查询条件.KeyPress
         Try
-            If e.KeyChar = ChrW(13) Then 入库查询_Click(Nothing, Nothing)
+            If e.KeyChar = ChrW(13) Then 开始查询_Click(Nothing, Nothing)
         Catch ex As Exception
         End Try
     End Sub
@@ -155,7 +155,7 @@ Partial Public Class Form1
     ''' Runs on each detection tick; a found key clears the failure count so only consecutive misses
     ''' add up.
     ''' </summary>
-    Private Sub 检测加密锁(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub 检测加密锁(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer验证加密锁.Tick
         Try
             加密锁返回值 = RY3_Find(加密锁厂商ID, 加密锁数量)
             ' Only a zero return counts as the key being present; any other value starts the alert
@@ -166,27 +166,27 @@ Partial Public Class Form1
                 ToolStripStatusLabel小狗.Visible = True
             Else
                 ' Detection pauses while the alert is pending; 加密锁未找到报警 turns it back on.
-                Timer加密锁检测.Enabled = False
+                Timer验证加密锁.Enabled = False
                 ToolStripStatusLabel小狗.Visible = False
                 PictureBox加密锁.Visible = False
-                Timer加密锁报警.Interval = 100
-                Timer加密锁报警.Enabled = True
+                Timer未检测到加密锁提示.Interval = 100
+                Timer未检测到加密锁提示.Enabled = True
             End If
         Catch ex As Exception
             公共模块.记录错误(ex)
         End Try
     End Sub
 
-    Private Sub 加密锁未找到报警(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub 加密锁未找到报警(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer未检测到加密锁提示.Tick
         Try
             ' Stopped before the modal message box so it cannot fire again while the box is open;
             ' each failed check gives one alert.
-            Timer加密锁报警.Enabled = False
+            Timer未检测到加密锁提示.Enabled = False
             MsgBox(公共模块.解密字符串("", 公共模块.获取密钥("")), MsgBoxStyle.OkOnly)
             ' Detection restarts only after the user dismisses the message, so the two timers
             ' alternate rather than overlap.
-            Timer加密锁检测.Enabled = True
-            Timer加密锁检测.Interval = 5000
+            Timer验证加密锁.Enabled = True
+            Timer验证加密锁.Interval = 5000
             加密锁失败次数 += 1
             ' The count is reset only by a successful find, so the eleventh consecutive missed
             ' check, after its message is dismissed, ends the program.
@@ -238,13 +238,13 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub 检查即将过期商品(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub 检查即将过期商品(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1商品过期.Tick
         Dim 过期数据 As DataTable
         Dim 查询条件 As String
         Dim frm As Form2_即将过期商品
         Try
             ' The timer is stopped first, so an early exit or an error below still leaves it off.
-            Timer即将过期提醒.Enabled = False
+            Timer1商品过期.Enabled = False
             If Not 公共模块.检查权限(0, 公共模块.当前用户权限) Then
                 Exit Sub
             End If

@@ -5,13 +5,13 @@ Imports System.Web.Security
 Partial Public Class Form1
     Inherits Form
 
-    Private Sub Form1_Load(sender As Object, e As System.EventArgs)
+    Private Sub Form1_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         Try
             '禁止同时重复启动相同程序
             If UBound(Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName)) > 0 Then
-                MainWindow.Visible = False
-                MainWindow.Dispose()
+                Me.Visible = False
+                Me.Dispose()
                 Dim f As New Form2_程序已启动
                 f.ShowDialog()
             End If
@@ -267,7 +267,11 @@ Partial Public Class Form1
             Catch ex As Exception
             End Try
 
-            LockResult = RY3_Find(VendorId, LockCount)
+            Try
+                LockResult = RY3_Find(VendorId, LockCount)
+            Catch ex As DllNotFoundException
+                LockResult = RY_NOT_FOUND '没有加密锁的驱动库，就是没有加密锁
+            End Try
             If LockResult = 0 Then
                 Dim h As Integer = CInt(RY3_Open(LockHandle, 1))
                 If h = 0 Then
@@ -1188,8 +1192,8 @@ Partial Public Class Form1
                     ExpiryAlert = CBool(ReadIni("", "Af5Tm5LaCU", "", IniFile).ToString)
                     Me.即将过期商品ToolStripMenuItem.Visible = ExpiryAlert
                     If ExpiryAlert Then
-                        TimerExpiry.Interval = 10000
-                        TimerExpiry.Enabled = True
+                        Timer1商品过期.Interval = 10000
+                        Timer1商品过期.Enabled = True
                     End If
                 End If
 
@@ -1490,8 +1494,8 @@ Partial Public Class Form1
                 IsTime = True
 
                 If 加密锁 Then
-                    TimerLock.Interval = 20000
-                    TimerLock.Enabled = True
+                    Timer验证加密锁.Interval = 20000
+                    Timer验证加密锁.Enabled = True
                 End If
 
                 Control.CheckForIllegalCrossThreadCalls = False

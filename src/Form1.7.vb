@@ -313,14 +313,13 @@ Partial Public Class Form1
                 Dim polygonPoints As Point = New Point(tabPageRect.X, 7)
                 e.Graphics.DrawImage(aa, polygonPoints)
             End Using
-            e.Graphics.Dispose()
         Catch ex As Exception
 
         End Try
 
     End Sub
 
-    Private Sub CloseTab(sender As Object, e As MouseEventArgs)
+    Private Sub CloseTab(sender As Object, e As MouseEventArgs) Handles TabControl1.MouseDown
         Try
             If Not String.IsNullOrEmpty((Me.TabControl1.SelectedTab.Text)) Then
                 If Me.TabControl1.SelectedTab.Text = "首页" Then
@@ -352,7 +351,7 @@ Partial Public Class Form1
     ''' The tray setting is read again on every resize; if it is missing or unreadable, the
     ''' window minimizes to the taskbar as usual.
     ''' </summary>
-    Private Sub Form1_Resize(sender As Object, e As EventArgs)
+    Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         Try
             Dim 最小化缩小图标 As Boolean = False
             Try

@@ -60,7 +60,7 @@ Partial Public Class Form1
 #Region "菜单按钮开始"
 
 #Region "公司资料"
-    Private Sub 公司信息_Click(sender As Object, e As EventArgs)
+    Private Sub 公司信息_Click(sender As Object, e As EventArgs) Handles Label1公司名称.Click
         Try
             If 判断_用户权限(0, _窗体列表_公司资料) = False Then Exit Sub
             Dim tmp As 公司资料

@@ -200,7 +200,7 @@ Partial Public Class 入库单
 
 #Region "**********系统菜单和按钮事件**********"
 
-    Private Sub Button1打印预览_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1打印预览_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         Try
 
@@ -272,7 +272,7 @@ Partial Public Class 入库单
     End Sub
 
 
-    Private Sub 入库单_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub 入库单_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         Try
 
@@ -339,7 +339,7 @@ Partial Public Class 入库单
 
     End Sub
 
-    Private Sub 入库单_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub 入库单_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         Try
 
@@ -355,12 +355,12 @@ Partial Public Class 入库单
                 If (e.Modifiers = System.Windows.Forms.Keys.Shift And e.KeyCode = System.Windows.Forms.Keys.N) Then
 
                     ' The sender tells Button1保存_Click which save button the shortcut stands for.
-                    Button1保存_Click(Button1保存新增, Nothing)
+                    Button保存_Click(Button1保存新增, Nothing)
 
                 End If
                 If (e.Modifiers = System.Windows.Forms.Keys.Shift And e.KeyCode = System.Windows.Forms.Keys.S) Then
 
-                    Button1保存_Click(Button1保存关闭, Nothing)
+                    Button保存_Click(Button1保存关闭, Nothing)
 
                 End If
 

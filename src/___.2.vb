@@ -11,7 +11,7 @@ Partial Public Class 入库单
     ''' </summary>
     Public Sub 生成编码()
         Dim dt_max As DataTable = Sql.取表("select max(单据编号) from 入库单")
-        If dt_max.Rows.Count > 0 Then
+        If dt_max.Rows.Count > 0 AndAlso Not IsDBNull(dt_max.Rows(0).Item(0)) Then
             ' The column name is the text of the select expression, so this key must change if the
             ' query does.
             Dim iu As String = dt_max.Rows(0).Item("max(单据编号)") + 1

@@ -7,7 +7,7 @@ Partial Public Class 入库单
     ''' Form setup on first show runs in this order: settings, view or new mode, alert pre-fill,
     ''' then column visibility, widths and order.
     ''' </summary>
-    Private Sub 入库单_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub 入库单_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
 
         Try

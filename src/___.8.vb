@@ -170,7 +170,7 @@ Partial Public Class 入库单
                     str = "请选择客户或供应商"
                 End If
                 MsgBox(str)
-                Button1下拉_Click(Button1下拉, Nothing)
+                TextBox1供应商_Click(Button1下拉, Nothing)
                 Exit Sub
 
             ElseIf TextBox1数量.Text.Trim = "" Or TextBox1数量.Text.Trim = "0" Then

@@ -1286,7 +1286,7 @@ Partial Class 入库单
         '
         Me.Column1自动选择商品_图片.HeaderText = "图片"
         Me.Column1自动选择商品_图片.Image = Global.norrivan.My.Resources.Resources.nopic
-        Me.Column1自动选择商品_图片.Name = "Column1自动选择商品_图片"
+        Me.Column1自动选择商品_图片.Name = "快递单打印数量"
         Me.Column1自动选择商品_图片.ReadOnly = True
         Me.Column1自动选择商品_图片.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.Column1自动选择商品_图片.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
@@ -1504,7 +1504,7 @@ Partial Class 入库单
         Me.Column1商品图片.HeaderText = "图片"
         Me.Column1商品图片.Image = Global.norrivan.My.Resources.Resources.nopic
         Me.Column1商品图片.ImageLayout = System.Windows.Forms.DataGridViewImageCellLayout.Stretch
-        Me.Column1商品图片.Name = "Column1商品图片"
+        Me.Column1商品图片.Name = "快递单打印"
         Me.Column1商品图片.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.Column1商品图片.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
         '

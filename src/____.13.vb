@@ -50,7 +50,7 @@ Partial Public Class 产品选择
             异常上报(ex)
         End Try
     End Sub
-    Private Sub 产品选择_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub 产品选择_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         Try
             ' The pending IDs are returned with OK only when the pending list is visible or only

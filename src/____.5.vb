@@ -12,7 +12,7 @@ Partial Public Class 产品选择
     Dim CurrentPage As Integer
     Dim TotalPages As Integer
     Dim SelectableRow As Boolean
-    Dim buildStr As String
+    Dim buildStr As String = ""
 
     Sub 读取数据(ByVal sqlstr As String)
         Try
@@ -25,6 +25,7 @@ Partial Public Class 产品选择
             If buildStr.Trim <> "" Then
                 sqlstr = buildStr.Trim
             End If
+            If sqlstr.Trim = "" Then sqlstr = "1=1"
 
 
             Try
@@ -47,7 +48,7 @@ Partial Public Class 产品选择
             Dim 总批发 As Double = 0.0
             Dim 当前库存 As Double = 0.0
             Dim 每页行数 As Integer = TextBox1每页商品数.Text.Trim
-            Dim 总数sql As String = "select * from T产品 " & sqlstr
+            Dim 总数sql As String = "select * from T产品 where " & sqlstr
             Dim 总数 As DataTable = 从数据库取出记录(总数sql)
             TotalPages = 总数.Rows.Count \ 每页行数
             If 总数.Rows.Count > 每页行数 Then

@@ -162,7 +162,7 @@ Partial Public Class 产品选择
 
 #End Region
 
-    Private Sub 刷新合计宽度(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub 刷新合计宽度(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Resize
         Try
             合计宽度()
         Catch ex As Exception

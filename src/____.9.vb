@@ -210,8 +210,8 @@ Partial Public Class 产品选择
                 读取列记录()
             End If
 
-            计时器1.Interval = 800
-            计时器1.Enabled = True
+            Timer1.Interval = 800
+            Timer1.Enabled = True
             ' The checks run 1-then-0 so each load moves ReadColumnCount one step only: 0 becomes
             ' 1, 1 becomes 2, and 2 stays 2. Testing 0 first would take 0 straight to 2.
             If ReadColumnCount = 1 Then

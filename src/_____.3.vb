@@ -8,7 +8,7 @@ Partial Public Class 添加操作员vb
     ''' Fills the form from the stored operator row when in edit mode; with 员工是否修改 False only the
     ''' form refresh runs. Boxes are only ever ticked here, never cleared, except profit analysis.
     ''' </summary>
-    Private Sub 读取操作员权限(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub 读取操作员权限(ByVal e As Object, ByVal o As System.EventArgs) Handles MyBase.Load
         Try
             api_pck.jglw.SendMessageA(Me.Handle, 11, False, 0)
             Me.Refresh()

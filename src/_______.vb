@@ -292,7 +292,7 @@ Partial Public Class 产品选择
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1_快速添加_类别名称.KeyPress
         Try
             If e.KeyChar = Chr(13) Then
                 Me.Button1添加类别_Click(Me.Button1添加类别, Nothing)

@@ -34,7 +34,7 @@ Module 公用函数
         Try
             If 数据库类型 = "OleDb" Then
 
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\db\用品仓库管理系统.mdb;jet oledb:database password=YOUR_DB_PASSWORD"
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DataPath & "\Excel.exe;jet oledb:database password=YOUR_DB_PASSWORD"
 
             ElseIf 数据库类型 = "Sql" Then
                 Return Sql连接字符串

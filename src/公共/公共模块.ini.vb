@@ -1,5 +1,7 @@
 ' 公共模块：错误日志、提示、设置文件、路径和格式部分（其他成员在别的文件）。
 Partial Public Class 公共模块
+    ' 导航动画开关：关掉导航蝴蝶时设为 False。
+    Public Shared 显示导航动画 As Boolean = True
     Public Shared ReadOnly Property 金额格式 As String
         Get
             Return 数字格式模块.金额格式

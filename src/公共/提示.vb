@@ -10,7 +10,12 @@ Public Module 提示模块
             气泡.Show(消息, c, 0, c.Height, 3000)
             c.Focus()
         Else
-            If 托盘图标 Is Nothing Then 托盘图标 = New NotifyIcon With {.Icon = SystemIcons.Information}
+            If 托盘图标 Is Nothing Then
+                托盘图标 = New NotifyIcon With {.Icon = SystemIcons.Information}
+                ' 程序退出时收起托盘图标；Mono 在进程结束时终结未释放的 NotifyIcon 会崩溃，所以不留给终结器。
+                GC.SuppressFinalize(托盘图标)
+                AddHandler Application.ApplicationExit, Sub() 托盘图标.Dispose()
+            End If
             托盘图标.Visible = True
             托盘图标.ShowBalloonTip(3000, Application.ProductName, 消息, ToolTipIcon.Info)
         End If

@@ -4,7 +4,7 @@ Public Module 程序路径模块
 
     ' 程序目录下的文件或子目录；名称为 "" 时即程序目录本身加分隔符。
     Public Function 程序文件(ByVal 名称 As String) As String
-        Return IO.Path.Combine(Application.StartupPath, 名称)
+        Return Application.StartupPath & IO.Path.DirectorySeparatorChar & 名称
     End Function
 
     ' 通用设置文件（INI）

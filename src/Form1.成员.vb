@@ -1,0 +1,134 @@
+' Form1 的本窗体成员：代码里用到而各部分文件没有声明的字段、表名列名常量、以及几个只被调用的处理程序。
+Partial Public Class Form1
+
+    ' 入库信息的表名列名与 SQL 片段（取代码中可见 SQL 的写法；看不到的留空）
+    Dim 入库时间 As String = "单据日期"
+    Dim m1_strTableName As String = ""
+    Dim 单位选择 As String = ""
+    Dim 客户 As String = "#"
+    Dim 供货 As String = "'"
+    Dim 类型编号 As String = "商品分类"
+    Dim File_类型coad As String = ""
+    Dim 客户类型标识 As String = ""
+    Dim 单据付款期限 As String = ""
+    Dim 单据类型选项 As Integer = 0
+    Dim NameMark As String = ""
+    Dim KeyColumn As String = ""
+
+    ' Form1_Load 的启动状态
+    Dim IsLoadOK As Boolean
+    Dim IsTime As Boolean
+    Dim ShowNavigation As Boolean
+    Dim SettingFlagA As Boolean
+    Dim SettingFlagB As Boolean
+    Dim SettingFlagC As Boolean
+    Public NetUserName As String = ""
+    Public RetryConnect As Boolean
+    Public print正在修改 As Boolean
+    Public 自定义费用启用状态 As String = ""
+
+    ' 供应商窗体关闭后要求转到入库/出仓
+    Public 供应商_向入库发送消息 As Boolean
+    Public 客户中心_向出仓发送消息 As Boolean
+
+    ''' <summary>刷新当前视图：重新执行当前出入库列表的查询。</summary>
+    Private Sub ToolStripButton1刷新_Click(sender As Object, e As EventArgs)
+        Try
+            If TabControl1.SelectedTab Is TabPage1商品入库信息 Then 入库信息(入库信息SQLBack)
+        Catch ex As Exception
+            出错处理(ex)
+        End Try
+    End Sub
+
+    ''' <summary>在 入库单 中打开订单列表当前行的单据详细。</summary>
+    Private Sub 出库详细窗体_双击(sender As Object, e As EventArgs)
+        Try
+            Dim id As Integer = DataGridView1入库.CurrentRow.Cells("入库id").Value.ToString
+            If id > 0 Then
+                Dim f As New 入库单
+                f.状态 = SMtphdQBK6
+                f.查看详细 = True
+                f.查看详细ID = id
+                If f.ShowDialog() = DialogResult.OK Then 入库信息(入库信息SQLBack)
+            End If
+        Catch ex As Exception
+            出错处理(ex)
+        End Try
+    End Sub
+
+    ''' <summary>显示库存报警当前行的商品（其出入库历史记录）。</summary>
+    Private Sub DataGridView1库存报警查看(sender As Object, e As EventArgs)
+        Try
+            Dim id As Integer = DataGridView1库存报警.CurrentRow.Cells("列id").Value.ToString
+            If id > 0 Then
+                Dim f As New 商品详细历史记录
+                f.商品ID = id
+                f.ShowDialog()
+            End If
+        Catch ex As Exception
+            出错处理(ex)
+        End Try
+    End Sub
+
+#Region "未接处理的控件事件"
+    Private Sub Button1入库Execl导出_Click(sender As Object, e As EventArgs) Handles Button1入库Execl导出.Click
+        Try
+            If TabControl1入库选项卡.SelectedTab Is TabPage1按商品方式查看 Then
+                将DGV中内容转化为Excel(DataGridView1入库商品列表, DataGridView1入库商品列表_合计)
+            Else
+                将DGV中内容转化为Excel(DataGridView1入库, DataGridView1入库合计)
+            End If
+        Catch ex As Exception
+            弹出错误提示(ex)
+        End Try
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Try
+            将DGV中内容转化为Excel(DataGridView1库存报警, DataGridView1库存报警合计)
+        Catch ex As Exception
+            弹出错误提示(ex)
+        End Try
+    End Sub
+
+    Private Sub Button2报警打印_Click(sender As Object, e As EventArgs) Handles Button2报警打印.Click
+        Try
+            Dim 打印 As New DgPrint.PrintService
+            打印.Print(DataGridView1库存报警, "库存报警")
+        Catch ex As Exception
+            弹出错误提示(ex)
+        End Try
+    End Sub
+
+    Private Sub PictureBox1小鸟_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox1小鸟.MouseEnter
+        Label9小鸟提示.Visible = True
+    End Sub
+
+    Private Sub PictureBox1小鸟_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox1小鸟.MouseLeave
+        Label9小鸟提示.Visible = False
+    End Sub
+
+    Private Sub ToolStripButton1程序设置_Click(sender As Object, e As EventArgs) Handles ToolStripButton1程序设置.Click
+        ToolStripButton1程序设置.ShowDropDown()
+    End Sub
+
+    Private Sub ToolStripStatusLabel1公告_Click(sender As Object, e As EventArgs) Handles ToolStripStatusLabel1公告.Click
+        Try
+            打开网站(Main_Public.公告网址)
+        Catch ex As Exception
+            showerror(ex)
+        End Try
+    End Sub
+
+    Private Sub ToolStripStatusLabel1硬盘号_Click(sender As Object, e As EventArgs) Handles ToolStripStatusLabel1硬盘号.Click
+        InputBox("机器码", "机器码", sys注册信息.机器码)
+    End Sub
+
+    Private Sub NotifyIcon1_DoubleClick(sender As Object, e As EventArgs) Handles NotifyIcon1.DoubleClick
+        Show()
+        WindowState = FormWindowState.Normal
+        Activate()
+    End Sub
+#End Region
+
+End Class

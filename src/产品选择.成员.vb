@@ -1,0 +1,88 @@
+Partial Public Class 产品选择
+    Inherits System.Windows.Forms.Form
+
+    ' 产品选择 自己调用但没有声明的成员：标志、设置、线程和 Invoke 的目标。
+
+    Public 数据已更改 As Boolean
+    Dim 是否启用显示库存 As Boolean
+    Dim 允许负库存出库 As Boolean
+    Dim 库存管理 As String = ""
+    Dim IsHbr As Boolean
+    Dim IsWinForm As Boolean
+    Dim SqlStrAndReads As String = IniFile
+
+    ' 编辑模式 是 修改选中商品 打开的修改状态（编辑商品开关），当前索引 是被修改商品的 ID（被选ID）。
+    Private Property 编辑模式 As Boolean
+        Get
+            Return 编辑商品开关
+        End Get
+        Set(value As Boolean)
+            编辑商品开关 = value
+        End Set
+    End Property
+
+    Private ReadOnly Property 当前索引 As Integer
+        Get
+            Return 被选ID
+        End Get
+    End Property
+
+    ' 批量导入：库存模式（CjpPYIwPHv）时按 ID 增加库存；用户点“停止导入”（QJUPMMQ2If）时结束。
+    Private ReadOnly Property 停止批量导入 As Boolean
+        Get
+            Return CjpPYIwPHv
+        End Get
+    End Property
+
+    Private ReadOnly Property bStopCollectData As Boolean
+        Get
+            Return QJUPMMQ2If
+        End Get
+    End Property
+
+    Private Sub 产品选择_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            DataGridView1合计.Rows.Add()
+            加载分类下拉(Me.ComboBox1单位, 0, "单位")
+            加载分类下拉(Me.ComboBox1规格, 0, "规格")
+            加载分类下拉(Me.ComboBox1类别, 0, "类别")
+            读取分类()
+            读取数据("")
+            装载页面完成 = True
+            允许搜索 = True
+        Catch ex As Exception
+            报错(ex)
+        End Try
+    End Sub
+
+    ' 翻页按钮的线程：读 HXHPuOssDQ 那一页，记下总页数。
+    Public Sub 读取分页数据()
+        CurrentPage = HXHPuOssDQ
+        读取数据(SearchOrder)
+        QYPPIV33mL = TotalPages
+    End Sub
+
+    Public Sub 加载产品图片()
+        读取分页数据()
+    End Sub
+
+    ' 读取数据 每读到一行，按表格的列顺序加一行。
+    Public Sub 添加行(ByVal ID As String, ByVal 编码 As String, ByVal 产品图片 As Image, ByVal 名称 As String, ByVal 助记码 As String, ByVal 分类 As String, ByVal 过期时间 As String, ByVal 规格 As String, ByVal 库存 As String, ByVal 单位 As String, ByVal 单价 As Double, ByVal 出库价 As Double, ByVal 条码 As String, ByVal 报警数 As String, ByVal 备注 As String, ByVal 自定义1 As String, ByVal 自定义2 As String, ByVal 自定义3 As String, ByVal 自定义4 As String, ByVal 自定义5 As String, ByVal 自定义6 As String)
+        DataGridView1.Rows.Add(ID, 编码, 产品图片, 名称, 助记码, 分类, 过期时间, 规格, 单位, 库存, 单价, Val(库存) * 单价, 出库价, Val(库存) * 出库价, 条码, 报警数, 备注, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5, 自定义6)
+    End Sub
+
+    Private Sub 禁止选择行()
+        DataGridView1.Enabled = False
+    End Sub
+
+    Private Sub 显示行内容()
+        PictureBox1进度条.Visible = False
+        ProgressBar进度77.Visible = False
+        合计宽度()
+    End Sub
+
+    Private Sub FillColor()
+        DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.AliceBlue
+    End Sub
+
+End Class

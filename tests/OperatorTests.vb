@@ -1,0 +1,47 @@
+' Operators (issue 14): 员工信息.修改操作员_Click (src/____.15.vb:90-110) opens 添加操作员vb with 员工是否修改 and
+' 员工修改id set; its Load reads that operator's row from 11操作员信息 and ticks the rights the row grants.
+Imports LxteF16QD7ZyjxAJge
+
+Public Class OperatorTests
+
+    Private ReadOnly 库 As String
+
+    Public Sub New()
+        库 = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
+        If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
+    End Sub
+
+    <Fact>
+    Public Sub 修改已有操作员时显示其权限()
+        Dim 姓名 As String = "测试" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim id As Long
+        Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
+            Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
+            cmd.CommandText = "insert into [11操作员信息] (姓名, 公司信息, 员工) values (@a, '1,,1', '1,,1,'); select last_insert_rowid()"
+            cmd.Parameters.AddWithValue("@a", 姓名)
+            id = CLng(cmd.ExecuteScalar())
+        End Using
+        Try
+            Using f As New Global.norrivan.添加操作员vb()
+                f.员工是否修改 = True
+                f.员工修改id = CInt(id)
+                f.Show()
+                Application.DoEvents()
+                Assert.Equal(姓名, f.TextBox1姓名.Text)
+                Assert.True(f.CheckBox1公司信息查看.Checked)
+                Assert.True(f.CheckBox1公司信息修改.Checked)
+                Assert.True(f.CheckBox1员工查看.Checked)
+                Assert.False(f.CheckBox1员工添加.Checked)
+                Assert.True(f.CheckBox1员工修改.Checked)
+                Assert.False(f.CheckBox1员工删除.Checked)
+            End Using
+        Finally
+            Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
+                Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
+                cmd.CommandText = "delete from [11操作员信息] where id = " & id
+                cmd.ExecuteNonQuery()
+            End Using
+        End Try
+    End Sub
+
+End Class

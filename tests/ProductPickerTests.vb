@@ -1,0 +1,33 @@
+' 产品选择 (issue 13): the product picker as 入库单 opens it (src/___.6.vb:20-37). Two products
+' double-clicked in its grid come back to the caller in 选择商品ID with OK when the user finishes.
+Public Class ProductPickerTests
+
+    <Fact>
+    Public Sub 选择模式选两个商品交回两个ID()
+        Using f As New Global.norrivan.产品选择()
+            f.GroupBox1等待添加产品ID.Visible = True
+            f.增加ToolStripMenuItem.Visible = True
+            f.商品选择 = True
+            f.Button1确定选中商品.Visible = True
+            f.Show()
+            Application.DoEvents()
+
+            ' Two rows as the form's loader adds them (读取数据 → 添加行).
+            f.添加行("11", "0011", Nothing, "螺丝", "LS", "", "", "M3", "100", "个", 0.5, 0.8, "6900011", "5", "", "", "", "", "", "", "")
+            f.添加行("12", "0012", Nothing, "螺母", "LM", "", "", "M3", "80", "个", 0.3, 0.6, "6900012", "5", "", "", "", "", "", "", "")
+
+            Dim 双击 As Reflection.MethodInfo = GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            For Each 行 As Integer In {f.DataGridView1.Rows.Count - 3, f.DataGridView1.Rows.Count - 2}
+                f.DataGridView1.CurrentCell = f.DataGridView1.Rows(行).Cells(0)
+                双击.Invoke(f.DataGridView1, {New DataGridViewCellMouseEventArgs(0, 行, 5, 5, New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))})
+            Next
+
+            f.Button1完成商品选择.PerformClick()
+            Application.DoEvents()
+
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+            Assert.Equal("11,12", f.选择商品ID)
+        End Using
+    End Sub
+
+End Class
