@@ -17,14 +17,9 @@ Public Module 文本工具模块
         Return 网页文本(网址)
     End Function
 
-    ' 两个标记之间的文本；找不到时为空。
+    ' 两个标记之间的文本，同 取设置值。
     Public Function 取中间文本(ByVal 左 As String, ByVal 右 As String, ByVal 文本 As String) As String
-        Dim 起 As Integer = 文本.IndexOf(左)
-        If 起 < 0 Then Return ""
-        起 += 左.Length
-        Dim 止 As Integer = 文本.IndexOf(右, 起)
-        If 止 < 0 Then Return ""
-        Return 文本.Substring(起, 止 - 起)
+        Return 取设置值(左, 右, 文本)
     End Function
     Public Function GetBetween(ByVal 左 As String, ByVal 右 As String, ByVal 文本 As String) As String
         Return 取中间文本(左, 右, 文本)
