@@ -201,7 +201,7 @@ Partial Public Class Form1
         Try
             Dim mForm2 As New Form2_打印出入库客户方式2
             mForm2.Text = "打印盘点单"
-            mForm2.sql语句 = sql查询语句_盘点单
+            mForm2.sql语句 = sqlstrinventoryAllstr
             mForm2.模板路径 = 运行所在目录 & "/模板文件/库存入库单.doc"
             mForm2.ShowDialog()
         Catch ex As Exception
@@ -225,11 +225,11 @@ Partial Public Class Form1
             Dim mForm2 As New Form2_打印出入库客户方式2
             ' On any other tab the print form opens with no query or template.
             If TabControl1入库选项卡.SelectedTab Is TabPage1按客户方式查看 Then
-                mForm2.sql语句 = sql查询语句_客户方式查看
+                mForm2.sql语句 = 入库信息SQL
                 mForm2.模板路径 = 运行所在目录 & "/模板文件/入库单_客户方式01.doc"
             End If
             If TabControl1入库选项卡.SelectedTab Is TabPage1按商品方式查看 Then
-                mForm2.sql语句 = sql查询语句_商品方式查看
+                mForm2.sql语句 = 入库商品方式_查询语句
                 mForm2.模板路径 = 运行所在目录 & "/模板文件/入库单_商品方式01.doc"
             End If
 

@@ -101,6 +101,10 @@ Partial Public Class Form1
         Dim frm As Form2_打印入库单2
         Try
             frm = New Form2_打印入库单2
+            ' The chosen row's document, its lines selected as 入库单 selects them for its own print;
+            ' the state is the list's kind (1 inbound, 2 outbound).
+            当前单据状态 = 出入库类型
+            当前打印sql语句 = "select * from 产品入库单 where 单据ID=" & CInt(DataGridView1入库.CurrentRow.Cells(Column1入库_ID.Index).Value) & "  order by ID asc"
             frm.状态 = 当前单据状态
             ' Only states 1 and 2 change the caption; other states keep the form's default.
             If 当前单据状态 = 1 Then frm.Text = ""

@@ -18,31 +18,31 @@ Public Class Form2_打印标签
     Dim 纸张横向纸张 As String = "横向"
     Dim 设计视图或预览 As String = "设计视图"
     ''' <summary>
-    ''' Each key keeps its current value when the INI entry is empty. A non-numeric entry throws and
+    ''' Reads what Form2_标签页面设置 writes. Each key keeps its current value when the INI entry is empty. A non-numeric entry throws and
     ''' is swallowed, so the keys after it are not read and keep their earlier values.
     ''' </summary>
     Public Sub 读取配置()
         Try
-            If 公共函数.读取INI("label_set", "landscape", "", 公共函数.配置文件路径).ToString <> "" Then
-                纸张横向纸张 = 公共函数.读取INI("label_set", "landscape", "", 公共函数.配置文件路径).ToString
+            If 公共函数.读取INI("标签页面设置", "方向", "", 公共函数.配置文件路径).ToString <> "" Then
+                纸张横向纸张 = 公共函数.读取INI("标签页面设置", "方向", "", 公共函数.配置文件路径).ToString
             End If
-            If 公共函数.读取INI("label_set", "width", "", 公共函数.配置文件路径).ToString <> "" Then
-                纸张宽度 = 公共函数.读取INI("label_set", "width", "", 公共函数.配置文件路径).ToString
+            If 公共函数.读取INI("标签页面设置", "宽度", "", 公共函数.配置文件路径).ToString <> "" Then
+                纸张宽度 = 公共函数.读取INI("标签页面设置", "宽度", "", 公共函数.配置文件路径).ToString
             End If
-            If 公共函数.读取INI("label_set", "high", "", 公共函数.配置文件路径).ToString <> "" Then
-                纸张长度 = 公共函数.读取INI("label_set", "high", "", 公共函数.配置文件路径).ToString
+            If 公共函数.读取INI("标签页面设置", "高度", "", 公共函数.配置文件路径).ToString <> "" Then
+                纸张长度 = 公共函数.读取INI("标签页面设置", "高度", "", 公共函数.配置文件路径).ToString
             End If
-            If 公共函数.读取INI("label_set", "left", "", 公共函数.配置文件路径).ToString <> "" Then
-                左边边距 = 公共函数.读取INI("label_set", "left", "", 公共函数.配置文件路径).ToString
+            If 公共函数.读取INI("标签页面设置", "左边距", "", 公共函数.配置文件路径).ToString <> "" Then
+                左边边距 = 公共函数.读取INI("标签页面设置", "左边距", "", 公共函数.配置文件路径).ToString
             End If
-            If 公共函数.读取INI("label_set", "down", "", 公共函数.配置文件路径).ToString <> "" Then
-                下边边距 = 公共函数.读取INI("label_set", "down", "", 公共函数.配置文件路径).ToString
+            If 公共函数.读取INI("标签页面设置", "下边距", "", 公共函数.配置文件路径).ToString <> "" Then
+                下边边距 = 公共函数.读取INI("标签页面设置", "下边距", "", 公共函数.配置文件路径).ToString
             End If
-            If 公共函数.读取INI("label_set", "up", "", 公共函数.配置文件路径).ToString <> "" Then
-                上边边距 = 公共函数.读取INI("label_set", "up", "", 公共函数.配置文件路径).ToString
+            If 公共函数.读取INI("标签页面设置", "上边距", "", 公共函数.配置文件路径).ToString <> "" Then
+                上边边距 = 公共函数.读取INI("标签页面设置", "上边距", "", 公共函数.配置文件路径).ToString
             End If
-            If 公共函数.读取INI("label_set", "right", "", 公共函数.配置文件路径).ToString <> "" Then
-                右边边距 = 公共函数.读取INI("label_set", "right", "", 公共函数.配置文件路径).ToString
+            If 公共函数.读取INI("标签页面设置", "右边距", "", 公共函数.配置文件路径).ToString <> "" Then
+                右边边距 = 公共函数.读取INI("标签页面设置", "右边距", "", 公共函数.配置文件路径).ToString
             End If
         Catch ex As Exception
         End Try

@@ -123,15 +123,15 @@ Partial Public Class Form_利润分析
         End Try
     End Sub
     ''' <summary>
-    ''' Before any period button is clicked, all four statements are still Nothing.
+    ''' Hands on the four queries the lists were last loaded with (Nothing before the first search).
     ''' </summary>
     Private Sub 利润分析_打印_Click(ByVal e As Object, ByVal o As System.EventArgs) Handles Button1打印.Click
         Try
             Dim Form1 As New Form_利润分析打印
-            Form1.进货支出sql语句 = 进货支出sql语句
-            Form1.出货收入sql语句2 = 出货收入sql语句2
-            Form1.自费支出sql语句 = 自费支出sql语句
-            Form1.自费收入sql语句2 = 自费收入sql语句2
+            Form1.进货支出sql语句 = sqlstr_进货支出
+            Form1.出货收入sql语句2 = eEbEW4FZU6
+            Form1.自费支出sql语句 = sqlstr_自定义费用
+            Form1.自费收入sql语句2 = TRSEqlTaA6
             Form1.ShowDialog()
         Catch ex As Exception
             自定义消息框.出错处理(ex)

@@ -276,9 +276,9 @@ Public Class Form_快递单打印
             ' A positive ID takes priority over the name. In the name branch single quotes are
             ' doubled, so a name containing an apostrophe stays inside the SQL literal.
             If 供应商或客户ID > 0 Then
-                查询语句 = "select * from Info WHere ID = " & 供应商或客户ID & 供应商或客户
+                查询语句 = "select * from Info WHere ID = " & 供应商或客户ID
             Else
-                查询语句 = "select * from Info WHere 名称 = '" & Replace(供应商或客户字段, "'", "''") & "'" & 供应商或客户
+                查询语句 = "select * from Info WHere 名称 = '" & Replace(供应商或客户字段, "'", "''") & "'"
             End If
             Dim dt As DataTable = 从SQL中读取一段信息(查询语句)
             ' Only the first matching row is used. With no row, the recipient parameters keep

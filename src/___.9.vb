@@ -104,6 +104,7 @@ Partial Public Class 入库单
             窗口入库单.单据号 = TextBox1单据编号.Text
 
             窗口入库单.日期 = Me.DateTimePicker1单据日期.Value.Year & "-" & Me.DateTimePicker1单据日期.Value.Month & "-" & Me.DateTimePicker1单据日期.Value.Day
+            ID = If(生成单据号 > 0, 生成单据号, 查看详细ID) 'the saved document, or the one opened for viewing
             窗口入库单.sql语句 = "select * from 产品入库单 where 单据ID=" & ID & "  order by ID asc"
             窗口入库单.ShowDialog()
         Catch ex As Exception
@@ -196,6 +197,7 @@ Partial Public Class 入库单
             窗口入库单.项目名称 = TextBox1项目名称.Text
             窗口入库单.单据号 = TextBox1单据编号.Text
             窗口入库单.日期 = Me.DateTimePicker1单据日期.Value.Year & "-" & Me.DateTimePicker1单据日期.Value.Month & "-" & Me.DateTimePicker1单据日期.Value.Day
+            ID = If(生成单据号 > 0, 生成单据号, 查看详细ID) 'the saved document, or the one opened for viewing
             窗口入库单.sql语句 = "select * from 产品入库单 where 单据ID=" & ID & "  order by ID asc"
             窗口入库单.ShowDialog()
 

@@ -3,7 +3,7 @@ Partial Public Class 产品选择
     Inherits Form
 
     Private 允许搜索 As Boolean
-    Private Printer1 As grproLib.GridppReport
+    Private Printer1 As New grproLib.GridppReport
 
 #Region "搜索"
     ''' <summary>
@@ -80,6 +80,8 @@ Partial Public Class 产品选择
             ' Continue only when IsHbr is true and IsWinForm is false.
             If Not (IsHbr And Not IsWinForm) Then Return
             Printer1.LoadFromFile(模板路径 & "产品信息表.grf")
+            清空报表()
+            填充导出内容()
             Printer1.PrintPreview(True)
         Catch ex As Exception
         End Try
@@ -377,7 +379,7 @@ Partial Public Class 产品选择
                     Dim 计数 As Integer = 0
                     For j As Integer = selectcount To 1 Step -1
                         '循环获取编号集合
-                        Dim 转换 As String = DataGridView1.SelectedRows(j - 1).Cells("列表_ID").Value.ToString
+                        Dim 转换 As String = DataGridView1.SelectedRows(j - 1).Cells(Column1商品ID.Index).Value.ToString
                         If Not 转换.ToString = "" Then
                             If 计数 = 0 Then
                                 打印编号 = 转换  '第一个编号
@@ -392,7 +394,7 @@ Partial Public Class 产品选择
 
                     ' With zero or one selected row the current row is printed, not the selection.
                     ' Its ID goes through Integer, so a non-numeric ID throws to ErrMsg.
-                    Dim 编号 As Integer = DataGridView1.CurrentRow.Cells("列表_ID").Value.ToString
+                    Dim 编号 As Integer = DataGridView1.CurrentRow.Cells(Column1商品ID.Index).Value.ToString
                     打印编号 = 编号
 
                 End If

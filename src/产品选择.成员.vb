@@ -7,7 +7,7 @@ Partial Public Class 产品选择
     Dim 是否启用显示库存 As Boolean
     Dim 允许负库存出库 As Boolean
     Dim 库存管理 As String = ""
-    Dim IsHbr As Boolean
+    Dim IsHbr As Boolean = True '导出所有产品信息包括图片 的开关：代码里没有关它的地方
     Dim IsWinForm As Boolean
     Dim SqlStrAndReads As String = IniFile
 

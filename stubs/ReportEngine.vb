@@ -219,6 +219,13 @@ Namespace Global.grproLib
             Dim 文档 As New PrintDocument
             文档.PrinterSettings.Copies = CShort(Printer.Copies)
             文档.DefaultPageSettings.Landscape = (Printer.PaperOrientation = GRPaperOrientation.grpoLandscape)
+            If PrintAsDesignPaper AndAlso DesignPaperWidth > 0 AndAlso DesignPaperLength > 0 Then
+                ' 按设计纸张打印：自定义纸张大小、方向（2 横向）和 Printer 的边距（Unit 1 厘米，2 英寸）。
+                Dim 换算 As Func(Of Double, Integer) = Function(v) CInt(If(Unit = 2, v, v / 2.54) * 100)
+                文档.DefaultPageSettings.PaperSize = New PaperSize("Custom", 换算(DesignPaperWidth), 换算(DesignPaperLength))
+                文档.DefaultPageSettings.Landscape = (DesignPaperOrientation = 2)
+                文档.DefaultPageSettings.Margins = New Margins(换算(Printer.LeftMargin), 换算(Printer.RightMargin), 换算(Printer.TopMargin), 换算(Printer.BottomMargin))
+            End If
             If showPrintDialog Then
                 Dim 对话框 As New PrintDialog With {.Document = 文档}
                 If 对话框.ShowDialog() <> DialogResult.OK Then Return

@@ -169,7 +169,7 @@ Public Class PrintService
                             e.Graphics.FillRectangle(New SolidBrush(Drawing.Color.LightGray), New Rectangle(CInt(Me.rowCellBounds(count)), topMargin, CInt(Me.rowCellBoundsWidth(count)), Me.headerHeight))
 
                             e.Graphics.DrawRectangle(Pens.Black, New Rectangle(CInt(Me.rowCellBounds(count)), topMargin, CInt(Me.rowCellBoundsWidth(count)), Me.headerHeight))
-                            e.Graphics.DrawString(hColumn.HeaderText, New Font(HFont, FontStyle.Bold), New SolidBrush(Color.Black), New RectangleF(CType(Me.rowCellBounds(count), Integer), topMargin, CType(Me.rowCellBoundsWidth(count), Integer), Me.headerHeight), stringFormat)
+                            e.Graphics.DrawString(hColumn.HeaderText, New Font(HFont, FontStyle.Bold), New SolidBrush(Color.Black), New PointF(CInt(Me.rowCellBounds(count)) + CInt(Me.rowCellBoundsWidth(count)) / 2, topMargin + Me.headerHeight / 2), stringFormat)
 
                             count = count + 1
                         End If
@@ -186,7 +186,7 @@ Public Class PrintService
                     If mydatagrid.Columns.Item(cell.ColumnIndex).Visible = True Then      '如果本列可见才打印
                         ' Line feeds are removed so the value stays on one line within the 22-unit
                         ' row.
-                        e.Graphics.DrawString(cell.Value.ToString.Replace(Chr(10), "").Trim, cHeaderFont, New SolidBrush(Color.Black), New RectangleF(CType(Me.rowCellBounds(colIndex), Integer), topMargin, CType(Me.rowCellBoundsWidth(colIndex), Integer), Me.RowPrintingHeight), stringFormat)
+                        e.Graphics.DrawString(cell.Value.ToString.Replace(Chr(10), "").Trim, cHeaderFont, New SolidBrush(Color.Black), New PointF(CInt(Me.rowCellBounds(colIndex)) + CInt(Me.rowCellBoundsWidth(colIndex)) / 2, topMargin + Me.RowPrintingHeight / 2), stringFormat)
 
                         e.Graphics.DrawRectangle(Pens.Black, New Rectangle(CInt(Me.rowCellBounds(colIndex)), topMargin, CInt(Me.rowCellBoundsWidth(colIndex)), Me.RowPrintingHeight))
                         colIndex = colIndex + 1
