@@ -79,9 +79,28 @@ Namespace Global.StandIn
             Dim b As New SqliteConnectionStringBuilder With {.DataSource = path, .Pooling = False}
             Dim cn As New SqliteConnection(b.ToString())
             cn.Open()
-            RegisterFunctions(cn)
+            Dim rows As RowChanges = Changes.GetOrCreateValue(cn)
+            SQLitePCL.raw.sqlite3_update_hook(cn.Handle, AddressOf rows.Changed, Nothing)
+            RegisterFunctions(cn, rows)
             Return cn
         End Function
+
+        ''' <summary>
+        ''' The rows a connection's statements, and the triggers they fire, insert, update or delete. Jet and SQL Server
+        ''' count a change made through a view and give its new row's id as @@Identity; SQLite's changes() and
+        ''' last_insert_rowid() do not once an INSTEAD OF trigger has ended, so both are taken from here.
+        ''' </summary>
+        Friend Class RowChanges
+            Public LastInsertId As Long
+            Public Count As Integer
+
+            Public Sub Changed(userData As Object, type As Integer, database As String, table As String, rowid As Long)
+                Count += 1
+                If type = SQLitePCL.raw.SQLITE_INSERT Then LastInsertId = rowid
+            End Sub
+        End Class
+
+        Private ReadOnly Changes As New System.Runtime.CompilerServices.ConditionalWeakTable(Of SqliteConnection, RowChanges)
 
         ''' <summary>An OleDb connection string: a Jet/ACE Data Source is that file; a SQL Server one is its catalog.</summary>
         Friend Function OpenOleDb(connectionString As String) As SqliteConnection
@@ -139,8 +158,11 @@ Namespace Global.StandIn
         Friend Function ExecuteNonQuery(db As SqliteConnection, sql As String, parameters As IList(Of KeyValuePair(Of String, Object))) As Integer
             Dim cmd As SqliteCommand = Prepare(db, sql, parameters)
             If cmd Is Nothing Then Return -1
+            Dim rows As RowChanges = Changes.GetOrCreateValue(db)
+            rows.Count = 0
             Using cmd
-                Return cmd.ExecuteNonQuery()
+                Dim n As Integer = cmd.ExecuteNonQuery()
+                Return If(n <= 0 AndAlso rows.Count > 0, rows.Count, n)
             End Using
         End Function
 
@@ -258,7 +280,7 @@ Namespace Global.StandIn
 
         ''' <summary>
         ''' Rewrites outside '...' strings and [...] names: #date# literals into ISO text, ? markers into @p0.. (their
-        ''' count comes back in positional), @@Identity and SCOPE_IDENTITY() into last_insert_rowid(), TOP n into LIMIT n,
+        ''' count comes back in positional), @@Identity and SCOPE_IDENTITY() into last_identity(), TOP n into LIMIT n,
         ''' isnull(a,b) into ifnull(a,b) and isnull(x) into (x IS NULL), (NoLock) dropped, a bare DATEDIFF interval quoted,
         ''' names that begin with a digit bracketed, and a T-SQL SELECT following INSERT ... VALUES(...) made a new statement.
         ''' </summary>
@@ -289,7 +311,7 @@ Namespace Global.StandIn
                     positional += 1
                     i += 1
                 ElseIf c = "@"c AndAlso String.Compare(sql, i, "@@identity", 0, 10, StringComparison.OrdinalIgnoreCase) = 0 Then
-                    o.Append("last_insert_rowid()")
+                    o.Append("last_identity()")
                     i += 10
                 ElseIf c = "("c Then
                     Dim m As Match = Regex.Match(sql.Substring(i), "^\(\s*nolock\s*\)", RegexOptions.IgnoreCase)
@@ -320,7 +342,7 @@ Namespace Global.StandIn
                         o.Append("[" & word & "]")
                         i = e
                     ElseIf lower = "scope_identity" AndAlso Regex.IsMatch(rest, "^\s*\(\s*\)") Then
-                        o.Append("last_insert_rowid()")
+                        o.Append("last_identity()")
                         i = e + Regex.Match(rest, "^\s*\(\s*\)").Length
                     ElseIf lower = "top" AndAlso Regex.IsMatch(o.ToString(), "\bselect(\s+distinct)?\s*$", RegexOptions.IgnoreCase) AndAlso Regex.IsMatch(rest, "^\s+\d+") Then
                         Dim m As Match = Regex.Match(rest, "^\s+(\d+)")
@@ -437,7 +459,8 @@ Namespace Global.StandIn
 
         ' ---- Access / T-SQL functions the statements call ----
 
-        Private Sub RegisterFunctions(cn As SqliteConnection)
+        Private Sub RegisterFunctions(cn As SqliteConnection, rows As RowChanges)
+            cn.CreateFunction(Of Long)("LAST_IDENTITY", Function() rows.LastInsertId)
             cn.CreateFunction(Of Object, Object, Object, Object)("DATEDIFF", AddressOf DateDiffSql)
             cn.CreateFunction(Of Object)("GETDATE", Function() DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture))
             cn.CreateFunction(Of Object, Object)("CDATE", Function(v) If(IsNull(v), Nothing, CType(IsoDate(ToDate(v)), Object)))
