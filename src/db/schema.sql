@@ -59,11 +59,11 @@ CREATE VIEW 产品21 AS SELECT id AS cindex, 状态, 报警数, 备注, 编码, 
   商品名称 AS 名称, 条码, 助记码, 单价, 库存, 出库价, 产品图片地址, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5, 自定义6, 时间, 过期时间, 图片 FROM 产品;
 CREATE TRIGGER 产品21_insert INSTEAD OF INSERT ON 产品21 BEGIN
   INSERT INTO 产品 (状态, 报警数, 备注, 编码, 单位, 规格, 类别, 商品名称, 条码, 助记码, 单价, 库存, 出库价, 产品图片地址, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5, 自定义6, 时间, 过期时间, 图片)
-  VALUES (NEW.状态, NEW.报警数, NEW.备注, NEW.编码, NEW.单位, NEW.规格, NEW.类别, NEW.名称, NEW.条码, NEW.助记码, NEW.单价, ifnull(NEW.库存, 0), NEW.出库价, NEW.产品图片地址, NEW.自定义1, NEW.自定义2, NEW.自定义3, NEW.自定义4, NEW.自定义5, NEW.自定义6, NEW.时间, NEW.过期时间, NEW.图片);
+  VALUES (NEW.状态, NEW.报警数, NEW.备注, NEW.编码, NEW.单位, NEW.规格, NEW.类别, NEW.名称, NEW.条码, NEW.助记码, NEW.单价, ifnull(nullif(NEW.库存, ''), 0), NEW.出库价, NEW.产品图片地址, NEW.自定义1, NEW.自定义2, NEW.自定义3, NEW.自定义4, NEW.自定义5, NEW.自定义6, NEW.时间, NEW.过期时间, NEW.图片);
 END;
 CREATE TRIGGER 产品21_update INSTEAD OF UPDATE ON 产品21 BEGIN
   UPDATE 产品 SET 状态 = NEW.状态, 报警数 = NEW.报警数, 备注 = NEW.备注, 编码 = NEW.编码, 单位 = NEW.单位, 规格 = NEW.规格, 类别 = NEW.类别, 商品名称 = NEW.名称, 条码 = NEW.条码,
-    助记码 = NEW.助记码, 单价 = NEW.单价, 库存 = NEW.库存, 出库价 = NEW.出库价, 产品图片地址 = NEW.产品图片地址, 自定义1 = NEW.自定义1, 自定义2 = NEW.自定义2, 自定义3 = NEW.自定义3,
+    助记码 = NEW.助记码, 单价 = NEW.单价, 库存 = ifnull(nullif(NEW.库存, ''), 0), 出库价 = NEW.出库价, 产品图片地址 = NEW.产品图片地址, 自定义1 = NEW.自定义1, 自定义2 = NEW.自定义2, 自定义3 = NEW.自定义3,
     自定义4 = NEW.自定义4, 自定义5 = NEW.自定义5, 自定义6 = NEW.自定义6, 时间 = NEW.时间, 过期时间 = NEW.过期时间, 图片 = NEW.图片 WHERE id = OLD.cindex;
 END;
 CREATE VIEW T产品 AS SELECT id AS ID, id AS Z记录编号, 商品名称 AS aa_产品名称, 颜色 AS aa_颜色, 规格 AS aa_大小尺寸, 编码 AS aa_产品编码, 单位 AS aa_计量单位, 条码 AS aa_条码,
