@@ -126,7 +126,8 @@ CREATE VIEW 入库信息 AS SELECT ID AS 入库ID, 用途 AS 入库标识, 编�
   CASE WHEN 状态 = 0 THEN 总额 ELSE 0 END AS 末付额, 0 AS 开始抵消额, NULL AS 付款期限, 状态, 备注 FROM 仓库单表;
 CREATE VIEW 客户名称 AS SELECT * FROM 入库信息;
 CREATE VIEW 供应商名称 AS SELECT * FROM 入库信息;
-CREATE VIEW file_入库单 AS SELECT s.ID, s.仓库单ID, s.商品ID, h.用途 = 1 AS file_地区hh, '' AS file_类型coad, s.数量 AS file_storen, h.仓管员 AS file_makeperson,
+-- Form1's by-product list: document lines, file_地区hh true for inbound ones.
+CREATE VIEW file_入库单 AS SELECT s.ID, s.仓库单ID, s.商品ID, h.用途, h.用途 = 1 AS file_地区hh, '' AS file_类型coad, s.数量 AS file_storen, h.仓管员 AS file_makeperson,
   h.单据日期 AS file_indate, h.单据日期 AS datead, p.类别 AS file_goodsclass, s.商品名称 AS file_goodstype, s.规格1 AS file_spgg, s.编号 AS file_code, p.单位 AS file_jldw,
   s.数量 AS file_amount, s.价格 AS file_PurchasePrice, s.数量 * s.价格 AS file_PurchaseSum, s.位置 AS file_storefloor, s.件数 AS file_PackingAmount, p.出库价 AS file_SalePrice,
   s.数量 * p.出库价 AS file_SaleSum, s.生产日期 AS file_Productdate, s.有效日期 AS file_Periodvalidity, s.备注1 AS file_goodsbz, h.客户或供应商 AS file_SupplierName,
@@ -135,7 +136,7 @@ CREATE VIEW file_入库单 AS SELECT s.ID, s.仓库单ID, s.商品ID, h.用途 =
   FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID LEFT JOIN 产品 p ON p.id = s.商品ID;
 -- A product's movements (商品详细历史记录): its document lines.
 CREATE VIEW 产品_记录 AS SELECT s.ID, s.商品ID, s.仓库单ID AS 订单表单ID, s.商品名称, CASE WHEN h.用途 = 1 THEN s.数量 ELSE 0 END AS 入库,
-  CASE WHEN h.用途 = 1 THEN 0 ELSE s.数量 END AS 出库, h.单据日期 AS 时间, s.规格1 AS 规格, p.单位, s.价格 AS 单价, s.数量 * s.价格 AS 金额, NULL AS 库存结余,
+  CASE WHEN h.用途 = 2 THEN s.数量 ELSE 0 END AS 出库, h.单据日期 AS 时间, s.规格1 AS 规格, p.单位, s.价格 AS 单价, s.数量 * s.价格 AS 金额, NULL AS 库存结余,
   CASE h.用途 WHEN 1 THEN '入库' WHEN 2 THEN '出库' ELSE '其他' END AS 类型, h.用途 AS 标识, h.编号, h.备注
   FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID LEFT JOIN 产品 p ON p.id = s.商品ID;
 -- The lines of a document for printing (单据ID is the document).
