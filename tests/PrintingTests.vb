@@ -30,7 +30,7 @@ Public Class PrintingTests
 
     <Fact>
     Public Sub 利润分析打印拿到出货收入列表的行()
-        执行("insert into 出货单主 (单据编号,单据日期,客户名称,数量,总额) values (@a, date('now'), '打印客户', 2, 88)", "XS-P21")
+        执行("insert into 仓库单表 (编号,单据日期,客户或供应商,用途,数量,总额,状态) values (@a, date('now'), '打印客户', 2, 2, 88, 0)", "XS-P21")
         Try
             Dim 行 As List(Of String) = Nothing
             Using f As New Global.norrivan.Form_利润分析()
@@ -50,7 +50,7 @@ Public Class PrintingTests
             End Using
             Assert.Contains(行, Function(r) r.Contains("XS-P21") AndAlso r.Contains("打印客户"))
         Finally
-            执行("delete from 出货单主 where 单据编号 = @a", "XS-P21")
+            执行("delete from 仓库单表 where 编号 = @a", "XS-P21")
         End Try
     End Sub
 
@@ -78,11 +78,11 @@ Public Class PrintingTests
 
     <Fact>
     Public Sub 快递单收件人按客户名称查到()
-        执行("insert into Info (名称, 公司名称) values (@a, '收件公司P21')", "快递客户P21")
+        执行("insert into 供应商 (名称, 标记, 联系人) values (@a, 1, '收件人P21')", "快递客户P21")
         Try
             Dim 模板 As String = Path.Combine(Path.GetTempPath(), "快递单P21.grf")
             Dim 报表 As New grproLib.GridppReport
-            报表.AddParameter("收件人_公司名称", grproLib.GRParameterDataType.grptString)
+            报表.AddParameter("收件人_收件人姓名", grproLib.GRParameterDataType.grptString)
             报表.SaveToFile(模板)
             Using f As New Global.norrivan.Form_快递单打印()
                 f.模板路径 = 模板
@@ -90,10 +90,10 @@ Public Class PrintingTests
                 f.购货单位 = "快递客户P21"
                 f.Show()
                 Application.DoEvents()
-                Assert.Contains("收件人_公司名称：收件公司P21", f.AxGRDesigner1.Controls.OfType(Of TextBox)().Single().Lines)
+                Assert.Contains("收件人_收件人姓名：收件人P21", f.AxGRDesigner1.Controls.OfType(Of TextBox)().Single().Lines)
             End Using
         Finally
-            执行("delete from Info where 名称 = @a", "快递客户P21")
+            执行("delete from 供应商 where 名称 = @a", "快递客户P21")
         End Try
     End Sub
 
