@@ -131,6 +131,78 @@ Public Class PrintingTests
         Assert.Contains("螺栓P21", 文字)
     End Sub
 
+    ' A document with two lines, as 入库单's save stores it.
+    Private Function 存单据(编号 As String) As Integer
+        执行("insert into 仓库单表 (编号,单据日期,客户或供应商,用途,数量,总额,状态) values (@a, date('now'), '打印供应商', 1, 7, 9.1, 0)", 编号)
+        Dim id As Integer = CInt(LxteF16QD7ZyjxAJge.公用函数.获取数据表("select ID from 仓库单表 where 编号='" & 编号 & "'").Rows(0)(0))
+        执行("insert into 仓库单子表 (仓库单ID,商品名称,编号,数量,价格) values (" & id & ", @a || '螺栓', 'LS-M8', 5, 1.5), (" & id & ", @a || '垫圈', 'DQ-M8', 2, 0.8)", 编号)
+        Return id
+    End Function
+
+    Private Sub 删单据(id As Integer)
+        执行("delete from 仓库单子表 where 仓库单ID = " & id, "")
+        执行("delete from 仓库单表 where ID = " & id, "")
+    End Sub
+
+    ' Form1's lists filled as 进出汇总 fills them (入库信息("")), with the row of document id current.
+    Private Shared Function 列表窗体(id As Integer) As Global.norrivan.Form1
+        Dim f As New Global.norrivan.Form1
+        f.DataGridView1入库.AutoGenerateColumns = False
+        f.入库信息("")
+        For i As Integer = 1 To 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Next
+        Dim 行 As DataGridViewRow = f.DataGridView1入库.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(f.Column1入库_ID.Index).Value) = id)
+        f.DataGridView1入库.CurrentCell = 行.Cells(f.Column1入库_编号.Index)
+        Return f
+    End Function
+
+    ' The rows the print form hands to the report, read when the modal print form opens.
+    Private Shared Function 打印行(Of T As Form)(打开 As Action, 报表 As Func(Of T, grproLib.GridppReport)) As List(Of String)
+        Dim 行 As List(Of String) = Nothing
+        应答(打开, Function(o)
+                     If TypeOf o Is T Then
+                         行 = 报表(CType(o, T)).明细行().Select(Function(r) String.Join("|", r)).ToList()
+                         o.Close()
+                         Return True
+                     End If
+                     Return False
+                 End Function)
+        Return 行
+    End Function
+
+    <Fact>
+    Public Sub 订单列表打印当前单据的明细()
+        Dim id As Integer = 存单据("RK-P21A")
+        Try
+            Using f As Global.norrivan.Form1 = 列表窗体(id)
+                Dim 行 As List(Of String) = 打印行(Of Global.norrivan.Form2_打印入库单2)(Sub() f.打印订单及商品信息ToolStripMenuItem.PerformClick(), Function(p) p.AxGRDesigner1.Report)
+                Assert.Equal(3, 行.Count)
+                Assert.Contains(行, Function(r) r.Contains("RK-P21A螺栓") AndAlso r.Contains("LS-M8"))
+            End Using
+        Finally
+            删单据(id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 出入库列表打印列表显示的单据和商品()
+        Dim id As Integer = 存单据("RK-P21B")
+        Try
+            Using f As Global.norrivan.Form1 = 列表窗体(id)
+                ' The button's click as the user makes it (the form is not shown, so PerformClick would not fire).
+                Dim 打印 As Action = Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Button2入库打印DGV, {EventArgs.Empty})
+                f.TabControl1入库选项卡.SelectedTab = f.TabPage1按客户方式查看
+                Assert.Contains(打印行(Of Global.norrivan.Form2_打印出入库客户方式2)(打印, Function(p) p.AxGRDesigner1.Report), Function(r) r.Contains("RK-P21B"))
+                f.TabControl1入库选项卡.SelectedTab = f.TabPage1按商品方式查看
+                Assert.Contains(打印行(Of Global.norrivan.Form2_打印出入库客户方式2)(打印, Function(p) p.AxGRDesigner1.Report), Function(r) r.Contains("RK-P21B垫圈"))
+            End Using
+        Finally
+            删单据(id)
+        End Try
+    End Sub
+
     Private Sub 执行(sql As String, 值 As String)
         Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
             Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
