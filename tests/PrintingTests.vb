@@ -203,6 +203,52 @@ Public Class PrintingTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub 同时导出详细数据把列表单据的明细交给导出窗体()
+        Dim id As Integer = 存单据("RK-P21C")
+        Try
+            Using f As Global.norrivan.Form1 = 列表窗体(id)
+                f.CheckBox1出入库_同时导出详细数据.Checked = True
+                Dim 行 As List(Of String) = Nothing
+                应答(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Button1入库Execl导出, {EventArgs.Empty}),
+                     Function(o)
+                         If o.GetType().FullName.Contains("DialogForm") Then o.Close() : Return True 'the list file's dialog, cancelled
+                         Dim d As Global.norrivan.Form2_出入库客户方式付加详细数据 = TryCast(o, Global.norrivan.Form2_出入库客户方式付加详细数据)
+                         If d Is Nothing Then Return False
+                         行 = d.AxGRPrintViewer1.Report.明细行().Select(Function(r) String.Join("|", r)).ToList()
+                         d.Close()
+                         Return True
+                     End Function)
+                Assert.Contains(行, Function(r) r.Contains("RK-P21C螺栓") AndAlso r.Contains("打印供应商"))
+                Assert.Contains(行, Function(r) r.Contains("RK-P21C垫圈"))
+            End Using
+        Finally
+            删单据(id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 导出所有产品信息包括图片预览产品列表()
+        执行("insert into 产品 (商品名称, 编码, 库存) values (@a, 'TP-P21', 4)", "图片清单P21")
+        Try
+            Dim 行 As List(Of String) = Nothing
+            Using c As New Global.norrivan.产品选择()
+                c.Show()
+                Application.DoEvents()
+                应答(Sub() c.导出所有产品信息包括图片ToolStripMenuItem.PerformClick(),
+                     Function(o)
+                         If o.Text <> "打印预览" Then Return False
+                         行 = o.Controls.OfType(Of AxgrproLib.AxGRPrintViewer)().Single().Report.明细行().Select(Function(r) String.Join("|", r)).ToList()
+                         o.Close()
+                         Return True
+                     End Function)
+            End Using
+            Assert.Contains(行, Function(r) r.Contains("图片清单P21"))
+        Finally
+            执行("delete from 产品 where 商品名称 = @a", "图片清单P21")
+        End Try
+    End Sub
+
     Private Sub 执行(sql As String, 值 As String)
         Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
             Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
