@@ -4,7 +4,7 @@ Imports tdO7ErHYSpuJpUUZbN
 Partial Public Class 入库单
     Inherits System.Windows.Forms.Form
 
-    Private qvgZ9SWIBS As String
+    Private qvgZ9SWIBS As String = FGSBO78MqSjO6qYrQI.ODLTy0Thr5
 
     ''' <summary>
     ''' Applies saved settings to six remark label/box pairs. Each label shows its saved text,

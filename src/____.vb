@@ -248,7 +248,7 @@ Public Class 产品分类
 
             Dim i32 As Integer
             Dim i33 As Integer = 0
-            For i32 = 0 To ComboBox1产品分类属于.Items.Count - 1
+            For i32 = 1 To ComboBox1产品分类属于.Items.Count - 1
                 i33 = CType(CType(ComboBox1产品分类属于.Items(i32), sOpTiOnItEm).Value, Integer)
                 If i33 = strArray(1) Then
                     ComboBox1产品分类属于.Text = CType(ComboBox1产品分类属于.Items(i32), sOpTiOnItEm).Text
@@ -275,7 +275,7 @@ Public Class 产品分类
             执行SQL命令("DELETE FROM 分类表 WHERE ID = " + strArray(0))
             ' Removes the node, and the children shown under it, from the tree directly instead of
             ' reloading from the table.
-            TreeView1产品分类.Nodes.Remove(TreeView1产品分类.SelectedNode)
+            TreeView1产品分类.SelectedNode.Remove()
         Catch ex As Exception
             测试输出错误信息(ex)
         End Try

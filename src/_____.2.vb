@@ -6,7 +6,7 @@ Public Class 添加供应商
     Public 是否修改 As Boolean = False
     Public 供应商ID As Integer = 0
     Public 标记 As Integer = 0
-    Public 标记文字 As String = "供应商"
+    Public 标记文字 As String = "供应商分类"
     Dim 更改语言 As Boolean = False
 
     Private Sub Button1关闭窗口_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1关闭窗口.Click

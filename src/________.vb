@@ -524,7 +524,7 @@ Public Class 供应商_批量导入
                         sFiled = sFiled & " and 手机='" & 手机 & "'"
                     End If
                     If 电话.Trim <> "" Then
-                        sFiled = sFiled & " and 手机='" & 电话 & "'"
+                        sFiled = sFiled & " and 电话='" & 电话 & "'"
                     End If
                     If 传真.Trim <> "" Then
                         sFiled = sFiled & " and 传真='" & 传真 & "'"

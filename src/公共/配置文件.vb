@@ -10,8 +10,8 @@ Public Module 设置文件读写
             Dim t As String = 行.Trim
             If t.StartsWith("[") AndAlso t.EndsWith("]") Then
                 当前节 = t.Substring(1, t.Length - 2).Trim
-            ElseIf t.Contains("=") AndAlso String.Equals(当前节, 节, StringComparison.OrdinalIgnoreCase) Then
-                If String.Equals(t.Substring(0, t.IndexOf("=")).Trim, 键, StringComparison.OrdinalIgnoreCase) Then Return t.Substring(t.IndexOf("=") + 1).Trim
+            ElseIf 是该键(t, 键) AndAlso String.Equals(当前节, 节, StringComparison.OrdinalIgnoreCase) Then
+                Return t.Substring(键.Length).TrimStart.Substring(1).Trim
             End If
         Next
         Return 默认值
@@ -31,7 +31,7 @@ Public Module 设置文件读写
                 在节内 = String.Equals(t.Substring(1, t.Length - 2).Trim, 节, StringComparison.OrdinalIgnoreCase)
                 If 在节内 Then 插入处 = i + 1
             ElseIf 在节内 AndAlso t <> "" Then
-                If t.Contains("=") AndAlso String.Equals(t.Substring(0, t.IndexOf("=")).Trim, 键, StringComparison.OrdinalIgnoreCase) Then
+                If 是该键(t, 键) Then
                     行(i) = 键 & "=" & CStr(值)
                     IO.File.WriteAllLines(文件, 行, System.Text.Encoding.UTF8)
                     Exit Sub
@@ -45,8 +45,14 @@ Public Module 设置文件读写
         Else
             行.Insert(插入处, 键 & "=" & CStr(值))
         End If
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(文件))
         IO.File.WriteAllLines(文件, 行, System.Text.Encoding.UTF8)
     End Sub
+
+    ' 行是不是 键=值（键本身可以以 "=" 结尾，如 "6ybNG49VH/A==150"）。
+    Private Function 是该键(ByVal 行 As String, ByVal 键 As String) As Boolean
+        Return 行.StartsWith(键, StringComparison.OrdinalIgnoreCase) AndAlso 行.Substring(键.Length).TrimStart.StartsWith("=")
+    End Function
 
     Private Function 设置文件全名(ByVal 文件 As String) As String
         If 文件 = "" OrElse IO.Path.IsPathRooted(文件) Then Return 文件

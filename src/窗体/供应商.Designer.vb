@@ -26,6 +26,7 @@ Partial Class 供应商
         Me.Button1添加新供应商 = New System.Windows.Forms.Button()
         Me.Button1修改 = New System.Windows.Forms.Button()
         Me.Button1删除 = New System.Windows.Forms.Button()
+        Me.Button1批量导入 = New System.Windows.Forms.Button()
         Me.Button1关闭窗口 = New System.Windows.Forms.Button()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.Column1id = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -48,6 +49,7 @@ Partial Class 供应商
         Me.Panel1.Controls.Add(Me.Button1添加新供应商)
         Me.Panel1.Controls.Add(Me.Button1修改)
         Me.Panel1.Controls.Add(Me.Button1删除)
+        Me.Panel1.Controls.Add(Me.Button1批量导入)
         Me.Panel1.Controls.Add(Me.Button1关闭窗口)
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel1.Location = New System.Drawing.Point(0, 0)
@@ -109,12 +111,21 @@ Partial Class 供应商
         Me.Button1删除.Text = "删除"
         Me.Button1删除.UseVisualStyleBackColor = True
         '
+        'Button1批量导入
+        '
+        Me.Button1批量导入.Location = New System.Drawing.Point(598, 9)
+        Me.Button1批量导入.Name = "Button1批量导入"
+        Me.Button1批量导入.Size = New System.Drawing.Size(75, 23)
+        Me.Button1批量导入.TabIndex = 6
+        Me.Button1批量导入.Text = "批量导入"
+        Me.Button1批量导入.UseVisualStyleBackColor = True
+        '
         'Button1关闭窗口
         '
-        Me.Button1关闭窗口.Location = New System.Drawing.Point(598, 9)
+        Me.Button1关闭窗口.Location = New System.Drawing.Point(679, 9)
         Me.Button1关闭窗口.Name = "Button1关闭窗口"
         Me.Button1关闭窗口.Size = New System.Drawing.Size(75, 23)
-        Me.Button1关闭窗口.TabIndex = 6
+        Me.Button1关闭窗口.TabIndex = 7
         Me.Button1关闭窗口.Text = "关闭"
         Me.Button1关闭窗口.UseVisualStyleBackColor = True
         '
@@ -218,6 +229,7 @@ Partial Class 供应商
     Friend WithEvents Button1添加新供应商 As System.Windows.Forms.Button
     Friend WithEvents Button1修改 As System.Windows.Forms.Button
     Friend WithEvents Button1删除 As System.Windows.Forms.Button
+    Friend WithEvents Button1批量导入 As System.Windows.Forms.Button
     Friend WithEvents Button1关闭窗口 As System.Windows.Forms.Button
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents Column1id As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -42,6 +42,7 @@ Public Class 供应商
         Try
             Dim f As New 添加供应商
             f.标记 = 标记
+            f.标记文字 = 分类种类()
             f.Text = 标记文字
             If f.ShowDialog() = DialogResult.OK Then Me.读取供应商()
         Catch ex As Exception
@@ -54,6 +55,7 @@ Public Class 供应商
             If Me.DataGridView1.CurrentRow Is Nothing Then Exit Sub
             Dim f As New 添加供应商
             f.标记 = 标记
+            f.标记文字 = 分类种类()
             f.是否修改 = True
             f.供应商ID = CInt(Me.DataGridView1.CurrentRow.Cells("Column1id").Value)
             If f.ShowDialog() = DialogResult.OK Then Me.读取供应商()
@@ -74,6 +76,22 @@ Public Class 供应商
                 cn.Close()
                 Me.读取供应商()
             End If
+        Catch ex As Exception
+            出错(ex)
+        End Try
+    End Sub
+
+    ' 产品分类 里客户的分类存为 客户分类，供应商的存为 供应商分类。
+    Private Function 分类种类() As String
+        Return If(标记 = 1, "客户分类", "供应商分类")
+    End Function
+
+    Private Sub Button1批量导入_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1批量导入.Click
+        Try
+            Dim f As New 供应商_批量导入
+            f.标记 = 标记
+            f.标记文字 = 分类种类()
+            If f.ShowDialog() = DialogResult.OK Then Me.读取供应商()
         Catch ex As Exception
             出错(ex)
         End Try
