@@ -45,7 +45,7 @@ Public Module 设置文件读写
         Else
             行.Insert(插入处, 键 & "=" & CStr(值))
         End If
-        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(文件))
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(IO.Path.GetFullPath(文件)))
         IO.File.WriteAllLines(文件, 行, System.Text.Encoding.UTF8)
     End Sub
 
