@@ -143,7 +143,7 @@ Public Class CategorySupplierTests
                 Assert.Contains("钱七" & 标识, 显示的)
             End Using
         Finally
-            执行("delete from 供应商_联系人 where 公司名称 = @a", "测试公司" & 标识)
+            执行("delete from 供应商 where 名称 = @a", "测试公司" & 标识)
             Directory.Delete(目录, True)
         End Try
     End Sub
