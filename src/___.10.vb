@@ -184,7 +184,7 @@ Partial Public Class 入库单
 
     End Sub
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Try
             ' Draws the snapshot at the page's top-left corner at its own size. A missing image
             ' throws and is handled.
@@ -220,6 +220,7 @@ Partial Public Class 入库单
                     Exit Do
                 Catch ex As Exception
                     If 截图重试次数 < 5 Then
+                        截图重试次数 += 1
                         System.Threading.Thread.Sleep(500)
                         Continue Do
                     Else

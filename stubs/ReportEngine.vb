@@ -4,7 +4,7 @@
 ' QuerySQL, run through the program's own data module (公用函数.获取数据表; the connection string
 ' the code sets is kept but the module uses its own), or from the rows the code appends.
 ' Preview shows those rows with the header texts and parameters, Print sends them to the printer
-' through System.Drawing.Printing, Export writes them to the option's FileName (XLS as an HTML
+' through System.Drawing.Printing (on the design paper when PrintAsDesignPaper is set), Export writes them to the option's FileName (XLS as an HTML
 ' table, otherwise CSV), and SaveToFile/LoadFromFile keep a template in a tab-separated text
 ' format of this stand-in's own (a missing or foreign file gives the blank report).
 Imports System.Drawing.Printing

@@ -169,6 +169,7 @@ Public Class PrintService
                             e.Graphics.FillRectangle(New SolidBrush(Drawing.Color.LightGray), New Rectangle(CInt(Me.rowCellBounds(count)), topMargin, CInt(Me.rowCellBoundsWidth(count)), Me.headerHeight))
 
                             e.Graphics.DrawRectangle(Pens.Black, New Rectangle(CInt(Me.rowCellBounds(count)), topMargin, CInt(Me.rowCellBoundsWidth(count)), Me.headerHeight))
+                            ' Drawn centred on the cell's middle point: Mono prints no text laid out in a rectangle.
                             e.Graphics.DrawString(hColumn.HeaderText, New Font(HFont, FontStyle.Bold), New SolidBrush(Color.Black), New PointF(CInt(Me.rowCellBounds(count)) + CInt(Me.rowCellBoundsWidth(count)) / 2, topMargin + Me.headerHeight / 2), stringFormat)
 
                             count = count + 1
