@@ -55,25 +55,40 @@ Public Class PrintingTests
     End Sub
 
     <Fact>
-    Public Sub 标签页面设置改变下一次标签打印的纸张()
-        Using s As New Global.norrivan.Form2_标签页面设置()
-            s.Show()
-            s.ComboBox纸型.Text = "A5"
-            s.RadioButton横向.Checked = True
-            应答(Sub() s.Button确定.PerformClick(),
-                 Function(o)
-                     If Not o.GetType().FullName.Contains("MessageBox") Then Return False
-                     o.Close()
-                     Return True
-                 End Function)
-        End Using
-        Using l As New Global.norrivan.Form2_打印标签()
-            l.Show()
-            Dim 报表 As grproLib.GridppReport = l.AxGRDesigner1.Report
-            Assert.Equal(14.8, 报表.DesignPaperWidth)
-            Assert.Equal(21.0, 报表.DesignPaperLength)
-            Assert.Equal(2, 报表.DesignPaperOrientation)
-        End Using
+    Public Sub 标签页面设置改变下一次标签打印的纸张_标签有名称和编码()
+        执行("insert into 产品 (商品名称, 编码, 库存) values (@a, 'BQ-P21', 3)", "标签产品P21")
+        Try
+            Using s As New Global.norrivan.Form2_标签页面设置()
+                s.Show()
+                s.ComboBox纸型.Text = "A5"
+                s.RadioButton横向.Checked = True
+                应答(Sub() s.Button确定.PerformClick(),
+                     Function(o)
+                         If Not o.GetType().FullName.Contains("MessageBox") Then Return False
+                         o.Close()
+                         Return True
+                     End Function)
+            End Using
+            Dim 报表 As grproLib.GridppReport = Nothing
+            Dim 行 As List(Of String) = Nothing
+            Using c As New Global.norrivan.产品选择()
+                c.Show()
+                Application.DoEvents()
+                应答(Sub() c.打印全部产品标签ToolStripMenuItem.PerformClick(),
+                     Function(o)
+                         Dim l As Global.norrivan.Form2_打印标签 = TryCast(o, Global.norrivan.Form2_打印标签)
+                         If l Is Nothing Then Return False
+                         报表 = l.AxGRDesigner1.Report
+                         行 = 报表.明细行().Select(Function(r) String.Join("|", r)).ToList()
+                         l.Close()
+                         Return True
+                     End Function)
+            End Using
+            Assert.Equal({14.8, 21.0, 2.0}, {报表.DesignPaperWidth, 报表.DesignPaperLength, CDbl(报表.DesignPaperOrientation)})
+            Assert.Contains(行, Function(r) r.Contains("标签产品P21") AndAlso r.Contains("BQ-P21"))
+        Finally
+            执行("delete from 产品 where 商品名称 = @a", "标签产品P21")
+        End Try
     End Sub
 
     <Fact>
