@@ -70,6 +70,9 @@ Public Class Form2_标签页面设置
             Dim 型号文本 As String = ""
             If ComboBox纸型.Text = "自定义" Then
                 型号文本 = "自定义"
+                ' The typed size is the label's size (stored portrait, as 设置尺寸 shows it).
+                标签_宽 = CDbl(If(RadioButton横向.Checked, TextBox高度.Text, TextBox宽度.Text))
+                标签_高 = CDbl(If(RadioButton横向.Checked, TextBox宽度.Text, TextBox高度.Text))
             Else
                 型号文本 = ComboBox纸型.Text
             End If

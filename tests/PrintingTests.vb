@@ -60,8 +60,11 @@ Public Class PrintingTests
         Try
             Using s As New Global.norrivan.Form2_标签页面设置()
                 s.Show()
-                s.ComboBox纸型.Text = "A5"
+                ' A typed label size, shown landscape (the boxes show it swapped; it is stored portrait).
+                s.ComboBox纸型.Text = "自定义"
                 s.RadioButton横向.Checked = True
+                s.TextBox宽度.Text = "5"
+                s.TextBox高度.Text = "3"
                 应答(Sub() s.Button确定.PerformClick(),
                      Function(o)
                          If Not o.GetType().FullName.Contains("MessageBox") Then Return False
@@ -84,7 +87,7 @@ Public Class PrintingTests
                          Return True
                      End Function)
             End Using
-            Assert.Equal({14.8, 21.0, 2.0}, {报表.DesignPaperWidth, 报表.DesignPaperLength, CDbl(报表.DesignPaperOrientation)})
+            Assert.Equal({3.0, 5.0, 2.0}, {报表.DesignPaperWidth, 报表.DesignPaperLength, CDbl(报表.DesignPaperOrientation)})
             Assert.Contains(行, Function(r) r.Contains("标签产品P21") AndAlso r.Contains("BQ-P21"))
         Finally
             执行("delete from 产品 where 商品名称 = @a", "标签产品P21")
