@@ -1,6 +1,6 @@
 ' Stand-in for the database engines (Access/Jet and SQL Server), shared part: it opens SQLite files through
 ' Microsoft.Data.Sqlite, makes new databases from the shipped schema (src/db/schema.sql, embedded as "schema.sql"),
-' rewrites the Access/T-SQL the program sends into SQLite SQL, registers the Access/T-SQL functions those statements
+' rewrites the Access/T-SQL the program sends into SQLite SQL (dates as ISO text), registers the Access/T-SQL functions those statements
 ' call, and turns results into DataTables. OleDb.vb and SqlClient.vb in this folder hand their work to it.
 Imports System.Globalization
 Imports System.IO
@@ -145,11 +145,11 @@ Namespace Global.StandIn
             cmd.CommandText = text
             If positional > 0 Then
                 For i As Integer = 0 To Math.Min(positional, parameters.Count) - 1
-                    cmd.Parameters.AddWithValue("@p" & i, parameters(i).Value)
+                    cmd.Parameters.AddWithValue("@p" & i, DateText(parameters(i).Value))
                 Next
             Else
                 For Each p As KeyValuePair(Of String, Object) In parameters
-                    cmd.Parameters.AddWithValue(If(p.Key.StartsWith("@"), p.Key, "@" & p.Key), p.Value)
+                    cmd.Parameters.AddWithValue(If(p.Key.StartsWith("@"), p.Key, "@" & p.Key), DateText(p.Value))
                 Next
             End If
             Return cmd
@@ -282,7 +282,8 @@ Namespace Global.StandIn
         ''' Rewrites outside '...' strings and [...] names: #date# literals into ISO text, ? markers into @p0.. (their
         ''' count comes back in positional), @@Identity and SCOPE_IDENTITY() into last_identity(), TOP n into LIMIT n,
         ''' isnull(a,b) into ifnull(a,b) and isnull(x) into (x IS NULL), (NoLock) dropped, a bare DATEDIFF interval quoted,
-        ''' names that begin with a digit bracketed, and a T-SQL SELECT following INSERT ... VALUES(...) made a new statement.
+        ''' names that begin with a digit bracketed, a T-SQL SELECT following INSERT ... VALUES(...) made a new statement,
+        ''' and a '...' string that is a whole date made ISO text (DateText).
         ''' </summary>
         Friend Function Rewrite(sql As String, ByRef positional As Integer) As String
             Dim o As New StringBuilder()
@@ -294,7 +295,7 @@ Namespace Global.StandIn
                 Dim c As Char = sql(i)
                 If c = "'"c OrElse c = "["c Then
                     Dim e As Integer = EndOfQuoted(sql, i)
-                    o.Append(sql, i, e - i)
+                    o.Append(If(c = "'"c AndAlso e - i >= 2 AndAlso sql(e - 1) = "'"c, "'" & CStr(DateText(sql.Substring(i + 1, e - i - 2))) & "'", sql.Substring(i, e - i)))
                     i = e
                 ElseIf c = "#"c Then
                     Dim e As Integer = sql.IndexOf("#"c, i + 1)
@@ -391,6 +392,16 @@ Namespace Global.StandIn
                 o.Append(" limit " & l)
             Next
             Return o.ToString()
+        End Function
+
+        ''' <summary>
+        ''' A text that is a whole date ('12/15/2026', '2026/12/15 8:05', as the code writes Date.ToString) as ISO text:
+        ''' Jet stores such a value in a date column as a date, so dates must compare in order as they do there.
+        ''' </summary>
+        Friend Function DateText(v As Object) As Object
+            If Not TypeOf v Is String OrElse Not Regex.IsMatch(CStr(v), "^\d{1,4}[-/.]\d{1,2}[-/.]\d{1,4}(\s+\d{1,2}:\d{2}(:\d{2})?)?$") Then Return v
+            Dim d As DateTime? = ParseDate(CStr(v))
+            Return If(d.HasValue, IsoDate(d.Value), v)
         End Function
 
         Private Function IsWordChar(c As Char) As Boolean
