@@ -123,6 +123,7 @@ Public Class PrintingTests
             Dim 表格 As New DataGridView With {.AllowUserToAddRows = False}
             表格.Columns.Add("名称", "名称P21")
             表格.Columns.Add("数量", "数量")
+            表格.Rows.Add("螺母P21", Nothing) 'an empty cell
             表格.Rows.Add("螺栓P21", "7")
             f.Controls.Add(表格)
             f.Show()

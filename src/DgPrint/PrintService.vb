@@ -187,7 +187,7 @@ Public Class PrintService
                     If mydatagrid.Columns.Item(cell.ColumnIndex).Visible = True Then      '如果本列可见才打印
                         ' Line feeds are removed so the value stays on one line within the 22-unit
                         ' row.
-                        e.Graphics.DrawString(cell.Value.ToString.Replace(Chr(10), "").Trim, cHeaderFont, New SolidBrush(Color.Black), New PointF(CInt(Me.rowCellBounds(colIndex)) + CInt(Me.rowCellBoundsWidth(colIndex)) / 2, topMargin + Me.RowPrintingHeight / 2), stringFormat)
+                        e.Graphics.DrawString(Convert.ToString(cell.Value).Replace(Chr(10), "").Trim, cHeaderFont, New SolidBrush(Color.Black), New PointF(CInt(Me.rowCellBounds(colIndex)) + CInt(Me.rowCellBoundsWidth(colIndex)) / 2, topMargin + Me.RowPrintingHeight / 2), stringFormat)
 
                         e.Graphics.DrawRectangle(Pens.Black, New Rectangle(CInt(Me.rowCellBounds(colIndex)), topMargin, CInt(Me.rowCellBoundsWidth(colIndex)), Me.RowPrintingHeight))
                         colIndex = colIndex + 1
