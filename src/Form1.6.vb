@@ -11,9 +11,10 @@ Partial Public Class Form1
             '禁止同时重复启动相同程序
             If UBound(Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName)) > 0 Then
                 Me.Visible = False
-                Me.Dispose()
                 Dim f As New Form2_程序已启动
                 f.ShowDialog()
+                Me.Dispose()
+                Exit Sub
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
