@@ -360,6 +360,8 @@ Partial Public Class Form1
                 End If
                 Exit Do
             Loop
+            '程序设置 选了SQL数据库时（[系统设置] 数据库类型），公用函数 已用它保存的连接
+            If 实参.数据库 = "SQL" Then ToolStripStatusLabel1数据库.Text = API.取文本("目前使用数据库：SQL数据库", API.取参数("文本参数"))
 
             Try
                 ListBox1产品.Items.Clear()

@@ -213,6 +213,7 @@ Public Class 程序设置
                 Call API.WriteINI("系统设置", "密码", Me.TextBox1sql密码.Text.Trim, API.INI文件路径)
                 Call API.WriteINI("系统设置", "数据库名", Me.ComboBox1sql数据库.Text.Trim, API.INI文件路径)
                 实参.SQL主机操作 = "server=" & Me.TextBox1sqlip.Text.Trim & "," & Me.TextBox1sql端口.Text.Trim & ";database=" & Me.ComboBox1sql数据库.Text.Trim & ";uid=" & Me.TextBox1sql用户名.Text.Trim & ";pwd=" & Me.TextBox1sql密码.Text.Trim & ";"
+                Call API.WriteINI("系统设置", "SQL主机操作", 实参.SQL主机操作, API.INI文件路径)
             End If
             If Me.TextBox1金额格式.Text = "" Then
                 Me.TextBox1金额格式.Text = "0.00"

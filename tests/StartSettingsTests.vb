@@ -39,4 +39,64 @@ Public Class StartSettingsTests
         End Try
     End Sub
 
+    ' 程序设置 里选 SQL数据库 和一个库并保存；下次启动（数据模块重新读设置）时状态栏显示 SQL数据库，
+    ' 新加的供应商存进所选的库（SqlClient 替身的 <库名>.mdf），不进 Access 文件。
+    <Fact>
+    Public Sub 选了SQL数据库后下次启动用所选的库()
+        Dim 设置 As String = 配置文件路径()
+        Dim 原设置 As String = If(File.Exists(设置), File.ReadAllText(设置), Nothing)
+        Dim 库名 As String = "测试库" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim 库 As String = Path.Combine(Application.StartupPath, 库名 & ".mdf")
+        Dim 主窗口 As Form1 = Nothing
+        Try
+            Using s As New 程序设置()
+                s.Show()
+                s.RadioButton1SQL数据库.PerformClick()
+                s.TextBox1sqlip.Text = "127.0.0.1"
+                s.TextBox1sql端口.Text = "1433"
+                s.TextBox1sql用户名.Text = "sa"
+                s.ComboBox1sql数据库.Text = 库名
+                s.Button1确定保存.PerformClick()
+            End Using
+            Global.norrivan.My.MyProject.Forms.Form1 = Nothing
+            下次启动()
+            Dim 应答 As New Timer With {.Interval = 200}
+            AddHandler 应答.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                        If TypeOf f Is 程序登录 Then CType(f, 程序登录).Button1登录.PerformClick()
+                                    Next
+                                End Sub
+            应答.Start()
+            主窗口 = Global.norrivan.My.MyProject.Forms.Form1
+            主窗口.Show()
+            应答.Stop()
+            Assert.Equal("目前使用数据库：SQL数据库", 主窗口.ToolStripStatusLabel1数据库.Text)
+            Using a As New 添加供应商()
+                a.Show()
+                a.TextBox1名称.Text = "甲库供应商"
+                a.Button1确定保存.PerformClick()
+            End Using
+            Assert.Equal("1", 查询(库, "select count(*) from 供应商 where 名称 = '甲库供应商'"))
+        Finally
+            If 主窗口 IsNot Nothing Then 主窗口.Close()
+            If 原设置 Is Nothing Then File.Delete(设置) Else File.WriteAllText(设置, 原设置)
+            下次启动()
+            File.Delete(库)
+        End Try
+    End Sub
+
+    ' 程序再启动时数据模块与设置值重新读设置文件。
+    Private Shared Sub 下次启动()
+        GetType(实参).TypeInitializer.Invoke(Nothing, Nothing)
+        GetType(公用函数).TypeInitializer.Invoke(Nothing, Nothing)
+    End Sub
+
+    Private Shared Function 查询(库 As String, sql As String) As String
+        Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
+            Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
+            cmd.CommandText = sql
+            Return Convert.ToString(cmd.ExecuteScalar())
+        End Using
+    End Function
+
 End Class

@@ -9,11 +9,11 @@ Module 公用函数
 
    ''' <summary>
    ''' "OleDb" uses the Access file and "Sql" uses Sql连接字符串; any other value makes 获取数据表 and 执行Sql
-   ''' take the Sql branch.
+   ''' take the Sql branch. Both come from the choice 程序设置 saved ([系统设置] 数据库类型, 实参.SQL主机操作).
    ''' </summary>
-   Public 数据库类型 As String = "OleDb" 'Sql  'OleDb
+   Public 数据库类型 As String = If(实参.数据库 = "SQL", "Sql", "OleDb") 'Sql  'OleDb
     Private Sql连接 As SqlConnection
-    Public Sql连接字符串 As String = ""  'Sql
+    Public Sql连接字符串 As String = 实参.SQL主机操作  'Sql
     Public 备用字符串 As String = ""
     ''' <summary>
     ''' One shared connection is kept open across calls and reopened here when it is closed.
@@ -37,7 +37,7 @@ Module 公用函数
                 Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DataPath & "\Excel.exe;jet oledb:database password=YOUR_DB_PASSWORD"
 
             ElseIf 数据库类型 = "Sql" Then
-                Return Sql连接字符串
+                Return "Provider=SQLOLEDB;" & Sql连接字符串
             End If
 
         Catch ex As Exception
