@@ -19,7 +19,7 @@ Public Class Form_重命名列
             ' The appended note itself contains #, so once saved it is not added again.
             If Not 已有忽略代码 Then
                 '追加忽略代码
-                TextBox1.AppendText("#norrivan中，文件““重命名列.txt””里一行代表一个要重命名的列名称，以““=””左边的名称为原名，右侧为新名；")
+                TextBox1.AppendText(vbCrLf & "#norrivan中，文件““重命名列.txt””里一行代表一个要重命名的列名称，以““=””左边的名称为原名，右侧为新名；")
                 TextBox1.AppendText("以““#””开头的列表示忽略的列")
                 TextBox1.AppendText("在相关窗口中会遍历第一行的列，并对每列查找本文件；有的列名称相同，见全部列名、删除项；参见““如何筛掉不想查看的列””一文（在本软件运行目录下）")
                 TextBox1.AppendText("我个人认识：表格遍历列名时，直到查找到对应的名称，为顺着查找；而可以优化后，顺着字符集找：即在查找到对应的集合后，尝试第一个列，如不是，尝试下一个，直到找到")

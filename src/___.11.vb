@@ -281,10 +281,10 @@ Partial Public Class 入库单
             If IO.File.Exists(列名配置路径) Then
                 jsonStr = IO.File.ReadAllText(列名配置路径)
                 For i As Integer = 0 To Me.DataGridView1.ColumnCount - 1
-                    ' Every "列" is removed. For example, "列单价" looks up the key "单价名称".
+                    ' Every "列" is removed. For example, "列单价" looks up the line "单价名称=新名".
                     Dim colName As String = DataGridView1.Columns(i).Name.Replace("列", "")
                     If jsonStr.Contains(colName) Then
-                        Dim colTitleName As String = JsonGet(colName & "名称", "", jsonStr)
+                        Dim colTitleName As String = JsonGet(colName & "名称=", "", jsonStr).Split(vbCr)(0)
                         ' A blank title keeps the existing header.
                         If colTitleName.Trim <> "" Then
                             Me.DataGridView1.Columns(i).HeaderText = colTitleName.Trim

@@ -109,41 +109,41 @@ Partial Public Class 产品选择
                         ' at the end then stops the remaining renames without any message.
                         Dim splitStr2() As String = splitStr(i).Trim.Split("=")
                         If Not splitStr2(1) Is Nothing AndAlso splitStr2(1).Trim <> "" Then
-                            If splitStr(i).Trim.Contains("商品名称") Then Me.Label商品名称.Text = splitStr(i).Replace("商品名称", "").Trim
-                            If splitStr(i).Trim.Contains("单位") Then Me.Label单位.Text = splitStr(i).Replace("单位", "").Trim
-                            If splitStr(i).Trim.Contains("规格") Then Me.Label规格.Text = splitStr(i).Replace("规格", "").Trim
-                            If splitStr(i).Trim.Contains("单位") Then Me.Label单位.Text = splitStr(i).Replace("单位", "").Trim
-                            If splitStr(i).Trim.Contains("条码") Then Me.Label条码.Text = splitStr(i).Replace("条码", "").Trim
-                            If splitStr(i).Trim.Contains("商品编码") Then Me.Label商品编码.Text = splitStr(i).Replace("商品编码", "").Trim
-                            If splitStr(i).Trim.Contains("商品图片") Then Me.Label商品图片.Text = splitStr(i).Replace("商品图片", "").Trim
-                            If splitStr(i).Trim.Contains("入库价") Then Me.Label入库价.Text = splitStr(i).Replace("入库价", "").Trim
-                            If splitStr(i).Trim.Contains("库存") Then Me.Label库存.Text = splitStr(i).Replace("库存", "").Trim
-                            If splitStr(i).Trim.Contains("备注") Then Me.Label备注.Text = splitStr(i).Replace("备注", "").Trim
-                            If splitStr(i).Trim.Contains("助记码") Then Me.Label助记码.Text = splitStr(i).Replace("助记码", "").Trim
-                            If splitStr(i).Trim.Contains("自定义1") Then Me.Label自定义1.Text = splitStr(i).Replace("自定义1", "").Trim
-                            If splitStr(i).Trim.Contains("自定义2") Then Me.Label自定义2.Text = splitStr(i).Replace("自定义2", "").Trim
-                            If splitStr(i).Trim.Contains("自定义3") Then Me.Label自定义3.Text = splitStr(i).Replace("自定义3", "").Trim
-                            If splitStr(i).Trim.Contains("自定义4") Then Me.Label自定义4.Text = splitStr(i).Replace("自定义4", "").Trim
-                            If splitStr(i).Trim.Contains("自定义5") Then Me.Label自定义5.Text = splitStr(i).Replace("自定义5", "").Trim
-                            If splitStr(i).Trim.Contains("自定义6") Then Me.Label自定义6.Text = splitStr(i).Replace("自定义6", "").Trim
-                            If splitStr(i).Trim.Contains("自定义1") Then Me.Label_导入_自定义1.Text = splitStr(i).Replace("自定义1", "").Trim
-                            If splitStr(i).Trim.Contains("自定义2") Then Me.Label_导入_自定义2.Text = splitStr(i).Replace("自定义2", "").Trim
-                            If splitStr(i).Trim.Contains("自定义3") Then Me.Label_导入_自定义3.Text = splitStr(i).Replace("自定义3", "").Trim
-                            If splitStr(i).Trim.Contains("自定义4") Then Me.Label_导入_自定义4.Text = splitStr(i).Replace("自定义4", "").Trim
-                            If splitStr(i).Trim.Contains("自定义5") Then Me.Label_导入_自定义5.Text = splitStr(i).Replace("自定义5", "").Trim
-                            If splitStr(i).Trim.Contains("自定义6") Then Me.Label_导入_自定义6.Text = splitStr(i).Replace("自定义6", "").Trim
+                            If splitStr(i).Trim.Contains("商品名称") Then Me.Label商品名称.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("单位") Then Me.Label单位.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("规格") Then Me.Label规格.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("单位") Then Me.Label单位.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("条码") Then Me.Label条码.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("商品编码") Then Me.Label商品编码.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("商品图片") Then Me.Label商品图片.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("入库价") Then Me.Label入库价.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("库存") Then Me.Label库存.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("备注") Then Me.Label备注.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("助记码") Then Me.Label助记码.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("自定义1") Then Me.Label自定义1.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("自定义2") Then Me.Label自定义2.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("自定义3") Then Me.Label自定义3.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("自定义4") Then Me.Label自定义4.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("自定义5") Then Me.Label自定义5.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("自定义6") Then Me.Label自定义6.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("自定义1") Then Me.Label_导入_自定义1.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("自定义2") Then Me.Label_导入_自定义2.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("自定义3") Then Me.Label_导入_自定义3.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("自定义4") Then Me.Label_导入_自定义4.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("自定义5") Then Me.Label_导入_自定义5.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("自定义6") Then Me.Label_导入_自定义6.Text = splitStr2(1).Trim
 
-                            If splitStr(i).Trim.Contains("商品名称") Then Me.Label_批量_商品名称.Text = splitStr(i).Replace("商品名称", "").Trim
-                            If splitStr(i).Trim.Contains("单位") Then Me.Label_批量_单位.Text = splitStr(i).Replace("单位", "").Trim
-                            If splitStr(i).Trim.Contains("规格") Then Me.Label_批量_规格.Text = splitStr(i).Replace("规格", "").Trim
-                            If splitStr(i).Trim.Contains("单位") Then Me.Label_批量_单位.Text = splitStr(i).Replace("单位", "").Trim
-                            If splitStr(i).Trim.Contains("条码") Then Me.Label_批量_条码.Text = splitStr(i).Replace("条码", "").Trim
-                            If splitStr(i).Trim.Contains("商品编码") Then Me.Label_批量_商品编码.Text = splitStr(i).Replace("商品编码", "").Trim
-                            If splitStr(i).Trim.Contains("商品图片") Then Me.Label_批量_商品图片.Text = splitStr(i).Replace("商品图片", "").Trim
-                            If splitStr(i).Trim.Contains("入库价") Then Me.Label_批量_入库价.Text = splitStr(i).Replace("入库价", "").Trim
-                            If splitStr(i).Trim.Contains("库存") Then Me.Label_批量_库存.Text = splitStr(i).Replace("库存", "").Trim
-                            If splitStr(i).Trim.Contains("备注") Then Me.Label_批量_备注.Text = splitStr(i).Replace("备注", "").Trim
-                            If splitStr(i).Trim.Contains("助记码") Then Me.Label_批量_助记码.Text = splitStr(i).Replace("助记码", "").Trim
+                            If splitStr(i).Trim.Contains("商品名称") Then Me.Label_批量_商品名称.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("单位") Then Me.Label_批量_单位.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("规格") Then Me.Label_批量_规格.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("单位") Then Me.Label_批量_单位.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("条码") Then Me.Label_批量_条码.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("商品编码") Then Me.Label_批量_商品编码.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("商品图片") Then Me.Label_批量_商品图片.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("入库价") Then Me.Label_批量_入库价.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("库存") Then Me.Label_批量_库存.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("备注") Then Me.Label_批量_备注.Text = splitStr2(1).Trim
+                            If splitStr(i).Trim.Contains("助记码") Then Me.Label_批量_助记码.Text = splitStr2(1).Trim
                         End If
                     End If
                 Next
@@ -151,7 +151,7 @@ Partial Public Class 产品选择
                     ' A column's settings key is its Name without the "数据表列" prefix, plus "重命名".
                     Dim str As String = Me.DataGridView1.Columns(i).Name.Replace("数据表列", "")
                     If 表名.Contains(str) Then
-                        Dim Str3 As String = 函数类.读取个人设置(str & "重命名", "", 表名)
+                        Dim Str3 As String = 函数类.读取个人设置(str & "重命名=", "", 表名).Split(vbCr)(0)
                         If Str3.Trim <> "" Then Me.DataGridView1.Columns(i).HeaderText = Str3.Trim
                     End If
                 Next

@@ -48,6 +48,7 @@ Partial Public Class 产品选择
             加载分类下拉(Me.ComboBox1类别, 0, "类别")
             读取分类()
             读取数据("")
+            重命名列()
             装载页面完成 = True
             允许搜索 = True
         Catch ex As Exception

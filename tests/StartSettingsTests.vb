@@ -85,6 +85,48 @@ Public Class StartSettingsTests
         End Try
     End Sub
 
+    ' 产品选择 → 重命名数据字段 写下的新列名，在产品中心（标签与表头）和新开的 入库单 表头都显示：两处读同一个文件。
+    <Fact>
+    Public Sub 重命名的列在产品中心和入库单显示新名()
+        Dim 文件 As String = 文件重命名列
+        Dim 原文 As String = If(File.Exists(文件), File.ReadAllText(文件), Nothing)
+        Dim 已填 As Boolean = False
+        Dim 应答 As New Timer With {.Interval = 200}
+        AddHandler 应答.Tick, Sub()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                    If TypeOf f Is Form_重命名列 AndAlso Not 已填 Then
+                                        已填 = True
+                                        CType(f, Form_重命名列).TextBox1.Text = "商品名称=品名" & vbCrLf & "名称重命名=货品" & vbCrLf & "Column1单价名称=售价"
+                                        f.BeginInvoke(New MethodInvoker(AddressOf CType(f, Form_重命名列).Button1.PerformClick))
+                                    ElseIf f.GetType().FullName.Contains("MessageBox") Then
+                                        f.Close()
+                                    End If
+                                Next
+                            End Sub
+        Try
+            File.Delete(文件)
+            应答.Start()
+            Using p As New 产品选择()
+                p.Show()
+                p.重命名数据字段ToolStripMenuItem.PerformClick()
+                Assert.Equal("品名", p.Label商品名称.Text)
+                Assert.Equal("货品", p.DataGridView1.Columns("名称").HeaderText)
+            End Using
+            Using r As New 入库单()
+                r.状态 = 1
+                r.Show()
+                For i As Integer = 1 To 20
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                Next
+                Assert.Equal("售价", r.DataGridView1.Columns("Column1单价").HeaderText)
+            End Using
+        Finally
+            应答.Stop()
+            If 原文 Is Nothing Then File.Delete(文件) Else File.WriteAllText(文件, 原文)
+        End Try
+    End Sub
+
     ' 程序再启动时数据模块与设置值重新读设置文件。
     Private Shared Sub 下次启动()
         GetType(实参).TypeInitializer.Invoke(Nothing, Nothing)

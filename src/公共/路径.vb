@@ -234,7 +234,7 @@ Public Module 程序路径模块
     End Property
     Public ReadOnly Property 列名配置路径 As String
         Get
-            Return 程序文件("列名配置.json")
+            Return 文件重命名列
         End Get
     End Property
     Public ReadOnly Property 设置文件路径 As String
