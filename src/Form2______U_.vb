@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.IO
 ''' <summary>
-''' Copies db1.db, the 报表 folder and the 图片 folder to a new folder under the chosen directory, and
+''' Copies the database (Excel.exe, the file 公用函数 opens), the 报表 folder and the 图片 folder to a new folder under the chosen directory, and
 ''' copies them back. SQL Server backup and restore run only when 系统参数.运行模式 is "反序列化".
 ''' </summary>
 Public Class Form2_备份数据到U盘
@@ -32,7 +32,7 @@ Public Class Form2_备份数据到U盘
                 MsgBox("请先选择U盘(或磁盘)目录")
                 Button1选择目录_Click(Nothing, Nothing)
             End If
-            ' With nothing ticked, the database is forced on, so every run copies at least db1.db.
+            ' With nothing ticked, the database is forced on, so every run copies at least the database.
             If Not CheckBox1备份数据库.Checked And Not CheckBox1产品图片文件.Checked And Not CheckBox1打印模板文件.Checked Then
                 CheckBox1备份数据库.Checked = True
             End If
@@ -65,7 +65,7 @@ Public Class Form2_备份数据到U盘
             If CheckBox1备份数据库.Checked = True Then
                 ' CopyFile without overwrite throws if the target exists; the fresh folder keeps
                 ' it from existing.
-                My.Computer.FileSystem.CopyFile(程序目录 & "\db1.db", 备份目录路径 & "\db1.db")
+                My.Computer.FileSystem.CopyFile(程序目录 & "\Excel.exe", 备份目录路径 & "\Excel.exe")
 
             End If
             If CheckBox1打印模板文件.Checked = True Then
@@ -225,7 +225,7 @@ Public Class Form2_备份数据到U盘
 
         Try
             Dim upath As String = TextBox1恢复U盘目录.Text
-            ' Pick the 数据备份_ folder itself; db1.db, 报表 and 图片 are expected directly inside it.
+            ' Pick the 数据备份_ folder itself; Excel.exe, 报表 and 图片 are expected directly inside it.
             If My.Computer.FileSystem.DirectoryExists(upath) = False Then
                 MsgBox("数据备份目录选择错误,请重新选择")
                 Exit Sub
@@ -236,7 +236,7 @@ Public Class Form2_备份数据到U盘
             End If
             If CheckBox1恢复数据库文件.Checked = True Then
 
-                My.Computer.FileSystem.CopyFile(upath & "\db1.db", mpaht_nee & "\db1.db", True)
+                My.Computer.FileSystem.CopyFile(upath & "\Excel.exe", 程序目录 & "\Excel.exe", True)
 
             End If
             If CheckBox1恢复打印模板报表文件.Checked = True Then

@@ -127,6 +127,56 @@ Public Class StartSettingsTests
         End Try
     End Sub
 
+    ' 数据备份到U盘：备份目录里有程序的数据库（公用函数 打开的文件）；之后删掉的行，恢复后又回来。
+    <Fact>
+    Public Sub U盘备份带走数据库恢复时带回()
+        Dim 库 As String = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
+        If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
+        Dim U盘 As String = Path.Combine(Path.GetTempPath(), "U盘" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(U盘)
+        Dim 名称 As String = "备份供应商" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim 计数 As String = "select count(*) from 供应商 where 名称 = '" & 名称 & "'"
+        查询(库, "insert into 供应商 (名称, 标记, 停用) values ('" & 名称 & "', 0, 0)")
+        Dim 答复 As New Timer With {.Interval = 200}
+        AddHandler 答复.Tick, Sub()
+                                For Each o As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().FullName.Contains("MessageBox")).ToList()
+                                    o.BeginInvoke(New MethodInvoker(AddressOf o.Close))
+                                Next
+                            End Sub
+        Try
+            答复.Start()
+            Using f As New Form2_备份数据到U盘()
+                f.Show()
+                f.TextBox1U盘目录.Text = U盘
+                f.CheckBox1打印模板文件.Checked = False
+                f.Button1开始备份.PerformClick()
+                等到(Function() f.Button1开始备份.Enabled)
+                Dim 备份 As String = Directory.GetDirectories(U盘).Single()
+                Assert.Equal("1", 查询(Path.Combine(备份, "Excel.exe"), 计数))
+
+                查询(库, "delete from 供应商 where 名称 = '" & 名称 & "'")
+                f.TabControl1.SelectedTab = f.TabPage2恢复
+                f.TextBox1恢复U盘目录.Text = 备份
+                f.CheckBox1恢复打印模板报表文件.Checked = False
+                f.Button1开始恢复.PerformClick()
+                等到(Function() f.Button1开始恢复.Enabled)
+                Assert.Equal("1", 查询(库, 计数))
+            End Using
+        Finally
+            答复.Stop()
+            查询(库, "delete from 供应商 where 名称 = '" & 名称 & "'")
+            Directory.Delete(U盘, True)
+        End Try
+    End Sub
+
+    Private Shared Sub 等到(条件 As Func(Of Boolean))
+        For i As Integer = 1 To 200
+            Application.DoEvents()
+            If 条件() Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+    End Sub
+
     ' 程序再启动时数据模块与设置值重新读设置文件。
     Private Shared Sub 下次启动()
         GetType(实参).TypeInitializer.Invoke(Nothing, Nothing)
