@@ -1,6 +1,6 @@
 ' Stand-in for the database engines (Access/Jet and SQL Server), shared part: it opens SQLite files through
 ' Microsoft.Data.Sqlite, makes new databases from the shipped schema (src/db/schema.sql, embedded as "schema.sql"),
-' rewrites the Access/T-SQL the program sends into SQLite SQL, registers the Access/T-SQL functions those statements
+' rewrites the Access/T-SQL the program sends into SQLite SQL (dates as ISO text), registers the Access/T-SQL functions those statements
 ' call, and turns results into DataTables. OleDb.vb and SqlClient.vb in this folder hand their work to it.
 Imports System.Globalization
 Imports System.IO
@@ -79,9 +79,28 @@ Namespace Global.StandIn
             Dim b As New SqliteConnectionStringBuilder With {.DataSource = path, .Pooling = False}
             Dim cn As New SqliteConnection(b.ToString())
             cn.Open()
-            RegisterFunctions(cn)
+            Dim rows As RowChanges = Changes.GetOrCreateValue(cn)
+            SQLitePCL.raw.sqlite3_update_hook(cn.Handle, AddressOf rows.Changed, Nothing)
+            RegisterFunctions(cn, rows)
             Return cn
         End Function
+
+        ''' <summary>
+        ''' The rows a connection's statements, and the triggers they fire, insert, update or delete. Jet and SQL Server
+        ''' count a change made through a view and give its new row's id as @@Identity; SQLite's changes() and
+        ''' last_insert_rowid() do not once an INSTEAD OF trigger has ended, so both are taken from here.
+        ''' </summary>
+        Friend Class RowChanges
+            Public LastInsertId As Long
+            Public Count As Integer
+
+            Public Sub Changed(userData As Object, type As Integer, database As String, table As String, rowid As Long)
+                Count += 1
+                If type = SQLitePCL.raw.SQLITE_INSERT Then LastInsertId = rowid
+            End Sub
+        End Class
+
+        Private ReadOnly Changes As New System.Runtime.CompilerServices.ConditionalWeakTable(Of SqliteConnection, RowChanges)
 
         ''' <summary>An OleDb connection string: a Jet/ACE Data Source is that file; a SQL Server one is its catalog.</summary>
         Friend Function OpenOleDb(connectionString As String) As SqliteConnection
@@ -126,11 +145,11 @@ Namespace Global.StandIn
             cmd.CommandText = text
             If positional > 0 Then
                 For i As Integer = 0 To Math.Min(positional, parameters.Count) - 1
-                    cmd.Parameters.AddWithValue("@p" & i, parameters(i).Value)
+                    cmd.Parameters.AddWithValue("@p" & i, DateText(parameters(i).Value))
                 Next
             Else
                 For Each p As KeyValuePair(Of String, Object) In parameters
-                    cmd.Parameters.AddWithValue(If(p.Key.StartsWith("@"), p.Key, "@" & p.Key), p.Value)
+                    cmd.Parameters.AddWithValue(If(p.Key.StartsWith("@"), p.Key, "@" & p.Key), DateText(p.Value))
                 Next
             End If
             Return cmd
@@ -139,8 +158,11 @@ Namespace Global.StandIn
         Friend Function ExecuteNonQuery(db As SqliteConnection, sql As String, parameters As IList(Of KeyValuePair(Of String, Object))) As Integer
             Dim cmd As SqliteCommand = Prepare(db, sql, parameters)
             If cmd Is Nothing Then Return -1
+            Dim rows As RowChanges = Changes.GetOrCreateValue(db)
+            rows.Count = 0
             Using cmd
-                Return cmd.ExecuteNonQuery()
+                Dim n As Integer = cmd.ExecuteNonQuery()
+                Return If(n <= 0 AndAlso rows.Count > 0, rows.Count, n)
             End Using
         End Function
 
@@ -258,9 +280,10 @@ Namespace Global.StandIn
 
         ''' <summary>
         ''' Rewrites outside '...' strings and [...] names: #date# literals into ISO text, ? markers into @p0.. (their
-        ''' count comes back in positional), @@Identity and SCOPE_IDENTITY() into last_insert_rowid(), TOP n into LIMIT n,
+        ''' count comes back in positional), @@Identity and SCOPE_IDENTITY() into last_identity(), TOP n into LIMIT n,
         ''' isnull(a,b) into ifnull(a,b) and isnull(x) into (x IS NULL), (NoLock) dropped, a bare DATEDIFF interval quoted,
-        ''' names that begin with a digit bracketed, and a T-SQL SELECT following INSERT ... VALUES(...) made a new statement.
+        ''' names that begin with a digit bracketed, a T-SQL SELECT following INSERT ... VALUES(...) made a new statement,
+        ''' and a '...' string that is a whole date made ISO text (DateText).
         ''' </summary>
         Friend Function Rewrite(sql As String, ByRef positional As Integer) As String
             Dim o As New StringBuilder()
@@ -272,7 +295,7 @@ Namespace Global.StandIn
                 Dim c As Char = sql(i)
                 If c = "'"c OrElse c = "["c Then
                     Dim e As Integer = EndOfQuoted(sql, i)
-                    o.Append(sql, i, e - i)
+                    o.Append(If(c = "'"c AndAlso e - i >= 2 AndAlso sql(e - 1) = "'"c, "'" & CStr(DateText(sql.Substring(i + 1, e - i - 2))) & "'", sql.Substring(i, e - i)))
                     i = e
                 ElseIf c = "#"c Then
                     Dim e As Integer = sql.IndexOf("#"c, i + 1)
@@ -289,7 +312,7 @@ Namespace Global.StandIn
                     positional += 1
                     i += 1
                 ElseIf c = "@"c AndAlso String.Compare(sql, i, "@@identity", 0, 10, StringComparison.OrdinalIgnoreCase) = 0 Then
-                    o.Append("last_insert_rowid()")
+                    o.Append("last_identity()")
                     i += 10
                 ElseIf c = "("c Then
                     Dim m As Match = Regex.Match(sql.Substring(i), "^\(\s*nolock\s*\)", RegexOptions.IgnoreCase)
@@ -320,7 +343,7 @@ Namespace Global.StandIn
                         o.Append("[" & word & "]")
                         i = e
                     ElseIf lower = "scope_identity" AndAlso Regex.IsMatch(rest, "^\s*\(\s*\)") Then
-                        o.Append("last_insert_rowid()")
+                        o.Append("last_identity()")
                         i = e + Regex.Match(rest, "^\s*\(\s*\)").Length
                     ElseIf lower = "top" AndAlso Regex.IsMatch(o.ToString(), "\bselect(\s+distinct)?\s*$", RegexOptions.IgnoreCase) AndAlso Regex.IsMatch(rest, "^\s+\d+") Then
                         Dim m As Match = Regex.Match(rest, "^\s+(\d+)")
@@ -369,6 +392,16 @@ Namespace Global.StandIn
                 o.Append(" limit " & l)
             Next
             Return o.ToString()
+        End Function
+
+        ''' <summary>
+        ''' A text that is a whole date ('12/15/2026', '2026/12/15 8:05', as the code writes Date.ToString) as ISO text:
+        ''' Jet stores such a value in a date column as a date, so dates must compare in order as they do there.
+        ''' </summary>
+        Friend Function DateText(v As Object) As Object
+            If Not TypeOf v Is String OrElse Not Regex.IsMatch(CStr(v), "^\d{1,4}[-/.]\d{1,2}[-/.]\d{1,4}(\s+\d{1,2}:\d{2}(:\d{2})?)?$") Then Return v
+            Dim d As DateTime? = ParseDate(CStr(v))
+            Return If(d.HasValue, IsoDate(d.Value), v)
         End Function
 
         Private Function IsWordChar(c As Char) As Boolean
@@ -437,7 +470,8 @@ Namespace Global.StandIn
 
         ' ---- Access / T-SQL functions the statements call ----
 
-        Private Sub RegisterFunctions(cn As SqliteConnection)
+        Private Sub RegisterFunctions(cn As SqliteConnection, rows As RowChanges)
+            cn.CreateFunction(Of Long)("LAST_IDENTITY", Function() rows.LastInsertId)
             cn.CreateFunction(Of Object, Object, Object, Object)("DATEDIFF", AddressOf DateDiffSql)
             cn.CreateFunction(Of Object)("GETDATE", Function() DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture))
             cn.CreateFunction(Of Object, Object)("CDATE", Function(v) If(IsNull(v), Nothing, CType(IsoDate(ToDate(v)), Object)))
