@@ -129,6 +129,7 @@ Public Class PrintingTests
             f.Show()
             应答(Sub() Call New Global.norrivan.DgPrint.PrintService().Print(表格, "表格打印P21"),
                  Function(o)
+                     If o.GetType().FullName.Contains("MessageBox") Then o.Close() : Return True
                      If TypeOf o Is PrintPreviewDialog Then o.DialogResult = DialogResult.OK : Return True
                      If o.GetType().FullName.Contains("DialogForm") Then o.AcceptButton.PerformClick() : Return True
                      Return False
