@@ -353,7 +353,7 @@ dddd:
                 End If
 
             Next
-            Button1确定开始批量导入.Text = "确定开始批量导入"
+            Button1确定开始批量导入.Text = "确定开始导入"
             MsgBox("批量导入数据完毕，共计导入:" & i8 & "个产品")
 导入结束:
             PictureBox1雷达效果.Visible = False

@@ -106,10 +106,10 @@ Partial Public Class 产品选择
                         ComboBox编码.Items.Add(FFF)
                         ComboBox单价.Items.Add(FFF)
                         ComboBox1出库价.Items.Add(FFF)
-                        ' Unit and spec items carry the prefix 选 before the column name, unlike
-                        ' the other lists.
-                        ComboBox单位.Items.Add("选" & FFF)
-                        ComboBox规格.Items.Add("选" & FFF)
+                        ' Unit and spec items carry the prefix the import reads (开始导出数据) before
+                        ' the column name, unlike the other lists.
+                        ComboBox单位.Items.Add("excel中包含表头的列->" & FFF)
+                        ComboBox规格.Items.Add("excel中包含表头的列->" & FFF)
                         ComboBox库存.Items.Add(FFF)
                         ComboBox条码.Items.Add(FFF)
                         ComboBox助记码.Items.Add(FFF)

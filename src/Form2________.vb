@@ -121,7 +121,7 @@ Public Class Form2_产品组合_添加
 
     ''' <summary>
     ''' Opens the product picker in selection mode. 选择商品ID comes back as a single ID or as IDs
-    ''' separated by "|".
+    ''' separated by ",".
     ''' </summary>
     Private Sub Button1添加选中的商品_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1添加选中的商品.Click
         Dim f As 产品选择
@@ -149,8 +149,8 @@ Public Class Form2_产品组合_添加
             f.DataGridView1.Height = f.DataGridView1.Height - 78
 
             If f.ShowDialog = Windows.Forms.DialogResult.OK Then
-                If f.选择商品ID.Contains("|") Then
-                    sArray = f.选择商品ID.Split("|"c)
+                If f.选择商品ID.Contains(",") Then
+                    sArray = f.选择商品ID.Split(","c)
                     For i = 0 To sArray.Length - 1
                         If sArray(i).Trim <> "" Then
                             cc = False

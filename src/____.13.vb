@@ -32,7 +32,7 @@ Partial Public Class 产品选择
                 If 库存 = 0 Then MsgBox("库存为0的商品不能进行出库操作！") : Exit Sub
             End If
 
-            Dim 产品ID As String = DataGridView1.CurrentRow.Cells("商品ID").Value.ToString
+            Dim 产品ID As String = DataGridView1.CurrentRow.Cells("id").Value.ToString
 
             ' An ID is added only if it is not already in the comma-separated list, so picking the
             ' same product twice does nothing and shows no message.

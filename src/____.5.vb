@@ -17,13 +17,13 @@ Partial Public Class 产品选择
     Sub 读取数据(ByVal sqlstr As String)
         Try
             If 查询即将过期商品 Then
-                buildStr = "SELECT AA_cangkudangqiankuncun as 单品库存,Z记录编号 as 产品ID ,aa_产品名称 as 名称,aa_颜色 as 颜色,aa_大小尺寸 as 大小尺寸,aa_产品编码,aa_计量单位,aa_条码 as 条码,aa_q批发价 as 批发价,aa_L零售价 as 零售价,aa_保质期，aa_保质期单位 from T产品 where (aa_过期日期 <= " & 日期界定符 & DateTime.Now.ToString("yyyy-MM-dd") & 日期界定符 & ")"
+                buildStr = "SELECT AA_cangkudangqiankuncun as 单品库存,Z记录编号 as 产品ID ,aa_产品名称 as 名称,aa_颜色 as 颜色,aa_大小尺寸 as 大小尺寸,aa_产品编码,aa_计量单位,aa_条码 as 条码,aa_q批发价 as 批发价,aa_L零售价 as 零售价,aa_保质期,aa_保质期单位 from T产品 where (aa_过期日期 <= " & 日期界定符 & DateTime.Now.ToString("yyyy-MM-dd") & 日期界定符 & ")"
                 If DBtype = "Access" Then
-                    buildStr = "SELECT AA_cangkudangqiankuncun as 单品库存,Z记录编号 as 产品ID ,aa_产品名称 as 名称,aa_颜色 as 颜色,aa_大小尺寸 as 大小尺寸,aa_产品编码,aa_计量单位,aa_条码 as 条码,aa_q批发价 as 批发价,aa_L零售价 as 零售价,aa_保质期，aa_保质期单位 from T产品 where (CDate(aa_过期日期) <= " & 日期界定符 & DateTime.Now.ToString("yyyy-MM-dd") & 日期界定符 & ")"
+                    buildStr = "SELECT AA_cangkudangqiankuncun as 单品库存,Z记录编号 as 产品ID ,aa_产品名称 as 名称,aa_颜色 as 颜色,aa_大小尺寸 as 大小尺寸,aa_产品编码,aa_计量单位,aa_条码 as 条码,aa_q批发价 as 批发价,aa_L零售价 as 零售价,aa_保质期,aa_保质期单位 from T产品 where (CDate(aa_过期日期) <= " & 日期界定符 & DateTime.Now.ToString("yyyy-MM-dd") & 日期界定符 & ")"
                 End If
             End If
             If buildStr.Trim <> "" Then
-                sqlstr = buildStr.Trim
+                sqlstr = "Z记录编号 in (select 产品ID from (" & buildStr.Trim & "))"
             End If
             If sqlstr.Trim = "" Then sqlstr = "1=1"
 

@@ -125,13 +125,13 @@ Partial Public Class 产品选择
                             buffer1 = File.ReadAllBytes(Tools.AppDir + "\图片\" + 产品图片地址.Trim)
                         End If
 
-                        Dim bmstr As String = "insert into 产品21(状态,报警数,备注,编码,单位,规格,类别,名称,条码,助记码,单价,库存,出库价,产品图片地址,自定义1,自定义2,自定义3,自定义4,自定义5,自定义6,时间,过期时间,图片) values('" +
+                        Dim bmstr As String = "insert into 产品21(状态,报警数,备注,编码,单位,规格,类别,名称,条码,助记码,单价,库存,出库价,产品图片地址,自定义1,自定义2,自定义3,自定义4,自定义5,自定义6,时间,过期时间,图片) values('','" +
                             报警数 + "','" + 备注 + "','" + 编码 + "','" + 单位id + "','" + 规格id + "','" + 类别id + "','" +
                             SQL转义(名称) + "','" + 条码 + "','" + 助记码 + "','" & 单价 & "','" + 库存 + "','" & 出库价 & "','" +
                             SQL转义(产品图片地址) + "','" + 自定义1 + "','" + 自定义2 + "','" + 自定义3 + "','" + 自定义4 + "','" +
                             自定义5 + "','" + 自定义6 + "','" + Tools.DateQuote + 时间 + Tools.DateQuote + "','"
 
-                        Dim command1 As New SqlCommand(bmstr + "') select SCOPE_IDENTITY()", connection)
+                        Dim command1 As New SqlCommand(bmstr + "',@图片) select SCOPE_IDENTITY()", connection)
 
                         '把图片写入
                         command1.Parameters.Add("图片", SqlDbType.Image).Value = buffer1
@@ -140,7 +140,7 @@ Partial Public Class 产品选择
                         Dim lxid As Integer = Convert.ToInt32(command1.ExecuteScalar())
 
                         Dim sql As String = ""
-                        sql = "insert into 库存22(产品id,规格,加入时间) values(" & lxid & "','" + 库存 + "','" + DateTime.Now.ToString("yyyy-MM-dd hh:mm:ss") + "')"
+                        sql = "insert into 库存22(产品id,库存,加入时间) values(" & lxid & ",'" + 库存 + "','" + DateTime.Now.ToString("yyyy-MM-dd hh:mm:ss") + "')"
 
                         '更新库存22
                         Db.ExecuteSql(sql)
@@ -149,7 +149,7 @@ Partial Public Class 产品选择
                     Else
 
                         '不对图片进行操作，之前存的图片照样会保存
-                        Dim bmstr As String = "insert into 产品21(状态,报警数,备注,编码,单位,规格,类别,名称,条码,助记码,单价,库存,出库价,产品图片地址,自定义1,自定义2,自定义3,自定义4,自定义5,自定义6,时间,过期时间) values('" +
+                        Dim bmstr As String = "insert into 产品21(状态,报警数,备注,编码,单位,规格,类别,名称,条码,助记码,单价,库存,出库价,产品图片地址,自定义1,自定义2,自定义3,自定义4,自定义5,自定义6,时间,过期时间) values('','" +
                             报警数 + "','" + 备注 + "','" + 编码 + "','" + 单位id + "','" + 规格id + "','" + 类别id + "','" +
                             SQL转义(名称) + "','" + 条码 + "','" + 助记码 + "','" & 单价 & "','" + 库存 + "','" & 出库价 & "','" +
                             SQL转义(产品图片地址) + "','" + 自定义1 + "','" + 自定义2 + "','" + 自定义3 + "','" + 自定义4 + "','" +
@@ -160,7 +160,7 @@ Partial Public Class 产品选择
                         connection.Close()
 
                         Dim sql As String = ""
-                        sql = "insert into 库存22(产品id,规格,加入时间) values(" & lxid & "','" + 库存 + "','" + DateTime.Now.ToString("yyyy-MM-dd hh:mm:ss") + "')"
+                        sql = "insert into 库存22(产品id,库存,加入时间) values(" & lxid & ",'" + 库存 + "','" + DateTime.Now.ToString("yyyy-MM-dd hh:mm:ss") + "')"
                         '更新库存22
                         Db.ExecuteSql(sql)
                     End If
@@ -168,16 +168,16 @@ Partial Public Class 产品选择
 
                     Dim xsid As Integer
                     '保存到数据库
-                    xsid = Db.InsertAndGetId("insert into 产品21(状态,报警数,备注,编码,单位,规格,类别,名称,条码,助记码,单价,库存,出库价,产品图片地址,自定义1,自定义2,自定义3,自定义4,自定义5,自定义6,时间,过期时间) values('" +
+                    xsid = Db.InsertAndGetId("insert into 产品21(状态,报警数,备注,编码,单位,规格,类别,名称,条码,助记码,单价,库存,出库价,产品图片地址,自定义1,自定义2,自定义3,自定义4,自定义5,自定义6,时间,过期时间) values('','" +
                         报警数 + "','" + 备注 + "','" + 编码 + "','" + 单位id + "','" + 规格id + "','" + 类别id + "','" +
                         SQL转义(名称) + "','" + 条码 + "','" + 助记码 + "','" & 单价 & "','" + 库存 + "','" & 出库价 & "','" +
                         SQL转义(产品图片地址) + "','" + 自定义1 + "','" + 自定义2 + "','" + 自定义3 + "','" + 自定义4 + "','" +
-                        自定义5 + "','" + 自定义6 + "','" + Tools.DateQuote + 时间 + Tools.DateQuote + "','")
+                        自定义5 + "','" + 自定义6 + "','" + Tools.DateQuote + 时间 + Tools.DateQuote + "','')")
 
-                    Dim sql As String = "insert into 库存22(产品id,规格,加入时间) values(" & xsid & "','" + 库存 + "','" + DateTime.Now.ToString("yyyy-MM-dd hh:mm:ss") + "')"
+                    Dim sql As String = "insert into 库存22(产品id,库存,加入时间) values(" & xsid & ",'" + 库存 + "','" + DateTime.Now.ToString("yyyy-MM-dd hh:mm:ss") + "')"
 
                     If Db.ImageStorage = "数据库" Then
-                        sql = "insert into 库存22(产品id,规格,加入时间) values(" & xsid & "','" + 库存 + "','" + DateTime.Now.ToString("yyyy-MM-dd hh:mm:ss") + "')"
+                        sql = "insert into 库存22(产品id,库存,加入时间) values(" & xsid & ",'" + 库存 + "','" + DateTime.Now.ToString("yyyy-MM-dd hh:mm:ss") + "')"
                     End If
                     '更新库存22
                     Db.ExecuteSql(sql)

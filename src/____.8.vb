@@ -54,7 +54,7 @@ Partial Public Class 产品选择
             If 判断权限任意(3, 商品管理权限) = False Then Exit Sub
             If InputBox("请输入管理员密码,确定删除全部商品", "敏感操作提示") = "ADMIN_PASSWORD" Then
                 DataGridView1.Rows.Clear()
-                执行SQL("select * from 商品表")
+                执行SQL("delete from 商品表")
             End If
         Catch ex As Exception
             报错(ex)

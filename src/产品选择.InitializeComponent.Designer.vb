@@ -1481,6 +1481,7 @@ Partial Class 产品选择
         'DataGridView2批量导入
         '
         Me.DataGridView2批量导入.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DataGridView2批量导入.AllowUserToAddRows = False
         Me.DataGridView2批量导入.ContextMenuStrip = Me.ContextMenuStrip1批量等待导入数据
         Me.DataGridView2批量导入.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView2批量导入.Location = New System.Drawing.Point(0, 0)

@@ -58,7 +58,7 @@ Partial Public Class 产品选择
     ' 翻页按钮的线程：读 HXHPuOssDQ 那一页，记下总页数。
     Public Sub 读取分页数据()
         CurrentPage = HXHPuOssDQ
-        读取数据(SearchOrder)
+        读取数据(If(SearchOrder, ""))
         QYPPIV33mL = TotalPages
     End Sub
 
@@ -66,9 +66,9 @@ Partial Public Class 产品选择
         读取分页数据()
     End Sub
 
-    ' 读取数据 每读到一行，按表格的列顺序加一行。
-    Public Sub 添加行(ByVal ID As String, ByVal 编码 As String, ByVal 产品图片 As Image, ByVal 名称 As String, ByVal 助记码 As String, ByVal 分类 As String, ByVal 过期时间 As String, ByVal 规格 As String, ByVal 库存 As String, ByVal 单位 As String, ByVal 单价 As Double, ByVal 出库价 As Double, ByVal 条码 As String, ByVal 报警数 As String, ByVal 备注 As String, ByVal 自定义1 As String, ByVal 自定义2 As String, ByVal 自定义3 As String, ByVal 自定义4 As String, ByVal 自定义5 As String, ByVal 自定义6 As String)
-        DataGridView1.Rows.Add(ID, 编码, 产品图片, 名称, 助记码, 分类, 过期时间, 规格, 单位, 库存, 单价, Val(库存) * 单价, 出库价, Val(库存) * 出库价, 条码, 报警数, 备注, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5, 自定义6)
+    ' 读取数据 每读到一行，按它传参的顺序（src/____.5.vb:207）收下，按表格的列顺序加一行。
+    Public Sub 添加行(ByVal 库存 As String, ByVal 单位 As String, ByVal 产品图片 As Image, ByVal 规格 As String, ByVal 编码 As String, ByVal 颜色 As String, ByVal 入库时间 As String, ByVal ID As String, ByVal 单价 As String, ByVal 名称 As String, ByVal 期初数量 As Double, ByVal 期初单价 As Double, ByVal 保质期 As String, ByVal 保质期单位 As String, ByVal 过期日期 As String, ByVal 总库存 As String, ByVal 条码 As String, ByVal 产地 As String, ByVal 品牌 As String, ByVal 供应商 As String, ByVal 出库价 As String)
+        DataGridView1.Rows.Add(ID, 编码, 产品图片, 名称, "", "", 过期日期, 规格, 单位, 库存, 单价, Val(库存) * Val(单价), 出库价, Val(库存) * Val(出库价), 条码, "", "", "", "", "", "", "", "")
     End Sub
 
     Private Sub 禁止选择行()

@@ -36,13 +36,16 @@ Namespace Global.StandIn
             Return New ExcelSource(数据源, 有标题, 文本)
         End Function
 
-        ''' <summary>The Tables schema: one row per sheet, TABLE_NAME (column 2) as "Sheet1$".</summary>
+        ''' <summary>The Tables schema: one row per sheet, TABLE_NAME (column 2) as "Sheet1$" (a .csv file: its name).</summary>
         Friend Function Tables() As DataTable
             Dim dt As New DataTable()
             For Each c As String In {"TABLE_CATALOG", "TABLE_SCHEMA", "TABLE_NAME", "TABLE_TYPE"}
                 dt.Columns.Add(c)
             Next
-            If Not 文本 AndAlso File.Exists(数据源) Then
+            If Not 文本 AndAlso 数据源.EndsWith(".csv", StringComparison.OrdinalIgnoreCase) Then
+                ' A .csv is delimited text, not a workbook: one sheet named after the file, as Excel shows it.
+                dt.Rows.Add(Nothing, Nothing, Path.GetFileNameWithoutExtension(数据源) & "$", "TABLE")
+            ElseIf Not 文本 AndAlso File.Exists(数据源) Then
                 Dim wb As IWorkbook = 读工作簿(数据源)
                 For i As Integer = 0 To wb.NumberOfSheets - 1
                     dt.Rows.Add(Nothing, Nothing, wb.GetSheetName(i) & "$", "TABLE")

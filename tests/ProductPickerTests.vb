@@ -13,8 +13,8 @@ Public Class ProductPickerTests
             Application.DoEvents()
 
             ' Two rows as the form's loader adds them (读取数据 → 添加行).
-            f.添加行("11", "0011", Nothing, "螺丝", "LS", "", "", "M3", "100", "个", 0.5, 0.8, "6900011", "5", "", "", "", "", "", "", "")
-            f.添加行("12", "0012", Nothing, "螺母", "LM", "", "", "M3", "80", "个", 0.3, 0.6, "6900012", "5", "", "", "", "", "", "", "")
+            f.添加行("100", "个", Nothing, "M3", "0011", "", "", "11", "0.5", "螺丝", 0, 0, "", "", "", "", "6900011", "", "", "", "0.8")
+            f.添加行("80", "个", Nothing, "M3", "0012", "", "", "12", "0.3", "螺母", 0, 0, "", "", "", "", "6900012", "", "", "", "0.6")
 
             Dim 双击 As Reflection.MethodInfo = GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             For Each 行 As Integer In {f.DataGridView1.Rows.Count - 3, f.DataGridView1.Rows.Count - 2}

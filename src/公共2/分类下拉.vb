@@ -23,8 +23,29 @@ Public Module 分类下拉模块
         Return 结果
     End Function
 
+    ' 产品选择 的规格、单位、类别下拉框：从快速添加写入的 产品规格表、产品数量单位表、产品类别表（按 父ID 逐级）加载，项的值是 ID。
+    ' 种类不是 规格/单位/类别 时（"重新加载"、"按分类显示"）按下拉框的名字取。
     Public Sub 加载分类下拉(ByVal 下拉框 As ComboBox, ByVal 上级 As Integer, ByVal 种类 As String)
-        加载分类下拉项(下拉框, 上级, 种类)
+        If 种类 <> "规格" AndAlso 种类 <> "单位" AndAlso 种类 <> "类别" Then 种类 = If(下拉框.Name.EndsWith("规格"), "规格", If(下拉框.Name.EndsWith("单位"), "单位", "类别"))
+        If 种类 = "规格" Then
+            For Each 行 As DataRow In 公用函数.获取数据表("select * from 产品规格表").Rows
+                下拉框.Items.Add(New Common.ComboBoxItem(行("规格名称").ToString, 行("ID")))
+            Next
+        ElseIf 种类 = "单位" Then
+            For Each 行 As DataRow In 公用函数.获取数据表("select * from 产品数量单位表").Rows
+                下拉框.Items.Add(New Common.ComboBoxItem(行("数量单位名称").ToString, 行("ID")))
+            Next
+        Else
+            添加下级类别(下拉框, 公用函数.获取数据表("select * from 产品类别表"), 上级, "")
+        End If
+    End Sub
+    Private Sub 添加下级类别(ByVal 下拉框 As ComboBox, ByVal 表 As DataTable, ByVal 上级 As Integer, ByVal 缩进 As String)
+        For Each 行 As DataRow In 表.Rows
+            If 行("父ID").ToString = 上级.ToString Then
+                下拉框.Items.Add(New Common.ComboBoxItem(缩进 & 行("类别名称").ToString, 行("ID")))
+                添加下级类别(下拉框, 表, CInt(行("ID")), 缩进 & "  ")
+            End If
+        Next
     End Sub
     Public Sub SelectIndexChanged_T(ByVal 下拉框 As ComboBox, ByVal 上级 As Integer, ByVal 种类 As String)
         加载分类下拉项(下拉框, 上级, 种类)
@@ -66,6 +87,6 @@ End Namespace
 
 Partial Public Class DallaRia_Class_事件类
     Public Shared Sub 初始化Combox(ByVal 下拉框 As ComboBox, ByVal 上级 As Integer, ByVal 种类 As String)
-        加载分类下拉项(下拉框, 上级, 种类)
+        加载分类下拉(下拉框, 上级, 种类)
     End Sub
 End Class
