@@ -129,7 +129,7 @@ Partial Public Class 产品选择
                             报警数 + "','" + 备注 + "','" + 编码 + "','" + 单位id + "','" + 规格id + "','" + 类别id + "','" +
                             SQL转义(名称) + "','" + 条码 + "','" + 助记码 + "','" & 单价 & "','" + 库存 + "','" & 出库价 & "','" +
                             SQL转义(产品图片地址) + "','" + 自定义1 + "','" + 自定义2 + "','" + 自定义3 + "','" + 自定义4 + "','" +
-                            自定义5 + "','" + 自定义6 + "','" + Tools.DateQuote + 时间 + Tools.DateQuote + "','"
+                            自定义5 + "','" + 自定义6 + "'," + Tools.DateQuote + 时间 + Tools.DateQuote + ",'"
 
                         Dim command1 As New SqlCommand(bmstr + "',@图片) select SCOPE_IDENTITY()", connection)
 
@@ -153,7 +153,7 @@ Partial Public Class 产品选择
                             报警数 + "','" + 备注 + "','" + 编码 + "','" + 单位id + "','" + 规格id + "','" + 类别id + "','" +
                             SQL转义(名称) + "','" + 条码 + "','" + 助记码 + "','" & 单价 & "','" + 库存 + "','" & 出库价 & "','" +
                             SQL转义(产品图片地址) + "','" + 自定义1 + "','" + 自定义2 + "','" + 自定义3 + "','" + 自定义4 + "','" +
-                            自定义5 + "','" + 自定义6 + "','" + Tools.DateQuote + 时间 + Tools.DateQuote + "','"
+                            自定义5 + "','" + 自定义6 + "'," + Tools.DateQuote + 时间 + Tools.DateQuote + ",'"
 
                         Dim command1 As New SqlCommand(bmstr + "') select SCOPE_IDENTITY()", connection)
                         Dim lxid As Integer = Convert.ToInt32(command1.ExecuteScalar())
@@ -172,7 +172,7 @@ Partial Public Class 产品选择
                         报警数 + "','" + 备注 + "','" + 编码 + "','" + 单位id + "','" + 规格id + "','" + 类别id + "','" +
                         SQL转义(名称) + "','" + 条码 + "','" + 助记码 + "','" & 单价 & "','" + 库存 + "','" & 出库价 & "','" +
                         SQL转义(产品图片地址) + "','" + 自定义1 + "','" + 自定义2 + "','" + 自定义3 + "','" + 自定义4 + "','" +
-                        自定义5 + "','" + 自定义6 + "','" + Tools.DateQuote + 时间 + Tools.DateQuote + "','')")
+                        自定义5 + "','" + 自定义6 + "'," + Tools.DateQuote + 时间 + Tools.DateQuote + ",'')")
 
                     Dim sql As String = "insert into 库存22(产品id,库存,加入时间) values(" & xsid & ",'" + 库存 + "','" + DateTime.Now.ToString("yyyy-MM-dd hh:mm:ss") + "')"
 
@@ -220,7 +220,7 @@ Partial Public Class 产品选择
                             "', 名称='" + SQL转义(名称) + "', 条码='" + 条码 + "', 助记码='" + 助记码 + "', 库存='" + 库存 +
                             "',出库价='" & 出库价 & "', 产品图片地址='" + SQL转义(产品图片地址) + "', 图片=@图片, 自定义1='" + 自定义1 +
                             "', 自定义2='" + 自定义2 + "', 自定义3='" + 自定义3 + "', 自定义4='" + 自定义4 + "', 自定义5='" + 自定义5 +
-                            "', 自定义6='" + 自定义6 + "', 时间='" + Tools.DateQuote + 时间 + Tools.DateQuote + "' where cindex=" & 当前索引
+                            "', 自定义6='" + 自定义6 + "', 时间=" + Tools.DateQuote + 时间 + Tools.DateQuote + " where cindex=" & 当前索引
 
                         Dim command1 As New SqlCommand(sql, connection)
 
@@ -237,7 +237,7 @@ Partial Public Class 产品选择
                             "', 名称='" + SQL转义(名称) + "', 条码='" + 条码 + "', 助记码='" + 助记码 + "', 库存='" + 库存 +
                             "',出库价='" & 出库价 & "', 产品图片地址='" + SQL转义(产品图片地址) + "', 自定义1='" + 自定义1 +
                             "', 自定义2='" + 自定义2 + "', 自定义3='" + 自定义3 + "', 自定义4='" + 自定义4 + "', 自定义5='" + 自定义5 +
-                            "', 自定义6='" + 自定义6 + "', 时间='" + Tools.DateQuote + 时间 + Tools.DateQuote + "' where cindex=" & 当前索引
+                            "', 自定义6='" + 自定义6 + "', 时间=" + Tools.DateQuote + 时间 + Tools.DateQuote + " where cindex=" & 当前索引
 
                         Dim command1 As New SqlCommand(sql, connection)
                         command1.ExecuteNonQuery()
@@ -249,7 +249,7 @@ Partial Public Class 产品选择
                         "', 名称='" + SQL转义(名称) + "', 条码='" + 条码 + "', 助记码='" + 助记码 + "', 库存='" + 库存 +
                         "',出库价='" & 出库价 & "', 产品图片地址='" + SQL转义(产品图片地址) + "', 自定义1='" + 自定义1 +
                         "', 自定义2='" + 自定义2 + "', 自定义3='" + 自定义3 + "', 自定义4='" + 自定义4 + "', 自定义5='" + 自定义5 +
-                        "', 自定义6='" + 自定义6 + "', 时间='" + Tools.DateQuote + 时间 + Tools.DateQuote + "' where cindex=" & 当前索引)
+                        "', 自定义6='" + 自定义6 + "', 时间=" + Tools.DateQuote + 时间 + Tools.DateQuote + " where cindex=" & 当前索引)
                 End If
 
                 Me.TextBox1编码前缀.Enabled = True

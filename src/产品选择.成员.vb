@@ -3,7 +3,15 @@ Partial Public Class 产品选择
 
     ' 产品选择 自己调用但没有声明的成员：标志、设置、线程和 Invoke 的目标。
 
-    Public 数据已更改 As Boolean
+    ' 添加商品后置 数据已更改，回到产品中心时按 要重新读取数据库 重读列表：同一个标志。
+    Public Property 数据已更改 As Boolean
+        Get
+            Return 要重新读取数据库
+        End Get
+        Set(value As Boolean)
+            要重新读取数据库 = value
+        End Set
+    End Property
     Dim 是否启用显示库存 As Boolean
     Dim 允许负库存出库 As Boolean
     Dim 库存管理 As String = ""

@@ -1,0 +1,271 @@
+' Product centre 产品选择 (issue 18): products added through its add tab show in the list, a search and page 2;
+' edit, delete, zero stock, quick-add, Excel/csv and stock import, and the picker go through its own buttons.
+Imports LxteF16QD7ZyjxAJge
+
+Public Class ProductCentreTests
+
+    Private ReadOnly 库 As String
+    Private ReadOnly 前缀 As String = "中心" & Guid.NewGuid().ToString("N").Substring(0, 6)
+
+    Public Sub New()
+        库 = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
+        If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
+    End Sub
+
+    <Fact>
+    Public Sub 添加的商品在列表搜索和第二页各列正确()
+        Using f As 产品选择 = 打开中心()
+            添加(f, 前缀 & "扳手", "9100001", "12.5", "20", "30")
+            添加(f, 前缀 & "螺丝刀", "9100002", "3", "5", "100")
+            f.Button1产品中心.PerformClick()
+            Dim id1 As String = 值("select id from 产品 where 商品名称='" & 前缀 & "扳手'")
+            Dim 行 As DataGridViewRow = 找行(f, 前缀 & "扳手")
+            Assert.Equal({id1, "30", "12.50", "20", "9100001"}, {行.Cells("id").Value, 行.Cells("库存").Value, 行.Cells("入库价").Value, 行.Cells("出库价").Value, 行.Cells("条码").Value}.Select(Function(v) Convert.ToString(v)))
+
+            f.TextBox1搜索商品名称.Text = 前缀 & "螺丝"
+            f.ComboBox1搜索字段.Text = "名称"
+            f.Button1确定搜索.PerformClick()
+            Assert.Equal({前缀 & "螺丝刀"}, 名称列(f))
+
+            f.TextBox1搜索商品名称.Text = 前缀
+            f.Button1确定搜索.PerformClick()
+            f.TextBox1每页商品数.Text = "1"
+            f.Button1头页.PerformClick()
+            等待(Function() f.Label1页数统计.Text.StartsWith("1/2"))
+            f.Button1下一页.PerformClick()
+            等待(Function() f.Label1页数统计.Text.StartsWith("2/2"))
+            Assert.Equal({前缀 & "螺丝刀"}, 名称列(f))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 修改删除和归零写入数据库()
+        Using f As 产品选择 = 打开中心()
+            添加(f, 前缀 & "甲", "9200001", "1", "2", "10")
+            添加(f, 前缀 & "乙", "9200002", "1", "2", "20")
+            添加(f, 前缀 & "丙", "9200003", "1", "2", "30")
+            f.Button1产品中心.PerformClick()
+
+            f.DataGridView1.CurrentCell = 找行(f, 前缀 & "甲").Cells("名称")
+            f.修改选中商品ToolStripMenuItem.PerformClick()
+            f.TextBox1商品名称.Text = 前缀 & "甲改"
+            f.Button1确定添加.PerformClick()
+            Assert.Equal("1", 值("select count(*) from 产品 where 商品名称='" & 前缀 & "甲改'"))
+
+            f.DataGridView1.CurrentCell = 找行(f, 前缀 & "乙").Cells("名称")
+            应答("0")
+            f.选中产品归零ToolStripMenuItem.PerformClick()
+            Assert.Equal("0", 值("select 库存 from 产品 where 条码='9200002'"))
+            Assert.Equal("30", 值("select 库存 from 产品 where 条码='9200003'"))
+
+            f.DataGridView1.CurrentCell = 找行(f, 前缀 & "乙").Cells("名称")
+            应答("")
+            f.删除选中商品ToolStripMenuItem.PerformClick()
+            Assert.Equal("0", 值("select count(*) from 产品 where 条码='9200002'"))
+
+            应答("0")
+            f.所有产品归零ToolStripMenuItem.PerformClick()
+            Assert.Equal("0", 值("select count(*) from 产品 where 库存<>0"))
+
+            应答("ADMIN_PASSWORD")
+            f.删除全部商品ToolStripMenuItem.PerformClick()
+            Assert.Equal("0", 值("select count(*) from 产品"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 快速添加的规格单位类别出现在下拉框()
+        Using f As 产品选择 = 打开中心()
+            f.Button1添加新产品.PerformClick()
+            f.TextBox1_快速添加_规格名称.Text = 前缀 & "M8"
+            f.Button1添加规格.PerformClick()
+            f.TextBox1_快速添加_单位名称.Text = 前缀 & "箱"
+            f.Button1添加单位.PerformClick()
+            f.TextBox1_快速添加_类别名称.Text = 前缀 & "五金"
+            f.Button1添加类别.PerformClick()
+            Assert.Equal({前缀 & "M8", 前缀 & "箱", 前缀 & "五金"}, {f.ComboBox1规格.Text, f.ComboBox1单位.Text, f.ComboBox1类别.Text})
+            Assert.Contains(前缀 & "M8", f.ComboBox1规格.Items.Cast(Of Object).Select(Function(o) o.ToString))
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("xls")>
+    <InlineData("csv")>
+    Public Sub Excel和csv导入报告数量并在列表显示(扩展名 As String)
+        Dim 文件 As String = 表格文件(扩展名, {"名称,单价,库存", 前缀 & "导入一,1.5,3", 前缀 & "导入二,2.5,4", 前缀 & "导入三,3.5,5"})
+        Using f As 产品选择 = 打开中心()
+            f.Button1EXCEL批量导入商品.PerformClick()
+            Dim 提示 As String = 导入(f, 文件, Sub()
+                                                 f.ComboBox商品名称.Text = "名称"
+                                                 f.ComboBox单价.Text = "单价"
+                                                 f.ComboBox库存.Text = "库存"
+                                             End Sub)
+            Assert.Contains("共计导入:3个产品", 提示)
+            Assert.Equal("确定开始导入", f.Button1确定开始批量导入.Text)
+            f.TextBox1搜索商品名称.Text = 前缀 & "导入"
+            f.ComboBox1搜索字段.Text = "名称"
+            f.Button1确定搜索.PerformClick()
+            Assert.Equal({前缀 & "导入一", 前缀 & "导入二", 前缀 & "导入三"}, 名称列(f))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 库存导入按商品ID增加库存()
+        Using f As 产品选择 = 打开中心()
+            添加(f, 前缀 & "库存", "9300001", "1", "2", "7")
+            Dim id As String = 值("select id from 产品 where 条码='9300001'")
+            Dim 文件 As String = 表格文件("xls", {"ID,名称,数量", id & "," & 前缀 & "库存,5"})
+            f.Button1EXCEL批量导入库存.PerformClick()
+            f.CheckBox1批量导入判断_商品ID.Checked = True
+            导入(f, 文件, Sub()
+                            f.ComboBox1商品ID.Text = "ID"
+                            f.ComboBox商品名称.Text = "名称"
+                            f.ComboBox库存.Text = "数量"
+                        End Sub)
+            Assert.Equal("12", 值("select 库存 from 产品 where id=" & id))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 选择器把选中的商品交给组合()
+        Using f As 产品选择 = 打开中心()
+            添加(f, 前缀 & "组一", "9400001", "1", "2", "5")
+            添加(f, 前缀 & "组二", "9400002", "1", "2", "5")
+        End Using
+        Using 组合 As New Global.norrivan.Form2_产品组合_添加()
+            组合.Show()
+            Dim 选 As New Timer With {.Interval = 300}
+            AddHandler 选.Tick, Sub()
+                                   Dim p As 产品选择 = Application.OpenForms.OfType(Of 产品选择)().FirstOrDefault(Function(x) x.Visible)
+                                   If p Is Nothing Then Return
+                                   选.Stop()
+                                   For Each 名称 As String In {前缀 & "组一", 前缀 & "组二"}
+                                       p.DataGridView1.CurrentCell = 找行(p, 名称).Cells("名称")
+                                       p.增加ToolStripMenuItem.PerformClick()
+                                   Next
+                                   p.Button1完成商品选择.PerformClick()
+                               End Sub
+            选.Start()
+            组合.Button1添加选中的商品.PerformClick()
+            Dim 名称们 As IEnumerable(Of String) = 组合.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Convert.ToString(r.Cells(0).Value))
+            Assert.Equal({前缀 & "组一", 前缀 & "组二"}, 名称们)
+        End Using
+    End Sub
+
+    ' ---- helpers ----
+
+    Private Function 打开中心() As 产品选择
+        Dim f As New 产品选择()
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Sub 添加(f As 产品选择, 名称 As String, 条码 As String, 单价 As String, 出库价 As String, 库存 As String)
+        f.Button1添加新产品.PerformClick()
+        f.TextBox1商品名称.Text = 名称
+        f.TextBox1条码.Text = 条码
+        f.TextBox1单价.Text = 单价
+        f.TextBox1出库价.Text = 出库价
+        f.TextBox1库存.Text = 库存
+        f.Button1确定添加.PerformClick()
+    End Sub
+
+    Private Function 找行(f As 产品选择, 名称 As String) As DataGridViewRow
+        Return f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) Convert.ToString(r.Cells("名称").Value) = 名称)
+    End Function
+
+    Private Function 名称列(f As 产品选择) As String()
+        Return f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Convert.ToString(r.Cells("名称").Value)).ToArray()
+    End Function
+
+    ' Pumps messages until the condition holds (the form's paging and import run on threads).
+    Private Sub 等待(条件 As Func(Of Boolean), Optional 秒 As Integer = 20)
+        Dim 截止 As Date = Now.AddSeconds(秒)
+        While Not 条件() AndAlso Now < 截止
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        End While
+    End Sub
+
+    ' Answers the next dialog: an input box gets the text, a message box is closed with Yes/OK.
+    ' Returns (through 最后提示) the text of the message boxes it closed.
+    Private 最后提示 As String = ""
+    Private Sub 应答(文本 As String)
+        Dim t As New Timer With {.Interval = 150}
+        AddHandler t.Tick, Sub()
+                               For Each o As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                   Dim 框 As TextBox = o.Controls.OfType(Of TextBox)().FirstOrDefault()
+                                   If 框 IsNot Nothing Then
+                                       框.Text = 文本
+                                       o.AcceptButton.PerformClick()
+                                   Else
+                                       最后提示 &= 对话框文字(o) & vbLf
+                                       o.DialogResult = If(o.Controls.OfType(Of Button)().Any(Function(b) b.DialogResult = DialogResult.Yes), DialogResult.Yes, DialogResult.OK)
+                                       o.Close()
+                                   End If
+                                   t.Stop()
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    Private Shared Function 对话框文字(o As Form) As String
+        For Each fi In o.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If fi.FieldType Is GetType(String) AndAlso fi.Name.ToLower.Contains("text") Then Return CStr(fi.GetValue(o))
+        Next
+        Return o.Text
+    End Function
+
+    ' Loads the file into the import grid as the form's reload does, maps columns, clicks start and waits for the
+    ' count message; returns its text.
+    Private Function 导入(f As 产品选择, 文件 As String, 映射 As Action) As String
+        f.TextBox1EXCEL文件地址.Text = 文件
+        f.GetExcelTableNames(文件)
+        f.EcxelToDataGridView(文件, f.DataGridView2批量导入)
+        映射()
+        最后提示 = ""
+        Dim 关 As New Timer With {.Interval = 150}
+        AddHandler 关.Tick, Sub()
+                               For Each o As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().FullName.Contains("MessageBox")).ToList()
+                                   最后提示 &= 对话框文字(o)
+                                   o.Invoke(Sub() o.Close())
+                               Next
+                           End Sub
+        关.Start()
+        f.Button1确定开始批量导入.PerformClick()
+        等待(Function() 最后提示 <> "" AndAlso f.Button1确定开始批量导入.Text = "确定开始导入", 40)
+        关.Stop()
+        Return 最后提示
+    End Function
+
+    Private Function 表格文件(扩展名 As String, 行 As String()) As String
+        Dim 文件 As String = Path.Combine(Path.GetTempPath(), 前缀 & "." & 扩展名)
+        If 扩展名 = "csv" Then
+            File.WriteAllLines(文件, 行)
+        Else
+            Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook()
+            Dim sh As NPOI.SS.UserModel.ISheet = wb.CreateSheet("商品")
+            For r As Integer = 0 To 行.Length - 1
+                Dim 格 As String() = 行(r).Split(","c)
+                Dim 行r As NPOI.SS.UserModel.IRow = sh.CreateRow(r)
+                For c As Integer = 0 To 格.Length - 1
+                    行r.CreateCell(c).SetCellValue(格(c))
+                Next
+            Next
+            Using fs As New FileStream(文件, FileMode.Create)
+                wb.Write(fs)
+            End Using
+        End If
+        Return 文件
+    End Function
+
+    Private Function 值(sql As String) As String
+        Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
+            Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
+            cmd.CommandText = sql
+            Return Convert.ToString(cmd.ExecuteScalar())
+        End Using
+    End Function
+
+End Class
