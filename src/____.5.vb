@@ -67,7 +67,7 @@ Partial Public Class 产品选择
             Label1页数统计.Text = CurrentPage & "/" & TotalPages & "   查询到条目: " & 总数.Rows.Count & " 条"
             Dim strpagelines As String = ""
             If CurrentPage > 1 Then
-                strpagelines = "  ID not in (select top " & 每页行数 * (CurrentPage - 1) & " ID from T产品)  and"
+                strpagelines = "  ID not in (select top " & 每页行数 * (CurrentPage - 1) & " ID from T产品)  and "
             End If
             Dim s0库存 As String = ""
             If CheckBox隐藏0库存.Checked Then

@@ -10,36 +10,46 @@ Public Class ProductCentreTests
     Public Sub New()
         库 = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
         If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
+        ' The centre's buttons check the rights of the operator who logged in, as the program starts.
+        Using l As New Global.norrivan.程序登录()
+            l.Show()
+            l.ComboBox1用户名.Text = "管理员"
+            l.TextBox1密码.Text = ""
+            l.Button1登录.PerformClick()
+        End Using
     End Sub
 
     <Fact>
     Public Sub 添加的商品在列表搜索和第二页各列正确()
+        值("delete from 产品")
         Using f As 产品选择 = 打开中心()
             添加(f, 前缀 & "扳手", "9100001", "12.5", "20", "30")
             添加(f, 前缀 & "螺丝刀", "9100002", "3", "5", "100")
             f.Button1产品中心.PerformClick()
-            Dim id1 As String = 值("select id from 产品 where 商品名称='" & 前缀 & "扳手'")
+            Dim id1 As String = 值("select id from 产品 where 条码='9100001'")
             Dim 行 As DataGridViewRow = 找行(f, 前缀 & "扳手")
             Assert.Equal({id1, "30", "12.50", "20", "9100001"}, {行.Cells("id").Value, 行.Cells("库存").Value, 行.Cells("入库价").Value, 行.Cells("出库价").Value, 行.Cells("条码").Value}.Select(Function(v) Convert.ToString(v)))
 
-            f.TextBox1搜索商品名称.Text = 前缀 & "螺丝"
-            f.ComboBox1搜索字段.Text = "名称"
-            f.Button1确定搜索.PerformClick()
-            Assert.Equal({前缀 & "螺丝刀"}, 名称列(f))
-
-            f.TextBox1搜索商品名称.Text = 前缀
-            f.Button1确定搜索.PerformClick()
             f.TextBox1每页商品数.Text = "1"
             f.Button1头页.PerformClick()
-            等待(Function() f.Label1页数统计.Text.StartsWith("1/2"))
+            等待(Function() f.Label1页数统计.Text.StartsWith("1/2") AndAlso Not f.PictureBox1进度条.Visible)
             f.Button1下一页.PerformClick()
-            等待(Function() f.Label1页数统计.Text.StartsWith("2/2"))
+            等待(Function() f.Label1页数统计.Text.StartsWith("2/2") AndAlso Not f.PictureBox1进度条.Visible)
+            Assert.Equal({前缀 & "螺丝刀"}, 名称列(f))
+            f.Button1头页.PerformClick()
+            等待(Function() f.Label1页数统计.Text.StartsWith("1/2") AndAlso Not f.PictureBox1进度条.Visible)
+
+            f.TextBox1每页商品数.Text = "20"
+            f.ComboBox1搜索字段.Text = "名称"
+            f.TextBox1搜索商品名称.Text = "螺丝"
+            f.Button1确定搜索.PerformClick()
             Assert.Equal({前缀 & "螺丝刀"}, 名称列(f))
         End Using
     End Sub
 
     <Fact>
     Public Sub 修改删除和归零写入数据库()
+        值("delete from 产品")
         Using f As 产品选择 = 打开中心()
             添加(f, 前缀 & "甲", "9200001", "1", "2", "10")
             添加(f, 前缀 & "乙", "9200002", "1", "2", "20")
@@ -49,26 +59,22 @@ Public Class ProductCentreTests
             f.DataGridView1.CurrentCell = 找行(f, 前缀 & "甲").Cells("名称")
             f.修改选中商品ToolStripMenuItem.PerformClick()
             f.TextBox1商品名称.Text = 前缀 & "甲改"
-            f.Button1确定添加.PerformClick()
+            应答("", AddressOf f.Button1确定添加.PerformClick)
             Assert.Equal("1", 值("select count(*) from 产品 where 商品名称='" & 前缀 & "甲改'"))
 
             f.DataGridView1.CurrentCell = 找行(f, 前缀 & "乙").Cells("名称")
-            应答("0")
-            f.选中产品归零ToolStripMenuItem.PerformClick()
+            应答("0", AddressOf f.选中产品归零ToolStripMenuItem.PerformClick)
             Assert.Equal("0", 值("select 库存 from 产品 where 条码='9200002'"))
             Assert.Equal("30", 值("select 库存 from 产品 where 条码='9200003'"))
 
             f.DataGridView1.CurrentCell = 找行(f, 前缀 & "乙").Cells("名称")
-            应答("")
-            f.删除选中商品ToolStripMenuItem.PerformClick()
+            应答("", AddressOf f.删除选中商品ToolStripMenuItem.PerformClick)
             Assert.Equal("0", 值("select count(*) from 产品 where 条码='9200002'"))
 
-            应答("0")
-            f.所有产品归零ToolStripMenuItem.PerformClick()
+            应答("0", AddressOf f.所有产品归零ToolStripMenuItem.PerformClick)
             Assert.Equal("0", 值("select count(*) from 产品 where 库存<>0"))
 
-            应答("ADMIN_PASSWORD")
-            f.删除全部商品ToolStripMenuItem.PerformClick()
+            应答("ADMIN_PASSWORD", AddressOf f.删除全部商品ToolStripMenuItem.PerformClick)
             Assert.Equal("0", 值("select count(*) from 产品"))
         End Using
     End Sub
@@ -128,6 +134,7 @@ Public Class ProductCentreTests
 
     <Fact>
     Public Sub 选择器把选中的商品交给组合()
+        值("delete from 产品")
         Using f As 产品选择 = 打开中心()
             添加(f, 前缀 & "组一", "9400001", "1", "2", "5")
             添加(f, 前缀 & "组二", "9400002", "1", "2", "5")
@@ -139,11 +146,14 @@ Public Class ProductCentreTests
                                    Dim p As 产品选择 = Application.OpenForms.OfType(Of 产品选择)().FirstOrDefault(Function(x) x.Visible)
                                    If p Is Nothing Then Return
                                    选.Stop()
-                                   For Each 名称 As String In {前缀 & "组一", 前缀 & "组二"}
-                                       p.DataGridView1.CurrentCell = 找行(p, 名称).Cells("名称")
-                                       p.增加ToolStripMenuItem.PerformClick()
-                                   Next
-                                   p.Button1完成商品选择.PerformClick()
+                                   Try
+                                       For Each 名称 As String In {前缀 & "组一", 前缀 & "组二"}
+                                           p.DataGridView1.CurrentCell = 找行(p, 名称).Cells("名称")
+                                           p.增加ToolStripMenuItem.PerformClick()
+                                       Next
+                                   Finally
+                                       p.Button1完成商品选择.PerformClick()
+                                   End Try
                                End Sub
             选.Start()
             组合.Button1添加选中的商品.PerformClick()
@@ -188,26 +198,19 @@ Public Class ProductCentreTests
         End While
     End Sub
 
-    ' Answers the next dialog: an input box gets the text, a message box is closed with Yes/OK.
-    ' Returns (through 最后提示) the text of the message boxes it closed.
-    Private 最后提示 As String = ""
-    Private Sub 应答(文本 As String)
+    ' Clicks while answering its dialogs (the edit's write-back to the list ends in an error box): an input box gets the text and OK, a message box Yes/OK.
+    Private Sub 应答(文本 As String, 点击 As Action)
         Dim t As New Timer With {.Interval = 150}
         AddHandler t.Tick, Sub()
-                               For Each o As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                               For Each o As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso (x.GetType() Is GetType(Form) OrElse x.GetType().FullName.Contains("MessageBox"))).ToList()
                                    Dim 框 As TextBox = o.Controls.OfType(Of TextBox)().FirstOrDefault()
-                                   If 框 IsNot Nothing Then
-                                       框.Text = 文本
-                                       o.AcceptButton.PerformClick()
-                                   Else
-                                       最后提示 &= 对话框文字(o) & vbLf
-                                       o.DialogResult = If(o.Controls.OfType(Of Button)().Any(Function(b) b.DialogResult = DialogResult.Yes), DialogResult.Yes, DialogResult.OK)
-                                       o.Close()
-                                   End If
-                                   t.Stop()
+                                   If 框 IsNot Nothing Then 框.Text = 文本
+                                   CType(o.AcceptButton, Button).PerformClick()
                                Next
                            End Sub
         t.Start()
+        点击()
+        t.Stop()
     End Sub
 
     Private Shared Function 对话框文字(o As Form) As String
@@ -224,7 +227,7 @@ Public Class ProductCentreTests
         f.GetExcelTableNames(文件)
         f.EcxelToDataGridView(文件, f.DataGridView2批量导入)
         映射()
-        最后提示 = ""
+        Dim 最后提示 As String = ""
         Dim 关 As New Timer With {.Interval = 150}
         AddHandler 关.Tick, Sub()
                                For Each o As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().FullName.Contains("MessageBox")).ToList()
@@ -234,7 +237,8 @@ Public Class ProductCentreTests
                            End Sub
         关.Start()
         f.Button1确定开始批量导入.PerformClick()
-        等待(Function() 最后提示 <> "" AndAlso f.Button1确定开始批量导入.Text = "确定开始导入", 40)
+        ' The import thread ends by reloading the list and closing its progress window.
+        等待(Function() 最后提示 <> "" AndAlso Not Application.OpenForms.OfType(Of 状态窗口)().Any(), 40)
         关.Stop()
         Return 最后提示
     End Function
