@@ -11,9 +11,10 @@ Partial Public Class Form1
             '禁止同时重复启动相同程序
             If UBound(Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName)) > 0 Then
                 Me.Visible = False
-                Me.Dispose()
                 Dim f As New Form2_程序已启动
                 f.ShowDialog()
+                Me.Dispose()
+                Exit Sub
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -359,6 +360,8 @@ Partial Public Class Form1
                 End If
                 Exit Do
             Loop
+            '程序设置 选了SQL数据库时（[系统设置] 数据库类型），公用函数 已用它保存的连接
+            If 实参.数据库 = "SQL" Then ToolStripStatusLabel1数据库.Text = API.取文本("目前使用数据库：SQL数据库", API.取参数("文本参数"))
 
             Try
                 ListBox1产品.Items.Clear()
