@@ -64,11 +64,12 @@ Partial Public Class 产品选择
         End Try
     End Sub
 
-    ' 翻页按钮的线程：读 HXHPuOssDQ 那一页，记下总页数。
+    ' 翻页按钮的线程：读 HXHPuOssDQ 那一页（还没有搜索时读全部），记下总页数；别的读取（搜索、刷新）从第一页开始。
     Public Sub 读取分页数据()
         CurrentPage = HXHPuOssDQ
         读取数据(If(SearchOrder, ""))
         QYPPIV33mL = TotalPages
+        CurrentPage = 0
     End Sub
 
     Public Sub 加载产品图片()

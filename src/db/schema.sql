@@ -210,3 +210,6 @@ CREATE VIEW View_出入库详细 AS
 -- The operator that a new database starts with (the name Form1_Load's auto-login uses): empty password, every right.
 INSERT INTO tUsers (fName, fPwd, fEm, fSE, fPr, fSu, fCu, fIn, fOu, fay, fAc, tCompanyBarCode)
   VALUES ('管理员', '', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1');
+-- issue 18
+-- The add tab logs each new product's opening stock in 库存22 (src/____.7.vb: 产品id, 库存, 加入时间).
+ALTER TABLE 库存22 ADD COLUMN 库存 NUMERIC;
