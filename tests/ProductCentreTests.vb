@@ -162,7 +162,39 @@ Public Class ProductCentreTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub 导出把列表各列写进文件()
+        值("delete from 产品")
+        Dim 文件 As String = Path.Combine(Path.GetTempPath(), 前缀 & "导出.xls")
+        Using f As 产品选择 = 打开中心()
+            添加(f, 前缀 & "导出", "9500001", "12.5", "20", "30")
+            f.Button1产品中心.PerformClick()
+            ' The save dialog gets the file name as the user types it.
+            Dim t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   Dim d As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().FullName.Contains("DialogForm"))
+                                   If d Is Nothing Then Return
+                                   t.Stop()
+                                   Dim 框 As Control = 子控件(d).First(Function(c) TypeOf c Is ComboBox AndAlso c.Visible AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)
+                                   框.Text = 文件
+                                   CType(d.AcceptButton, Button).PerformClick()
+                               End Sub
+            t.Start()
+            f.导出产品ToolStripMenuItem.PerformClick()
+        End Using
+        Using fs As New FileStream(文件, FileMode.Open, FileAccess.Read)
+            Dim sh As NPOI.SS.UserModel.ISheet = NPOI.SS.UserModel.WorkbookFactory.Create(fs).GetSheetAt(0)
+            Dim 标题 As List(Of String) = sh.GetRow(0).Cells.Select(Function(c) c.ToString()).ToList()
+            Dim 行 As NPOI.SS.UserModel.IRow = sh.GetRow(1)
+            Assert.Equal({前缀 & "导出", "30", "9500001"}, {行.GetCell(标题.IndexOf("名称")).ToString(), 行.GetCell(标题.IndexOf("库存")).ToString(), 行.GetCell(标题.IndexOf("条码")).ToString()})
+        End Using
+    End Sub
+
     ' ---- helpers ----
+
+    Private Shared Function 子控件(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(子控件(k)))
+    End Function
 
     Private Function 打开中心() As 产品选择
         Dim f As New 产品选择()
