@@ -142,6 +142,7 @@ Partial Public Class 产品选择
             ComboBox单价.SelectedIndex = 0
             ComboBox1出库价.SelectedIndex = 0
             ComboBox规格.SelectedIndex = 0
+            ComboBox单位.SelectedIndex = 0
             ComboBox库存.SelectedIndex = 0
             ComboBox条码.SelectedIndex = 0
             ComboBox助记码.SelectedIndex = 0
