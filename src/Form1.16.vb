@@ -41,6 +41,8 @@ Partial Public Class Form1
 
             Dim inventoryMeterCount As Integer = 0 '数据库盘点库存表行数
             Dim nPageSize As Integer = TextBox1盘点_每页商品数.Text.Trim
+            ' sqlstr 是 库存物品 的查询（sql查询语句_盘点），为空时列出全部商品
+            If sqlstr <> "" Then sqlstr = " where id in (select 商品id from (" & sqlstr & "))" Else sqlstr = " where 1=1"
             Dim inventoryTableSource As DataTable = SqlMgr.GetDataTable("select  id  from " & m1_strTableName & sqlstr & " ")
             inventoryPageCount = inventoryTableSource.Rows.Count \ nPageSize
             If inventoryPageCount = 0 Then inventoryPageCount = 1
@@ -61,14 +63,14 @@ Partial Public Class Form1
             Dim qian As String = ""
             Dim hou As String = " top " & nPageSize
 
-            If m1_PageIndex <= 1 Then
+            If m1_PageIndex < 1 Then
             Else
                 qian = " top " & nPageSize * (m1_PageIndex - 1) & "  id  from " & m1_strTableName & " "
             End If
             '分页未确定
             If sqlstr.Trim = " where 1=1" Then hou = ""
-            Dim sqlstrr As String = "select  " & hou & " *  from " & m1_strTableName & " where id not in (select  " & qian & sqlstr & " order by  Id Desc)"
-            Me.sqlstrinventoryAllstr = "select  " & hou & " *  from " & m1_strTableName & " where id not in (select  " & qian & sqlstr & " order by  Id Desc)"
+            Dim sqlstrr As String = "select  " & hou & " *  from " & m1_strTableName & sqlstr & " and id not in (select  " & qian & sqlstr & " order by  Id Desc)"
+            Me.sqlstrinventoryAllstr = "select  " & hou & " *  from " & m1_strTableName & sqlstr & " and id not in (select  " & qian & sqlstr & " order by  Id Desc)"
             Dim table As DataTable = SqlMgr.GetDataTable(sqlstrr)
 
 

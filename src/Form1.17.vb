@@ -45,16 +45,16 @@ Partial Public Class Form1
             ' reported rather than added.
             If b.Trim() <> "" Then
                 Dim n As Integer = DataGridView1库存盘点.Rows.Add()
-                DataGridView1库存盘点.Rows(n).Cells("列_分类id").Value = i
+                DataGridView1库存盘点.Rows(n).Cells("商品id").Value = i
                 DataGridView1库存盘点.Rows(n).Cells("列_分类").Value = a
-                DataGridView1库存盘点.Rows(n).Cells("列_品名").Value = b
+                DataGridView1库存盘点.Rows(n).Cells("商品名称").Value = b
                 DataGridView1库存盘点.Rows(n).Cells("列_品牌").Value = c
-                DataGridView1库存盘点.Rows(n).Cells("列_规格").Value = d
+                DataGridView1库存盘点.Rows(n).Cells("分类关系").Value = d
                 DataGridView1库存盘点.Rows(n).Cells("列_型号").Value = e
                 DataGridView1库存盘点.Rows(n).Cells("列_参数").Value = f
                 DataGridView1库存盘点.Rows(n).Cells("列_供应商").Value = g
                 DataGridView1库存盘点.Rows(n).Cells("列_采购员").Value = h
-                DataGridView1库存盘点.Rows(n).Cells("列_使用范围").Value = j
+                DataGridView1库存盘点.Rows(n).Cells("合计").Value = j
                 DataGridView1库存盘点.Rows(n).Cells("列_备注").Value = k
                 DataGridView1库存盘点.Rows(n).Cells("列_单位").Value = l
                 DataGridView1库存盘点.Rows(n).Cells("列_最低库存量").Value = y
@@ -315,7 +315,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Thread entry point. 分类读取完毕 is True only while 读取分类 runs. Each full load restarts at page 1
-    ''' with the current filter and condition.
+    ''' with the current search (sql查询语句_盘点), run on the UI thread.
     ''' </summary>
     Public Sub 盘点读取数据()
         Try
@@ -323,7 +323,7 @@ Partial Public Class Form1
             读取分类()
             分类读取完毕 = False
             库存盘点_页码 = 1
-            盘点读取数据(库存盘点_设置分类, 库存盘点_设置条件)
+            Me.Invoke(New Action(Of String, String)(AddressOf 盘点读取数据), sql查询语句_盘点, 当前页_开始时间_盘点)
             ' Hiding the progress image has its own handler, so a failure there is reported
             ' separately from the load.
             Try

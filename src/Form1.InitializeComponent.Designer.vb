@@ -928,10 +928,6 @@ Partial Class Form1
         'DataGridView1库存盘点
         '
         Me.DataGridView1库存盘点.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1盘点_商品id, Me.Column1盘点_编号, Me.Column1盘点_名称, Me.Column1盘点_助记码, Me.Column1盘点_分类, Me.Column1盘点_规格, Me.Column1盘点_上月库存, Me.Column1盘点_本月出库, Me.Column1盘点_本月入库, Me.Column1盘点_库存, Me.Column1盘点_报警数, Me.Column1盘点_单位, Me.Column1盘点_单价, Me.Column1盘点_出库价, Me.Column1盘点_库存小计, Me.Column1盘点_条码, Me.Column1盘点_备注, Me.Column1盘点_自定义1, Me.Column1盘点_自定义2, Me.Column1盘点_自定义3, Me.Column1盘点_自定义4, Me.Column1盘点_自定义5, Me.Column1盘点_自定义6})
-        Me.DataGridView1库存盘点.Columns.Add("商品id", "商品id")
-        Me.DataGridView1库存盘点.Columns.Add("商品名称", "商品名称")
-        Me.DataGridView1库存盘点.Columns.Add("分类关系", "分类关系")
-        Me.DataGridView1库存盘点.Columns.Add("合计", "合计")
         Me.DataGridView1库存盘点.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1库存盘点.ReadOnly = True
         Me.DataGridView1库存盘点.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
@@ -2669,7 +2665,7 @@ Partial Class Form1
         '
         'Column1盘点_商品id
         '
-        Me.Column1盘点_商品id.Name = "列_分类id"
+        Me.Column1盘点_商品id.Name = "商品id"
         Me.Column1盘点_商品id.HeaderText = "商品id"
         '
         'Column1盘点_编号
@@ -2679,7 +2675,7 @@ Partial Class Form1
         '
         'Column1盘点_名称
         '
-        Me.Column1盘点_名称.Name = "列_品名"
+        Me.Column1盘点_名称.Name = "商品名称"
         Me.Column1盘点_名称.HeaderText = "名称"
         '
         'Column1盘点_助记码
@@ -2689,7 +2685,7 @@ Partial Class Form1
         '
         'Column1盘点_分类
         '
-        Me.Column1盘点_分类.Name = "列_规格"
+        Me.Column1盘点_分类.Name = "分类关系"
         Me.Column1盘点_分类.HeaderText = "分类"
         '
         'Column1盘点_规格
@@ -2714,7 +2710,7 @@ Partial Class Form1
         '
         'Column1盘点_库存
         '
-        Me.Column1盘点_库存.Name = "列_使用范围"
+        Me.Column1盘点_库存.Name = "合计"
         Me.Column1盘点_库存.HeaderText = "库存"
         '
         'Column1盘点_报警数
