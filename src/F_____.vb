@@ -34,17 +34,17 @@ Partial Public Class Form_利润分析
 
             Me.DataGridView1出货收入.DataSource = 出货表
 
-            Dim 出货合计表 As DataTable = 数据库.查询数据表("SELECT 总额 FROM 出货单主 WHERE 单据编号<>'期初入库单'" + sqlstr)
+            Dim 出货合计表 As DataTable = 数据库.查询数据表("SELECT SUM(总额) AS 总额 FROM 出货单主 WHERE 单据编号<>'期初入库单'" + sqlstr)
 
             XTcEs1vS0U = 0
             If 出货合计表.Rows.Count > 0 Then
-                Dim 合计行 As DataGridViewRow = Me.DataGridView1出货收入.Rows(Me.DataGridView1出货收入.Rows.Count - 1)
-                合计行.Cells("Column1进货_单据编号").Value = "合计"
-                合计行.Cells("Column1进货_总额").Value = 出货合计表.Rows(0)("总额")
+                Dim 合计行 As DataGridViewRow = 加合计行(Me.DataGridView1出货收入)
+                合计行.Cells("Column1出货_编号").Value = "合计"
+                合计行.Cells("Column1出货_总额").Value = 出货合计表.Rows(0)("总额")
                 If 出货合计表.Rows(0)("总额").ToString Is Nothing OrElse 出货合计表.Rows(0)("总额").ToString = "" Then
-                    合计行.Cells("Column1进货_数量").Value = "-----"
+                    合计行.Cells("Column1出货_数量").Value = "-----"
                 Else
-                    合计行.Cells("Column1进货_数量").Value = (Convert.ToDouble(出货合计表.Rows(0)("总额"))).ToString(公共模块.金额格式)
+                    合计行.Cells("Column1出货_数量").Value = (Convert.ToDouble(出货合计表.Rows(0)("总额"))).ToString(公共模块.金额格式)
                 End If
                 Try
                     XTcEs1vS0U = (Convert.ToDouble(出货合计表.Rows(0)("总额"))).ToString(公共模块.金额格式)
@@ -82,7 +82,7 @@ Partial Public Class Form_利润分析
 
             Dim 费用合计表 As DataTable = 数据库.查询数据表("SELECT SUM(收取金额) AS 总额 FROM 自定义费用收取 WHERE 1>0 " + 费用条件)
             If 费用合计表.Rows.Count > 0 Then
-                Dim 费用合计行 As DataGridViewRow = Me.DataGridView1自定义费用收入.Rows(Me.DataGridView1自定义费用收入.Rows.Count - 1)
+                Dim 费用合计行 As DataGridViewRow = 加合计行(Me.DataGridView1自定义费用收入)
                 费用合计行.Cells("Column1自定义费用收入_备注").Value = "合计"
                 If 费用合计表.Rows(0)("总额").ToString Is Nothing OrElse 费用合计表.Rows(0)("总额").ToString = "" Then
                     费用合计行.Cells("Column1自定义费用收入_金额").Value = "-----"
@@ -139,7 +139,7 @@ Partial Public Class Form_利润分析
 
 
             进货信息(条件语句 + " ORDER BY 单据日期 DESC,单据编号 DESC")
-            出货信息(条件语句 + " ORDER BY 单据日期 DESC,单据编号 DESC")
+            出货信息(条件语句)
         Catch ex As Exception
             公共模块.显示错误(ex)
         End Try
@@ -177,7 +177,7 @@ Partial Public Class Form_利润分析
             Me.P1REmF53e5 = " AND DATEDIFF(" & 引号符 & "d" & 引号符 & ",发生日期," & 日期符 & System.DateTime.Now.ToString("yyyy/MM/dd") & 日期符 & ")=0"
 
             进货信息(今日条件 + " ORDER BY 单据日期 DESC,单据编号 DESC")
-            出货信息(今日条件 + " ORDER BY 单据日期 DESC,单据编号 DESC")
+            出货信息(今日条件)
             Me.Label利润计算.Text = "一、销售收入(元)：" & (XTcEs1vS0U - IN1EkRAQQ8) & "元"
 
         Catch ex As Exception

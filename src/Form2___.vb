@@ -112,12 +112,12 @@ Public Class Form2_发票记录
                 If (M.数据库.数据库类型 = "MYSQL") Then
                     keyword = keyword.Replace("\", "\\\\")
                 End If
-                sql = sql + " And (Bianhao like " + "'%" + keyword.Replace("'", "''") + "%') "
+                sql = sql + " And (供应商名称 like " + "'%" + keyword.Replace("'", "''") + "%') "
 
             End If
             Dim ctime As String = ComboBox1日期状态.Text
             If (DateTimePicker1订货日期开始.Checked = True AndAlso DateTimePicker1订货日期结束.Checked = True) Then
-                sql = sql + " and " + ctime + ">=" + span + DateTimePicker1订货日期开始.Value + span + " and " + span + DateTimePicker1订货日期结束.Value + span
+                sql = sql + " and " + ctime + ">=" + span + DateTimePicker1订货日期开始.Value + span + " and " + ctime + "<=" + span + DateTimePicker1订货日期结束.Value + span
             Else
                 If (DateTimePicker1订货日期开始.Checked = True) Then
                     sql = sql + " and " + ctime + ">=" + span + DateTimePicker1订货日期开始.Value + span

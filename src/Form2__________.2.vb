@@ -3,7 +3,7 @@ Option Strict Off
 
 Public Class Form2_合并订单_选择单号
     ''' <summary>
-    ''' Holds the ticked 编号 values joined by ";", for example "12;15".
+    ''' Holds the ticked 编号 values joined by "/", for example "12/15".
     ''' </summary>
     Public 返回订单 As String = ""
     Sub 入库信息(ByVal sqlstr As String)
@@ -123,7 +123,7 @@ Public Class Form2_合并订单_选择单号
                     If 返回订单.Trim = "" Then
                         返回订单 = Row.Cells("Column1入库_编号").Value
                     Else
-                        返回订单 = 返回订单 & ";" & Row.Cells("Column1入库_编号").Value
+                        返回订单 = 返回订单 & "/" & Row.Cells("Column1入库_编号").Value
                     End If
                 End If
             Next

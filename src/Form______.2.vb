@@ -35,9 +35,9 @@ Public Class Form_自定义费用
             Dim dt1 As DataTable = 数据库操作.取得数据库数据表("Select Sum(金额) AS 总额 From 自定义费用 " & sql)
 
             If dt1.Rows.Count > 0 Then
-                ' The total goes into the grid's last row, not into the DataTable, so it is lost
-                ' on the next reload.
-                Dim NewRow As DataGridViewRow = Me.DataGridView1.Rows(Me.DataGridView1.Rows.Count - 1)
+                ' The total goes into a row added after the listed rows (加合计行), so it is lost on
+                ' the next reload.
+                Dim NewRow As DataGridViewRow = 加合计行(Me.DataGridView1)
                 NewRow.Cells("Column1日期").Value = "总额"
                 If dt1.Rows(0)("总额").ToString Is Nothing OrElse dt1.Rows(0)("总额").ToString = "" Then
                     NewRow.Cells("Column1金额").Value = "0"
@@ -84,13 +84,13 @@ Public Class Form_自定义费用
                 Me.TextBox1备注.Focus()
                 Exit Sub
             End If
-            Dim sql As String = ""
+            Dim sql As String = " where 1=1"
             Dim 标号 As String = "'"
             If 数据库操作.数据库类型 = "SQLSERVER" Then
                 标号 = "'"
             End If
             If ss <> "" Then
-                sql = " And 备注 like '%" & ss.Replace("'", "''") & "%'"
+                sql = sql & " And 备注 like '%" & ss.Replace("'", "''") & "%'"
             End If
             If Me.ComboBox1状态.Text <> "全部" Then
                 sql = sql & " And 状态='" & ComboBox1状态.Text.Replace("'", "''") & "'"
