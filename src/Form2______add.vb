@@ -75,6 +75,14 @@ Public Class Form2_合并订单_add
 
     End Sub
 
+    Private Sub 删除ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 删除ToolStripMenuItem.Click
+        Try
+            If ListBox1单号.SelectedIndex >= 0 Then ListBox1单号.Items.RemoveAt(ListBox1单号.SelectedIndex)
+        Catch ex As Exception
+            Logging.ErrorLog.Write(ex)
+        End Try
+    End Sub
+
     Private Sub Form2_合并订单_add_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' The group is loaded only when 修改 is set and 修改ID is positive. Otherwise the form
