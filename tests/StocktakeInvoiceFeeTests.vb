@@ -15,7 +15,7 @@ Public Class StocktakeInvoiceFeeTests
     <Fact>
     Public Sub 盘点列出商品库存搜索后记下盘点数()
         Dim 名称 As String = "盘点螺丝" & 标记
-        执行("insert into 库存物品 (商品编号, 商品名称, 分类关系, 合计, 单位名称) values (@a, @b, '五金', 12, '个')", "PD" & 标记, 名称)
+        执行("insert into 产品 (编码, 商品名称, 类别, 库存, 单位) values (@a, @b, '五金', 12, '个')", "PD" & 标记, 名称)
         Dim id As String = 查询("select 商品id from 库存物品 where 商品名称 = @a", 名称)
         Dim 应答 As Timer = 应答计时器(Sub(f)
                                    If TypeOf f Is Global.norrivan.程序登录 Then CType(f, Global.norrivan.程序登录).Button1登录.PerformClick()
@@ -53,8 +53,8 @@ Public Class StocktakeInvoiceFeeTests
         Finally
             主窗口.Close()
             应答.Stop()
-            执行("delete from 盘点修正记录表 where 商品id = @a", id)
-            执行("delete from 库存物品 where 商品名称 = @a", 名称)
+            执行("delete from 产品_盘点_修正 where fu产品ID = @a", id)
+            执行("delete from 产品 where 商品名称 = @a", 名称)
         End Try
     End Sub
 
@@ -151,7 +151,7 @@ Public Class StocktakeInvoiceFeeTests
     <Fact>
     Public Sub 合并订单拒绝空名称和无订单选两单存为两项()
         Dim 时间 As String = Now.ToString("yyyy-MM-dd HH:mm:ss")
-        执行("insert into SellOrder (合并订单, 客户名称, 单据日期, 编号, 备注) values (0, '出库信息', @a, 7701, @b), (0, '出库信息', @a, 7702, @b)", 时间, 标记)
+        执行("insert into 仓库单表 (用途, 单据日期, 编号, 备注) values (2, @a, '7701', @b), (2, @a, '7702', @b)", 时间, 标记)
         Dim 应答 As Timer = 应答计时器(Sub(f)
                                    If TypeOf f Is Global.norrivan.Form2_合并订单_选择单号 Then
                                        Dim p = CType(f, Global.norrivan.Form2_合并订单_选择单号)
@@ -177,14 +177,14 @@ Public Class StocktakeInvoiceFeeTests
         Finally
             应答.Stop()
             执行("delete from 订单组 where 备注 = @a", 标记)
-            执行("delete from SellOrder where 备注 = @a", 标记)
+            执行("delete from 仓库单表 where 备注 = @a", 标记)
         End Try
     End Sub
 
     <Fact>
     Public Sub 利润分析列出今天的销售及合计()
         Dim 时间 As String = Now.ToString("yyyy-MM-dd HH:mm:ss")
-        执行("insert into 出货单主 (单据编号, 单据日期, 客户名称, 数量, 总额, 备注) values ('LR1' || @b, @a, '客户', 5, 150.5, @b), ('LR2' || @b, @a, '客户', 2, 49.5, @b)", 时间, 标记)
+        执行("insert into 仓库单表 (用途, 编号, 单据日期, 客户或供应商, 数量, 总额, 备注) values (2, 'LR1' || @b, @a, '客户', 5, 150.5, @b), (2, 'LR2' || @b, @a, '客户', 2, 49.5, @b)", 时间, 标记)
         Dim 应答 As Timer = 应答计时器(Nothing)
         Try
             Using p As New Global.norrivan.Form_利润分析()
@@ -196,7 +196,7 @@ Public Class StocktakeInvoiceFeeTests
             End Using
         Finally
             应答.Stop()
-            执行("delete from 出货单主 where 备注 = @a", 标记)
+            执行("delete from 仓库单表 where 备注 = @a", 标记)
         End Try
     End Sub
 
