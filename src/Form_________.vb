@@ -9,8 +9,8 @@ Public Class Form_自定义费用_添加
 
     Private Sub Form_自定义费用_添加_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' Index 0 is "出账(-)", the default.
-            Me.ComboBox1状态.SelectedIndex = 0
+            ' Index 0 is "出账(-)", the default for a new fee; an edit keeps the state the list set.
+            If Not 修改 Then Me.ComboBox1状态.SelectedIndex = 0
         Catch ex As Exception
 
         End Try

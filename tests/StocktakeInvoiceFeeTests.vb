@@ -118,6 +118,7 @@ Public Class StocktakeInvoiceFeeTests
                 a.Button1.PerformClick()
                 a.TextBox1金额.Text = "120.5"
                 a.TextBox1备注.Text = "房租" & 标记
+                a.ComboBox1状态.SelectedIndex = 1
                 a.Button1.PerformClick()
                 a.TextBox1金额.Text = "30"
                 a.TextBox1备注.Text = "水电" & 标记
@@ -140,7 +141,7 @@ Public Class StocktakeInvoiceFeeTests
                                End Sub, Action(Of Form))
                 表格.CurrentCell = 表格.Rows.Cast(Of DataGridViewRow)().First(Function(r) Convert.ToString(r.Cells("Column1备注").Value) = "房租" & 标记).Cells("Column1备注")
                 l.修改选中ToolStripMenuItem.PerformClick()
-                Assert.Equal("150", 查询("select 金额 from 自定义费用 where 备注 = @a", "房租" & 标记))
+                Assert.Equal("入账(+)|150", 查询("select 状态 || '|' || 金额 from 自定义费用 where 备注 = @a", "房租" & 标记))
             End Using
         Finally
             应答.Stop()
