@@ -149,7 +149,7 @@ END;
 CREATE TRIGGER 产品入库单_delete INSTEAD OF DELETE ON 产品入库单 BEGIN DELETE FROM 仓库单子表 WHERE ID = OLD.ID; END;
 -- Outbound documents for profit analysis and saved orders for order merge (客户名称 there is the kind the merge
 -- form asks for: 出库信息 outbound, 库存信息 inbound; the customer is 订单单位).
-CREATE VIEW 出货单主 AS SELECT ID, 编号 AS 单据编号, 单据日期, 客户或供应商 AS 客户名称, 合同编号, 仓管员, 进出人 AS 进出料人, 数量, 总额,
+CREATE VIEW 出货单主 AS SELECT ID, 编号 AS 单据编号, 单据日期, 单据日期 AS 发生日期, 项目名称 AS 名称, 客户或供应商 AS 客户名称, 合同编号, 仓管员, 进出人 AS 进出料人, 数量, 总额,
   CASE WHEN 状态 = 0 THEN '未付款' ELSE '已付款' END AS 付款状态, 备注 FROM 仓库单表 WHERE 用途 = 2;
 CREATE VIEW SellOrder AS SELECT ID, 0 AS 合并订单, CASE WHEN 用途 = 2 THEN '出库信息' ELSE '库存信息' END AS 客户名称, 用途 AS 标识, 项目名称, 单据日期, 仓管员,
   客户或供应商 AS 订单单位, 进出人 AS 进出料人, 备注, 合同编号, 总额, 数量, 编号, NULL AS 上级 FROM 仓库单表;
