@@ -55,8 +55,10 @@ Partial Public Class Form1
             End If
             inventoryMeterCount = inventoryTableSource.Rows.Count
 
+            m1_PageIndex = 库存盘点_页码
             If m1_PageIndex <= 0 Then m1_PageIndex = 1
             If inventoryPageCount <= 0 Then inventoryPageCount = 1
+            库存盘点_页码 = m1_PageIndex : 库存盘点_总页数 = inventoryPageCount
             Label1盘点_页数统计.Text = m1_PageIndex & " / " & inventoryPageCount & "  共 " & inventoryMeterCount & " 条记录"
             '根据页大小及当前页索引 ，获取数据
 
@@ -69,8 +71,8 @@ Partial Public Class Form1
             End If
             '分页未确定
             If sqlstr.Trim = " where 1=1" Then hou = ""
-            Dim sqlstrr As String = "select  " & hou & " *  from " & m1_strTableName & sqlstr & " and id not in (select  " & qian & sqlstr & " order by  Id Desc)"
-            Me.sqlstrinventoryAllstr = "select  " & hou & " *  from " & m1_strTableName & sqlstr & " and id not in (select  " & qian & sqlstr & " order by  Id Desc)"
+            Dim sqlstrr As String = "select  " & hou & " *  from " & m1_strTableName & sqlstr & " and id not in (select  " & qian & sqlstr & " order by  Id Desc) order by  Id Desc"
+            Me.sqlstrinventoryAllstr = "select  " & hou & " *  from " & m1_strTableName & sqlstr & " and id not in (select  " & qian & sqlstr & " order by  Id Desc) order by  Id Desc"
             Dim table As DataTable = SqlMgr.GetDataTable(sqlstrr)
 
 
