@@ -224,6 +224,39 @@ Public Class PrintingTests
     End Sub
 
     <Fact>
+    Public Sub 盘点单打印盘点列表的商品()
+        执行("insert into 产品 (商品名称, 编码, 库存) values (@a, 'PD-P21', 6)", "盘点打印P21")
+        Dim 主窗口 As Global.norrivan.Form1 = Global.norrivan.My.MyProject.Forms.Form1
+        Try
+            Dim 行 As List(Of String) = Nothing
+            ' Started as the user starts it: log in, toolbar 库存盘点, then 打印表单 once the list is there.
+            应答(Sub()
+                   主窗口.Show()
+                   主窗口.ToolStripButton1库存盘点.PerformClick()
+                   For i As Integer = 1 To 100
+                       If 主窗口.DataGridView1库存盘点.Rows.Count > 0 Then Exit For
+                       Application.DoEvents()
+                       Threading.Thread.Sleep(50)
+                   Next
+                   主窗口.Button1打印表单.PerformClick()
+               End Sub,
+               Function(o)
+                   If o.GetType().FullName.Contains("MessageBox") Then o.Close() : Return True
+                   If TypeOf o Is Global.norrivan.程序登录 AndAlso o.Modal Then CType(o, Global.norrivan.程序登录).Button1登录.PerformClick() : Return True
+                   Dim p As Global.norrivan.Form2_打印出入库客户方式2 = TryCast(o, Global.norrivan.Form2_打印出入库客户方式2)
+                   If p Is Nothing Then Return False
+                   行 = p.AxGRDesigner1.Report.明细行().Select(Function(r) String.Join("|", r)).ToList()
+                   p.Close()
+                   Return True
+               End Function)
+            Assert.Contains(行, Function(r) r.Contains("盘点打印P21") AndAlso r.Contains("PD-P21"))
+        Finally
+            主窗口.Close()
+            执行("delete from 产品 where 商品名称 = @a", "盘点打印P21")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub 同时导出详细数据把列表单据的明细交给导出窗体()
         Dim id As Integer = 存单据("RK-P21C")
         Try
