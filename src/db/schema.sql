@@ -37,7 +37,7 @@ CREATE TABLE 员工信息数据 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 信息输
 CREATE TABLE 商品组合 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 名称 TEXT);
 CREATE TABLE 商品组合模板 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 编号 TEXT, 备注 TEXT);
 CREATE TABLE 四酿族 (四酿族ID INTEGER PRIMARY KEY AUTOINCREMENT, 全领领人 TEXT, 排序 NUMERIC, 加入时间 DATETIME);
-CREATE TABLE 库存22 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 产品id INTEGER, 规格 TEXT, 加入时间 DATETIME);
+CREATE TABLE 库存22 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 产品id INTEGER, 规格 TEXT, 库存 NUMERIC, 加入时间 DATETIME);
 CREATE TABLE 库存日报 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 商品ID INTEGER, 日期 DATETIME, 需重算 NUMERIC DEFAULT 0, 库存 NUMERIC DEFAULT 0);
 CREATE TABLE 生产表 (ID INTEGER PRIMARY KEY AUTOINCREMENT, SKU TEXT, 生产数量 NUMERIC, 制单时间 DATETIME);
 CREATE TABLE 登录用户 (ID INTEGER PRIMARY KEY AUTOINCREMENT);
@@ -51,17 +51,17 @@ CREATE TABLE 领料人 (领料人ID INTEGER PRIMARY KEY AUTOINCREMENT, 领料人
 CREATE TABLE 产品 (id INTEGER PRIMARY KEY AUTOINCREMENT, 产品ID INTEGER AS (id), 商品ID INTEGER AS (id), 类型 TEXT, 状态 TEXT, 商品名称 TEXT, 编码 TEXT, 条码 TEXT, 助记码 TEXT, 规格 TEXT, 单位 TEXT, 类别 TEXT, 单价 NUMERIC, 出库价 NUMERIC, 库存 NUMERIC DEFAULT 0, 库存数量 NUMERIC AS (库存), 件数 NUMERIC DEFAULT 0, 报警数 NUMERIC, 备注 TEXT, 图片前缀 TEXT, 图片, 产品图片, 产品图片地址 TEXT, 自定义1 TEXT, 自定义2 TEXT, 自定义3 TEXT, 自定义4 TEXT, 自定义5 TEXT, 自定义6 TEXT, 颜色 TEXT, 产地 TEXT, 品牌 TEXT, 供应商 TEXT, 期初数量 NUMERIC, 期初单价 NUMERIC, 时间 DATETIME, 过期时间 DATETIME, 保质期 TEXT, 保质期单位 TEXT, 过期提醒 TEXT);
 CREATE TABLE 发票记录 (id INTEGER PRIMARY KEY AUTOINCREMENT, 发票ID INTEGER AS (id), 发票记录id INTEGER AS (id), 订货日期 DATETIME, 开票日期 DATETIME, 供应商 TEXT, 供应商名称 TEXT AS (供应商), 订货金额 NUMERIC, 开票金额 NUMERIC, 是否开票 NUMERIC, 备注 TEXT, 添加日期 DATETIME);
 CREATE TABLE 自定义费用 (自定义费用ID INTEGER PRIMARY KEY AUTOINCREMENT, 序号 INTEGER AS (自定义费用ID), 日期 DATETIME, 状态 TEXT, 备注 TEXT, 金额 NUMERIC, 总额 NUMERIC AS (金额), 添加时间 DATETIME);
--- Products: other names of 产品.
+-- Products: other names of 产品. 产品21's 时间 is the expiry date the add tab picks (src/____.7.vb:76).
 CREATE VIEW 产品21 AS SELECT id AS cindex, 状态, 报警数, 备注, 编码, 单位, 单位 AS 单位id, 规格, 规格 AS 规格id, 类别, 类别 AS 类别id,
-  商品名称 AS 名称, 条码, 助记码, 单价, 库存, 出库价, 产品图片地址, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5, 自定义6, 时间, 过期时间, 图片 FROM 产品;
+  商品名称 AS 名称, 条码, 助记码, 单价, 库存, 出库价, 产品图片地址, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5, 自定义6, 过期时间 AS 时间, 时间 AS 过期时间, 图片 FROM 产品;
 CREATE TRIGGER 产品21_insert INSTEAD OF INSERT ON 产品21 BEGIN
-  INSERT INTO 产品 (状态, 报警数, 备注, 编码, 单位, 规格, 类别, 商品名称, 条码, 助记码, 单价, 库存, 出库价, 产品图片地址, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5, 自定义6, 时间, 过期时间, 图片)
-  VALUES (NEW.状态, NEW.报警数, NEW.备注, NEW.编码, NEW.单位, NEW.规格, NEW.类别, NEW.名称, NEW.条码, NEW.助记码, NEW.单价, ifnull(nullif(NEW.库存, ''), 0), NEW.出库价, NEW.产品图片地址, NEW.自定义1, NEW.自定义2, NEW.自定义3, NEW.自定义4, NEW.自定义5, NEW.自定义6, NEW.时间, NEW.过期时间, NEW.图片);
+  INSERT INTO 产品 (状态, 报警数, 备注, 编码, 单位, 规格, 类别, 商品名称, 条码, 助记码, 单价, 库存, 出库价, 产品图片地址, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5, 自定义6, 过期时间, 时间, 图片)
+  VALUES (NEW.状态, NEW.报警数, NEW.备注, NEW.编码, NEW.单位, NEW.规格, NEW.类别, NEW.名称, NEW.条码, NEW.助记码, NEW.单价, ifnull(nullif(NEW.库存, ''), 0), NEW.出库价, NEW.产品图片地址, NEW.自定义1, NEW.自定义2, NEW.自定义3, NEW.自定义4, NEW.自定义5, NEW.自定义6, NEW.时间, nullif(NEW.过期时间, ''), NEW.图片);
 END;
 CREATE TRIGGER 产品21_update INSTEAD OF UPDATE ON 产品21 BEGIN
   UPDATE 产品 SET 状态 = NEW.状态, 报警数 = NEW.报警数, 备注 = NEW.备注, 编码 = NEW.编码, 单位 = NEW.单位, 规格 = NEW.规格, 类别 = NEW.类别, 商品名称 = NEW.名称, 条码 = NEW.条码,
     助记码 = NEW.助记码, 单价 = NEW.单价, 库存 = ifnull(nullif(NEW.库存, ''), 0), 出库价 = NEW.出库价, 产品图片地址 = NEW.产品图片地址, 自定义1 = NEW.自定义1, 自定义2 = NEW.自定义2, 自定义3 = NEW.自定义3,
-    自定义4 = NEW.自定义4, 自定义5 = NEW.自定义5, 自定义6 = NEW.自定义6, 时间 = NEW.时间, 过期时间 = NEW.过期时间, 图片 = NEW.图片 WHERE id = OLD.cindex;
+    自定义4 = NEW.自定义4, 自定义5 = NEW.自定义5, 自定义6 = NEW.自定义6, 过期时间 = NEW.时间, 时间 = nullif(NEW.过期时间, ''), 图片 = NEW.图片 WHERE id = OLD.cindex;
 END;
 CREATE VIEW T产品 AS SELECT id AS ID, id AS Z记录编号, 商品名称 AS aa_产品名称, 颜色 AS aa_颜色, 规格 AS aa_大小尺寸, 编码 AS aa_产品编码, 单位 AS aa_计量单位, 条码 AS aa_条码,
   单价 AS aa_q批发价, 出库价 AS aa_L零售价, 库存 AS AA_总库存, 库存 AS AA_cangkudangqiankuncun, 期初数量 AS aa_Q期初数量, 期初单价 AS aa_Q期初单价,
@@ -210,6 +210,3 @@ CREATE VIEW View_出入库详细 AS
 -- The operator that a new database starts with (the name Form1_Load's auto-login uses): empty password, every right.
 INSERT INTO tUsers (fName, fPwd, fEm, fSE, fPr, fSu, fCu, fIn, fOu, fay, fAc, tCompanyBarCode)
   VALUES ('管理员', '', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1');
--- issue 18
--- The add tab logs each new product's opening stock in 库存22 (src/____.7.vb: 产品id, 库存, 加入时间).
-ALTER TABLE 库存22 ADD COLUMN 库存 NUMERIC;
