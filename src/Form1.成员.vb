@@ -80,10 +80,11 @@ Partial Public Class Form1
                 将DGV中内容转化为Excel(DataGridView1入库, DataGridView1入库合计)
             End If
             ' 同时导出详细数据: the listed documents' lines too (入库信息 loads them for the same filter
-            ' into the by-product query), through the export-with-details form (状态 1 入库单, 0 出库单).
+            ' into the by-product query), through the export-with-details form (its 状态: 1 入库单, 0 出库单,
+            ' 2 一体式 for 进出汇总's list of both).
             If CheckBox1出入库_同时导出详细数据.Checked Then
                 Dim 详细 As New Form2_出入库客户方式付加详细数据
-                详细.状态 = If(出入库类型 = 1, 1, 0)
+                详细.状态 = If(出入库类型 = 1, 1, If(出入库类型 = 2, 0, 2))
                 详细.sql语句 = 入库商品方式_查询语句
                 详细.ShowDialog()
             End If
