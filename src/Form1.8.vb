@@ -3,7 +3,15 @@ Partial Public Class Form1
 
     Private 出仓_初始加载 As Boolean
     Private 菜单按钮前一天 As String
-    Private 出入库类型 As Integer
+    ' The in/out mode is SMtphdQBK6 (src/Form1.2.vb), which 新增入库, delete and the lists read.
+    Private Property 出入库类型 As Integer
+        Get
+            Return SMtphdQBK6
+        End Get
+        Set(value As Integer)
+            SMtphdQBK6 = value
+        End Set
+    End Property
 
 #Region "库存盘点合计宽度处理"
     ''' <summary>

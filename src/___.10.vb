@@ -12,7 +12,7 @@ Partial Public Class 入库单
     Private 是否保存 As Boolean
     Private 打印方式 As String
     Private 截图重试次数 As Int32
-    Private 设置文件路径 As String
+    Private 设置文件路径 As String = 程序路径模块.设置文件路径
 
 #End Region
 

@@ -173,7 +173,7 @@ Partial Public Class 入库单
                     Panel1自动查询产品.Visible = True
                     Panel1自动查询产品.BringToFront()
 
-                    Dim t1 As DataTable = GetDataTable("Select * From 产品管理 WHERE 名称 '" & 文本.Replace("'", "''") & "' )")
+                    Dim t1 As DataTable = GetDataTable("Select * From 产品管理 WHERE (名称 like '%" & 文本.Replace("'", "''") & "%' )")
 
                     If t1.Rows.Count > 0 Then
                         Dim 流水号 As Integer = 0

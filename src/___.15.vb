@@ -7,7 +7,7 @@ Partial Public Class 入库单
             Dim customForm As New Form_出入库单_批量导入产品
             If customForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 suspost = True
-                Dim name = 读取资料("select * from [产品信息] where ID='" + customForm.选择商品ID + "'")
+                Dim name = 读取资料("select * from [产品信息] where ID in (" + customForm.选择商品ID + ")")
                 If name.Rows.Count > 0 Then
                     Dim 行号 As Integer = 0
                     For Each rn As DataRow In name.Rows
@@ -250,7 +250,7 @@ Partial Public Class 入库单
                     If dtb_form.Rows.Count > 0 Then
                         ' The FB values of the old document's rows are joined into the same
                         ' comma-separated list that the bundle loader uses.
-                        Dim dtb_formB As DataTable = 读取资料("select * from [出入库大写] where FD='" & dtb_form.Rows(0)("ID"))
+                        Dim dtb_formB As DataTable = 读取资料("select * from [出入库大写] where FD='" & dtb_form.Rows(0)("ID") & "'")
                         If dtb_formB.Rows.Count > 0 Then
                             Dim s As String = ""
                             Dim mi As Integer = 0

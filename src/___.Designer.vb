@@ -118,6 +118,7 @@ Partial Class 入库单
         Me.Column1自动选择商品_规格 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1自动选择商品_分类 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1自动选择商品_商品id = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2成品图片 = New System.Windows.Forms.DataGridViewImageColumn()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Panel1客户自动选择 = New System.Windows.Forms.Panel()
@@ -155,6 +156,92 @@ Partial Class 入库单
         Me.Column1自定义5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1自定义6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1订单产品id = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2售价 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2产品编号 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2产品名称 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2品牌 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2规格 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列扫描次数 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列数量 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列数量1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列小计 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列图片 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列产品图片 = New System.Windows.Forms.DataGridViewImageColumn()
+        Me.Column2列添加时间 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列生产批号 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列规格_2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列单价 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2标记 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列物资编码 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列图片文件 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列库存数量 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列零售价 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列库位 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2简称 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2产品型号 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2客户名称 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2类别 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2仓位 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2柜子 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2楼层 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2仓库 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2供应商名称 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2运费 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2图片 = New System.Windows.Forms.DataGridViewImageColumn()
+        Me.Column2零售价 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2产品编号字符串 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2备注模板 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2产品ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列0 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列1 = New System.Windows.Forms.DataGridViewImageColumn()
+        Me.Column2列2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列16 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列17 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2列18 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2商品编号 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2小计 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2单号 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2国条码 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2自定义编号 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2市场价格 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2最低售价 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2会员价 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2批发价 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2成本单价 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2所属供应商 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2所属类别 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2二级类别 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2图片_ = New System.Windows.Forms.DataGridViewImageColumn()
+        Me.Column2单价 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2仓库编号_ = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2所属仓库 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2类别编号 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2y24原kc = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2y1库位 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2y7YYY6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2y1单 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2y7七e8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2xje但总额 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2y846 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2y3济1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2件数 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2颜色 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2位置 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2换算率 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2生产日期 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2有效日期 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2退货ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.删除选中商品ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
@@ -296,7 +383,7 @@ Partial Class 入库单
         '
         Me.Column1商品组合_备注.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.Column1商品组合_备注.HeaderText = "备注"
-        Me.Column1商品组合_备注.Name = "Column1商品组合_备注"
+        Me.Column1商品组合_备注.Name = "Column3备注"
         Me.Column1商品组合_备注.ReadOnly = True
         '
         'Button1批量导入商品信息
@@ -1262,7 +1349,7 @@ Partial Class 入库单
         Me.DataGridView1自动查询产品.AllowUserToResizeRows = False
         Me.DataGridView1自动查询产品.BackgroundColor = System.Drawing.Color.White
         Me.DataGridView1自动查询产品.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Me.DataGridView1自动查询产品.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1自动选择商品_序号, Me.Column1自动选择商品_图片, Me.Column1自动选择商品_商品名称, Me.Column1自动选择商品_规格, Me.Column1自动选择商品_分类, Me.Column1自动选择商品_商品id})
+        Me.DataGridView1自动查询产品.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1自动选择商品_序号, Me.Column1自动选择商品_图片, Me.Column1自动选择商品_商品名称, Me.Column1自动选择商品_规格, Me.Column1自动选择商品_分类, Me.Column1自动选择商品_商品id, Me.Column2成品图片})
         Me.DataGridView1自动查询产品.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1自动查询产品.Location = New System.Drawing.Point(0, 0)
         Me.DataGridView1自动查询产品.Name = "DataGridView1自动查询产品"
@@ -1320,9 +1407,16 @@ Partial Class 入库单
         'Column1自动选择商品_商品id
         '
         Me.Column1自动选择商品_商品id.HeaderText = "ID"
-        Me.Column1自动选择商品_商品id.Name = "Column1自动选择商品_商品id"
+        Me.Column1自动选择商品_商品id.Name = "查询产品编号"
         Me.Column1自动选择商品_商品id.ReadOnly = True
         Me.Column1自动选择商品_商品id.Visible = False
+        '
+        'Column2成品图片
+        '
+        Me.Column2成品图片.HeaderText = "成品图片"
+        Me.Column2成品图片.Name = "成品图片"
+        Me.Column2成品图片.ImageLayout = System.Windows.Forms.DataGridViewImageCellLayout.Zoom
+        Me.Column2成品图片.Visible = False
         '
         'Label6
         '
@@ -1397,7 +1491,7 @@ Partial Class 入库单
         '
         Me.Column1自动选择_客户名称.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.Column1自动选择_客户名称.HeaderText = "客户信息"
-        Me.Column1自动选择_客户名称.Name = "Column1自动选择_客户名称"
+        Me.Column1自动选择_客户名称.Name = "客户名称"
         Me.Column1自动选择_客户名称.ReadOnly = True
         '
         'Column1自动选择_ID
@@ -1463,7 +1557,7 @@ Partial Class 入库单
         DataGridViewCellStyle11.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.DataGridView1.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle11
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1商品编码, Me.Column1商品图片, Me.Column1商品名称, Me.Column1规格, Me.Column1单位, Me.Column1数量, Me.Column1单价, Me.Column1金额, Me.Column1备注, Me.Column1商品id, Me.Column1库存, Me.Column1库存2, Me.Column1pcid, Me.Column1助记码, Me.Column1条码, Me.Column1入库价, Me.Column1出库价, Me.Column1自定义1, Me.Column1自定义2, Me.Column1自定义3, Me.Column1自定义4, Me.Column1自定义5, Me.Column1自定义6, Me.Column1订单产品id})
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1商品编码, Me.Column1商品图片, Me.Column1商品名称, Me.Column1规格, Me.Column1单位, Me.Column1数量, Me.Column1单价, Me.Column1金额, Me.Column1备注, Me.Column1商品id, Me.Column1库存, Me.Column1库存2, Me.Column1pcid, Me.Column1助记码, Me.Column1条码, Me.Column1入库价, Me.Column1出库价, Me.Column1自定义1, Me.Column1自定义2, Me.Column1自定义3, Me.Column1自定义4, Me.Column1自定义5, Me.Column1自定义6, Me.Column1订单产品id, Me.Column2售价, Me.Column2产品编号, Me.Column2产品名称, Me.Column2品牌, Me.Column2规格, Me.Column2列扫描次数, Me.Column2列数量, Me.Column2列数量1, Me.Column2列小计, Me.Column2列图片, Me.Column2列产品图片, Me.Column2列添加时间, Me.Column2列生产批号, Me.Column2列规格_2, Me.Column2列单价, Me.Column2标记, Me.Column2列物资编码, Me.Column2列图片文件, Me.Column2列库存数量, Me.Column2列零售价, Me.Column2列库位, Me.Column2简称, Me.Column2产品型号, Me.Column2客户名称, Me.Column2类别, Me.Column2仓位, Me.Column2柜子, Me.Column2楼层, Me.Column2仓库, Me.Column2供应商名称, Me.Column2运费, Me.Column2图片, Me.Column2零售价, Me.Column2产品编号字符串, Me.Column2备注模板, Me.Column2产品ID, Me.Column2列0, Me.Column2列1, Me.Column2列2, Me.Column2列3, Me.Column2列4, Me.Column2列5, Me.Column2列6, Me.Column2列7, Me.Column2列8, Me.Column2列9, Me.Column2列10, Me.Column2列11, Me.Column2列13, Me.Column2列16, Me.Column2列17, Me.Column2列18, Me.Column2商品编号, Me.Column2小计, Me.Column2单号, Me.Column2国条码, Me.Column2自定义编号, Me.Column2市场价格, Me.Column2最低售价, Me.Column2会员价, Me.Column2批发价, Me.Column2成本单价, Me.Column2所属供应商, Me.Column2所属类别, Me.Column2二级类别, Me.Column2图片_, Me.Column2单价, Me.Column2仓库编号_, Me.Column2所属仓库, Me.Column2类别编号, Me.Column2y24原kc, Me.Column2y1库位, Me.Column2y7YYY6, Me.Column2y1单, Me.Column2y7七e8, Me.Column2xje但总额, Me.Column2y846, Me.Column2y3济1, Me.Column2件数, Me.Column2颜色, Me.Column2位置, Me.Column2换算率, Me.Column2生产日期, Me.Column2有效日期, Me.Column2退货ID, Me.Column2ID})
         Me.DataGridView1.ContextMenuStrip = Me.ContextMenuStrip1
         DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle5.BackColor = System.Drawing.SystemColors.Window
@@ -1493,7 +1587,7 @@ Partial Class 入库单
         'Column1商品编码
         '
         Me.Column1商品编码.HeaderText = "商品编码"
-        Me.Column1商品编码.Name = "Column1商品编码"
+        Me.Column1商品编码.Name = "编号"
         Me.Column1商品编码.Width = 70
         '
         'Column1商品图片
@@ -1512,28 +1606,28 @@ Partial Class 入库单
         '
         Me.Column1商品名称.HeaderText = "商品名称"
         Me.Column1商品名称.MinimumWidth = 150
-        Me.Column1商品名称.Name = "Column1商品名称"
+        Me.Column1商品名称.Name = "商品名称"
         Me.Column1商品名称.Width = 200
         '
         'Column1规格
         '
         Me.Column1规格.HeaderText = "规格"
         Me.Column1规格.MinimumWidth = 70
-        Me.Column1规格.Name = "Column1规格"
+        Me.Column1规格.Name = "规格1"
         Me.Column1规格.Width = 70
         '
         'Column1单位
         '
         Me.Column1单位.HeaderText = "单位"
         Me.Column1单位.MinimumWidth = 50
-        Me.Column1单位.Name = "Column1单位"
+        Me.Column1单位.Name = "单位"
         Me.Column1单位.Width = 50
         '
         'Column1数量
         '
         Me.Column1数量.HeaderText = "数量"
         Me.Column1数量.MinimumWidth = 60
-        Me.Column1数量.Name = "Column1数量"
+        Me.Column1数量.Name = "数量"
         Me.Column1数量.Width = 60
         '
         'Column1单价
@@ -1545,7 +1639,7 @@ Partial Class 入库单
         Me.Column1单价.DefaultCellStyle = DataGridViewCellStyle8
         Me.Column1单价.HeaderText = "单价"
         Me.Column1单价.MinimumWidth = 50
-        Me.Column1单价.Name = "Column1单价"
+        Me.Column1单价.Name = "价格"
         '
         'Column1金额
         '
@@ -1556,7 +1650,7 @@ Partial Class 入库单
         Me.Column1金额.DefaultCellStyle = DataGridViewCellStyle9
         Me.Column1金额.HeaderText = "金额"
         Me.Column1金额.MinimumWidth = 80
-        Me.Column1金额.Name = "Column1金额"
+        Me.Column1金额.Name = "金额"
         Me.Column1金额.Width = 120
         '
         'Column1备注
@@ -1564,12 +1658,12 @@ Partial Class 入库单
         Me.Column1备注.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.Column1备注.HeaderText = "备注"
         Me.Column1备注.MinimumWidth = 80
-        Me.Column1备注.Name = "Column1备注"
+        Me.Column1备注.Name = "备注"
         '
         'Column1商品id
         '
         Me.Column1商品id.HeaderText = "商品id"
-        Me.Column1商品id.Name = "Column1商品id"
+        Me.Column1商品id.Name = "商品ID"
         Me.Column1商品id.Visible = False
         '
         'Column1库存
@@ -1598,7 +1692,7 @@ Partial Class 入库单
         'Column1条码
         '
         Me.Column1条码.HeaderText = "条码"
-        Me.Column1条码.Name = "Column1条码"
+        Me.Column1条码.Name = "条码"
         '
         'Column1入库价
         '
@@ -1619,38 +1713,558 @@ Partial Class 入库单
         'Column1自定义1
         '
         Me.Column1自定义1.HeaderText = "自定义1"
-        Me.Column1自定义1.Name = "Column1自定义1"
+        Me.Column1自定义1.Name = "备注1"
         '
         'Column1自定义2
         '
         Me.Column1自定义2.HeaderText = "自定义2"
-        Me.Column1自定义2.Name = "Column1自定义2"
+        Me.Column1自定义2.Name = "备注2"
         '
         'Column1自定义3
         '
         Me.Column1自定义3.HeaderText = "自定义3"
-        Me.Column1自定义3.Name = "Column1自定义3"
+        Me.Column1自定义3.Name = "备注3"
         '
         'Column1自定义4
         '
         Me.Column1自定义4.HeaderText = "自定义4"
-        Me.Column1自定义4.Name = "Column1自定义4"
+        Me.Column1自定义4.Name = "备注4"
         '
         'Column1自定义5
         '
         Me.Column1自定义5.HeaderText = "自定义5"
-        Me.Column1自定义5.Name = "Column1自定义5"
+        Me.Column1自定义5.Name = "备注5"
         '
         'Column1自定义6
         '
         Me.Column1自定义6.HeaderText = "自定义6"
-        Me.Column1自定义6.Name = "Column1自定义6"
+        Me.Column1自定义6.Name = "备注6"
         '
         'Column1订单产品id
         '
         Me.Column1订单产品id.HeaderText = "订单产品id"
-        Me.Column1订单产品id.Name = "Column1订单产品id"
+        Me.Column1订单产品id.Name = "子表ID"
         Me.Column1订单产品id.Visible = False
+        '
+        'Column2售价
+        '
+        Me.Column2售价.HeaderText = "售价"
+        Me.Column2售价.Name = "售价"
+        Me.Column2售价.Visible = False
+        '
+        'Column2产品编号
+        '
+        Me.Column2产品编号.HeaderText = "产品编号"
+        Me.Column2产品编号.Name = "产品编号"
+        Me.Column2产品编号.Visible = False
+        '
+        'Column2产品名称
+        '
+        Me.Column2产品名称.HeaderText = "产品名称"
+        Me.Column2产品名称.Name = "产品名称"
+        Me.Column2产品名称.Visible = False
+        '
+        'Column2品牌
+        '
+        Me.Column2品牌.HeaderText = "品牌"
+        Me.Column2品牌.Name = "品牌"
+        Me.Column2品牌.Visible = False
+        '
+        'Column2规格
+        '
+        Me.Column2规格.HeaderText = "规格"
+        Me.Column2规格.Name = "规格"
+        Me.Column2规格.Visible = False
+        '
+        'Column2列扫描次数
+        '
+        Me.Column2列扫描次数.HeaderText = "列扫描次数"
+        Me.Column2列扫描次数.Name = "列扫描次数"
+        Me.Column2列扫描次数.Visible = False
+        '
+        'Column2列数量
+        '
+        Me.Column2列数量.HeaderText = "列数量"
+        Me.Column2列数量.Name = "列数量"
+        Me.Column2列数量.Visible = False
+        '
+        'Column2列数量1
+        '
+        Me.Column2列数量1.HeaderText = "列数量1"
+        Me.Column2列数量1.Name = "列数量1"
+        Me.Column2列数量1.Visible = False
+        '
+        'Column2列小计
+        '
+        Me.Column2列小计.HeaderText = "列小计"
+        Me.Column2列小计.Name = "列小计"
+        Me.Column2列小计.Visible = False
+        '
+        'Column2列图片
+        '
+        Me.Column2列图片.HeaderText = "列图片"
+        Me.Column2列图片.Name = "列图片"
+        Me.Column2列图片.Visible = False
+        '
+        'Column2列产品图片
+        '
+        Me.Column2列产品图片.HeaderText = "列产品图片"
+        Me.Column2列产品图片.Name = "列产品图片"
+        Me.Column2列产品图片.ImageLayout = System.Windows.Forms.DataGridViewImageCellLayout.Zoom
+        Me.Column2列产品图片.Visible = False
+        '
+        'Column2列添加时间
+        '
+        Me.Column2列添加时间.HeaderText = "列添加时间"
+        Me.Column2列添加时间.Name = "列添加时间"
+        Me.Column2列添加时间.Visible = False
+        '
+        'Column2列生产批号
+        '
+        Me.Column2列生产批号.HeaderText = "列生产批号"
+        Me.Column2列生产批号.Name = "列生产批号"
+        Me.Column2列生产批号.Visible = False
+        '
+        'Column2列规格_2
+        '
+        Me.Column2列规格_2.HeaderText = "列规格_2"
+        Me.Column2列规格_2.Name = "列规格_2"
+        Me.Column2列规格_2.Visible = False
+        '
+        'Column2列单价
+        '
+        Me.Column2列单价.HeaderText = "列单价"
+        Me.Column2列单价.Name = "列单价"
+        Me.Column2列单价.Visible = False
+        '
+        'Column2标记
+        '
+        Me.Column2标记.HeaderText = "标记"
+        Me.Column2标记.Name = "标记"
+        Me.Column2标记.Visible = False
+        '
+        'Column2列物资编码
+        '
+        Me.Column2列物资编码.HeaderText = "列物资编码"
+        Me.Column2列物资编码.Name = "列物资编码"
+        Me.Column2列物资编码.Visible = False
+        '
+        'Column2列图片文件
+        '
+        Me.Column2列图片文件.HeaderText = "列图片文件"
+        Me.Column2列图片文件.Name = "列图片文件"
+        Me.Column2列图片文件.Visible = False
+        '
+        'Column2列库存数量
+        '
+        Me.Column2列库存数量.HeaderText = "列库存数量"
+        Me.Column2列库存数量.Name = "列库存数量"
+        Me.Column2列库存数量.Visible = False
+        '
+        'Column2列零售价
+        '
+        Me.Column2列零售价.HeaderText = "列零售价"
+        Me.Column2列零售价.Name = "列零售价"
+        Me.Column2列零售价.Visible = False
+        '
+        'Column2列库位
+        '
+        Me.Column2列库位.HeaderText = "列库位"
+        Me.Column2列库位.Name = "列库位"
+        Me.Column2列库位.Visible = False
+        '
+        'Column2简称
+        '
+        Me.Column2简称.HeaderText = "简称"
+        Me.Column2简称.Name = "简称"
+        Me.Column2简称.Visible = False
+        '
+        'Column2产品型号
+        '
+        Me.Column2产品型号.HeaderText = "产品型号"
+        Me.Column2产品型号.Name = "产品型号"
+        Me.Column2产品型号.Visible = False
+        '
+        'Column2客户名称
+        '
+        Me.Column2客户名称.HeaderText = "客户名称"
+        Me.Column2客户名称.Name = "客户名称"
+        Me.Column2客户名称.Visible = False
+        '
+        'Column2类别
+        '
+        Me.Column2类别.HeaderText = "类别"
+        Me.Column2类别.Name = "类别"
+        Me.Column2类别.Visible = False
+        '
+        'Column2仓位
+        '
+        Me.Column2仓位.HeaderText = "仓位"
+        Me.Column2仓位.Name = "仓位"
+        Me.Column2仓位.Visible = False
+        '
+        'Column2柜子
+        '
+        Me.Column2柜子.HeaderText = "柜子"
+        Me.Column2柜子.Name = "柜子"
+        Me.Column2柜子.Visible = False
+        '
+        'Column2楼层
+        '
+        Me.Column2楼层.HeaderText = "楼层"
+        Me.Column2楼层.Name = "楼层"
+        Me.Column2楼层.Visible = False
+        '
+        'Column2仓库
+        '
+        Me.Column2仓库.HeaderText = "仓库"
+        Me.Column2仓库.Name = "仓库"
+        Me.Column2仓库.Visible = False
+        '
+        'Column2供应商名称
+        '
+        Me.Column2供应商名称.HeaderText = "供应商名称"
+        Me.Column2供应商名称.Name = "供应商名称"
+        Me.Column2供应商名称.Visible = False
+        '
+        'Column2运费
+        '
+        Me.Column2运费.HeaderText = "运费"
+        Me.Column2运费.Name = "运费"
+        Me.Column2运费.Visible = False
+        '
+        'Column2图片
+        '
+        Me.Column2图片.HeaderText = "图片"
+        Me.Column2图片.Name = "图片"
+        Me.Column2图片.ImageLayout = System.Windows.Forms.DataGridViewImageCellLayout.Zoom
+        Me.Column2图片.Visible = False
+        '
+        'Column2零售价
+        '
+        Me.Column2零售价.HeaderText = "零售价"
+        Me.Column2零售价.Name = "零售价"
+        Me.Column2零售价.Visible = False
+        '
+        'Column2产品编号字符串
+        '
+        Me.Column2产品编号字符串.HeaderText = "产品编号字符串"
+        Me.Column2产品编号字符串.Name = "产品编号字符串"
+        Me.Column2产品编号字符串.Visible = False
+        '
+        'Column2备注模板
+        '
+        Me.Column2备注模板.HeaderText = "备注模板"
+        Me.Column2备注模板.Name = "备注模板"
+        Me.Column2备注模板.Visible = False
+        '
+        'Column2产品ID
+        '
+        Me.Column2产品ID.HeaderText = "产品ID"
+        Me.Column2产品ID.Name = "产品ID"
+        Me.Column2产品ID.Visible = False
+        '
+        'Column2列0
+        '
+        Me.Column2列0.HeaderText = "列0"
+        Me.Column2列0.Name = "列0"
+        Me.Column2列0.Visible = False
+        '
+        'Column2列1
+        '
+        Me.Column2列1.HeaderText = "列1"
+        Me.Column2列1.Name = "列1"
+        Me.Column2列1.ImageLayout = System.Windows.Forms.DataGridViewImageCellLayout.Zoom
+        Me.Column2列1.Visible = False
+        '
+        'Column2列2
+        '
+        Me.Column2列2.HeaderText = "列2"
+        Me.Column2列2.Name = "列2"
+        Me.Column2列2.Visible = False
+        '
+        'Column2列3
+        '
+        Me.Column2列3.HeaderText = "列3"
+        Me.Column2列3.Name = "列3"
+        Me.Column2列3.Visible = False
+        '
+        'Column2列4
+        '
+        Me.Column2列4.HeaderText = "列4"
+        Me.Column2列4.Name = "列4"
+        Me.Column2列4.Visible = False
+        '
+        'Column2列5
+        '
+        Me.Column2列5.HeaderText = "列5"
+        Me.Column2列5.Name = "列5"
+        Me.Column2列5.Visible = False
+        '
+        'Column2列6
+        '
+        Me.Column2列6.HeaderText = "列6"
+        Me.Column2列6.Name = "列6"
+        Me.Column2列6.Visible = False
+        '
+        'Column2列7
+        '
+        Me.Column2列7.HeaderText = "列7"
+        Me.Column2列7.Name = "列7"
+        Me.Column2列7.Visible = False
+        '
+        'Column2列8
+        '
+        Me.Column2列8.HeaderText = "列8"
+        Me.Column2列8.Name = "列8"
+        Me.Column2列8.Visible = False
+        '
+        'Column2列9
+        '
+        Me.Column2列9.HeaderText = "列9"
+        Me.Column2列9.Name = "列9"
+        Me.Column2列9.Visible = False
+        '
+        'Column2列10
+        '
+        Me.Column2列10.HeaderText = "列10"
+        Me.Column2列10.Name = "列10"
+        Me.Column2列10.Visible = False
+        '
+        'Column2列11
+        '
+        Me.Column2列11.HeaderText = "列11"
+        Me.Column2列11.Name = "列11"
+        Me.Column2列11.Visible = False
+        '
+        'Column2列13
+        '
+        Me.Column2列13.HeaderText = "列13"
+        Me.Column2列13.Name = "列13"
+        Me.Column2列13.Visible = False
+        '
+        'Column2列16
+        '
+        Me.Column2列16.HeaderText = "列16"
+        Me.Column2列16.Name = "列16"
+        Me.Column2列16.Visible = False
+        '
+        'Column2列17
+        '
+        Me.Column2列17.HeaderText = "列17"
+        Me.Column2列17.Name = "列17"
+        Me.Column2列17.Visible = False
+        '
+        'Column2列18
+        '
+        Me.Column2列18.HeaderText = "列18"
+        Me.Column2列18.Name = "列18"
+        Me.Column2列18.Visible = False
+        '
+        'Column2商品编号
+        '
+        Me.Column2商品编号.HeaderText = "商品编号"
+        Me.Column2商品编号.Name = "商品编号"
+        Me.Column2商品编号.Visible = False
+        '
+        'Column2小计
+        '
+        Me.Column2小计.HeaderText = "小计"
+        Me.Column2小计.Name = "小计"
+        Me.Column2小计.Visible = False
+        '
+        'Column2单号
+        '
+        Me.Column2单号.HeaderText = "单号"
+        Me.Column2单号.Name = "单号"
+        Me.Column2单号.Visible = False
+        '
+        'Column2国条码
+        '
+        Me.Column2国条码.HeaderText = "国条码"
+        Me.Column2国条码.Name = "国条码"
+        Me.Column2国条码.Visible = False
+        '
+        'Column2自定义编号
+        '
+        Me.Column2自定义编号.HeaderText = "自定义编号"
+        Me.Column2自定义编号.Name = "自定义编号"
+        Me.Column2自定义编号.Visible = False
+        '
+        'Column2市场价格
+        '
+        Me.Column2市场价格.HeaderText = "市场价格"
+        Me.Column2市场价格.Name = "市场价格"
+        Me.Column2市场价格.Visible = False
+        '
+        'Column2最低售价
+        '
+        Me.Column2最低售价.HeaderText = "最低售价"
+        Me.Column2最低售价.Name = "最低售价"
+        Me.Column2最低售价.Visible = False
+        '
+        'Column2会员价
+        '
+        Me.Column2会员价.HeaderText = "会员价"
+        Me.Column2会员价.Name = "会员价"
+        Me.Column2会员价.Visible = False
+        '
+        'Column2批发价
+        '
+        Me.Column2批发价.HeaderText = "批发价"
+        Me.Column2批发价.Name = "批发价"
+        Me.Column2批发价.Visible = False
+        '
+        'Column2成本单价
+        '
+        Me.Column2成本单价.HeaderText = "成本单价"
+        Me.Column2成本单价.Name = "成本单价"
+        Me.Column2成本单价.Visible = False
+        '
+        'Column2所属供应商
+        '
+        Me.Column2所属供应商.HeaderText = "所属供应商"
+        Me.Column2所属供应商.Name = "所属供应商"
+        Me.Column2所属供应商.Visible = False
+        '
+        'Column2所属类别
+        '
+        Me.Column2所属类别.HeaderText = "所属类别"
+        Me.Column2所属类别.Name = "所属类别"
+        Me.Column2所属类别.Visible = False
+        '
+        'Column2二级类别
+        '
+        Me.Column2二级类别.HeaderText = "二级类别"
+        Me.Column2二级类别.Name = "二级类别"
+        Me.Column2二级类别.Visible = False
+        '
+        'Column2图片_
+        '
+        Me.Column2图片_.HeaderText = "图片_"
+        Me.Column2图片_.Name = "图片_"
+        Me.Column2图片_.ImageLayout = System.Windows.Forms.DataGridViewImageCellLayout.Zoom
+        Me.Column2图片_.Visible = False
+        '
+        'Column2单价
+        '
+        Me.Column2单价.HeaderText = "单价"
+        Me.Column2单价.Name = "单价"
+        Me.Column2单价.Visible = False
+        '
+        'Column2仓库编号_
+        '
+        Me.Column2仓库编号_.HeaderText = "仓库编号_"
+        Me.Column2仓库编号_.Name = "仓库编号_"
+        Me.Column2仓库编号_.Visible = False
+        '
+        'Column2所属仓库
+        '
+        Me.Column2所属仓库.HeaderText = "所属仓库"
+        Me.Column2所属仓库.Name = "所属仓库"
+        Me.Column2所属仓库.Visible = False
+        '
+        'Column2类别编号
+        '
+        Me.Column2类别编号.HeaderText = "类别编号"
+        Me.Column2类别编号.Name = "类别编号"
+        Me.Column2类别编号.Visible = False
+        '
+        'Column2y24原kc
+        '
+        Me.Column2y24原kc.HeaderText = "y24原kc"
+        Me.Column2y24原kc.Name = "y24原kc"
+        Me.Column2y24原kc.Visible = False
+        '
+        'Column2y1库位
+        '
+        Me.Column2y1库位.HeaderText = "y1库位"
+        Me.Column2y1库位.Name = "y1库位"
+        Me.Column2y1库位.Visible = False
+        '
+        'Column2y7YYY6
+        '
+        Me.Column2y7YYY6.HeaderText = "y7YYY6"
+        Me.Column2y7YYY6.Name = "y7YYY6"
+        Me.Column2y7YYY6.Visible = False
+        '
+        'Column2y1单
+        '
+        Me.Column2y1单.HeaderText = "y1单"
+        Me.Column2y1单.Name = "y1单"
+        Me.Column2y1单.Visible = False
+        '
+        'Column2y7七e8
+        '
+        Me.Column2y7七e8.HeaderText = "y7七e8"
+        Me.Column2y7七e8.Name = "y7七e8"
+        Me.Column2y7七e8.Visible = False
+        '
+        'Column2xje但总额
+        '
+        Me.Column2xje但总额.HeaderText = "xje但总额"
+        Me.Column2xje但总额.Name = "xje但总额"
+        Me.Column2xje但总额.Visible = False
+        '
+        'Column2y846
+        '
+        Me.Column2y846.HeaderText = "y846"
+        Me.Column2y846.Name = "y846"
+        Me.Column2y846.Visible = False
+        '
+        'Column2y3济1
+        '
+        Me.Column2y3济1.HeaderText = "y3济1"
+        Me.Column2y3济1.Name = "y3济1"
+        Me.Column2y3济1.Visible = False
+        '
+        'Column2件数
+        '
+        Me.Column2件数.HeaderText = "件数"
+        Me.Column2件数.Name = "件数"
+        Me.Column2件数.Visible = False
+        '
+        'Column2颜色
+        '
+        Me.Column2颜色.HeaderText = "颜色"
+        Me.Column2颜色.Name = "颜色"
+        Me.Column2颜色.Visible = False
+        '
+        'Column2位置
+        '
+        Me.Column2位置.HeaderText = "位置"
+        Me.Column2位置.Name = "位置"
+        Me.Column2位置.Visible = False
+        '
+        'Column2换算率
+        '
+        Me.Column2换算率.HeaderText = "换算率"
+        Me.Column2换算率.Name = "换算率"
+        Me.Column2换算率.Visible = False
+        '
+        'Column2生产日期
+        '
+        Me.Column2生产日期.HeaderText = "生产日期"
+        Me.Column2生产日期.Name = "生产日期"
+        Me.Column2生产日期.Visible = False
+        '
+        'Column2有效日期
+        '
+        Me.Column2有效日期.HeaderText = "有效日期"
+        Me.Column2有效日期.Name = "有效日期"
+        Me.Column2有效日期.Visible = False
+        '
+        'Column2退货ID
+        '
+        Me.Column2退货ID.HeaderText = "退货ID"
+        Me.Column2退货ID.Name = "退货ID"
+        Me.Column2退货ID.Visible = False
+        '
+        'Column2ID
+        '
+        Me.Column2ID.HeaderText = "ID"
+        Me.Column2ID.Name = "ID"
+        Me.Column2ID.Visible = False
         '
         'ContextMenuStrip1
         '
@@ -1984,6 +2598,93 @@ Partial Class 入库单
     Friend WithEvents Column1自定义5 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column1自定义6 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column1订单产品id As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2售价 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2产品编号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2产品名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2品牌 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2规格 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列扫描次数 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列数量 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列数量1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列小计 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列图片 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列产品图片 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents Column2列添加时间 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列生产批号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列规格_2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列单价 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2标记 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列物资编码 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列图片文件 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列库存数量 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列零售价 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列库位 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2简称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2产品型号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2客户名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2类别 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2仓位 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2柜子 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2楼层 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2仓库 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2供应商名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2运费 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2图片 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents Column2零售价 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2产品编号字符串 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2备注模板 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2产品ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列0 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列1 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents Column2列2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2列18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2商品编号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2小计 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2单号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2国条码 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2自定义编号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2市场价格 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2最低售价 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2会员价 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2批发价 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2成本单价 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2所属供应商 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2所属类别 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2二级类别 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2图片_ As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents Column2单价 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2仓库编号_ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2所属仓库 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2类别编号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2y24原kc As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2y1库位 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2y7YYY6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2y1单 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2y7七e8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2xje但总额 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2y846 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2y3济1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2件数 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2颜色 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2位置 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2换算率 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2生产日期 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2有效日期 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2退货ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2成品图片 As System.Windows.Forms.DataGridViewImageColumn
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents 删除选中商品ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
