@@ -40,20 +40,9 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    ''' <summary>在 入库单 中打开订单列表当前行的单据详细。</summary>
+    ''' <summary>在 入库单 中打开订单列表当前行的单据详细：与双击该行相同（src/Form1.14.vb）。</summary>
     Private Sub 出库详细窗体_双击(sender As Object, e As EventArgs)
-        Try
-            Dim id As Integer = DataGridView1入库.CurrentRow.Cells("入库id").Value.ToString
-            If id > 0 Then
-                Dim f As New 入库单
-                f.状态 = SMtphdQBK6
-                f.查看详细 = True
-                f.查看详细ID = id
-                If f.ShowDialog() = DialogResult.OK Then 入库信息(入库信息SQLBack)
-            End If
-        Catch ex As Exception
-            出错处理(ex)
-        End Try
+        DataGridView1入库_CellContentDoubleClick(sender, Nothing)
     End Sub
 
     ''' <summary>显示库存报警当前行的商品（其出入库历史记录）。</summary>

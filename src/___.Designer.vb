@@ -156,6 +156,7 @@ Partial Class 入库单
         Me.Column1自定义5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1自定义6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1订单产品id = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2商品信息 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2售价 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2产品编号 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2产品名称 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -1557,7 +1558,7 @@ Partial Class 入库单
         DataGridViewCellStyle11.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.DataGridView1.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle11
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1商品编码, Me.Column1商品图片, Me.Column1商品名称, Me.Column1规格, Me.Column1单位, Me.Column1数量, Me.Column1单价, Me.Column1金额, Me.Column1备注, Me.Column1商品id, Me.Column1库存, Me.Column1库存2, Me.Column1pcid, Me.Column1助记码, Me.Column1条码, Me.Column1入库价, Me.Column1出库价, Me.Column1自定义1, Me.Column1自定义2, Me.Column1自定义3, Me.Column1自定义4, Me.Column1自定义5, Me.Column1自定义6, Me.Column1订单产品id, Me.Column2售价, Me.Column2产品编号, Me.Column2产品名称, Me.Column2品牌, Me.Column2规格, Me.Column2列扫描次数, Me.Column2列数量, Me.Column2列数量1, Me.Column2列小计, Me.Column2列图片, Me.Column2列产品图片, Me.Column2列添加时间, Me.Column2列生产批号, Me.Column2列规格_2, Me.Column2列单价, Me.Column2标记, Me.Column2列物资编码, Me.Column2列图片文件, Me.Column2列库存数量, Me.Column2列零售价, Me.Column2列库位, Me.Column2简称, Me.Column2产品型号, Me.Column2客户名称, Me.Column2类别, Me.Column2仓位, Me.Column2柜子, Me.Column2楼层, Me.Column2仓库, Me.Column2供应商名称, Me.Column2运费, Me.Column2图片, Me.Column2零售价, Me.Column2产品编号字符串, Me.Column2备注模板, Me.Column2产品ID, Me.Column2列0, Me.Column2列1, Me.Column2列2, Me.Column2列3, Me.Column2列4, Me.Column2列5, Me.Column2列6, Me.Column2列7, Me.Column2列8, Me.Column2列9, Me.Column2列10, Me.Column2列11, Me.Column2列13, Me.Column2列16, Me.Column2列17, Me.Column2列18, Me.Column2商品编号, Me.Column2小计, Me.Column2单号, Me.Column2国条码, Me.Column2自定义编号, Me.Column2市场价格, Me.Column2最低售价, Me.Column2会员价, Me.Column2批发价, Me.Column2成本单价, Me.Column2所属供应商, Me.Column2所属类别, Me.Column2二级类别, Me.Column2图片_, Me.Column2单价, Me.Column2仓库编号_, Me.Column2所属仓库, Me.Column2类别编号, Me.Column2y24原kc, Me.Column2y1库位, Me.Column2y7YYY6, Me.Column2y1单, Me.Column2y7七e8, Me.Column2xje但总额, Me.Column2y846, Me.Column2y3济1, Me.Column2件数, Me.Column2颜色, Me.Column2位置, Me.Column2换算率, Me.Column2生产日期, Me.Column2有效日期, Me.Column2退货ID, Me.Column2ID})
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1商品编码, Me.Column1商品图片, Me.Column1商品名称, Me.Column2商品信息, Me.Column2产品名称, Me.Column1规格, Me.Column1单位, Me.Column1数量, Me.Column1单价, Me.Column1金额, Me.Column1备注, Me.Column1商品id, Me.Column1库存, Me.Column1库存2, Me.Column1pcid, Me.Column1助记码, Me.Column1条码, Me.Column1入库价, Me.Column1出库价, Me.Column1自定义1, Me.Column1自定义2, Me.Column1自定义3, Me.Column1自定义4, Me.Column1自定义5, Me.Column1自定义6, Me.Column1订单产品id, Me.Column2售价, Me.Column2产品编号, Me.Column2品牌, Me.Column2规格, Me.Column2列扫描次数, Me.Column2列数量, Me.Column2列数量1, Me.Column2列小计, Me.Column2列图片, Me.Column2列产品图片, Me.Column2列添加时间, Me.Column2列生产批号, Me.Column2列规格_2, Me.Column2列单价, Me.Column2标记, Me.Column2列物资编码, Me.Column2列图片文件, Me.Column2列库存数量, Me.Column2列零售价, Me.Column2列库位, Me.Column2简称, Me.Column2产品型号, Me.Column2客户名称, Me.Column2类别, Me.Column2仓位, Me.Column2柜子, Me.Column2楼层, Me.Column2仓库, Me.Column2供应商名称, Me.Column2运费, Me.Column2图片, Me.Column2零售价, Me.Column2产品编号字符串, Me.Column2备注模板, Me.Column2产品ID, Me.Column2列0, Me.Column2列1, Me.Column2列2, Me.Column2列3, Me.Column2列4, Me.Column2列5, Me.Column2列6, Me.Column2列7, Me.Column2列8, Me.Column2列9, Me.Column2列10, Me.Column2列11, Me.Column2列13, Me.Column2列16, Me.Column2列17, Me.Column2列18, Me.Column2商品编号, Me.Column2小计, Me.Column2单号, Me.Column2国条码, Me.Column2自定义编号, Me.Column2市场价格, Me.Column2最低售价, Me.Column2会员价, Me.Column2批发价, Me.Column2成本单价, Me.Column2所属供应商, Me.Column2所属类别, Me.Column2二级类别, Me.Column2图片_, Me.Column2单价, Me.Column2仓库编号_, Me.Column2所属仓库, Me.Column2类别编号, Me.Column2y24原kc, Me.Column2y1库位, Me.Column2y7YYY6, Me.Column2y1单, Me.Column2y7七e8, Me.Column2xje但总额, Me.Column2y846, Me.Column2y3济1, Me.Column2件数, Me.Column2颜色, Me.Column2位置, Me.Column2换算率, Me.Column2生产日期, Me.Column2有效日期, Me.Column2退货ID, Me.Column2ID})
         Me.DataGridView1.ContextMenuStrip = Me.ContextMenuStrip1
         DataGridViewCellStyle5.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle5.BackColor = System.Drawing.SystemColors.Window
@@ -1746,6 +1747,12 @@ Partial Class 入库单
         Me.Column1订单产品id.Name = "子表ID"
         Me.Column1订单产品id.Visible = False
         '
+        'Column2商品信息
+        '
+        Me.Column2商品信息.HeaderText = "商品信息"
+        Me.Column2商品信息.Name = "商品信息"
+        Me.Column2商品信息.ReadOnly = True
+        '
         'Column2售价
         '
         Me.Column2售价.HeaderText = "售价"
@@ -1762,7 +1769,6 @@ Partial Class 入库单
         '
         Me.Column2产品名称.HeaderText = "产品名称"
         Me.Column2产品名称.Name = "产品名称"
-        Me.Column2产品名称.Visible = False
         '
         'Column2品牌
         '
@@ -2598,6 +2604,7 @@ Partial Class 入库单
     Friend WithEvents Column1自定义5 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column1自定义6 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column1订单产品id As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2商品信息 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column2售价 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column2产品编号 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column2产品名称 As System.Windows.Forms.DataGridViewTextBoxColumn
