@@ -340,10 +340,10 @@ Namespace Global.StandIn
                             o.Append("ifnull(" & String.Join(",", parts) & ")")
                         End If
                         i = close
-                    ElseIf lower = "collate" AndAlso Regex.IsMatch(rest, "^\s+[a-z0-9]+_CI_[a-z0-9_]*", RegexOptions.IgnoreCase) Then
+                    ElseIf lower = "collate" AndAlso Regex.IsMatch(rest, "^\s+[a-z0-9_]+_CI_[a-z0-9_]+", RegexOptions.IgnoreCase) Then
                         ' A T-SQL case-insensitive collation (e.g. Chinese_PRC_CI_AS) becomes SQLite's NOCASE.
                         o.Append(word & " NOCASE")
-                        i = e + Regex.Match(rest, "^\s+[a-z0-9]+_CI_[a-z0-9_]*", RegexOptions.IgnoreCase).Length
+                        i = e + Regex.Match(rest, "^\s+[a-z0-9_]+_CI_[a-z0-9_]+", RegexOptions.IgnoreCase).Length
                     ElseIf lower = "datediff" AndAlso Regex.IsMatch(rest, "^\s*\(\s*[a-z]+\s*,", RegexOptions.IgnoreCase) Then
                         Dim m As Match = Regex.Match(rest, "^\s*\(\s*([a-z]+)\s*,", RegexOptions.IgnoreCase)
                         o.Append(word & "('" & m.Groups(1).Value & "',")
