@@ -1,0 +1,179 @@
+' 入库单 and Form1's document lists (issue 19): a document typed into 入库单 is saved with its lines and moves the
+' stock in or out; Form1's 进出汇总 lists it by document and by product; a listed document opens and is deleted from
+' the list's context menu; the product picker, the name type-ahead and the keyword batch reach their next step.
+Imports LxteF16QD7ZyjxAJge
+
+Public Class DocumentJobsTests
+
+    Private ReadOnly 库 As String
+    Private ReadOnly 标记 As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+    ' Forms seen by the answering timer (message boxes are answered Yes, 提示窗口 closed, the rest closed too).
+    Private ReadOnly 见到 As New List(Of Form)
+
+    Public Sub New()
+        库 = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
+        If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
+        Global.norrivan.PermStockIn = "1,1,1,1"
+        Global.norrivan.PermStockOut = "1,1,1,1"
+        Global.norrivan.PermSummary = "1,1,1,1"
+    End Sub
+
+    <Fact>
+    Public Sub 入库单两行出库单一行保存后库存增减()
+        Dim a As String = 新商品("钢管", 10), b As String = 新商品("水泥", 20)
+        保存(1, "北方建材" & 标记, {a, b}, {5, 3}, {12.5, 30})
+        保存(2, "南方客户" & 标记, {a}, {2}, {15})
+        Assert.Equal("2", 查("select count(*) from 仓库单子表 s join 仓库单表 h on h.ID = s.仓库单ID where h.用途 = 1 and h.客户或供应商 = @a", "北方建材" & 标记))
+        Assert.Equal("1", 查("select count(*) from 仓库单子表 s join 仓库单表 h on h.ID = s.仓库单ID where h.用途 = 2 and h.客户或供应商 = @a", "南方客户" & 标记))
+        Assert.Equal("13", 查("select 数量 from 商品表 where ID = @a", a))
+        Assert.Equal("23", 查("select 数量 from 商品表 where ID = @a", b))
+    End Sub
+
+    <Fact>
+    Public Sub 进出汇总按单据和按商品列出单据_查看和删除选中单据()
+        Dim a As String = 新商品("角钢", 10)
+        保存(1, "北方建材" & 标记, {a}, {4}, {9})
+        Dim 编号 As String = 查("select 编号 from 仓库单表 where 客户或供应商 = @a", "北方建材" & 标记)
+        Dim f As Form1 = 主窗口()
+        Try
+            应答(Sub() f.ToolStripButton1进出汇总.PerformClick())
+            Dim 行 As DataGridViewRow = f.DataGridView1入库.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) Convert.ToString(r.Cells("内部单号").Value) = 编号)
+            Assert.NotNull(行)
+            等到(Function() f.DataGridView1入库商品列表.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) Convert.ToString(c.Value) = "角钢" & 标记)))
+
+            f.DataGridView1入库.CurrentCell = 行.Cells(0)
+            应答(Sub() f.查看订单详细ToolStripMenuItem.PerformClick())
+            Dim 单据 As Global.norrivan.入库单 = 见到.OfType(Of Global.norrivan.入库单)().LastOrDefault()
+            Assert.NotNull(单据)
+            Assert.Equal(查("select ID from 仓库单表 where 编号 = @a", 编号), CStr(单据.查看详细ID))
+
+            f.DataGridView1入库.ClearSelection()
+            行.Selected = True
+            应答(Sub() f.删除选中订单ToolStripMenuItem.PerformClick())
+            等到(Function() Not f.DataGridView1入库.Rows.Cast(Of DataGridViewRow)().Any(Function(r) Convert.ToString(r.Cells("内部单号").Value) = 编号))
+            等到(Function() 查("select count(*) from 仓库单表 where 编号 = @a", 编号) = "0")
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 双击商品信息打开选择窗_名称联想列出商品_关键字批量添加行()
+        新商品("扁铁", 10)
+        Using d As Global.norrivan.入库单 = 打开(1)
+            ' Double-clicking the 商品信息 cell opens the product picker.
+            Dim 列 As Integer = d.DataGridView1.Columns("商品信息").Index
+            应答(Sub() d.DataGridView1.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d.DataGridView1, New Object() {New DataGridViewCellEventArgs(列, 0)}))
+            Assert.Contains(见到, Function(x) TypeOf x Is Global.norrivan.产品选择)
+
+            ' Typing part of a name in 产品名称 lists the product below the cell.
+            Dim 行 As Integer = d.DataGridView1.Rows.Add()
+            d.DataGridView1.CurrentCell = d.DataGridView1.Rows(行).Cells("产品名称")
+            d.DataGridView1.Rows(行).Cells("产品名称").Value = "扁铁" & 标记
+            Assert.True(d.Panel1自动查询产品.Visible)
+            Assert.Contains("扁铁" & 标记, d.DataGridView1自动查询产品.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(2).Value)))
+
+            ' The keyword batch hands back the matched products, which come in as lines.
+            批量关键字 = "扁铁" & 标记
+            应答(Sub() d.批量添加产品ToolStripMenuItem.PerformClick())
+            Assert.Contains("扁铁" & 标记, d.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells("列2").Value)))
+        End Using
+    End Sub
+
+    ' ---- helpers ----
+
+    Private 批量关键字 As String = ""
+
+    Private Function 新商品(名称 As String, 库存 As Integer) As String
+        执行("insert into 产品 (商品名称, 编码, 规格, 单位, 单价, 出库价, 库存) values (@a, @b, '1', '个', 1, 1, @c)", 名称 & 标记, "T" & 标记, CStr(库存))
+        Return 查("select id from 产品 where 商品名称 = @a", 名称 & 标记)
+    End Function
+
+    ' Opens 入库单 as Form1's 新增 does and types the lines and totals into it, then 保存并关闭.
+    Private Sub 保存(状态 As Integer, 单位 As String, 商品() As String, 数量() As Double, 价格() As Double)
+        Using d As Global.norrivan.入库单 = 打开(状态)
+            d.TextBox1供应商.Text = 单位
+            For i As Integer = 0 To 商品.Length - 1
+                Dim r As DataGridViewRow = d.DataGridView1.Rows(d.DataGridView1.Rows.Add())
+                r.Cells("商品名称").Value = 查("select 名称 from 商品表 where ID = @a", 商品(i))
+                r.Cells("规格1").Value = "1" : r.Cells("编号").Value = "T" & 标记 : r.Cells("件数").Value = "0"
+                r.Cells("数量").Value = CStr(数量(i)) : r.Cells("价格").Value = CStr(价格(i)) : r.Cells("换算率").Value = "1"
+                r.Cells("商品ID").Value = 商品(i) : r.Cells("退货ID").Value = "0"
+            Next
+            d.TextBox1数量.Text = CStr(数量.Sum())
+            d.TextBox1总额.Text = CStr(Enumerable.Range(0, 数量.Length).Sum(Function(i) 数量(i) * 价格(i)))
+            应答(Sub() d.Button1保存关闭.PerformClick())
+        End Using
+    End Sub
+
+    Private Function 打开(状态 As Integer) As Global.norrivan.入库单
+        Dim d As New Global.norrivan.入库单()
+        d.状态 = 状态
+        应答(Sub() d.Show())
+        Return d
+    End Function
+
+    Private Function 主窗口() As Form1
+        Dim f As New Form1()
+        应答(Sub() f.Show())
+        Return f
+    End Function
+
+    ' Runs the action while a timer answers what it opens: the login is logged in, the keyword batch is
+    ' started with 批量关键字, message boxes get Yes, and every other new form is noted and closed.
+    Private Sub 应答(动作 As Action)
+        Dim t As New Timer With {.Interval = 150}
+        AddHandler t.Tick, Sub()
+                               For Each o As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If TypeOf o Is Global.norrivan.程序登录 Then
+                                       CType(o, Global.norrivan.程序登录).Button1登录.PerformClick()
+                                   ElseIf TypeOf o Is Global.norrivan.Form_出入库单_批量导入产品 Then
+                                       Dim b As Global.norrivan.Form_出入库单_批量导入产品 = CType(o, Global.norrivan.Form_出入库单_批量导入产品)
+                                       If b.TextBox1.Text = "" Then b.TextBox1.Text = 批量关键字 : b.Button1开始导入.PerformClick()
+                                   ElseIf o.GetType().FullName.Contains("MessageBox") Then
+                                       o.DialogResult = DialogResult.Yes : o.Close()
+                                   ElseIf o.Modal AndAlso Not 见到.Contains(o) Then
+                                       见到.Add(o) : o.Close()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        动作()
+        For i As Integer = 1 To 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Next
+        t.Stop()
+    End Sub
+
+    Private Sub 等到(条件 As Func(Of Boolean))
+        For i As Integer = 1 To 100
+            If 条件() Then Return
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Next
+        Assert.True(条件())
+    End Sub
+
+    Private Function 查(sql As String, ParamArray 值() As String) As String
+        Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
+            Return Convert.ToString(命令(db, sql, 值).ExecuteScalar())
+        End Using
+    End Function
+
+    Private Sub 执行(sql As String, ParamArray 值() As String)
+        Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
+            命令(db, sql, 值).ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Function 命令(db As Microsoft.Data.Sqlite.SqliteConnection, sql As String, 值() As String) As Microsoft.Data.Sqlite.SqliteCommand
+        Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
+        cmd.CommandText = sql
+        For i As Integer = 0 To 值.Length - 1
+            cmd.Parameters.AddWithValue("@" & ChrW(AscW("a"c) + i), 值(i))
+        Next
+        Return cmd
+    End Function
+
+End Class
