@@ -210,3 +210,14 @@ CREATE VIEW View_出入库详细 AS
 -- The operator that a new database starts with (the name Form1_Load's auto-login uses): empty password, every right.
 INSERT INTO tUsers (fName, fPwd, fEm, fSE, fPr, fSu, fCu, fIn, fOu, fay, fAc, tCompanyBarCode)
   VALUES ('管理员', '', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1');
+-- issue 19
+-- 入库单's 旧单据编号 (src/___.15.vb:253) reads an old document's lines from 出入库大写: FD the document, FB the product.
+DROP TABLE 出入库大写;
+CREATE VIEW 出入库大写 AS SELECT ID, 仓库单ID AS FD, 商品ID AS FB, 数量 FROM 仓库单子表;
+-- Form1's delete-selected (src/Form1.13.vb) deletes a document's lines through 入库明细/出库明细; the document goes with its last line.
+CREATE TRIGGER 入库明细_delete_单据 INSTEAD OF DELETE ON 入库明细 BEGIN
+  DELETE FROM 仓库单表 WHERE ID = OLD.入库单号 AND NOT EXISTS (SELECT 1 FROM 仓库单子表 WHERE 仓库单ID = OLD.入库单号 AND ID <> OLD.ID);
+END;
+CREATE TRIGGER 出库明细_delete_单据 INSTEAD OF DELETE ON 出库明细 BEGIN
+  DELETE FROM 仓库单表 WHERE ID = OLD.出库单号 AND NOT EXISTS (SELECT 1 FROM 仓库单子表 WHERE 仓库单ID = OLD.出库单号 AND ID <> OLD.ID);
+END;
