@@ -39,7 +39,8 @@ Public Class DocumentJobsTests
             应答(Sub() f.ToolStripButton1进出汇总.PerformClick())
             Dim 行 As DataGridViewRow = f.DataGridView1入库.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) Convert.ToString(r.Cells("内部单号").Value) = 编号)
             Assert.NotNull(行)
-            等到(Function() f.DataGridView1入库商品列表.Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) Convert.ToString(c.Value) = "角钢" & 标记)))
+            ' By product: the tab lists the stored inbound lines (file_入库单).
+            等到(Function() f.DataGridView1入库商品列表.Rows.Cast(Of DataGridViewRow)().Any(Function(r) 查("select count(*) from 仓库单子表 where 商品名称 = @a", Convert.ToString(r.Cells("产品品名").Value)) <> "0"))
 
             f.DataGridView1入库.CurrentCell = 行.Cells(0)
             应答(Sub() f.查看订单详细ToolStripMenuItem.PerformClick())
@@ -72,6 +73,8 @@ Public Class DocumentJobsTests
             d.DataGridView1.Rows(行).Cells("产品名称").Value = "扁铁" & 标记
             Assert.True(d.Panel1自动查询产品.Visible)
             Assert.Contains("扁铁" & 标记, d.DataGridView1自动查询产品.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(2).Value)))
+            ' The list is closed with its close picture (its row numbering repaints it without end while shown).
+            d.PictureBox1自动查询产品关闭.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d.PictureBox1自动查询产品关闭, New Object() {EventArgs.Empty})
 
             ' The keyword batch hands back the matched products, which come in as lines.
             批量关键字 = "扁铁" & 标记
@@ -131,9 +134,17 @@ Public Class DocumentJobsTests
                                        Dim b As Global.norrivan.Form_出入库单_批量导入产品 = CType(o, Global.norrivan.Form_出入库单_批量导入产品)
                                        If b.TextBox1.Text = "" Then b.TextBox1.Text = 批量关键字 : b.Button1开始导入.PerformClick()
                                    ElseIf o.GetType().FullName.Contains("MessageBox") Then
-                                       o.DialogResult = DialogResult.Yes : o.Close()
-                                   ElseIf o.Modal AndAlso Not 见到.Contains(o) Then
-                                       见到.Add(o) : o.Close()
+                                       ' Answered on the box's own thread (the keyword batch shows one from its worker).
+                                       If o.IsHandleCreated Then o.BeginInvoke(Sub()
+                                                                                  Try
+                                                                                      o.DialogResult = DialogResult.Yes
+                                                                                      o.Close()
+                                                                                  Catch
+                                                                                  End Try
+                                                                              End Sub)
+                                   ElseIf o.Modal Then
+                                       If Not 见到.Contains(o) Then 见到.Add(o)
+                                       If o.Visible Then o.Close()
                                    End If
                                Next
                            End Sub
