@@ -96,7 +96,7 @@ Public Class StartSettingsTests
                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
                                     If TypeOf f Is Form_重命名列 AndAlso Not 已填 Then
                                         已填 = True
-                                        CType(f, Form_重命名列).TextBox1.Text = "商品名称=品名" & vbCrLf & "名称重命名=货品" & vbCrLf & "Column1单价名称=售价"
+                                        CType(f, Form_重命名列).TextBox1.Text = "商品名称=品名" & vbCrLf & "名称重命名=货品" & vbCrLf & "价格名称=售价"
                                         f.BeginInvoke(New MethodInvoker(AddressOf CType(f, Form_重命名列).Button1.PerformClick))
                                     ElseIf f.GetType().FullName.Contains("MessageBox") Then
                                         f.Close()
@@ -119,7 +119,7 @@ Public Class StartSettingsTests
                     Application.DoEvents()
                     Threading.Thread.Sleep(50)
                 Next
-                Assert.Equal("售价", r.DataGridView1.Columns("Column1单价").HeaderText)
+                Assert.Equal("售价", r.DataGridView1.Columns("价格").HeaderText)
             End Using
         Finally
             应答.Stop()
