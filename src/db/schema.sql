@@ -214,10 +214,17 @@ INSERT INTO tUsers (fName, fPwd, fEm, fSE, fPr, fSu, fCu, fIn, fOu, fay, fAc, tC
 -- 入库单's 旧单据编号 (src/___.15.vb:253) reads an old document's lines from 出入库大写: FD the document, FB the product.
 DROP TABLE 出入库大写;
 CREATE VIEW 出入库大写 AS SELECT ID, 仓库单ID AS FD, 商品ID AS FB, 数量 FROM 仓库单子表;
--- Form1's delete-selected (src/Form1.13.vb) deletes a document's lines through 入库明细/出库明细; the document goes with its last line.
-CREATE TRIGGER 入库明细_delete_单据 INSTEAD OF DELETE ON 入库明细 BEGIN
-  DELETE FROM 仓库单表 WHERE ID = OLD.入库单号 AND NOT EXISTS (SELECT 1 FROM 仓库单子表 WHERE 仓库单ID = OLD.入库单号 AND ID <> OLD.ID);
+-- Form1's delete-selected (src/Form1.13.vb) deletes by the number its list shows (编号, column 内部单号) through 入库明细/出库明细,
+-- which only that code reads: their 入库单号/出库单号 is that number, and the document goes with its last line.
+DROP VIEW 入库明细;
+DROP VIEW 出库明细;
+CREATE VIEW 入库明细 AS SELECT s.ID, CAST(h.编号 AS INTEGER) AS 入库单号, s.仓库单ID, s.商品ID AS SKU, s.数量 AS 入库数量 FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID;
+CREATE VIEW 出库明细 AS SELECT s.ID, CAST(h.编号 AS INTEGER) AS 出库单号, s.仓库单ID, s.商品ID AS SKU, s.数量 AS 出库数量 FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID;
+CREATE TRIGGER 入库明细_delete INSTEAD OF DELETE ON 入库明细 BEGIN
+  DELETE FROM 仓库单子表 WHERE ID = OLD.ID;
+  DELETE FROM 仓库单表 WHERE ID = OLD.仓库单ID AND NOT EXISTS (SELECT 1 FROM 仓库单子表 WHERE 仓库单ID = OLD.仓库单ID);
 END;
-CREATE TRIGGER 出库明细_delete_单据 INSTEAD OF DELETE ON 出库明细 BEGIN
-  DELETE FROM 仓库单表 WHERE ID = OLD.出库单号 AND NOT EXISTS (SELECT 1 FROM 仓库单子表 WHERE 仓库单ID = OLD.出库单号 AND ID <> OLD.ID);
+CREATE TRIGGER 出库明细_delete INSTEAD OF DELETE ON 出库明细 BEGIN
+  DELETE FROM 仓库单子表 WHERE ID = OLD.ID;
+  DELETE FROM 仓库单表 WHERE ID = OLD.仓库单ID AND NOT EXISTS (SELECT 1 FROM 仓库单子表 WHERE 仓库单ID = OLD.仓库单ID);
 END;
