@@ -274,7 +274,7 @@ Partial Public Class 产品选择
                 Dim dt1 As DataTable = Db.GetDataTable("select * from 产品21 where cindex=" & 当前索引)
                 If dt1.Rows.Count > 0 Then
                     DataGridView1.CurrentRow.Cells("类别编码").Value = dt1.Rows(0)("编码").ToString
-                    DataGridView1.CurrentRow.Cells("类别名称").Value = dt1.Rows(0)("类别").ToString
+                    DataGridView1.CurrentRow.Cells("分类").Value = dt1.Rows(0)("类别").ToString
                     DataGridView1.CurrentRow.Cells("规格").Value = dt1.Rows(0)("规格").ToString
                     If Not CType(Me.ComboBox1类别.SelectedItem, Tools.ComboItem) Is Nothing Then
                         DataGridView1.CurrentRow.Cells("类别编号").Value = CType(Me.ComboBox1类别.SelectedItem, Tools.ComboItem).CodeText().Replace("编码:", "").Trim
@@ -285,14 +285,14 @@ Partial Public Class 产品选择
                     If Not CType(Me.ComboBox1单位.SelectedItem, Tools.ComboItem) Is Nothing Then
                         DataGridView1.CurrentRow.Cells("单位编号").Value = CType(Me.ComboBox1单位.SelectedItem, Tools.ComboItem).CodeText().Replace("编码:", "").Trim
                     End If
-                    DataGridView1.CurrentRow.Cells("默认进货价").Value = Convert.ToDouble(dt1.Rows(0)("单价")).ToString(Tools.PriceFormat)
-                    DataGridView1.CurrentRow.Cells("默认出货价").Value = Convert.ToDouble(dt1.Rows(0)("出库价")).ToString(Tools.PriceFormat)
-                    DataGridView1.CurrentRow.Cells("商品条码").Value = dt1.Rows(0)("条码").ToString
-                    DataGridView1.CurrentRow.Cells("商品自定义编码").Value = dt1.Rows(0)("编码").ToString
-                    DataGridView1.CurrentRow.Cells("商品名称").Value = dt1.Rows(0)("名称").ToString
-                    DataGridView1.CurrentRow.Cells("商品助记码").Value = dt1.Rows(0)("助记码").ToString
+                    DataGridView1.CurrentRow.Cells("入库价").Value = Convert.ToDouble(dt1.Rows(0)("单价")).ToString(Tools.PriceFormat)
+                    DataGridView1.CurrentRow.Cells("出库价").Value = Convert.ToDouble(dt1.Rows(0)("出库价")).ToString(Tools.PriceFormat)
+                    DataGridView1.CurrentRow.Cells("条码").Value = dt1.Rows(0)("条码").ToString
+                    DataGridView1.CurrentRow.Cells("编号").Value = dt1.Rows(0)("编码").ToString
+                    DataGridView1.CurrentRow.Cells("名称").Value = dt1.Rows(0)("名称").ToString
+                    DataGridView1.CurrentRow.Cells("助记码").Value = dt1.Rows(0)("助记码").ToString
                     Try
-                        DataGridView1.CurrentRow.Cells("购买价").Value = dt1.Rows(0)("自定义1").ToString
+                        DataGridView1.CurrentRow.Cells("自定义1").Value = dt1.Rows(0)("自定义1").ToString
                     Catch ex As Exception
 
                     End Try
@@ -300,12 +300,12 @@ Partial Public Class 产品选择
                     Try
                         If Db.ImageStorage = "数据库" AndAlso Not dt1.Rows(0)("图片") Is Nothing Then
 
-                            DataGridView1.CurrentRow.Cells("出厂图片").Value = Tools.BytesToImage(CType(dt1.Rows(0)("图片"), Byte()))
+                            DataGridView1.CurrentRow.Cells("图片").Value = Tools.BytesToImage(CType(dt1.Rows(0)("图片"), Byte()))
 
                         Else
                             If Not dt1.Rows(0)("产品图片地址").ToString.Trim = "" AndAlso My.Computer.FileSystem.FileExists(Tools.ImageDir + dt1.Rows(0)("产品图片地址").ToString.Trim) Then
 
-                                DataGridView1.CurrentRow.Cells("出厂图片").Value = Image.FromFile(Tools.AppDir + "\图片\" + dt1.Rows(0)("产品图片地址").ToString)
+                                DataGridView1.CurrentRow.Cells("图片").Value = Image.FromFile(Tools.AppDir + "\图片\" + dt1.Rows(0)("产品图片地址").ToString)
 
                             End If
                         End If

@@ -61,6 +61,8 @@ Public Class ProductCentreTests
             f.TextBox1商品名称.Text = 前缀 & "甲改"
             应答("", AddressOf f.Button1确定添加.PerformClick)
             Assert.Equal("1", 值("select count(*) from 产品 where 商品名称='" & 前缀 & "甲改'"))
+            ' The edited row is written back into the list.
+            Assert.Equal(前缀 & "甲改", f.DataGridView1.CurrentRow.Cells("名称").Value)
 
             f.DataGridView1.CurrentCell = 找行(f, 前缀 & "乙").Cells("名称")
             应答("0", AddressOf f.选中产品归零ToolStripMenuItem.PerformClick)
