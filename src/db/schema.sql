@@ -28,7 +28,6 @@ CREATE TABLE 仓库单子表 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 仓库单ID 
 CREATE TABLE 仓库单表 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 编号 TEXT, 单据日期 DATETIME, 客户或供应商 TEXT, 仓管员 TEXT, 进出人 TEXT, 合同编号 TEXT, 项目名称 TEXT, 状态 TEXT, 用途 NUMERIC, 数量 NUMERIC, 总额 NUMERIC, 备注 TEXT, 备注1 TEXT, 备注2 TEXT, 备注3 TEXT, 备注4 TEXT, 备注5 TEXT, 备注6 TEXT);
 CREATE TABLE 供应商 (id INTEGER PRIMARY KEY AUTOINCREMENT, 编号 INTEGER AS (id), 名称 TEXT, 供应商名称 TEXT AS (名称), 类型 NUMERIC AS (标记), 标记 NUMERIC, 停用 NUMERIC DEFAULT 0, 供应商分类 NUMERIC, 传真 TEXT, 电话 TEXT, 邮箱 TEXT, 工厂地址 TEXT, 网址 TEXT, 联系人 TEXT, 门市地址 TEXT, QQ TEXT, 手机 TEXT);
 CREATE TABLE 入库单详细信息备注 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 产品编号 TEXT);
-CREATE TABLE 出入库大写 (ID INTEGER PRIMARY KEY AUTOINCREMENT, FD INTEGER);
 CREATE TABLE 分类表 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 类型 TEXT, 上级编号 NUMERIC DEFAULT 0, 分类名称 TEXT);
 CREATE TABLE 单位分类 (ID INTEGER PRIMARY KEY AUTOINCREMENT);
 CREATE TABLE 名称1 (ID INTEGER PRIMARY KEY AUTOINCREMENT);
@@ -87,7 +86,7 @@ CREATE VIEW 产品中心 AS SELECT id AS ID, 商品名称 AS 名称, 编码, 规
 CREATE TRIGGER 产品中心_delete INSTEAD OF DELETE ON 产品中心 BEGIN DELETE FROM 产品 WHERE id = OLD.ID; END;
 CREATE VIEW 产品表_import AS SELECT id AS ID, 商品名称 AS 名称, 编码, 条码, 助记码, 规格, 单位, 类别, 单价, 出库价, 库存, 备注, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5, 自定义6 FROM 产品;
 CREATE VIEW 产品信息表 AS SELECT id AS ID, 商品名称 AS 名称, 编码 AS 品号, 条码, 规格 FROM 产品;
-CREATE VIEW 产品信息 AS SELECT id AS ID, 编码 AS 产品编号, 商品名称 AS Form_产品名称, NULL AS Form_仓库, NULL AS Form_仓库2, 单价 AS 价格1, 出库价 AS 出库价格, 单价 AS 成本价,
+CREATE VIEW 产品信息 AS SELECT id AS ID, id AS 产品编号, 商品名称 AS Form_产品名称, NULL AS Form_仓库, NULL AS Form_仓库2, 单价 AS 价格1, 出库价 AS 出库价格, 单价 AS 成本价,
   规格 AS Form_型号, 编码 AS 货号, 产品图片 AS Form_图片, 产品图片地址 AS 图片路径, 备注, NULL AS 附件 FROM 产品;
 CREATE VIEW tb_Products AS SELECT id AS ID, 商品名称 AS Title, 编码 AS Code, 规格 AS Spec, 单位 AS Unit, 单价 AS Price FROM 产品;
 CREATE VIEW 产品管理 AS SELECT id AS 编号, 商品名称 AS 名称, 条码 AS barcode, 助记码 AS Pym, NULL AS Wbm, 条码 AS 产品条码, 助记码 AS 拼音代码, NULL AS 五笔代码, 产品图片,
@@ -113,10 +112,20 @@ CREATE VIEW 出入库单支持 AS SELECT ID, 仓库单ID, 商品ID, 数量 FROM 
 CREATE TRIGGER 出入库单支持_delete INSTEAD OF DELETE ON 出入库单支持 BEGIN DELETE FROM 仓库单子表 WHERE ID = OLD.ID; END;
 -- Form1's delete of selected documents (src/Form1.13.vb): a document's lines by its ID (出库单号, 入库单号), each
 -- product's stock by its ID (SKU).
-CREATE VIEW 出库明细 AS SELECT ID, 仓库单ID AS 出库单号, 商品ID AS SKU, 数量 AS 出库数量 FROM 仓库单子表;
-CREATE TRIGGER 出库明细_delete INSTEAD OF DELETE ON 出库明细 BEGIN DELETE FROM 仓库单子表 WHERE ID = OLD.ID; END;
-CREATE VIEW 入库明细 AS SELECT ID, 仓库单ID AS 入库单号, 商品ID AS SKU, 数量 AS 入库数量 FROM 仓库单子表;
-CREATE TRIGGER 入库明细_delete INSTEAD OF DELETE ON 入库明细 BEGIN DELETE FROM 仓库单子表 WHERE ID = OLD.ID; END;
+-- 入库单's 旧单据编号 (src/___.15.vb:253) reads an old document's lines from 出入库大写: FD the document, FB the product.
+CREATE VIEW 出入库大写 AS SELECT ID, 仓库单ID AS FD, 商品ID AS FB, 数量 FROM 仓库单子表;
+-- Form1's delete-selected (src/Form1.13.vb) deletes by the number its list shows (编号, column 内部单号) through 入库明细/出库明细,
+-- which only that code reads: their 入库单号/出库单号 is that number, and the document goes with its last line.
+CREATE VIEW 入库明细 AS SELECT s.ID, CAST(h.编号 AS INTEGER) AS 入库单号, s.仓库单ID, s.商品ID AS SKU, s.数量 AS 入库数量 FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID;
+CREATE VIEW 出库明细 AS SELECT s.ID, CAST(h.编号 AS INTEGER) AS 出库单号, s.仓库单ID, s.商品ID AS SKU, s.数量 AS 出库数量 FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID;
+CREATE TRIGGER 入库明细_delete INSTEAD OF DELETE ON 入库明细 BEGIN
+  DELETE FROM 仓库单子表 WHERE ID = OLD.ID;
+  DELETE FROM 仓库单表 WHERE ID = OLD.仓库单ID AND NOT EXISTS (SELECT 1 FROM 仓库单子表 WHERE 仓库单ID = OLD.仓库单ID);
+END;
+CREATE TRIGGER 出库明细_delete INSTEAD OF DELETE ON 出库明细 BEGIN
+  DELETE FROM 仓库单子表 WHERE ID = OLD.ID;
+  DELETE FROM 仓库单表 WHERE ID = OLD.仓库单ID AND NOT EXISTS (SELECT 1 FROM 仓库单子表 WHERE 仓库单ID = OLD.仓库单ID);
+END;
 CREATE VIEW 表单明细 AS SELECT id AS ID, id AS SKU, 商品名称, 库存 AS 库存数量 FROM 产品;
 CREATE TRIGGER 表单明细_update INSTEAD OF UPDATE ON 表单明细 BEGIN UPDATE 产品 SET 库存 = NEW.库存数量 WHERE id = OLD.ID; END;
 -- Form1's document lists and totals (入库标识 is 用途; 末付额 is the amount of an unpaid one, 状态 0).
@@ -131,7 +140,7 @@ CREATE VIEW file_入库单 AS SELECT s.ID, s.仓库单ID, s.商品ID, h.用途, 
   h.单据日期 AS file_indate, h.单据日期 AS datead, p.类别 AS file_goodsclass, s.商品名称 AS file_goodstype, s.规格1 AS file_spgg, s.编号 AS file_code, p.单位 AS file_jldw,
   s.数量 AS file_amount, s.价格 AS file_PurchasePrice, s.数量 * s.价格 AS file_PurchaseSum, s.位置 AS file_storefloor, s.件数 AS file_PackingAmount, p.出库价 AS file_SalePrice,
   s.数量 * p.出库价 AS file_SaleSum, s.生产日期 AS file_Productdate, s.有效日期 AS file_Periodvalidity, s.备注1 AS file_goodsbz, h.客户或供应商 AS file_SupplierName,
-  NULL AS file_Kh_Tel, NULL AS file_Kh_Email, NULL AS file_khkh_code, NULL AS file_ActualWeight, NULL AS file_ActualL, NULL AS file_ActualW, NULL AS file_ActualHe,
+  NULL AS file_Kh_Tel, NULL AS file_Kh_Email, NULL AS file_khkh_code, NULL AS file_ActualWeight, 0 AS file_ActualL, NULL AS file_ActualW, NULL AS file_ActualHe,
   NULL AS file_ysfs, NULL AS file_kdipzhm, p.产品图片 AS image
   FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID LEFT JOIN 产品 p ON p.id = s.商品ID;
 -- A product's movements (商品详细历史记录): its document lines.
@@ -210,21 +219,3 @@ CREATE VIEW View_出入库详细 AS
 -- The operator that a new database starts with (the name Form1_Load's auto-login uses): empty password, every right.
 INSERT INTO tUsers (fName, fPwd, fEm, fSE, fPr, fSu, fCu, fIn, fOu, fay, fAc, tCompanyBarCode)
   VALUES ('管理员', '', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1,1,1,1', '1');
--- issue 19
--- 入库单's 旧单据编号 (src/___.15.vb:253) reads an old document's lines from 出入库大写: FD the document, FB the product.
-DROP TABLE 出入库大写;
-CREATE VIEW 出入库大写 AS SELECT ID, 仓库单ID AS FD, 商品ID AS FB, 数量 FROM 仓库单子表;
--- Form1's delete-selected (src/Form1.13.vb) deletes by the number its list shows (编号, column 内部单号) through 入库明细/出库明细,
--- which only that code reads: their 入库单号/出库单号 is that number, and the document goes with its last line.
-DROP VIEW 入库明细;
-DROP VIEW 出库明细;
-CREATE VIEW 入库明细 AS SELECT s.ID, CAST(h.编号 AS INTEGER) AS 入库单号, s.仓库单ID, s.商品ID AS SKU, s.数量 AS 入库数量 FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID;
-CREATE VIEW 出库明细 AS SELECT s.ID, CAST(h.编号 AS INTEGER) AS 出库单号, s.仓库单ID, s.商品ID AS SKU, s.数量 AS 出库数量 FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID;
-CREATE TRIGGER 入库明细_delete INSTEAD OF DELETE ON 入库明细 BEGIN
-  DELETE FROM 仓库单子表 WHERE ID = OLD.ID;
-  DELETE FROM 仓库单表 WHERE ID = OLD.仓库单ID AND NOT EXISTS (SELECT 1 FROM 仓库单子表 WHERE 仓库单ID = OLD.仓库单ID);
-END;
-CREATE TRIGGER 出库明细_delete INSTEAD OF DELETE ON 出库明细 BEGIN
-  DELETE FROM 仓库单子表 WHERE ID = OLD.ID;
-  DELETE FROM 仓库单表 WHERE ID = OLD.仓库单ID AND NOT EXISTS (SELECT 1 FROM 仓库单子表 WHERE 仓库单ID = OLD.仓库单ID);
-END;
