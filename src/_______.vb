@@ -117,7 +117,7 @@ Partial Public Class 产品选择
                         '图片区域为第一列的索引位置1
                         Printer1.DetailGrid.Recordset.Fields(col + 1).LoadFromMemory(data(0), Convert.ToUInt32(data.Length))
                     Else
-                        Printer1.DetailGrid.Recordset.Fields(col + 1).AsString = DataGridView1.Rows(row).Cells(col).Value.ToString
+                        Printer1.DetailGrid.Recordset.Fields(col + 1).AsString = Convert.ToString(DataGridView1.Rows(row).Cells(col).Value)
                     End If
                 Next
 
