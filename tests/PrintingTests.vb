@@ -207,6 +207,45 @@ Public Class PrintingTests
     End Sub
 
     <Fact>
+    Public Sub 入库单保存后打印该单据的明细()
+        执行("insert into 产品 (商品名称, 编码, 单位, 库存) values (@a, 'RD-P21', '个', 0)", "入库单打印P21")
+        Dim 商品ID As String = LxteF16QD7ZyjxAJge.公用函数.获取数据表("select id from 产品 where 商品名称='入库单打印P21'").Rows(0)(0).ToString()
+        Dim 行 As List(Of String) = Nothing
+        Dim 单据号 As String = ""
+        Try
+            Using d As New Global.norrivan.入库单()
+                d.状态 = 1
+                Dim 答复 As Func(Of Form, Boolean) =
+                    Function(o)
+                        If o.GetType().FullName.Contains("MessageBox") OrElse TypeOf o Is Global.norrivan.Form2_提示窗口 Then o.Close() : Return True
+                        Dim p As Global.norrivan.Form2_打印入库单2 = TryCast(o, Global.norrivan.Form2_打印入库单2)
+                        If p Is Nothing Then Return False
+                        单据号 = p.单据号
+                        行 = p.AxGRDesigner1.Report.明细行().Select(Function(r) String.Join("|", r)).ToList()
+                        p.Close()
+                        Return True
+                    End Function
+                应答(Sub() d.Show(), 答复)
+                d.TextBox1供应商.Text = "打印供应商P21"
+                Dim 明细 As DataGridViewRow = d.DataGridView1.Rows(d.DataGridView1.Rows.Add())
+                明细.Cells("商品名称").Value = "入库单打印P21" : 明细.Cells("产品名称").Value = "入库单打印P21"
+                明细.Cells("规格1").Value = "1" : 明细.Cells("编号").Value = "RD-P21" : 明细.Cells("件数").Value = "0"
+                明细.Cells("数量").Value = "4" : 明细.Cells("价格").Value = "2.5" : 明细.Cells("换算率").Value = "1"
+                明细.Cells("商品ID").Value = 商品ID : 明细.Cells("退货ID").Value = "0"
+                d.TextBox1数量.Text = "4" : d.TextBox1总额.Text = "10"
+                应答(Sub() d.Button1保存新增.PerformClick(), 答复)
+                应答(Sub() d.Button1打印.PerformClick(), 答复)
+                Assert.Equal(d.TextBox1单据编号.Text, 单据号)
+            End Using
+            Assert.Contains(行, Function(x) x.Contains("入库单打印P21") AndAlso x.Contains("RD-P21"))
+        Finally
+            执行("delete from 仓库单表 where ID in (select 仓库单ID from 仓库单子表 where 商品名称 = @a)", "入库单打印P21")
+            执行("delete from 仓库单子表 where 商品名称 = @a", "入库单打印P21")
+            执行("delete from 产品 where 商品名称 = @a", "入库单打印P21")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub 出入库列表打印列表显示的单据和商品()
         Dim id As Integer = 存单据("RK-P21B")
         Try
@@ -295,8 +334,12 @@ Public Class PrintingTests
                          o.Close()
                          Return True
                      End Function)
+                ' One report row per listed product (the grid's last row is its new-row), each with its name.
+                Dim 名称 As List(Of String) = c.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Convert.ToString(r.Cells(c.Column1名称.Index).Value)).ToList()
+                Assert.NotEmpty(名称)
+                Assert.Equal(名称.Count + 1, 行.Count)
+                Assert.All(名称, Sub(n) Assert.Contains(行, Function(r) r.Contains(n)))
             End Using
-            Assert.Contains(行, Function(r) r.Contains("图片清单P21"))
         Finally
             执行("delete from 产品 where 商品名称 = @a", "图片清单P21")
         End Try
