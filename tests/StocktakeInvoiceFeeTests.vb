@@ -59,6 +59,32 @@ Public Class StocktakeInvoiceFeeTests
     End Sub
 
     <Fact>
+    Public Sub 盘点翻页显示下一页的商品()
+        Dim 甲 As String = "翻页甲" & 标记
+        Dim 乙 As String = "翻页乙" & 标记
+        执行("insert into 产品 (商品名称, 库存) values (@a, 1)", 甲)
+        执行("insert into 产品 (商品名称, 库存) values (@a, 2)", 乙)
+        Dim 应答 As Timer = 应答计时器(Sub(f)
+                                   If TypeOf f Is Global.norrivan.程序登录 Then CType(f, Global.norrivan.程序登录).Button1登录.PerformClick()
+                               End Sub)
+        Dim 主窗口 As Global.norrivan.Form1 = Global.norrivan.My.MyProject.Forms.Form1
+        Try
+            主窗口.Show()
+            主窗口.TextBox1盘点_每页商品数.Text = "1"
+            主窗口.ToolStripButton1库存盘点.PerformClick()
+            Dim 表格 As DataGridView = 主窗口.DataGridView1库存盘点
+            等到(Function() 行(表格, 乙) IsNot Nothing)
+            主窗口.Button1盘点_下一页.PerformClick()
+            等到(Function() 行(表格, 甲) IsNot Nothing)
+            Assert.Null(行(表格, 乙))
+        Finally
+            主窗口.Close()
+            应答.Stop()
+            执行("delete from 产品 where 商品名称 in (@a, @b)", 甲, 乙)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub 发票记录显示供应商可搜索修改删除()
         Dim 供应商 As String = "发票供应商" & 标记
         Dim 应答 As Timer = 应答计时器(Nothing)
