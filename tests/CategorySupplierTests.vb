@@ -5,11 +5,8 @@ Imports LxteF16QD7ZyjxAJge
 
 Public Class CategorySupplierTests
 
-    Private ReadOnly 库 As String
-
     Public Sub New()
-        库 = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
-        If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
+        库()
     End Sub
 
     <Fact>
@@ -206,25 +203,5 @@ Public Class CategorySupplierTests
     Private Shared Function 随机() As String
         Return Guid.NewGuid().ToString("N").Substring(0, 8)
     End Function
-
-    Private Function 查询(sql As String, a As String) As String
-        Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
-            Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
-            cmd.CommandText = sql
-            cmd.Parameters.AddWithValue("@a", a)
-            Return Convert.ToString(cmd.ExecuteScalar())
-        End Using
-    End Function
-
-    Private Sub 执行(sql As String, ParamArray 值() As String)
-        Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
-            Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
-            cmd.CommandText = sql
-            For i As Integer = 0 To 值.Length - 1
-                cmd.Parameters.AddWithValue("@" & ChrW(AscW("a"c) + i), 值(i))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
 
 End Class

@@ -5,14 +5,12 @@ Imports LxteF16QD7ZyjxAJge
 
 Public Class DocumentJobsTests
 
-    Private ReadOnly 库 As String
     Private ReadOnly 标记 As String = Guid.NewGuid().ToString("N").Substring(0, 6)
     ' Forms seen by the answering timer (message boxes are answered Yes, 提示窗口 closed, the rest closed too).
     Private ReadOnly 见到 As New List(Of Form)
 
     Public Sub New()
-        库 = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
-        If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
+        库()
         Global.norrivan.PermStockIn = "1,1,1,1"
         Global.norrivan.PermStockOut = "1,1,1,1"
         Global.norrivan.PermSummary = "1,1,1,1"
@@ -23,36 +21,36 @@ Public Class DocumentJobsTests
         Dim a As String = 新商品("钢管", 10), b As String = 新商品("水泥", 20)
         保存(1, "北方建材" & 标记, {a, b}, {5, 3}, {12.5, 30})
         保存(2, "南方客户" & 标记, {a}, {2}, {15})
-        Assert.Equal("2", 查("select count(*) from 仓库单子表 s join 仓库单表 h on h.ID = s.仓库单ID where h.用途 = 1 and h.客户或供应商 = @a", "北方建材" & 标记))
-        Assert.Equal("1", 查("select count(*) from 仓库单子表 s join 仓库单表 h on h.ID = s.仓库单ID where h.用途 = 2 and h.客户或供应商 = @a", "南方客户" & 标记))
-        Assert.Equal("13", 查("select 数量 from 商品表 where ID = @a", a))
-        Assert.Equal("23", 查("select 数量 from 商品表 where ID = @a", b))
+        Assert.Equal("2", 查询("select count(*) from 仓库单子表 s join 仓库单表 h on h.ID = s.仓库单ID where h.用途 = 1 and h.客户或供应商 = @a", "北方建材" & 标记))
+        Assert.Equal("1", 查询("select count(*) from 仓库单子表 s join 仓库单表 h on h.ID = s.仓库单ID where h.用途 = 2 and h.客户或供应商 = @a", "南方客户" & 标记))
+        Assert.Equal("13", 查询("select 数量 from 商品表 where ID = @a", a))
+        Assert.Equal("23", 查询("select 数量 from 商品表 where ID = @a", b))
     End Sub
 
     <Fact>
     Public Sub 进出汇总按单据和按商品列出单据_查看和删除选中单据()
         Dim a As String = 新商品("角钢", 10)
         保存(1, "北方建材" & 标记, {a}, {4}, {9})
-        Dim 编号 As String = 查("select 编号 from 仓库单表 where 客户或供应商 = @a", "北方建材" & 标记)
+        Dim 编号 As String = 查询("select 编号 from 仓库单表 where 客户或供应商 = @a", "北方建材" & 标记)
         Dim f As Form1 = 主窗口()
         Try
             应答(Sub() f.ToolStripButton1进出汇总.PerformClick())
             Dim 行 As DataGridViewRow = f.DataGridView1入库.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) Convert.ToString(r.Cells("内部单号").Value) = 编号)
             Assert.NotNull(行)
             ' By product: the tab lists the stored inbound lines (file_入库单).
-            等到(Function() f.DataGridView1入库商品列表.Rows.Cast(Of DataGridViewRow)().Any(Function(r) 查("select count(*) from 仓库单子表 where 商品名称 = @a", Convert.ToString(r.Cells("产品品名").Value)) <> "0"))
+            等到(Function() f.DataGridView1入库商品列表.Rows.Cast(Of DataGridViewRow)().Any(Function(r) 查询("select count(*) from 仓库单子表 where 商品名称 = @a", Convert.ToString(r.Cells("产品品名").Value)) <> "0"))
 
             f.DataGridView1入库.CurrentCell = 行.Cells(0)
             应答(Sub() f.查看订单详细ToolStripMenuItem.PerformClick())
             Dim 单据 As Global.norrivan.入库单 = 见到.OfType(Of Global.norrivan.入库单)().LastOrDefault()
             Assert.NotNull(单据)
-            Assert.Equal(查("select ID from 仓库单表 where 编号 = @a", 编号), CStr(单据.查看详细ID))
+            Assert.Equal(查询("select ID from 仓库单表 where 编号 = @a", 编号), CStr(单据.查看详细ID))
 
             f.DataGridView1入库.ClearSelection()
             行.Selected = True
             应答(Sub() f.删除选中订单ToolStripMenuItem.PerformClick())
             等到(Function() Not f.DataGridView1入库.Rows.Cast(Of DataGridViewRow)().Any(Function(r) Convert.ToString(r.Cells("内部单号").Value) = 编号))
-            等到(Function() 查("select count(*) from 仓库单表 where 编号 = @a", 编号) = "0")
+            等到(Function() 查询("select count(*) from 仓库单表 where 编号 = @a", 编号) = "0")
         Finally
             f.Close()
         End Try
@@ -89,7 +87,7 @@ Public Class DocumentJobsTests
 
     Private Function 新商品(名称 As String, 库存 As Integer) As String
         执行("insert into 产品 (商品名称, 编码, 规格, 单位, 单价, 出库价, 库存) values (@a, @b, '1', '个', 1, 1, @c)", 名称 & 标记, "T" & 标记, CStr(库存))
-        Return 查("select id from 产品 where 商品名称 = @a", 名称 & 标记)
+        Return 查询("select id from 产品 where 商品名称 = @a", 名称 & 标记)
     End Function
 
     ' Opens 入库单 as Form1's 新增 does and types the lines and totals into it, then 保存并关闭.
@@ -98,7 +96,7 @@ Public Class DocumentJobsTests
             d.TextBox1供应商.Text = 单位
             For i As Integer = 0 To 商品.Length - 1
                 Dim r As DataGridViewRow = d.DataGridView1.Rows(d.DataGridView1.Rows.Add())
-                r.Cells("商品名称").Value = 查("select 名称 from 商品表 where ID = @a", 商品(i))
+                r.Cells("商品名称").Value = 查询("select 名称 from 商品表 where ID = @a", 商品(i))
                 r.Cells("规格1").Value = "1" : r.Cells("编号").Value = "T" & 标记 : r.Cells("件数").Value = "0"
                 r.Cells("数量").Value = CStr(数量(i)) : r.Cells("价格").Value = CStr(价格(i)) : r.Cells("换算率").Value = "1"
                 r.Cells("商品ID").Value = 商品(i) : r.Cells("退货ID").Value = "0"
@@ -165,26 +163,5 @@ Public Class DocumentJobsTests
         Next
         Assert.True(条件())
     End Sub
-
-    Private Function 查(sql As String, ParamArray 值() As String) As String
-        Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
-            Return Convert.ToString(命令(db, sql, 值).ExecuteScalar())
-        End Using
-    End Function
-
-    Private Sub 执行(sql As String, ParamArray 值() As String)
-        Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
-            命令(db, sql, 值).ExecuteNonQuery()
-        End Using
-    End Sub
-
-    Private Function 命令(db As Microsoft.Data.Sqlite.SqliteConnection, sql As String, 值() As String) As Microsoft.Data.Sqlite.SqliteCommand
-        Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
-        cmd.CommandText = sql
-        For i As Integer = 0 To 值.Length - 1
-            cmd.Parameters.AddWithValue("@" & ChrW(AscW("a"c) + i), 值(i))
-        Next
-        Return cmd
-    End Function
 
 End Class

@@ -7,8 +7,7 @@ Imports NPOI.SS.UserModel
 Public Class ExcelTests
 
     Public Sub New()
-        Dim 数据库文件 As String = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
-        If Not File.Exists(数据库文件) Then Global.StandIn.DatabaseTemplate.CreateDatabase(数据库文件)
+        库()
     End Sub
 
     <Theory>

@@ -4,11 +4,8 @@ Imports LxteF16QD7ZyjxAJge
 
 Public Class FormsTests
 
-    Private ReadOnly 库 As String
-
     Public Sub New()
-        库 = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
-        If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
+        库()
     End Sub
 
     <Fact>
@@ -53,17 +50,6 @@ Public Class FormsTests
         Finally
             执行("delete from 供应商 where 名称 = @a", 名称)
         End Try
-    End Sub
-
-    Private Sub 执行(sql As String, ParamArray 值() As String)
-        Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
-            Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
-            cmd.CommandText = sql
-            For i As Integer = 0 To 值.Length - 1
-                cmd.Parameters.AddWithValue("@" & ChrW(AscW("a"c) + i), 值(i))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
     End Sub
 
 End Class

@@ -6,8 +6,7 @@ Imports LxteF16QD7ZyjxAJge
 Public Class OneDatabaseTests
 
     Public Sub New()
-        Dim 库 As String = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
-        If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
+        库()
     End Sub
 
     <Fact>

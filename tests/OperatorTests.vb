@@ -4,11 +4,8 @@ Imports LxteF16QD7ZyjxAJge
 
 Public Class OperatorTests
 
-    Private ReadOnly 库 As String
-
     Public Sub New()
-        库 = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
-        If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
+        库()
     End Sub
 
     <Fact>

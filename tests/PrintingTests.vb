@@ -2,11 +2,8 @@
 ' stand-in; the label form reads the page set-up; the grid print puts its text on a real printout.
 Public Class PrintingTests
 
-    Private ReadOnly 库 As String
-
     Public Sub New()
-        库 = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(LxteF16QD7ZyjxAJge.公用函数.获取连接字符串())("Data Source"))
-        If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
+        库()
     End Sub
 
     ' The detail rows a report designer/viewer shows in preview, one line per row.
@@ -343,15 +340,6 @@ Public Class PrintingTests
         Finally
             执行("delete from 产品 where 商品名称 = @a", "图片清单P21")
         End Try
-    End Sub
-
-    Private Sub 执行(sql As String, 值 As String)
-        Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
-            Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
-            cmd.CommandText = sql
-            cmd.Parameters.AddWithValue("@a", 值)
-            cmd.ExecuteNonQuery()
-        End Using
     End Sub
 
 End Class

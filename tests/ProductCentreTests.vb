@@ -4,12 +4,10 @@ Imports LxteF16QD7ZyjxAJge
 
 Public Class ProductCentreTests
 
-    Private ReadOnly 库 As String
     Private ReadOnly 前缀 As String = "中心" & Guid.NewGuid().ToString("N").Substring(0, 6)
 
     Public Sub New()
-        库 = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
-        If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
+        库()
         ' The centre's buttons check the rights of the operator who logged in, as the program starts.
         Using l As New Global.norrivan.程序登录()
             l.Show()
@@ -21,12 +19,12 @@ Public Class ProductCentreTests
 
     <Fact>
     Public Sub 添加的商品在列表搜索和第二页各列正确()
-        值("delete from 产品")
+        执行("delete from 产品")
         Using f As 产品选择 = 打开中心()
             添加(f, 前缀 & "扳手", "9100001", "12.5", "20", "30")
             添加(f, 前缀 & "螺丝刀", "9100002", "3", "5", "100")
             f.Button1产品中心.PerformClick()
-            Dim id1 As String = 值("select id from 产品 where 条码='9100001'")
+            Dim id1 As String = 查询("select id from 产品 where 条码='9100001'")
             Dim 行 As DataGridViewRow = 找行(f, 前缀 & "扳手")
             Assert.Equal({id1, "30", "12.50", "20", "9100001"}, {行.Cells("id").Value, 行.Cells("库存").Value, 行.Cells("入库价").Value, 行.Cells("出库价").Value, 行.Cells("条码").Value}.Select(Function(v) Convert.ToString(v)))
 
@@ -49,7 +47,7 @@ Public Class ProductCentreTests
 
     <Fact>
     Public Sub 修改删除和归零写入数据库()
-        值("delete from 产品")
+        执行("delete from 产品")
         Using f As 产品选择 = 打开中心()
             添加(f, 前缀 & "甲", "9200001", "1", "2", "10")
             添加(f, 前缀 & "乙", "9200002", "1", "2", "20")
@@ -60,24 +58,24 @@ Public Class ProductCentreTests
             f.修改选中商品ToolStripMenuItem.PerformClick()
             f.TextBox1商品名称.Text = 前缀 & "甲改"
             应答("", AddressOf f.Button1确定添加.PerformClick)
-            Assert.Equal("1", 值("select count(*) from 产品 where 商品名称='" & 前缀 & "甲改'"))
+            Assert.Equal("1", 查询("select count(*) from 产品 where 商品名称='" & 前缀 & "甲改'"))
             ' The edited row is written back into the list.
             Assert.Equal(前缀 & "甲改", f.DataGridView1.CurrentRow.Cells("名称").Value)
 
             f.DataGridView1.CurrentCell = 找行(f, 前缀 & "乙").Cells("名称")
             应答("0", AddressOf f.选中产品归零ToolStripMenuItem.PerformClick)
-            Assert.Equal("0", 值("select 库存 from 产品 where 条码='9200002'"))
-            Assert.Equal("30", 值("select 库存 from 产品 where 条码='9200003'"))
+            Assert.Equal("0", 查询("select 库存 from 产品 where 条码='9200002'"))
+            Assert.Equal("30", 查询("select 库存 from 产品 where 条码='9200003'"))
 
             f.DataGridView1.CurrentCell = 找行(f, 前缀 & "乙").Cells("名称")
             应答("", AddressOf f.删除选中商品ToolStripMenuItem.PerformClick)
-            Assert.Equal("0", 值("select count(*) from 产品 where 条码='9200002'"))
+            Assert.Equal("0", 查询("select count(*) from 产品 where 条码='9200002'"))
 
             应答("0", AddressOf f.所有产品归零ToolStripMenuItem.PerformClick)
-            Assert.Equal("0", 值("select count(*) from 产品 where 库存<>0"))
+            Assert.Equal("0", 查询("select count(*) from 产品 where 库存<>0"))
 
             应答("ADMIN_PASSWORD", AddressOf f.删除全部商品ToolStripMenuItem.PerformClick)
-            Assert.Equal("0", 值("select count(*) from 产品"))
+            Assert.Equal("0", 查询("select count(*) from 产品"))
         End Using
     End Sub
 
@@ -121,7 +119,7 @@ Public Class ProductCentreTests
     Public Sub 库存导入按商品ID增加库存()
         Using f As 产品选择 = 打开中心()
             添加(f, 前缀 & "库存", "9300001", "1", "2", "7")
-            Dim id As String = 值("select id from 产品 where 条码='9300001'")
+            Dim id As String = 查询("select id from 产品 where 条码='9300001'")
             Dim 文件 As String = 表格文件("xls", {"ID,名称,数量", id & "," & 前缀 & "库存,5"})
             f.Button1EXCEL批量导入库存.PerformClick()
             f.CheckBox1批量导入判断_商品ID.Checked = True
@@ -130,13 +128,13 @@ Public Class ProductCentreTests
                             f.ComboBox商品名称.Text = "名称"
                             f.ComboBox库存.Text = "数量"
                         End Sub)
-            Assert.Equal("12", 值("select 库存 from 产品 where id=" & id))
+            Assert.Equal("12", 查询("select 库存 from 产品 where id=" & id))
         End Using
     End Sub
 
     <Fact>
     Public Sub 选择器把选中的商品交给组合()
-        值("delete from 产品")
+        执行("delete from 产品")
         Using f As 产品选择 = 打开中心()
             添加(f, 前缀 & "组一", "9400001", "1", "2", "5")
             添加(f, 前缀 & "组二", "9400002", "1", "2", "5")
@@ -166,7 +164,7 @@ Public Class ProductCentreTests
 
     <Fact>
     Public Sub 导出把列表各列写进文件()
-        值("delete from 产品")
+        执行("delete from 产品")
         Dim 文件 As String = Path.Combine(Path.GetTempPath(), 前缀 & "导出.xls")
         Using f As 产品选择 = 打开中心()
             添加(f, 前缀 & "导出", "9500001", "12.5", "20", "30")
@@ -296,14 +294,6 @@ Public Class ProductCentreTests
             End Using
         End If
         Return 文件
-    End Function
-
-    Private Function 值(sql As String) As String
-        Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
-            Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
-            cmd.CommandText = sql
-            Return Convert.ToString(cmd.ExecuteScalar())
-        End Using
     End Function
 
 End Class

@@ -4,12 +4,10 @@ Imports LxteF16QD7ZyjxAJge
 
 Public Class StocktakeInvoiceFeeTests
 
-    Private ReadOnly 库 As String
     Private ReadOnly 标记 As String = Guid.NewGuid().ToString("N").Substring(0, 6)
 
     Public Sub New()
-        库 = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
-        If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
+        库()
     End Sub
 
     <Fact>
@@ -270,27 +268,5 @@ Public Class StocktakeInvoiceFeeTests
         表格.CurrentCell = 表格.Rows(行号).Cells(列)
         表格.GetType().GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(表格, New Object() {New DataGridViewCellEventArgs(列, 行号)})
     End Sub
-
-    Private Sub 执行(sql As String, ParamArray 值() As String)
-        Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
-            Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
-            cmd.CommandText = sql
-            For i As Integer = 0 To 值.Length - 1
-                cmd.Parameters.AddWithValue("@" & ChrW(AscW("a"c) + i), 值(i))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
-    Private Function 查询(sql As String, ParamArray 值() As String) As String
-        Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
-            Dim cmd As Microsoft.Data.Sqlite.SqliteCommand = db.CreateCommand()
-            cmd.CommandText = sql
-            For i As Integer = 0 To 值.Length - 1
-                cmd.Parameters.AddWithValue("@" & ChrW(AscW("a"c) + i), 值(i))
-            Next
-            Return Convert.ToString(cmd.ExecuteScalar())
-        End Using
-    End Function
 
 End Class
