@@ -65,14 +65,11 @@ Partial Public Class Form1
             Dim qian As String = ""
             Dim hou As String = " top " & nPageSize
 
-            If m1_PageIndex < 1 Then
-            Else
-                qian = " top " & nPageSize * (m1_PageIndex - 1) & "  id  from " & m1_strTableName & " "
-            End If
+            qian = " top " & nPageSize * (m1_PageIndex - 1) & "  id  from " & m1_strTableName & " "
             '分页未确定
             If sqlstr.Trim = " where 1=1" Then hou = ""
             Dim sqlstrr As String = "select  " & hou & " *  from " & m1_strTableName & sqlstr & " and id not in (select  " & qian & sqlstr & " order by  Id Desc) order by  Id Desc"
-            Me.sqlstrinventoryAllstr = "select  " & hou & " *  from " & m1_strTableName & sqlstr & " and id not in (select  " & qian & sqlstr & " order by  Id Desc) order by  Id Desc"
+            Me.sqlstrinventoryAllstr = sqlstrr
             Dim table As DataTable = SqlMgr.GetDataTable(sqlstrr)
 
 
