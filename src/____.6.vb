@@ -6,7 +6,7 @@ Partial Public Class 产品选择
     Inherits System.Windows.Forms.Form
 
     Private listid As Integer '整个表格history列表的新增自动增长id   下次列表id加1 如果 listid<> 0 则表示右键添加了id，但行可能未添加
-    Private 表名 As String
+    Private 表名 As String = 表头txtname
     Private 要重新读取数据库 As Boolean
 
 #Region "DataGridView"

@@ -57,6 +57,13 @@ Partial Public Class 产品选择
             读取分类()
             读取数据("")
             重命名列()
+            For Each 列 As DataGridViewColumn In DataGridView1.Columns
+                If 列.Visible Then
+                    Dim 显示 As Boolean = ReadIni("显示隐藏数据库字段", 列.HeaderText, "True", 表名)
+                    添加右键菜单(列.HeaderText, If(显示, "√", ""))
+                    显示隐藏列(列.HeaderText, 显示)
+                End If
+            Next
             装载页面完成 = True
             允许搜索 = True
         Catch ex As Exception
