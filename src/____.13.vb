@@ -2,7 +2,7 @@ Partial Public Class 产品选择
     Inherits Form
 
     Private 初次加载 As Boolean
-    Private 产品中心Widthini As String '用于保存表格的列宽
+    Private 产品中心Widthini As String = 所有列宽度txtname '用于保存表格的列宽
 
     Private Sub DataGridView2批量导入_RowPostPaint(sender As Object, e As DataGridViewRowPostPaintEventArgs) Handles DataGridView2批量导入.RowPostPaint
         Try

@@ -35,7 +35,7 @@ Partial Public Class 产品选择
     ''' printed.
     ''' </summary>
     Dim 报表 As grproLib.GridppReport = New grproLib.GridppReportClass()
-    Public 产品中心Columnini As String = Application.StartupPath & ""
+    Public 产品中心Columnini As String = 所有列顺序txtname
 
     ''' <summary>
     ''' Field initializers above, including the data path and the report object, run before
