@@ -190,6 +190,39 @@ Public Class ProductCentreTests
         End Using
     End Sub
 
+    ' 显示/隐藏数据库字段 lists the shown columns with their marks; a column hidden there is still hidden when the centre
+    ' opens again, and shown again the same way.
+    <Fact>
+    Public Sub 隐藏的列再打开仍隐藏再点又显示()
+        Try
+            For Each 显示 As Boolean In {False, True}
+                Using f As 产品选择 = 打开中心()
+                    Dim 菜单 As ToolStripMenuItem = f.ContextMenuStrip1.Items("显示/隐藏数据库字段")
+                    Assert.Contains("规格" & If(显示, "", "√"), 菜单.DropDownItems.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
+                    f.ContextMenuStrip1.Show(f.DataGridView1, 50, 50)
+                    菜单.ShowDropDown()
+                    菜单.DropDownItems("规格").PerformClick()
+                    f.ContextMenuStrip1.Close()
+                End Using
+                Using f As 产品选择 = 打开中心()
+                    Assert.Equal(显示, f.DataGridView1.Columns("规格").Visible)
+                End Using
+            Next
+        Finally
+            File.Delete(表头txtname)
+        End Try
+    End Sub
+
+    ' Closing the centre saves each column's width to the width file.
+    <Fact>
+    Public Sub 关闭时列宽写入列宽文件()
+        Using f As 产品选择 = 打开中心()
+            f.DataGridView1.Columns("名称").Width = 123
+            f.Close()
+        End Using
+        Assert.Equal("123", ReadIni("产品中心设置", "名称", "", 所有列宽度txtname))
+    End Sub
+
     ' ---- helpers ----
 
     Private Shared Function 子控件(c As Control) As IEnumerable(Of Control)
