@@ -127,7 +127,7 @@ Public Class StartSettingsTests
         End Try
     End Sub
 
-    ' 数据备份到U盘：备份目录里有程序的数据库（公用函数 打开的文件）；之后删掉的行，恢复后又回来。
+    ' 数据备份到U盘（默认勾选）：备份目录里有程序的数据库（公用函数 打开的文件）和 报表；之后删掉的行，恢复后又回来。
     <Fact>
     Public Sub U盘备份带走数据库恢复时带回()
         Dim 库 As String = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
@@ -148,16 +148,15 @@ Public Class StartSettingsTests
             Using f As New Form2_备份数据到U盘()
                 f.Show()
                 f.TextBox1U盘目录.Text = U盘
-                f.CheckBox1打印模板文件.Checked = False
                 f.Button1开始备份.PerformClick()
                 等到(Function() f.Button1开始备份.Enabled)
                 Dim 备份 As String = Directory.GetDirectories(U盘).Single()
                 Assert.Equal("1", 查询(Path.Combine(备份, "Excel.exe"), 计数))
+                Assert.True(Directory.Exists(Path.Combine(备份, "报表")))
 
                 查询(库, "delete from 供应商 where 名称 = '" & 名称 & "'")
                 f.TabControl1.SelectedTab = f.TabPage2恢复
                 f.TextBox1恢复U盘目录.Text = 备份
-                f.CheckBox1恢复打印模板报表文件.Checked = False
                 f.Button1开始恢复.PerformClick()
                 等到(Function() f.Button1开始恢复.Enabled)
                 Assert.Equal("1", 查询(库, 计数))
