@@ -11,7 +11,6 @@
 -- gitADDPrintList, tMoneyExchanger, tGysMoneyShouZhang, tPurchaseOrderT and tCompanyBarCode are made by the
 -- program itself at start-up (src/Form1.6.vb).
 CREATE TABLE [0产品中心201812345] (编号 TEXT);
-CREATE TABLE [11操作员信息] (id INTEGER PRIMARY KEY AUTOINCREMENT, 姓名 TEXT, 供应商信息 TEXT, 入库信息 TEXT, 公司信息 TEXT, 出库信息 TEXT, 分类信息 TEXT, 利润分析说明书 TEXT, 员工 TEXT, 商品信息 TEXT, 汇总信息 TEXT, 程序设置 TEXT);
 CREATE TABLE cuscompany (id INTEGER PRIMARY KEY AUTOINCREMENT, xh NUMERIC);
 CREATE TABLE gongsi (chuanzhen TEXT, dianhua TEXT, dizhi TEXT, youxiang TEXT, lianxiren TEXT, gongsi TEXT, gspin TEXT, QQhao TEXT, shouji TEXT, wangzhi TEXT);
 CREATE TABLE tCompany (fName TEXT);
@@ -31,8 +30,6 @@ CREATE TABLE 入库单详细信息备注 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 
 CREATE TABLE 分类表 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 类型 TEXT, 上级编号 NUMERIC DEFAULT 0, 分类名称 TEXT);
 CREATE TABLE 单位分类 (ID INTEGER PRIMARY KEY AUTOINCREMENT);
 CREATE TABLE 名称1 (ID INTEGER PRIMARY KEY AUTOINCREMENT);
-CREATE TABLE 员工 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 员工姓名 TEXT);
-CREATE TABLE 员工信息数据 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 信息输入者 TEXT, 管理员姓名 TEXT, 操作员类型 TEXT, 供应商 TEXT, 入库 TEXT, 公司信息 TEXT, 出库 TEXT, 分类信息 TEXT, 员工 TEXT, 商品中心 TEXT, 汇总 TEXT, 程序设置 TEXT);
 CREATE TABLE 商品组合 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 名称 TEXT);
 CREATE TABLE 商品组合模板 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 编号 TEXT, 备注 TEXT);
 CREATE TABLE 四酿族 (四酿族ID INTEGER PRIMARY KEY AUTOINCREMENT, 全领领人 TEXT, 排序 NUMERIC, 加入时间 DATETIME);
@@ -200,6 +197,15 @@ CREATE TRIGGER 产品数量单位表_insert INSTEAD OF INSERT ON 产品数量单
 CREATE VIEW 单位 AS SELECT ID, 分类名称 AS 名称 FROM 分类表 WHERE 类型 = '产品单位';
 CREATE TRIGGER 单位_insert INSTEAD OF INSERT ON 单位 BEGIN INSERT INTO 分类表 (类型, 上级编号, 分类名称) VALUES ('产品单位', 0, NEW.名称); END;
 CREATE TRIGGER 单位_delete INSTEAD OF DELETE ON 单位 BEGIN DELETE FROM 分类表 WHERE ID = OLD.ID; END;
+
+-- Operators: tUsers under the names 员工信息 (list, delete), 添加操作员vb (edit, name check) read; rights fSE 公司, fEm 员工,
+-- fPr 分类, fSu 供应商, fCu 商品, fIn 入库, fOu 出库, fay 汇总, fAc 程序设置, tCompanyBarCode 利润分析.
+CREATE VIEW 员工信息数据 AS SELECT ID, '是' AS 信息输入者, fName AS 管理员姓名, CASE WHEN fName = '管理员' THEN '管理员' ELSE '操作员' END AS 操作员类型,
+  fSu AS 供应商, fIn AS 入库, fSE AS 公司信息, fOu AS 出库, fPr AS 分类信息, fEm AS 员工, fCu AS 商品中心, fay AS 汇总, fAc AS 程序设置 FROM tUsers;
+CREATE TRIGGER 员工信息数据_delete INSTEAD OF DELETE ON 员工信息数据 BEGIN DELETE FROM tUsers WHERE ID = OLD.ID; END;
+CREATE VIEW [11操作员信息] AS SELECT ID AS id, fName AS 姓名, fSu AS 供应商信息, fIn AS 入库信息, fSE AS 公司信息, fOu AS 出库信息, fPr AS 分类信息,
+  CASE WHEN tCompanyBarCode + 0 <> 0 THEN '是' ELSE '' END AS 利润分析说明书, fEm AS 员工, fCu AS 商品信息, fay AS 汇总信息, fAc AS 程序设置 FROM tUsers;
+CREATE VIEW 员工 AS SELECT ID, fName AS 员工姓名 FROM tUsers;
 
 -- Custom fees: the add form writes 自定义默认费用, the list reads 自定义费用.
 CREATE VIEW 自定义默认费用 AS SELECT 自定义费用ID AS ID, 日期, 状态, 备注, 金额, 添加时间 FROM 自定义费用;
