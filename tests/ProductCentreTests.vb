@@ -94,6 +94,24 @@ Public Class ProductCentreTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub 添加的商品列出规格单位名称_第二个商品编码接着第一个()
+        执行("delete from 产品")
+        Using f As 产品选择 = 打开中心()
+            f.Button1添加新产品.PerformClick()
+            f.TextBox1_快速添加_规格名称.Text = 前缀 & "M8"
+            f.Button1添加规格.PerformClick()
+            f.TextBox1_快速添加_单位名称.Text = 前缀 & "把"
+            f.Button1添加单位.PerformClick()
+            添加(f, 前缀 & "一", "9600001", "1", "2", "3")
+            f.Button1添加新产品.PerformClick()
+            Assert.Equal("000002", f.TextBox1编码.Text)
+            f.Button1产品中心.PerformClick()
+            Dim 行 As DataGridViewRow = 找行(f, 前缀 & "一")
+            Assert.Equal({"0001", 前缀 & "M8", 前缀 & "把"}, {行.Cells("编号").Value, 行.Cells("规格").Value, 行.Cells("单位").Value}.Select(Function(v) Convert.ToString(v)))
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("xls")>
     <InlineData("csv")>

@@ -10,7 +10,6 @@
 -- dates DATETIME, references INTEGER, text TEXT; pictures have no type (bytes or a file name).
 -- gitADDPrintList, tMoneyExchanger, tGysMoneyShouZhang, tPurchaseOrderT and tCompanyBarCode are made by the
 -- program itself at start-up (src/Form1.6.vb).
-CREATE TABLE [0产品中心201812345] (编号 TEXT);
 CREATE TABLE cuscompany (id INTEGER PRIMARY KEY AUTOINCREMENT, xh NUMERIC);
 CREATE TABLE gongsi (chuanzhen TEXT, dianhua TEXT, dizhi TEXT, youxiang TEXT, lianxiren TEXT, gongsi TEXT, gspin TEXT, QQhao TEXT, shouji TEXT, wangzhi TEXT);
 CREATE TABLE tCompany (fName TEXT);
@@ -59,13 +58,13 @@ CREATE TRIGGER 产品21_update INSTEAD OF UPDATE ON 产品21 BEGIN
     助记码 = NEW.助记码, 单价 = NEW.单价, 库存 = ifnull(nullif(NEW.库存, ''), 0), 出库价 = NEW.出库价, 产品图片地址 = NEW.产品图片地址, 自定义1 = NEW.自定义1, 自定义2 = NEW.自定义2, 自定义3 = NEW.自定义3,
     自定义4 = NEW.自定义4, 自定义5 = NEW.自定义5, 自定义6 = NEW.自定义6, 过期时间 = NEW.时间, 时间 = nullif(NEW.过期时间, ''), 图片 = NEW.图片 WHERE id = OLD.cindex;
 END;
-CREATE VIEW T产品 AS SELECT id AS ID, id AS Z记录编号, 商品名称 AS aa_产品名称, 颜色 AS aa_颜色, 规格 AS aa_大小尺寸, 编码 AS aa_产品编码, 单位 AS aa_计量单位, 条码 AS aa_条码,
+CREATE VIEW T产品 AS SELECT id AS ID, id AS Z记录编号, 商品名称 AS aa_产品名称, 颜色 AS aa_颜色, (SELECT 分类名称 FROM 分类表 WHERE ID = 规格) AS aa_大小尺寸, 编码 AS aa_产品编码, (SELECT 分类名称 FROM 分类表 WHERE ID = 单位) AS aa_计量单位, 条码 AS aa_条码,
   单价 AS aa_q批发价, 出库价 AS aa_L零售价, 库存 AS AA_总库存, 库存 AS AA_cangkudangqiankuncun, 期初数量 AS aa_Q期初数量, 期初单价 AS aa_Q期初单价,
   (SELECT max(h.单据日期) FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID WHERE s.商品ID = 产品.id AND h.用途 = 1) AS aa_历史最近一次入仓时间,
   产地 AS aa_产地, 品牌 AS aa_品牌, 供应商 AS aa_供应商, 时间 AS aa_首次入仓时间, 产品图片 AS AA_产品照片, 保质期 AS aa_保质期, 保质期单位 AS aa_保质期单位,
   过期时间 AS aa_过期日期, 过期提醒 AS aa_过期提醒 FROM 产品;
 CREATE TRIGGER T产品_update INSTEAD OF UPDATE ON T产品 BEGIN
-  UPDATE 产品 SET 商品名称 = NEW.aa_产品名称, 颜色 = NEW.aa_颜色, 规格 = NEW.aa_大小尺寸, 编码 = NEW.aa_产品编码, 单位 = NEW.aa_计量单位, 条码 = NEW.aa_条码, 单价 = NEW.aa_q批发价,
+  UPDATE 产品 SET 商品名称 = NEW.aa_产品名称, 颜色 = NEW.aa_颜色, 编码 = NEW.aa_产品编码, 条码 = NEW.aa_条码, 单价 = NEW.aa_q批发价,
     出库价 = NEW.aa_L零售价, 期初数量 = NEW.aa_Q期初数量, 期初单价 = NEW.aa_Q期初单价, 产地 = NEW.aa_产地, 品牌 = NEW.aa_品牌, 供应商 = NEW.aa_供应商, 产品图片 = NEW.AA_产品照片,
     保质期 = NEW.aa_保质期, 保质期单位 = NEW.aa_保质期单位, 过期时间 = NEW.aa_过期日期, 过期提醒 = NEW.aa_过期提醒 WHERE id = OLD.ID;
 END;
@@ -79,6 +78,8 @@ CREATE TRIGGER 商品表_update INSTEAD OF UPDATE ON 商品表 BEGIN
     自定义1 = NEW.自定义1, 自定义2 = NEW.自定义2, 自定义3 = NEW.自定义3, 自定义4 = NEW.自定义4, 自定义5 = NEW.自定义5, 自定义6 = NEW.自定义6 WHERE id = OLD.ID;
 END;
 CREATE TRIGGER 商品表_delete INSTEAD OF DELETE ON 商品表 BEGIN DELETE FROM 产品 WHERE id = OLD.ID; END;
+-- 生成编码 (src/____.6.vb) takes the highest product code as a number.
+CREATE VIEW [0产品中心201812345] AS SELECT CAST(编码 AS INTEGER) AS 编号 FROM 产品;
 CREATE VIEW 产品中心 AS SELECT id AS ID, 商品名称 AS 名称, 编码, 规格, 单位, 库存 FROM 产品;
 CREATE TRIGGER 产品中心_delete INSTEAD OF DELETE ON 产品中心 BEGIN DELETE FROM 产品 WHERE id = OLD.ID; END;
 CREATE VIEW 产品表_import AS SELECT id AS ID, 商品名称 AS 名称, 编码, 条码, 助记码, 规格, 单位, 类别, 单价, 出库价, 库存, 备注, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5, 自定义6 FROM 产品;
@@ -142,7 +143,7 @@ CREATE VIEW file_入库单 AS SELECT s.ID, s.仓库单ID, s.商品ID, h.用途, 
   FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID LEFT JOIN 产品 p ON p.id = s.商品ID;
 -- A product's movements (商品详细历史记录): its document lines.
 CREATE VIEW 产品_记录 AS SELECT s.ID, s.商品ID, s.仓库单ID AS 订单表单ID, s.商品名称, CASE WHEN h.用途 = 1 THEN s.数量 ELSE 0 END AS 入库,
-  CASE WHEN h.用途 = 2 THEN s.数量 ELSE 0 END AS 出库, h.单据日期 AS 时间, s.规格1 AS 规格, p.单位, s.价格 AS 单价, s.数量 * s.价格 AS 金额, NULL AS 库存结余,
+  CASE WHEN h.用途 = 2 THEN s.数量 ELSE 0 END AS 出库, h.单据日期 AS 时间, s.规格1 AS 规格, (SELECT 分类名称 FROM 分类表 WHERE ID = p.单位) AS 单位, s.价格 AS 单价, s.数量 * s.价格 AS 金额, NULL AS 库存结余,
   CASE h.用途 WHEN 1 THEN '入库' WHEN 2 THEN '出库' ELSE '其他' END AS 类型, h.用途 AS 标识, h.编号, h.备注
   FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID LEFT JOIN 产品 p ON p.id = s.商品ID;
 -- The lines of a document for printing (单据ID is the document).
