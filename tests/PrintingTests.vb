@@ -207,7 +207,11 @@ Public Class PrintingTests
     Public Sub 入库单保存后打印该单据的明细()
         执行("insert into 产品 (商品名称, 编码, 单位, 库存) values (@a, 'RD-P21', '个', 0)", "入库单打印P21")
         Dim 商品ID As String = LxteF16QD7ZyjxAJge.公用函数.获取数据表("select id from 产品 where 商品名称='入库单打印P21'").Rows(0)(0).ToString()
-        Dim 行 As List(Of String) = Nothing
+        ' The header's 供应商 box is filled from the supplier list (供应商以及客户表) by the document's supplier name.
+        执行("insert into 供应商 (名称, 标记) values (@a, 0)", "打印供应商P21")
+        Dim 模板 As String = Path.Combine(Application.StartupPath, "产品入库单.xls")
+        File.WriteAllLines(模板, {"GRSTANDIN", "H" & vbTab & "表头" & vbTab & "2", "C" & vbTab & "表头" & vbTab & "1" & vbTab & "供应商" & vbTab & vbTab & "0" & vbTab & "0" & vbTab & "5" & vbTab & "1", "D"})
+        Dim 行 As List(Of String) = Nothing, 表头 As List(Of String) = Nothing
         Dim 单据号 As String = ""
         Try
             Using d As New Global.norrivan.入库单()
@@ -219,6 +223,7 @@ Public Class PrintingTests
                         If p Is Nothing Then Return False
                         单据号 = p.单据号
                         行 = p.AxGRDesigner1.Report.明细行().Select(Function(r) String.Join("|", r)).ToList()
+                        表头 = p.AxGRDesigner1.Report.表头文字()
                         p.Close()
                         Return True
                     End Function
@@ -235,7 +240,10 @@ Public Class PrintingTests
                 Assert.Equal(d.TextBox1单据编号.Text, 单据号)
             End Using
             Assert.Contains(行, Function(x) x.Contains("入库单打印P21") AndAlso x.Contains("RD-P21"))
+            Assert.Contains("打印供应商P21", 表头)
         Finally
+            File.Delete(模板)
+            执行("delete from 供应商 where 名称 = @a", "打印供应商P21")
             执行("delete from 仓库单表 where ID in (select 仓库单ID from 仓库单子表 where 商品名称 = @a)", "入库单打印P21")
             执行("delete from 仓库单子表 where 商品名称 = @a", "入库单打印P21")
             执行("delete from 产品 where 商品名称 = @a", "入库单打印P21")

@@ -180,7 +180,7 @@ CREATE VIEW Info AS SELECT id AS ID, 名称, 名称 AS 公司名称, 联系人, 
 CREATE VIEW 单位信息 AS SELECT id AS ID, 名称 AS 单位名称, 联系人, 供应商分类 AS 分类, NULL AS 行业, NULL AS 等级, 门市地址 AS 地址, 名称 AS 抬头, 电话, NULL AS 微信, 传真,
   NULL AS 收款方式 FROM 供应商;
 CREATE VIEW 供应商以及客户表 AS SELECT id, 名称 AS 供应商, NULL AS 付款方式, 传真, 门市地址 AS 地址, NULL AS 密码, NULL AS 应收总额, NULL AS 开户行, NULL AS 收款单号,
-  NULL AS 账号, NULL AS 邮编, NULL AS 预付款, 联系人, 电话, 手机 FROM 供应商;
+  NULL AS 账号, NULL AS 邮编, NULL AS 预付款, 联系人, 电话, 手机, 名称 AS 供应商id, 名称 AS 客户id FROM 供应商;
 
 -- Categories: 分类表 holds every kind by 类型 as 产品分类 (src/____.vb) writes it; other names are views of one kind.
 CREATE VIEW 供应商分类 AS SELECT ID AS id, 分类名称 AS 名称, 分类名称 AS 分类, 0 AS 停用, 类型, 上级编号 FROM 分类表 WHERE 类型 IN ('供应商分类', '客户分类');
