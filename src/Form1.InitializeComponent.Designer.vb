@@ -586,6 +586,11 @@ Partial Class Form1
         'DataGridView1入库
         '
         Me.DataGridView1入库.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1入库_单据日期, Me.Column1入库_标识, Me.Column1入库_客户名称, Me.Column1入库_编号, Me.Column1入库_数量, Me.Column1入库_总额, Me.Column1入库_仓管员, Me.Column1入库_进出料人, Me.Column1入库_项目名称, Me.Column1入库_合同编号, Me.Column1入库_备注, Me.Column1入库_ID})
+        Me.DataGridView1入库.Columns.Add("单据类型", "单据类型")
+        Me.DataGridView1入库.Columns("单据类型").DataPropertyName = "单据类型"
+        Me.DataGridView1入库.Columns("单据类型").Visible = False
+        Me.DataGridView1入库.Columns.Add("仓位", "仓位")
+        Me.DataGridView1入库.Columns("仓位").Visible = False
         Me.DataGridView1入库.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1入库.ReadOnly = True
         Me.DataGridView1入库.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
@@ -2343,17 +2348,17 @@ Partial Class Form1
         '
         'Column1入库_仓管员
         '
-        Me.Column1入库_仓管员.Name = "仓位"
+        Me.Column1入库_仓管员.Name = "Column1入库_仓管员"
         Me.Column1入库_仓管员.HeaderText = "仓管员"
         '
         'Column1入库_进出料人
         '
-        Me.Column1入库_进出料人.Name = "物品名称"
+        Me.Column1入库_进出料人.Name = "Column1入库_进出料人"
         Me.Column1入库_进出料人.HeaderText = "进出料人"
         '
         'Column1入库_项目名称
         '
-        Me.Column1入库_项目名称.Name = "单据类型"
+        Me.Column1入库_项目名称.Name = "Column1入库_项目名称"
         Me.Column1入库_项目名称.HeaderText = "项目名称"
         '
         'Column1入库_合同编号

@@ -57,6 +57,25 @@ Public Class DocumentJobsTests
     End Sub
 
     <Fact>
+    Public Sub 进出汇总删除出库单恢复库存()
+        Dim a As String = 新商品("槽钢", 10)
+        保存(2, "南方客户" & 标记, {a}, {3}, {9})
+        Dim 编号 As String = 查询("select 编号 from 仓库单表 where 客户或供应商 = @a", "南方客户" & 标记)
+        Dim f As Form1 = 主窗口()
+        Try
+            应答(Sub() f.ToolStripButton1进出汇总.PerformClick())
+            Dim 行 As DataGridViewRow = f.DataGridView1入库.Rows.Cast(Of DataGridViewRow)().First(Function(r) Convert.ToString(r.Cells("内部单号").Value) = 编号)
+            f.DataGridView1入库.ClearSelection()
+            f.DataGridView1入库.CurrentCell = 行.Cells(0)
+            行.Selected = True
+            应答(Sub() f.删除选中订单ToolStripMenuItem.PerformClick())
+            等到(Function() 查询("select 数量 from 商品表 where ID = @a", a) = "10")
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub 双击商品信息打开选择窗_名称联想列出商品_关键字批量添加行()
         新商品("扁铁", 10)
         Using d As Global.norrivan.入库单 = 打开(1)

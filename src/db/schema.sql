@@ -130,7 +130,8 @@ CREATE TRIGGER 表单明细_update INSTEAD OF UPDATE ON 表单明细 BEGIN UPDAT
 CREATE VIEW 入库信息 AS SELECT ID AS 入库ID, 用途 AS 入库标识, 编号, 编号 AS 单号, 单据日期, 客户或供应商 AS 客户名称,
   (SELECT g.id FROM 供应商 g WHERE g.名称 = 仓库单表.客户或供应商) AS 客户编号, 进出人 AS 发货人, 合同编号 AS 入库批次, 仓管员 AS 验收人,
   合同编号, 项目名称, 仓管员 AS 制单人, 进出人 AS 进料负责人, 数量 AS 合计数量, 数量 AS 合计售出数量, 数量 AS 合计进料数量, 总额 AS 合计金额,
-  CASE WHEN 状态 = 0 THEN 总额 ELSE 0 END AS 末付额, 0 AS 开始抵消额, NULL AS 付款期限, 状态, 备注 FROM 仓库单表;
+  CASE WHEN 状态 = 0 THEN 总额 ELSE 0 END AS 末付额, 0 AS 开始抵消额, NULL AS 付款期限, 状态, 备注,
+  CASE 用途 WHEN 1 THEN '入库单' WHEN 2 THEN '出库单' END AS 单据类型 FROM 仓库单表;
 CREATE VIEW 客户名称 AS SELECT * FROM 入库信息;
 CREATE VIEW 供应商名称 AS SELECT * FROM 入库信息;
 -- Form1's by-product list: document lines, file_地区hh true for inbound ones.
