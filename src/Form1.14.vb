@@ -236,6 +236,7 @@ Partial Public Class Form1
             ComboBox1盘点分类.Items.Add(New 下拉项("所有分类", "0"))
             加载分类下拉项(ComboBox1盘点分类, 0, "分类id")
             ComboBox1盘点分类.SelectedIndex = 0
+            数据源已加载 = True
 
         Catch ex As Exception
             记录错误(ex)

@@ -42,7 +42,8 @@ Partial Public Class Form1
             Dim inventoryMeterCount As Integer = 0 '数据库盘点库存表行数
             Dim nPageSize As Integer = TextBox1盘点_每页商品数.Text.Trim
             ' sqlstr 是 库存物品 的查询（sql查询语句_盘点），为空时列出全部商品
-            If sqlstr <> "" Then sqlstr = " where id in (select 商品id from (" & sqlstr & "))" Else sqlstr = " where 1=1"
+            ' 或分类下拉框选中分类时的条件（位置排序 = 分类 ID）
+            If sqlstr <> "" Then sqlstr = If(sqlstr.Contains("库存物品"), " where id in (select 商品id from (" & sqlstr & "))", " where " & sqlstr) Else sqlstr = " where 1=1"
             Dim inventoryTableSource As DataTable = SqlMgr.GetDataTable("select  id  from " & m1_strTableName & sqlstr & " ")
             inventoryPageCount = inventoryTableSource.Rows.Count \ nPageSize
             If inventoryPageCount = 0 Then inventoryPageCount = 1

@@ -57,6 +57,34 @@ Public Class StocktakeInvoiceFeeTests
     End Sub
 
     <Fact>
+    Public Sub 盘点分类下拉列出产品分类_选中分类只列出其商品()
+        执行("insert into 分类表 (类型, 上级编号, 分类名称) values ('产品分类', 0, @a), ('产品分类', 0, @b)", "五金" & 标记, "建材" & 标记)
+        执行("insert into 产品 (商品名称, 库存, 类别) select @a, 1, ID from 分类表 where 分类名称 = @b", "扳手" & 标记, "五金" & 标记)
+        执行("insert into 产品 (商品名称, 库存, 类别) select @a, 1, ID from 分类表 where 分类名称 = @b", "水泥" & 标记, "建材" & 标记)
+        Dim 应答 As Timer = 应答计时器(Sub(f)
+                                   If TypeOf f Is Global.norrivan.程序登录 Then CType(f, Global.norrivan.程序登录).Button1登录.PerformClick()
+                               End Sub)
+        Dim 主窗口 As Global.norrivan.Form1 = Global.norrivan.My.MyProject.Forms.Form1
+        Try
+            主窗口.Show()
+            主窗口.ToolStripButton1库存盘点.PerformClick()
+            Dim 表格 As DataGridView = 主窗口.DataGridView1库存盘点
+            等到(Function() 行(表格, "扳手" & 标记) IsNot Nothing)
+            Dim 框 As ComboBox = 主窗口.ComboBox1盘点分类
+            Assert.Contains("建材" & 标记, 主窗口.ComboBox1库存报警分类.Items.Cast(Of Object)().Select(Function(o) o.ToString()))
+            框.GetType().GetMethod("OnEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(框, {EventArgs.Empty})
+            框.SelectedIndex = 框.Items.Cast(Of Object)().ToList().FindIndex(Function(o) o.ToString() = "建材" & 标记)
+            等到(Function() 行(表格, "扳手" & 标记) Is Nothing)
+            Assert.NotNull(行(表格, "水泥" & 标记))
+        Finally
+            主窗口.Close()
+            应答.Stop()
+            执行("delete from 产品 where 商品名称 in (@a, @b)", "扳手" & 标记, "水泥" & 标记)
+            执行("delete from 分类表 where 分类名称 in (@a, @b)", "五金" & 标记, "建材" & 标记)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub 盘点翻页显示下一页的商品()
         Dim 甲 As String = "翻页甲" & 标记
         Dim 乙 As String = "翻页乙" & 标记
