@@ -10,8 +10,6 @@
 -- dates DATETIME, references INTEGER, text TEXT; pictures have no type (bytes or a file name).
 -- gitADDPrintList, tMoneyExchanger, tGysMoneyShouZhang, tPurchaseOrderT and tCompanyBarCode are made by the
 -- program itself at start-up (src/Form1.6.vb).
-CREATE TABLE [0产品中心201812345] (编号 TEXT);
-CREATE TABLE [11操作员信息] (id INTEGER PRIMARY KEY AUTOINCREMENT, 姓名 TEXT, 供应商信息 TEXT, 入库信息 TEXT, 公司信息 TEXT, 出库信息 TEXT, 分类信息 TEXT, 利润分析说明书 TEXT, 员工 TEXT, 商品信息 TEXT, 汇总信息 TEXT, 程序设置 TEXT);
 CREATE TABLE cuscompany (id INTEGER PRIMARY KEY AUTOINCREMENT, xh NUMERIC);
 CREATE TABLE gongsi (chuanzhen TEXT, dianhua TEXT, dizhi TEXT, youxiang TEXT, lianxiren TEXT, gongsi TEXT, gspin TEXT, QQhao TEXT, shouji TEXT, wangzhi TEXT);
 CREATE TABLE tCompany (fName TEXT);
@@ -31,8 +29,6 @@ CREATE TABLE 入库单详细信息备注 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 
 CREATE TABLE 分类表 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 类型 TEXT, 上级编号 NUMERIC DEFAULT 0, 分类名称 TEXT);
 CREATE TABLE 单位分类 (ID INTEGER PRIMARY KEY AUTOINCREMENT);
 CREATE TABLE 名称1 (ID INTEGER PRIMARY KEY AUTOINCREMENT);
-CREATE TABLE 员工 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 员工姓名 TEXT);
-CREATE TABLE 员工信息数据 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 信息输入者 TEXT, 管理员姓名 TEXT, 操作员类型 TEXT, 供应商 TEXT, 入库 TEXT, 公司信息 TEXT, 出库 TEXT, 分类信息 TEXT, 员工 TEXT, 商品中心 TEXT, 汇总 TEXT, 程序设置 TEXT);
 CREATE TABLE 商品组合 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 名称 TEXT);
 CREATE TABLE 商品组合模板 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 编号 TEXT, 备注 TEXT);
 CREATE TABLE 四酿族 (四酿族ID INTEGER PRIMARY KEY AUTOINCREMENT, 全领领人 TEXT, 排序 NUMERIC, 加入时间 DATETIME);
@@ -62,13 +58,13 @@ CREATE TRIGGER 产品21_update INSTEAD OF UPDATE ON 产品21 BEGIN
     助记码 = NEW.助记码, 单价 = NEW.单价, 库存 = ifnull(nullif(NEW.库存, ''), 0), 出库价 = NEW.出库价, 产品图片地址 = NEW.产品图片地址, 自定义1 = NEW.自定义1, 自定义2 = NEW.自定义2, 自定义3 = NEW.自定义3,
     自定义4 = NEW.自定义4, 自定义5 = NEW.自定义5, 自定义6 = NEW.自定义6, 过期时间 = NEW.时间, 时间 = nullif(NEW.过期时间, ''), 图片 = NEW.图片 WHERE id = OLD.cindex;
 END;
-CREATE VIEW T产品 AS SELECT id AS ID, id AS Z记录编号, 商品名称 AS aa_产品名称, 颜色 AS aa_颜色, 规格 AS aa_大小尺寸, 编码 AS aa_产品编码, 单位 AS aa_计量单位, 条码 AS aa_条码,
+CREATE VIEW T产品 AS SELECT id AS ID, id AS Z记录编号, 商品名称 AS aa_产品名称, 颜色 AS aa_颜色, (SELECT 分类名称 FROM 分类表 WHERE ID = 规格) AS aa_大小尺寸, 编码 AS aa_产品编码, (SELECT 分类名称 FROM 分类表 WHERE ID = 单位) AS aa_计量单位, 条码 AS aa_条码,
   单价 AS aa_q批发价, 出库价 AS aa_L零售价, 库存 AS AA_总库存, 库存 AS AA_cangkudangqiankuncun, 期初数量 AS aa_Q期初数量, 期初单价 AS aa_Q期初单价,
   (SELECT max(h.单据日期) FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID WHERE s.商品ID = 产品.id AND h.用途 = 1) AS aa_历史最近一次入仓时间,
   产地 AS aa_产地, 品牌 AS aa_品牌, 供应商 AS aa_供应商, 时间 AS aa_首次入仓时间, 产品图片 AS AA_产品照片, 保质期 AS aa_保质期, 保质期单位 AS aa_保质期单位,
   过期时间 AS aa_过期日期, 过期提醒 AS aa_过期提醒 FROM 产品;
 CREATE TRIGGER T产品_update INSTEAD OF UPDATE ON T产品 BEGIN
-  UPDATE 产品 SET 商品名称 = NEW.aa_产品名称, 颜色 = NEW.aa_颜色, 规格 = NEW.aa_大小尺寸, 编码 = NEW.aa_产品编码, 单位 = NEW.aa_计量单位, 条码 = NEW.aa_条码, 单价 = NEW.aa_q批发价,
+  UPDATE 产品 SET 商品名称 = NEW.aa_产品名称, 颜色 = NEW.aa_颜色, 编码 = NEW.aa_产品编码, 条码 = NEW.aa_条码, 单价 = NEW.aa_q批发价,
     出库价 = NEW.aa_L零售价, 期初数量 = NEW.aa_Q期初数量, 期初单价 = NEW.aa_Q期初单价, 产地 = NEW.aa_产地, 品牌 = NEW.aa_品牌, 供应商 = NEW.aa_供应商, 产品图片 = NEW.AA_产品照片,
     保质期 = NEW.aa_保质期, 保质期单位 = NEW.aa_保质期单位, 过期时间 = NEW.aa_过期日期, 过期提醒 = NEW.aa_过期提醒 WHERE id = OLD.ID;
 END;
@@ -82,6 +78,8 @@ CREATE TRIGGER 商品表_update INSTEAD OF UPDATE ON 商品表 BEGIN
     自定义1 = NEW.自定义1, 自定义2 = NEW.自定义2, 自定义3 = NEW.自定义3, 自定义4 = NEW.自定义4, 自定义5 = NEW.自定义5, 自定义6 = NEW.自定义6 WHERE id = OLD.ID;
 END;
 CREATE TRIGGER 商品表_delete INSTEAD OF DELETE ON 商品表 BEGIN DELETE FROM 产品 WHERE id = OLD.ID; END;
+-- 生成编码 (src/____.6.vb) takes the highest product code as a number.
+CREATE VIEW [0产品中心201812345] AS SELECT CAST(编码 AS INTEGER) AS 编号 FROM 产品;
 CREATE VIEW 产品中心 AS SELECT id AS ID, 商品名称 AS 名称, 编码, 规格, 单位, 库存 FROM 产品;
 CREATE TRIGGER 产品中心_delete INSTEAD OF DELETE ON 产品中心 BEGIN DELETE FROM 产品 WHERE id = OLD.ID; END;
 CREATE VIEW 产品表_import AS SELECT id AS ID, 商品名称 AS 名称, 编码, 条码, 助记码, 规格, 单位, 类别, 单价, 出库价, 库存, 备注, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5, 自定义6 FROM 产品;
@@ -132,7 +130,8 @@ CREATE TRIGGER 表单明细_update INSTEAD OF UPDATE ON 表单明细 BEGIN UPDAT
 CREATE VIEW 入库信息 AS SELECT ID AS 入库ID, 用途 AS 入库标识, 编号, 编号 AS 单号, 单据日期, 客户或供应商 AS 客户名称,
   (SELECT g.id FROM 供应商 g WHERE g.名称 = 仓库单表.客户或供应商) AS 客户编号, 进出人 AS 发货人, 合同编号 AS 入库批次, 仓管员 AS 验收人,
   合同编号, 项目名称, 仓管员 AS 制单人, 进出人 AS 进料负责人, 数量 AS 合计数量, 数量 AS 合计售出数量, 数量 AS 合计进料数量, 总额 AS 合计金额,
-  CASE WHEN 状态 = 0 THEN 总额 ELSE 0 END AS 末付额, 0 AS 开始抵消额, NULL AS 付款期限, 状态, 备注 FROM 仓库单表;
+  CASE WHEN 状态 = 0 THEN 总额 ELSE 0 END AS 末付额, 0 AS 开始抵消额, NULL AS 付款期限, 状态, 备注,
+  CASE 用途 WHEN 1 THEN '入库单' WHEN 2 THEN '出库单' END AS 单据类型 FROM 仓库单表;
 CREATE VIEW 客户名称 AS SELECT * FROM 入库信息;
 CREATE VIEW 供应商名称 AS SELECT * FROM 入库信息;
 -- Form1's by-product list: document lines, file_地区hh true for inbound ones.
@@ -145,7 +144,7 @@ CREATE VIEW file_入库单 AS SELECT s.ID, s.仓库单ID, s.商品ID, h.用途, 
   FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID LEFT JOIN 产品 p ON p.id = s.商品ID;
 -- A product's movements (商品详细历史记录): its document lines.
 CREATE VIEW 产品_记录 AS SELECT s.ID, s.商品ID, s.仓库单ID AS 订单表单ID, s.商品名称, CASE WHEN h.用途 = 1 THEN s.数量 ELSE 0 END AS 入库,
-  CASE WHEN h.用途 = 2 THEN s.数量 ELSE 0 END AS 出库, h.单据日期 AS 时间, s.规格1 AS 规格, p.单位, s.价格 AS 单价, s.数量 * s.价格 AS 金额, NULL AS 库存结余,
+  CASE WHEN h.用途 = 2 THEN s.数量 ELSE 0 END AS 出库, h.单据日期 AS 时间, s.规格1 AS 规格, (SELECT 分类名称 FROM 分类表 WHERE ID = p.单位) AS 单位, s.价格 AS 单价, s.数量 * s.价格 AS 金额, NULL AS 库存结余,
   CASE h.用途 WHEN 1 THEN '入库' WHEN 2 THEN '出库' ELSE '其他' END AS 类型, h.用途 AS 标识, h.编号, h.备注
   FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID LEFT JOIN 产品 p ON p.id = s.商品ID;
 -- The lines of a document for printing (单据ID is the document).
@@ -182,7 +181,7 @@ CREATE VIEW Info AS SELECT id AS ID, 名称, 名称 AS 公司名称, 联系人, 
 CREATE VIEW 单位信息 AS SELECT id AS ID, 名称 AS 单位名称, 联系人, 供应商分类 AS 分类, NULL AS 行业, NULL AS 等级, 门市地址 AS 地址, 名称 AS 抬头, 电话, NULL AS 微信, 传真,
   NULL AS 收款方式 FROM 供应商;
 CREATE VIEW 供应商以及客户表 AS SELECT id, 名称 AS 供应商, NULL AS 付款方式, 传真, 门市地址 AS 地址, NULL AS 密码, NULL AS 应收总额, NULL AS 开户行, NULL AS 收款单号,
-  NULL AS 账号, NULL AS 邮编, NULL AS 预付款, 联系人, 电话, 手机 FROM 供应商;
+  NULL AS 账号, NULL AS 邮编, NULL AS 预付款, 联系人, 电话, 手机, 名称 AS 供应商id, 名称 AS 客户id FROM 供应商;
 
 -- Categories: 分类表 holds every kind by 类型 as 产品分类 (src/____.vb) writes it; other names are views of one kind.
 CREATE VIEW 供应商分类 AS SELECT ID AS id, 分类名称 AS 名称, 分类名称 AS 分类, 0 AS 停用, 类型, 上级编号 FROM 分类表 WHERE 类型 IN ('供应商分类', '客户分类');
@@ -200,6 +199,15 @@ CREATE TRIGGER 产品数量单位表_insert INSTEAD OF INSERT ON 产品数量单
 CREATE VIEW 单位 AS SELECT ID, 分类名称 AS 名称 FROM 分类表 WHERE 类型 = '产品单位';
 CREATE TRIGGER 单位_insert INSTEAD OF INSERT ON 单位 BEGIN INSERT INTO 分类表 (类型, 上级编号, 分类名称) VALUES ('产品单位', 0, NEW.名称); END;
 CREATE TRIGGER 单位_delete INSTEAD OF DELETE ON 单位 BEGIN DELETE FROM 分类表 WHERE ID = OLD.ID; END;
+
+-- Operators: tUsers under the names 员工信息 (list, delete), 添加操作员vb (edit, name check) read; rights fSE 公司, fEm 员工,
+-- fPr 分类, fSu 供应商, fCu 商品, fIn 入库, fOu 出库, fay 汇总, fAc 程序设置, tCompanyBarCode 利润分析.
+CREATE VIEW 员工信息数据 AS SELECT ID, '是' AS 信息输入者, fName AS 管理员姓名, CASE WHEN fName = '管理员' THEN '管理员' ELSE '操作员' END AS 操作员类型,
+  fSu AS 供应商, fIn AS 入库, fSE AS 公司信息, fOu AS 出库, fPr AS 分类信息, fEm AS 员工, fCu AS 商品中心, fay AS 汇总, fAc AS 程序设置 FROM tUsers;
+CREATE TRIGGER 员工信息数据_delete INSTEAD OF DELETE ON 员工信息数据 BEGIN DELETE FROM tUsers WHERE ID = OLD.ID; END;
+CREATE VIEW [11操作员信息] AS SELECT ID AS id, fName AS 姓名, fSu AS 供应商信息, fIn AS 入库信息, fSE AS 公司信息, fOu AS 出库信息, fPr AS 分类信息,
+  CASE WHEN tCompanyBarCode + 0 <> 0 THEN '是' ELSE '' END AS 利润分析说明书, fEm AS 员工, fCu AS 商品信息, fay AS 汇总信息, fAc AS 程序设置 FROM tUsers;
+CREATE VIEW 员工 AS SELECT ID, fName AS 员工姓名 FROM tUsers;
 
 -- Custom fees: the add form writes 自定义默认费用, the list reads 自定义费用.
 CREATE VIEW 自定义默认费用 AS SELECT 自定义费用ID AS ID, 日期, 状态, 备注, 金额, 添加时间 FROM 自定义费用;
