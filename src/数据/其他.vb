@@ -76,10 +76,13 @@ Public Class SQL语句
 End Class
 
 ' 产品选择's query texts for 模块.数据库.User_gongju_dtGet (src/____.12.vb). The code gives none of their
-' text, so they stay empty; only the mode digit is named ("产品信息数字0": product info by names).
+' text, so they stay empty; only the mode digit is named ("产品信息数字0": product info by names), and
+' 获取所有产品信息 is written from the columns its export binds: every product, its unit, category and spec
+' named from 分类表.
 Partial Public Class SQL语言
     Public Const 产品信息数字0 As String = "0"
-    Public Const 获取所有产品信息 As String = "", 获取所有产品信息数字1 As String = ""
+    Public Const 获取所有产品信息 As String = "SELECT 名称, 编码, 助记码, (SELECT 分类名称 FROM 分类表 WHERE 分类表.ID = 商品表.单位) AS 单位名称, (SELECT 分类名称 FROM 分类表 WHERE 分类表.ID = 商品表.类别) AS 分类名称, (SELECT 分类名称 FROM 分类表 WHERE 分类表.ID = 商品表.规格) AS 规格名称, 库存, 单价, 出库价, 条码, 报警数, 备注 FROM 商品表 ORDER BY ID"
+    Public Const 获取所有产品信息数字1 As String = ""
     Public Const 产品搜索规格1 As String = "", 产品搜索规格1后缀 As String = "", 产品搜索规格1后缀下单 As String = ""
     Public Const 产品搜索单位1 As String = "", 产品搜索单位1后缀下单 As String = "", 产品查询全部 As String = ""
 End Class
