@@ -8,7 +8,7 @@ Partial Public Class Form_利润分析
 
     Dim 进货支出 As Double
 
-    Dim sql条件2 As String
+    Dim sql条件2 As String = "1>0" ' every fee; the date conditions are appended with " and"
     Sub 进货信息(ByVal sqlstr As String)
         Dim ds, ds2, ds_自定义费用, ds_自定义费用2 As DataTable
 
@@ -49,9 +49,7 @@ Partial Public Class Form_利润分析
             ds2 = 数据库.查询(sql_语句_进货支出01 & sqlstr) '进货支出
             进货支出 = 0
             If ds2.Rows.Count > 0 Then
-                ' The totals go into whichever row is currently last in the grid; no row is added
-                ' here.
-                Dim a2 As DataGridViewRow = DataGridView1进货支出.Rows(DataGridView1进货支出.Rows.Count - 1)
+                Dim a2 As DataGridViewRow = 加合计行(DataGridView1进货支出)
 
                 a2.Cells(Column1进货_单据日期.Name).Value = "合              计 :"
                 a2.Cells(Column1进货_客户名称.Name).Value = ds2.Rows(0)("总额")
@@ -118,7 +116,7 @@ Partial Public Class Form_利润分析
             ' Reuses the list's date condition so the sum covers the same rows.
             ds_自定义费用2 = 数据库.查询(sql_语句_自定义费用01 & 日期条件) '自定义费用支出
             If ds_自定义费用2.Rows.Count > 0 Then
-                Dim a2 As DataGridViewRow = DataGridView1自定义费用支出.Rows(DataGridView1自定义费用支出.Rows.Count - 1)
+                Dim a2 As DataGridViewRow = 加合计行(DataGridView1自定义费用支出)
 
                 a2.Cells(Column1自定义费用支出_日期.Name).Value = "合              计 :"
 

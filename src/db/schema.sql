@@ -43,8 +43,6 @@ CREATE TABLE 登录用户 (ID INTEGER PRIMARY KEY AUTOINCREMENT);
 CREATE TABLE 瞎跟全单 (瞎跟全单ID INTEGER PRIMARY KEY AUTOINCREMENT, 项目 TEXT, 排序 NUMERIC, 加入时间 DATETIME);
 CREATE TABLE 类别 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 类别编号 TEXT);
 CREATE TABLE 系统登录日志 (ID INTEGER PRIMARY KEY AUTOINCREMENT);
-CREATE TABLE 自定义费用支出 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 自定义费用支出_ID INTEGER, 自定义费用支出_自定义费用ID INTEGER, 自定义费用支出_日期 DATETIME, 自定义费用支出_金额 NUMERIC, 自定义费用支出_状态 TEXT, 自定义费用支出_备注 TEXT, 单据日期 DATETIME, 合同编号 TEXT, 备注 TEXT, 客户名称 TEXT, 总额 NUMERIC, 数量 NUMERIC, 经手人 TEXT, 编号 TEXT, 进出料人 TEXT, 项目名称 TEXT);
-CREATE TABLE 自定义费用收取 (ID INTEGER PRIMARY KEY AUTOINCREMENT, 自定义费用ID INTEGER, 名称 TEXT, 发生日期 DATETIME, 收取金额 NUMERIC, 备注 TEXT);
 CREATE TABLE 订单组 (id INTEGER PRIMARY KEY AUTOINCREMENT, 组名 TEXT, 备注 TEXT, 订单编号列表 TEXT, 创建时间 DATETIME);
 CREATE TABLE 领料人 (领料人ID INTEGER PRIMARY KEY AUTOINCREMENT, 领料人 TEXT, 排序 NUMERIC, 加入时间 DATETIME);
 CREATE TABLE 产品 (id INTEGER PRIMARY KEY AUTOINCREMENT, 产品ID INTEGER AS (id), 商品ID INTEGER AS (id), 类型 TEXT, 状态 TEXT, 商品名称 TEXT, 编码 TEXT, 条码 TEXT, 助记码 TEXT, 规格 TEXT, 单位 TEXT, 类别 TEXT, 单价 NUMERIC, 出库价 NUMERIC, 库存 NUMERIC DEFAULT 0, 库存数量 NUMERIC AS (库存), 件数 NUMERIC DEFAULT 0, 报警数 NUMERIC, 备注 TEXT, 图片前缀 TEXT, 图片, 产品图片, 产品图片地址 TEXT, 自定义1 TEXT, 自定义2 TEXT, 自定义3 TEXT, 自定义4 TEXT, 自定义5 TEXT, 自定义6 TEXT, 颜色 TEXT, 产地 TEXT, 品牌 TEXT, 供应商 TEXT, 期初数量 NUMERIC, 期初单价 NUMERIC, 时间 DATETIME, 过期时间 DATETIME, 保质期 TEXT, 保质期单位 TEXT, 过期提醒 TEXT);
@@ -160,6 +158,9 @@ CREATE TRIGGER 产品入库单_delete INSTEAD OF DELETE ON 产品入库单 BEGIN
 -- form asks for: 出库信息 outbound, 库存信息 inbound; the customer is 订单单位).
 CREATE VIEW 出货单主 AS SELECT ID, 编号 AS 单据编号, 单据日期, 单据日期 AS 发生日期, 项目名称 AS 名称, 客户或供应商 AS 客户名称, 合同编号, 仓管员, 进出人 AS 进出料人, 数量, 总额,
   CASE WHEN 状态 = 0 THEN '未付款' ELSE '已付款' END AS 付款状态, 备注 FROM 仓库单表 WHERE 用途 = 2;
+-- Inbound documents for profit analysis's purchase side (经手人 is the storekeeper its grid shows).
+CREATE VIEW 进货信息 AS SELECT ID, 编号, 编号 AS 单据编号, 单据日期, 单据日期 AS 发生日期, 项目名称, 项目名称 AS 名称, 客户或供应商 AS 客户名称, 合同编号, 仓管员, 仓管员 AS 经手人,
+  进出人 AS 进出料人, 数量, 总额, CASE WHEN 状态 = 0 THEN '未付款' ELSE '已付款' END AS 付款状态, 备注 FROM 仓库单表 WHERE 用途 = 1;
 CREATE VIEW SellOrder AS SELECT ID, 0 AS 合并订单, CASE WHEN 用途 = 2 THEN '出库信息' ELSE '库存信息' END AS 客户名称, 用途 AS 标识, 项目名称, 单据日期, 仓管员,
   客户或供应商 AS 订单单位, 进出人 AS 进出料人, 备注, 合同编号, 总额, 数量, 编号, NULL AS 上级 FROM 仓库单表;
 CREATE VIEW SellOrder客户信息 AS SELECT * FROM SellOrder;
@@ -201,7 +202,8 @@ CREATE VIEW 单位 AS SELECT ID, 分类名称 AS 名称 FROM 分类表 WHERE 类
 CREATE TRIGGER 单位_insert INSTEAD OF INSERT ON 单位 BEGIN INSERT INTO 分类表 (类型, 上级编号, 分类名称) VALUES ('产品单位', 0, NEW.名称); END;
 CREATE TRIGGER 单位_delete INSTEAD OF DELETE ON 单位 BEGIN DELETE FROM 分类表 WHERE ID = OLD.ID; END;
 
--- Custom fees: the add form writes 自定义默认费用, the list reads 自定义费用.
+-- Custom fees: the add form writes 自定义默认费用, the list reads 自定义费用; profit analysis reads the paid-out ones
+-- (出账(-)) as 自定义费用支出 and the received ones (入账(+)) as 自定义费用收取.
 CREATE VIEW 自定义默认费用 AS SELECT 自定义费用ID AS ID, 日期, 状态, 备注, 金额, 添加时间 FROM 自定义费用;
 CREATE TRIGGER 自定义默认费用_insert INSTEAD OF INSERT ON 自定义默认费用 BEGIN
   INSERT INTO 自定义费用 (日期, 状态, 备注, 金额, 添加时间) VALUES (NEW.日期, NEW.状态, NEW.备注, NEW.金额, NEW.添加时间);
@@ -209,6 +211,9 @@ END;
 CREATE TRIGGER 自定义默认费用_update INSTEAD OF UPDATE ON 自定义默认费用 BEGIN
   UPDATE 自定义费用 SET 日期 = NEW.日期, 状态 = NEW.状态, 备注 = NEW.备注, 金额 = NEW.金额, 添加时间 = NEW.添加时间 WHERE 自定义费用ID = OLD.ID;
 END;
+CREATE VIEW 自定义费用支出 AS SELECT 自定义费用ID AS ID, 自定义费用ID AS 自定义费用支出_ID, 自定义费用ID AS 自定义费用支出_自定义费用ID, 日期 AS 自定义费用支出_日期,
+  金额 AS 自定义费用支出_金额, 状态 AS 自定义费用支出_状态, 备注 AS 自定义费用支出_备注 FROM 自定义费用 WHERE 状态 = '出账(-)';
+CREATE VIEW 自定义费用收取 AS SELECT 自定义费用ID AS ID, 自定义费用ID, 日期 AS 发生日期, 金额 AS 收取金额, 状态 AS 付款状态, 备注 FROM 自定义费用 WHERE 状态 = '入账(+)';
 
 -- Stocktake corrections, read by 盘点详细 under another name.
 CREATE VIEW 盘点修正记录表 AS SELECT fuid AS ID, fu产品ID AS 商品id, fu时间 AS 修正日期, fu修正前库存 AS 修正前库存, fu库存 AS 修正库存, fu操作员 AS 修正人, 备注 FROM 产品_盘点_修正;
