@@ -75,6 +75,7 @@ Partial Public Class Form1
                 Dim 详细 As New Form2_出入库客户方式付加详细数据
                 详细.状态 = If(出入库类型 = 1, 1, If(出入库类型 = 2, 0, 2))
                 详细.sql语句 = 入库商品方式_查询语句
+                详细.模板路径 = 运行所在目录 & "/模板文件/入库单_商品方式01.doc"
                 详细.ShowDialog()
             End If
         Catch ex As Exception
