@@ -26,10 +26,10 @@ Public Class PrintingTests
     End Sub
 
     <Fact>
-    Public Sub 利润分析打印拿到出货收入列表的行()
-        执行("insert into 仓库单表 (编号,单据日期,客户或供应商,用途,数量,总额,状态) values (@a, date('now'), '打印客户', 2, 2, 88, 0)", "XS-P21")
+    Public Sub 利润分析打印拿到出货收入和进货支出列表的行()
+        执行("insert into 仓库单表 (编号,单据日期,客户或供应商,用途,数量,总额,状态) values (@a, date('now'), '打印客户', 2, 2, 88, 0), ('JH-P27', date('now'), '打印供应商', 1, 3, 45, 0)", "XS-P21")
         Try
-            Dim 行 As List(Of String) = Nothing
+            Dim 行 As List(Of String) = Nothing, 进货行 As List(Of String) = Nothing
             Using f As New Global.norrivan.Form_利润分析()
                 应答(Sub()
                        f.Show()
@@ -41,13 +41,16 @@ Public Class PrintingTests
                        Dim p As Global.norrivan.Form_利润分析打印 = TryCast(o, Global.norrivan.Form_利润分析打印)
                        If p Is Nothing Then Return False
                        行 = 预览行(p.AxGRDesigner1出货收入)
+                       进货行 = 预览行(p.AxGRDesigner1进货支出)
                        p.Close()
                        Return True
                    End Function)
             End Using
             Assert.Contains(行, Function(r) r.Contains("XS-P21") AndAlso r.Contains("打印客户"))
+            Assert.Contains(进货行, Function(r) r.Contains("JH-P27") AndAlso r.Contains("打印供应商"))
+            Assert.DoesNotContain(进货行, Function(r) r.Contains("XS-P21"))
         Finally
-            执行("delete from 仓库单表 where 编号 = @a", "XS-P21")
+            执行("delete from 仓库单表 where 编号 in (@a, 'JH-P27')", "XS-P21")
         End Try
     End Sub
 
@@ -312,6 +315,53 @@ Public Class PrintingTests
                 Assert.Contains(行, Function(r) r.Contains("RK-P21C垫圈"))
             End Using
         Finally
+            删单据(id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 导出窗体的模板编辑保存后再打开()
+        Dim id As Integer = 存单据("RK-P27")
+        Dim 模板 As String = Path.Combine(Application.StartupPath, "模板文件", "入库单_商品方式01.doc")
+        Dim 步 As Integer = 0
+        Dim 再打开 As List(Of String) = Nothing
+        Try
+            Using f As Global.norrivan.Form1 = 列表窗体(id)
+                f.CheckBox1出入库_同时导出详细数据.Checked = True
+                ' The export form's editor twice: a box added as the designer adds one, 保存模板; then opened again.
+                应答(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Button1入库Execl导出, {EventArgs.Empty}),
+                     Function(o)
+                         If o.GetType().FullName.Contains("DialogForm") OrElse o.GetType().FullName.Contains("MessageBox") OrElse TypeOf o Is Global.norrivan.Form2_提示窗口 Then o.Close() : Return True
+                         ' Buttons that open a window are clicked after the tick (the timer does not tick again inside its own tick).
+                         Dim 编辑 As Global.norrivan.Form2_报表设计编辑 = TryCast(o, Global.norrivan.Form2_报表设计编辑)
+                         If 编辑 IsNot Nothing AndAlso 步 = 1 Then
+                             步 = 2
+                             编辑.AxGRDesigner1.Report.ReportHeader("ReportHeader1").Controls.Add(grproLib.GRControlType.grctMemoBox).Text = "导出标题P27"
+                             编辑.BeginInvoke(Sub()
+                                                编辑.Button1保存模板.PerformClick()
+                                                编辑.Close()
+                                            End Sub)
+                             Return True
+                         ElseIf 编辑 IsNot Nothing AndAlso 步 = 3 Then
+                             再打开 = 编辑.AxGRDesigner1.Report.表头文字()
+                             编辑.Close()
+                             Return True
+                         End If
+                         Dim d As Global.norrivan.Form2_出入库客户方式付加详细数据 = TryCast(o, Global.norrivan.Form2_出入库客户方式付加详细数据)
+                         If d Is Nothing OrElse 步 <> 0 Then Return False
+                         步 = 1
+                         d.BeginInvoke(Sub()
+                                           d.Button1编辑设计模板.PerformClick()
+                                           步 = 3
+                                           d.Button1编辑设计模板.PerformClick()
+                                           d.Close()
+                                       End Sub)
+                         Return True
+                     End Function)
+            End Using
+            Assert.Contains("导出标题P27", 再打开)
+        Finally
+            File.Delete(模板)
             删单据(id)
         End Try
     End Sub

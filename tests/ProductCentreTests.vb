@@ -1,5 +1,5 @@
 ' Product centre 产品选择 (issue 18): products added through its add tab show in the list, a search and page 2;
-' edit, delete, zero stock, quick-add, Excel/csv and stock import, and the picker go through its own buttons.
+' edit, delete, zero stock, quick-add, Excel/csv and stock import, the picker and the exports go through its own buttons.
 Imports LxteF16QD7ZyjxAJge
 
 Public Class ProductCentreTests
@@ -169,28 +169,60 @@ Public Class ProductCentreTests
         Using f As 产品选择 = 打开中心()
             添加(f, 前缀 & "导出", "9500001", "12.5", "20", "30")
             f.Button1产品中心.PerformClick()
-            ' The save dialog gets the file name as the user types it.
-            Dim t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   Dim d As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().FullName.Contains("DialogForm"))
-                                   If d Is Nothing Then Return
-                                   t.Stop()
-                                   Dim 框 As Control = 子控件(d).First(Function(c) TypeOf c Is ComboBox AndAlso c.Visible AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)
-                                   框.Text = 文件
-                                   CType(d.AcceptButton, Button).PerformClick()
-                               End Sub
-            t.Start()
+            存到(文件)
             f.导出产品ToolStripMenuItem.PerformClick()
         End Using
-        Using fs As New FileStream(文件, FileMode.Open, FileAccess.Read)
-            Dim sh As NPOI.SS.UserModel.ISheet = NPOI.SS.UserModel.WorkbookFactory.Create(fs).GetSheetAt(0)
-            Dim 标题 As List(Of String) = sh.GetRow(0).Cells.Select(Function(c) c.ToString()).ToList()
-            Dim 行 As NPOI.SS.UserModel.IRow = sh.GetRow(1)
-            Assert.Equal({前缀 & "导出", "30", "9500001"}, {行.GetCell(标题.IndexOf("名称")).ToString(), 行.GetCell(标题.IndexOf("库存")).ToString(), 行.GetCell(标题.IndexOf("条码")).ToString()})
+        Dim 表 As List(Of String()) = 读表(文件)
+        Dim 标题 As List(Of String) = 表(0).ToList()
+        Assert.Equal({前缀 & "导出", "30", "9500001"}, {表(1)(标题.IndexOf("名称")), 表(1)(标题.IndexOf("库存")), 表(1)(标题.IndexOf("条码"))})
+    End Sub
+
+    <Fact>
+    Public Sub 导出所有产品信息写出每个商品及其单位分类规格名称()
+        执行("delete from 产品")
+        Dim 文件 As String = Path.Combine(Path.GetTempPath(), 前缀 & "全部.xls")
+        Using f As 产品选择 = 打开中心()
+            f.Button1添加新产品.PerformClick()
+            f.TextBox1_快速添加_规格名称.Text = 前缀 & "M6"
+            f.Button1添加规格.PerformClick()
+            f.TextBox1_快速添加_单位名称.Text = 前缀 & "盒"
+            f.Button1添加单位.PerformClick()
+            f.TextBox1_快速添加_类别名称.Text = 前缀 & "紧固件"
+            f.Button1添加类别.PerformClick()
+            添加(f, 前缀 & "螺母", "9600001", "1", "2", "40")
+            添加(f, 前缀 & "垫片", "9600002", "1", "2", "50")
+            存到(文件)
+            f.导出所有产品信息ToolStripMenuItem.PerformClick()
         End Using
+        Dim 表 As List(Of String()) = 读表(文件)
+        Assert.Equal({"名称", "编码", "助记码", "分类", "规格", "库存", "单位", "单价", "出库价", "条码", "报警数", "备注"}, 表(0))
+        Assert.Equal({前缀 & "螺母", 前缀 & "垫片"}, 表.Skip(1).Select(Function(r) r(0)))
+        Assert.Equal({前缀 & "紧固件", 前缀 & "M6", "40", 前缀 & "盒"}, 表(1).Skip(3).Take(4))
     End Sub
 
     ' ---- helpers ----
+
+    ' The next save dialog gets the file name as the user types it.
+    Private Sub 存到(文件 As String)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               Dim d As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().FullName.Contains("DialogForm"))
+                               If d Is Nothing Then Return
+                               t.Stop()
+                               Dim 框 As Control = 子控件(d).First(Function(c) TypeOf c Is ComboBox AndAlso c.Visible AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)
+                               框.Text = 文件
+                               CType(d.AcceptButton, Button).PerformClick()
+                           End Sub
+        t.Start()
+    End Sub
+
+    ' The rows of an exported workbook's first sheet, each cell as text.
+    Private Shared Function 读表(文件 As String) As List(Of String())
+        Using fs As New FileStream(文件, FileMode.Open, FileAccess.Read)
+            Dim sh As NPOI.SS.UserModel.ISheet = NPOI.SS.UserModel.WorkbookFactory.Create(fs).GetSheetAt(0)
+            Return Enumerable.Range(0, sh.LastRowNum + 1).Select(Function(i) sh.GetRow(i).Cells.Select(Function(c) c.ToString()).ToArray()).ToList()
+        End Using
+    End Function
 
     Private Shared Function 子控件(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(子控件(k)))
