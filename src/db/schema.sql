@@ -202,8 +202,7 @@ CREATE VIEW 单位 AS SELECT ID, 分类名称 AS 名称 FROM 分类表 WHERE 类
 CREATE TRIGGER 单位_insert INSTEAD OF INSERT ON 单位 BEGIN INSERT INTO 分类表 (类型, 上级编号, 分类名称) VALUES ('产品单位', 0, NEW.名称); END;
 CREATE TRIGGER 单位_delete INSTEAD OF DELETE ON 单位 BEGIN DELETE FROM 分类表 WHERE ID = OLD.ID; END;
 
--- Custom fees: the add form writes 自定义默认费用, the list reads 自定义费用; profit analysis reads the paid-out ones
--- (出账(-)) as 自定义费用支出 and the received ones (入账(+)) as 自定义费用收取.
+-- Custom fees: the add form writes 自定义默认费用, the list reads 自定义费用.
 CREATE VIEW 自定义默认费用 AS SELECT 自定义费用ID AS ID, 日期, 状态, 备注, 金额, 添加时间 FROM 自定义费用;
 CREATE TRIGGER 自定义默认费用_insert INSTEAD OF INSERT ON 自定义默认费用 BEGIN
   INSERT INTO 自定义费用 (日期, 状态, 备注, 金额, 添加时间) VALUES (NEW.日期, NEW.状态, NEW.备注, NEW.金额, NEW.添加时间);
@@ -211,6 +210,7 @@ END;
 CREATE TRIGGER 自定义默认费用_update INSTEAD OF UPDATE ON 自定义默认费用 BEGIN
   UPDATE 自定义费用 SET 日期 = NEW.日期, 状态 = NEW.状态, 备注 = NEW.备注, 金额 = NEW.金额, 添加时间 = NEW.添加时间 WHERE 自定义费用ID = OLD.ID;
 END;
+-- Profit analysis reads the paid-out fees (出账(-)) as 自定义费用支出 and the received ones (入账(+)) as 自定义费用收取.
 CREATE VIEW 自定义费用支出 AS SELECT 自定义费用ID AS ID, 自定义费用ID AS 自定义费用支出_ID, 自定义费用ID AS 自定义费用支出_自定义费用ID, 日期 AS 自定义费用支出_日期,
   金额 AS 自定义费用支出_金额, 状态 AS 自定义费用支出_状态, 备注 AS 自定义费用支出_备注 FROM 自定义费用 WHERE 状态 = '出账(-)';
 CREATE VIEW 自定义费用收取 AS SELECT 自定义费用ID AS ID, 自定义费用ID, 日期 AS 发生日期, 金额 AS 收取金额, 状态 AS 付款状态, 备注 FROM 自定义费用 WHERE 状态 = '入账(+)';
