@@ -39,7 +39,7 @@ Partial Public Class Form1
 
             Dim 商品搜索文件名框 As String = "file_地区hh and  file_类型coad like '%" + File_类型coad + "%' "
             If usertype = "是" Then 商品搜索文件名框 = "1=1"
-            If sqlstr.Trim <> "" And sqlstr.Trim <> "\\\" Then 商品搜索文件名框 = "" '全部选择搜索时，鼠标移上去图片要显示
+            If sqlstr.Trim <> "" And sqlstr.Trim <> "\\\" Then 商品搜索文件名框 = "1=1" '全部选择搜索时，鼠标移上去图片要显示
 
             If ComboBox1出入库分类商品方式.Text = "" And (TextBox1入库商品方式搜索条件.Text.Trim = "" Or TextBox1入库商品方式搜索条件.Text.Trim = "请输入查询条件") And DateTimePicker1入库商品方式搜索日期1.Checked = False And DateTimePicker1入库商品方式搜索日期2.Checked = False Then 商品搜索文件名框 = "file_地区hh and  file_类型coad like '%" + File_类型coad + "%' "
             If sqlstr.Contains("datead >='2010-02-28'") Then

@@ -51,7 +51,7 @@ Try
             End If
 
             If sqlstr.Trim() <> "" And sqlstr.Trim() <> "全部" Then
-                销售方式 = ""
+                销售方式 = "入库信息"
             End If
 
             If ComboBox付款状态.Text = "未付款" Then

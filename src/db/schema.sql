@@ -135,13 +135,17 @@ CREATE VIEW 入库信息 AS SELECT ID AS 入库ID, 用途 AS 入库标识, 编�
   CASE WHEN 状态 = 0 THEN 总额 ELSE 0 END AS 末付额, 0 AS 开始抵消额, NULL AS 付款期限, 状态, 备注 FROM 仓库单表;
 CREATE VIEW 客户名称 AS SELECT * FROM 入库信息;
 CREATE VIEW 供应商名称 AS SELECT * FROM 入库信息;
--- Form1's by-product list: document lines, file_地区hh true for inbound ones.
+-- Form1's by-product list: document lines, file_地区hh true for inbound ones. Its search reads 入库批次 … 备注 (the line's),
+-- its date filters 单据日期; the document list hands on its own filter (客户名称 … 末付额 as 入库信息 has them).
 CREATE VIEW file_入库单 AS SELECT s.ID, s.仓库单ID, s.商品ID, h.用途, h.用途 = 1 AS file_地区hh, '' AS file_类型coad, s.数量 AS file_storen, h.仓管员 AS file_makeperson,
   h.单据日期 AS file_indate, h.单据日期 AS datead, p.类别 AS file_goodsclass, s.商品名称 AS file_goodstype, s.规格1 AS file_spgg, s.编号 AS file_code, p.单位 AS file_jldw,
   s.数量 AS file_amount, s.价格 AS file_PurchasePrice, s.数量 * s.价格 AS file_PurchaseSum, s.位置 AS file_storefloor, s.件数 AS file_PackingAmount, p.出库价 AS file_SalePrice,
   s.数量 * p.出库价 AS file_SaleSum, s.生产日期 AS file_Productdate, s.有效日期 AS file_Periodvalidity, s.备注1 AS file_goodsbz, h.客户或供应商 AS file_SupplierName,
   NULL AS file_Kh_Tel, NULL AS file_Kh_Email, NULL AS file_khkh_code, NULL AS file_ActualWeight, 0 AS file_ActualL, NULL AS file_ActualW, NULL AS file_ActualHe,
-  NULL AS file_ysfs, NULL AS file_kdipzhm, p.产品图片 AS image
+  NULL AS file_ysfs, NULL AS file_kdipzhm, p.产品图片 AS image,
+  s.合同编号 AS 入库批次, s.商品名称, s.编号 AS 商品编号, s.规格1 AS 规格, p.产地, s.备注1 AS 备注, h.单据日期, h.客户或供应商 AS 客户名称,
+  (SELECT g.id FROM 供应商 g WHERE g.名称 = h.客户或供应商) AS 客户编号, h.进出人 AS 发货人, h.编号 AS 单号, h.仓管员 AS 验收人, h.状态, h.总额 AS 合计金额,
+  CASE WHEN h.状态 = 0 THEN h.总额 ELSE 0 END AS 末付额
   FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID LEFT JOIN 产品 p ON p.id = s.商品ID;
 -- A product's movements (商品详细历史记录): its document lines.
 CREATE VIEW 产品_记录 AS SELECT s.ID, s.商品ID, s.仓库单ID AS 订单表单ID, s.商品名称, CASE WHEN h.用途 = 1 THEN s.数量 ELSE 0 END AS 入库,
