@@ -29,6 +29,7 @@ Partial Class 选择供应商
         Me.DataGridView1 = New System.Windows.Forms.DataGridView
         Me.Column1供应商名称 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column1供应商id = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Column1汇总 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ComboBox1分类 = New System.Windows.Forms.ComboBox
         Me.TextBox1供应商名称 = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
@@ -97,7 +98,7 @@ Partial Class 选择供应商
         Me.DataGridView1.AllowUserToResizeRows = False
         Me.DataGridView1.BackgroundColor = System.Drawing.Color.White
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1供应商名称, Me.Column1供应商id})
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1供应商名称, Me.Column1供应商id, Me.Column1汇总})
         Me.DataGridView1.Location = New System.Drawing.Point(3, 3)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.ReadOnly = True
@@ -120,6 +121,13 @@ Partial Class 选择供应商
         Me.Column1供应商id.Name = "Column1供应商id"
         Me.Column1供应商id.ReadOnly = True
         Me.Column1供应商id.Visible = False
+        '
+        'Column1汇总
+        '
+        Me.Column1汇总.HeaderText = "汇总"
+        Me.Column1汇总.Name = "汇总"
+        Me.Column1汇总.ReadOnly = True
+        Me.Column1汇总.Visible = False
         '
         'ComboBox1分类
         '
@@ -177,6 +185,7 @@ Partial Class 选择供应商
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents Column1供应商名称 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column1供应商id As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1汇总 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Button1确定 As System.Windows.Forms.Button
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Button1关闭窗口 As System.Windows.Forms.Button
