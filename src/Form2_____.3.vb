@@ -1,11 +1,6 @@
 Imports System.Runtime.InteropServices
 
 Public Class Form2_提示窗口
-    <DllImport("User32.dll")> _
-    Private Shared Function AnimateWindow(ByVal p0 As IntPtr, ByVal p1 As Integer, ByVal p2 As Integer) As Boolean
-
-    End Function
-
     ''' <summary>
     ''' The first tick closes the notice, ending the caller's ShowDialog.
     ''' </summary>
@@ -22,8 +17,7 @@ Public Class Form2_提示窗口
             Dim arr() As String = s.Split(",")
 
             Dim strL As String = "500"
-            AnimateWindow(Handle, 500, strL)
-            ' 500 ms, the same time passed to AnimateWindow above.
+            ' The notice closes itself after 500 ms.
             Timer1.Interval = 500
             Timer1.Enabled = True
         Catch ex As Exception

@@ -1,5 +1,4 @@
 Public Class Form2_即将过期商品
-    Private Declare Function AnimateWindow Lib "User32.dll" (ByVal p0 As IntPtr, ByVal p1 As Integer, ByVal p2 As Integer) As Boolean
 
     Private Sub Form2_即将过期商品_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -14,7 +13,6 @@ Public Class Form2_即将过期商品
             Dim l As Integer = Screen.PrimaryScreen.WorkingArea.Right - Me.Width
             Dim hh As Integer = Screen.PrimaryScreen.WorkingArea.Bottom - Me.Height
             Me.Location = New Point(l, hh)
-            AnimateWindow(Me.Handle, 500, CInt(dd1))
         Catch ex As Exception
         End Try
     End Sub
