@@ -1,6 +1,7 @@
 ' 入库单 and Form1's document lists (issue 19): a document typed into 入库单 is saved with its lines and moves the
 ' stock in or out; Form1's 进出汇总 lists it by document and by product; a listed document opens and is deleted from
 ' the list's context menu; the product picker, the name type-ahead and the keyword batch reach their next step.
+' Issue 28: the list's filters narrow it, and an outbound document's customer comes from the picker.
 Imports LxteF16QD7ZyjxAJge
 
 Public Class DocumentJobsTests
@@ -81,19 +82,79 @@ Public Class DocumentJobsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub 进出汇总关键字只列出该单位的单据_本月列出本月单据()
+        Dim a As String = 新商品("槽钢", 10), b As String = 新商品("石灰", 10)
+        保存(1, "甲厂" & 标记, {a}, {2}, {5})
+        保存(1, "乙厂" & 标记, {b}, {3}, {6})
+        保存(2, "丙店" & 标记, {a}, {1}, {8})
+        Dim f As Form1 = 主窗口()
+        Try
+            应答(Sub() f.ToolStripButton1进出汇总.PerformClick())
+            f.TextBox1入库_查询条件.Text = "甲厂" & 标记
+            应答(Sub() f.Button1入库_开始查询.PerformClick())
+            Assert.Equal({"甲厂" & 标记}, 列出的单位(f))
+            应答(Sub() f.Button入库_本月.PerformClick())
+            Assert.Empty({"甲厂", "乙厂", "丙店"}.Select(Function(x) x & 标记).Except(列出的单位(f)))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 按商品搜索找到该商品的行和合计()
+        Dim a As String = 新商品("圆钢", 10), b As String = 新商品("砂石", 10)
+        保存(1, "丁厂" & 标记, {a, b}, {4, 7}, {2.5, 3})
+        Dim f As Form1 = 主窗口()
+        Try
+            应答(Sub() f.ToolStripButton1进出汇总.PerformClick())
+            ' The button is clicked with its tab left hidden: shown, the by-product list repaints without end here.
+            f.TextBox1入库商品方式搜索条件.Text = "砂石" & 标记
+            应答(Sub() 点击(f.Button1入库商品方式开始搜索))
+            等到(Function() f.DataGridView1入库商品列表.Rows.Count = 1 AndAlso Convert.ToString(f.DataGridView1入库商品列表.Rows(0).Cells("产品品名").Value) = "砂石" & 标记)
+            Assert.Equal("7", Convert.ToString(f.DataGridView1入库商品列表_合计.Rows(0).Cells("file_storen").Value))
+            Assert.Equal(21.0, CDbl(f.DataGridView1入库商品列表_合计.Rows(0).Cells("file_PurchaseSum").Value))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 出库单点客户框从选择窗选客户并随单保存()
+        执行("insert into 分类表 (类型, 分类名称) values ('客户分类', @a)", "零售" & 标记)
+        执行("insert into 供应商 (名称, 标记, 供应商分类) select @a, 1, ID from 分类表 where 分类名称 = @b", "戊店" & 标记, "零售" & 标记)
+        保存(2, "戊店" & 标记, {新商品("铁丝", 10)}, {1}, {4}, True)
+        Assert.Equal("2", 查询("select 用途 from 仓库单表 where 客户或供应商 = @a", "戊店" & 标记))
+    End Sub
+
     ' ---- helpers ----
 
+    Private Function 列出的单位(f As Form1) As String()
+        Return f.DataGridView1入库.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells("入库日期列").Value)).Where(Function(x) x.EndsWith(标记)).ToArray()
+    End Function
+
     Private 批量关键字 As String = ""
+    Private 选择单位 As String = ""
 
     Private Function 新商品(名称 As String, 库存 As Integer) As String
         执行("insert into 产品 (商品名称, 编码, 规格, 单位, 单价, 出库价, 库存) values (@a, @b, '1', '个', 1, 1, @c)", 名称 & 标记, "T" & 标记, CStr(库存))
         Return 查询("select id from 产品 where 商品名称 = @a", 名称 & 标记)
     End Function
 
-    ' Opens 入库单 as Form1's 新增 does and types the lines and totals into it, then 保存并关闭.
-    Private Sub 保存(状态 As Integer, 单位 As String, 商品() As String, 数量() As Double, 价格() As Double)
+    ' Opens 入库单 as Form1's 新增 does and types the lines and totals into it, then 保存并关闭; with 选 the unit is
+    ' picked in the window a click on its box opens.
+    Private Sub 保存(状态 As Integer, 单位 As String, 商品() As String, 数量() As Double, 价格() As Double, Optional 选 As Boolean = False)
         Using d As Global.norrivan.入库单 = 打开(状态)
-            d.TextBox1供应商.Text = 单位
+            If 选 Then
+                选择单位 = 单位
+                ' The picked name also opens the name type-ahead list, closed with its close picture (shown, it repaints without end here).
+                应答(Sub()
+                       点击(d.TextBox1供应商)
+                       点击(d.PictureBox3)
+                   End Sub)
+            Else
+                d.TextBox1供应商.Text = 单位
+            End If
             For i As Integer = 0 To 商品.Length - 1
                 Dim r As DataGridViewRow = d.DataGridView1.Rows(d.DataGridView1.Rows.Add())
                 r.Cells("商品名称").Value = 查询("select 名称 from 商品表 where ID = @a", 商品(i))
@@ -105,6 +166,10 @@ Public Class DocumentJobsTests
             d.TextBox1总额.Text = CStr(Enumerable.Range(0, 数量.Length).Sum(Function(i) 数量(i) * 价格(i)))
             应答(Sub() d.Button1保存关闭.PerformClick())
         End Using
+    End Sub
+
+    Private Sub 点击(c As Control)
+        c.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
     Private Function 打开(状态 As Integer) As Global.norrivan.入库单
@@ -121,7 +186,8 @@ Public Class DocumentJobsTests
     End Function
 
     ' Runs the action while a timer answers what it opens: the login is logged in, the keyword batch is
-    ' started with 批量关键字, message boxes get Yes, and every other new form is noted and closed.
+    ' started with 批量关键字, 选择单位 is double-clicked in the unit picker, message boxes get Yes, and every
+    ' other new form is noted and closed.
     Private Sub 应答(动作 As Action)
         Dim t As New Timer With {.Interval = 150}
         AddHandler t.Tick, Sub()
@@ -131,6 +197,10 @@ Public Class DocumentJobsTests
                                    ElseIf TypeOf o Is Global.norrivan.Form_出入库单_批量导入产品 Then
                                        Dim b As Global.norrivan.Form_出入库单_批量导入产品 = CType(o, Global.norrivan.Form_出入库单_批量导入产品)
                                        If b.TextBox1.Text = "" Then b.TextBox1.Text = 批量关键字 : b.Button1开始导入.PerformClick()
+                                   ElseIf TypeOf o Is Global.norrivan.选择供应商 AndAlso o.Visible Then
+                                       Dim g As DataGridView = CType(o, Global.norrivan.选择供应商).DataGridView1
+                                       Dim r As DataGridViewRow = g.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(x) Convert.ToString(x.Cells("Column1供应商名称").Value) = 选择单位)
+                                       If r IsNot Nothing Then g.CurrentCell = r.Cells("Column1供应商名称") : g.GetType().GetMethod("OnCellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, New Object() {New DataGridViewCellEventArgs(0, r.Index)})
                                    ElseIf o.GetType().FullName.Contains("MessageBox") Then
                                        ' Answered on the box's own thread (the keyword batch shows one from its worker).
                                        If o.IsHandleCreated Then o.BeginInvoke(Sub()
