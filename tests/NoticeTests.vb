@@ -1,5 +1,5 @@
 ' Issue 28: a notice (Form2_提示窗口) closes itself, so 公司资料's save comes back with nobody closing it.
-Public Class Issue28Tests
+Public Class NoticeTests
 
     <Fact>
     Public Sub 公司资料保存后提示自行关闭()

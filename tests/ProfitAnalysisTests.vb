@@ -1,6 +1,6 @@
 ' Profit analysis, purchase side (issue 27): inbound documents saved through 入库单 are listed under 进货支出 with
 ' their total, and a paid-out fee added through the fee form under 自费支出 with its total; a received fee is not.
-Public Class Issue27Tests
+Public Class ProfitAnalysisTests
 
     Private ReadOnly 标记 As String = Guid.NewGuid().ToString("N").Substring(0, 6)
 
