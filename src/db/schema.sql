@@ -140,10 +140,9 @@ CREATE VIEW file_入库单 AS SELECT s.ID, s.仓库单ID, s.商品ID, h.用途, 
   s.数量 * p.出库价 AS file_SaleSum, s.生产日期 AS file_Productdate, s.有效日期 AS file_Periodvalidity, s.备注1 AS file_goodsbz, h.客户或供应商 AS file_SupplierName,
   NULL AS file_Kh_Tel, NULL AS file_Kh_Email, NULL AS file_khkh_code, NULL AS file_ActualWeight, 0 AS file_ActualL, NULL AS file_ActualW, NULL AS file_ActualHe,
   NULL AS file_ysfs, NULL AS file_kdipzhm, p.产品图片 AS image,
-  s.合同编号 AS 入库批次, s.商品名称, s.编号 AS 商品编号, s.规格1 AS 规格, p.产地, s.备注1 AS 备注, h.单据日期, h.客户或供应商 AS 客户名称,
-  (SELECT g.id FROM 供应商 g WHERE g.名称 = h.客户或供应商) AS 客户编号, h.进出人 AS 发货人, h.编号 AS 单号, h.仓管员 AS 验收人, h.状态, h.总额 AS 合计金额,
-  CASE WHEN h.状态 = 0 THEN h.总额 ELSE 0 END AS 末付额
-  FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID LEFT JOIN 产品 p ON p.id = s.商品ID;
+  s.合同编号 AS 入库批次, s.商品名称, s.编号 AS 商品编号, s.规格1 AS 规格, p.产地, s.备注1 AS 备注,
+  d.单据日期, d.客户名称, d.客户编号, d.发货人, d.单号, d.验收人, d.状态, d.合计金额, d.末付额
+  FROM 仓库单子表 s JOIN 仓库单表 h ON h.ID = s.仓库单ID JOIN 入库信息 d ON d.入库ID = s.仓库单ID LEFT JOIN 产品 p ON p.id = s.商品ID;
 -- A product's movements (商品详细历史记录): its document lines.
 CREATE VIEW 产品_记录 AS SELECT s.ID, s.商品ID, s.仓库单ID AS 订单表单ID, s.商品名称, CASE WHEN h.用途 = 1 THEN s.数量 ELSE 0 END AS 入库,
   CASE WHEN h.用途 = 2 THEN s.数量 ELSE 0 END AS 出库, h.单据日期 AS 时间, s.规格1 AS 规格, (SELECT 分类名称 FROM 分类表 WHERE ID = p.单位) AS 单位, s.价格 AS 单价, s.数量 * s.价格 AS 金额, NULL AS 库存结余,
