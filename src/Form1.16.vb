@@ -41,9 +41,9 @@ Partial Public Class Form1
 
             Dim inventoryMeterCount As Integer = 0 '数据库盘点库存表行数
             Dim nPageSize As Integer = TextBox1盘点_每页商品数.Text.Trim
-            ' sqlstr 是 库存物品 的查询（sql查询语句_盘点），为空时列出全部商品
+            ' sqlstr 是查询（select，sql查询语句_盘点 对 库存物品 的查询），为空时列出全部商品
             ' 或分类下拉框选中分类时的条件（位置排序 = 分类 ID）
-            If sqlstr <> "" Then sqlstr = If(sqlstr.Contains("库存物品"), " where id in (select 商品id from (" & sqlstr & "))", " where " & sqlstr) Else sqlstr = " where 1=1"
+            If sqlstr <> "" Then sqlstr = If(sqlstr.TrimStart().StartsWith("select", StringComparison.OrdinalIgnoreCase), " where id in (select 商品id from (" & sqlstr & "))", " where " & sqlstr) Else sqlstr = " where 1=1"
             Dim inventoryTableSource As DataTable = SqlMgr.GetDataTable("select  id  from " & m1_strTableName & sqlstr & " ")
             inventoryPageCount = inventoryTableSource.Rows.Count \ nPageSize
             If inventoryPageCount = 0 Then inventoryPageCount = 1
