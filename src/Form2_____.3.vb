@@ -1,5 +1,3 @@
-Imports System.Runtime.InteropServices
-
 Public Class Form2_提示窗口
     ''' <summary>
     ''' The first tick closes the notice, ending the caller's ShowDialog.
@@ -16,7 +14,6 @@ Public Class Form2_提示窗口
             Dim num As Integer = temp.Next(10)
             Dim arr() As String = s.Split(",")
 
-            Dim strL As String = "500"
             ' The notice closes itself after 500 ms.
             Timer1.Interval = 500
             Timer1.Enabled = True

@@ -2,12 +2,6 @@ Public Class Form2_即将过期商品
 
     Private Sub Form2_即将过期商品_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim dz As String = "AVS_BLEND,AVS_CENTER_BLEND,AVS_CENTER_VER_POS,AVS_CENTER_VER_NEG,AVS_CENTER_HOR_POS,AVS_CENTER_HOR_NEG,AVS_VER_POS,AVS_VER_NEG,AVS_HOR_POS,AVS_HOR_NEG"
-            Dim rm As New Random
-            ' Next(10) returns 0 to 9, one index per name in the list above, so adding or removing
-            ' a name means changing this bound.
-            Dim xh As Integer = rm.Next(10)
-            Dim dd1 As String = dz.Split(",")(xh)
             ' Anchor to the working area, not the full screen, so the taskbar never covers the
             ' pop-up.
             Dim l As Integer = Screen.PrimaryScreen.WorkingArea.Right - Me.Width
