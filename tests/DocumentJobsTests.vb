@@ -2,6 +2,7 @@
 ' stock in or out; Form1's 进出汇总 lists it by document and by product; a listed document opens and is deleted from
 ' the list's context menu; the product picker, the name type-ahead and the keyword batch reach their next step.
 ' Issue 28: the list's filters narrow it, and an outbound document's customer comes from the picker.
+' Issue 27: profit analysis lists the saved inbound documents under 进货支出 and a paid-out fee under 自费支出, with totals.
 Imports LxteF16QD7ZyjxAJge
 
 Public Class DocumentJobsTests
@@ -144,6 +145,38 @@ Public Class DocumentJobsTests
         执行("insert into 供应商 (名称, 标记, 供应商分类) select @a, 1, ID from 分类表 where 分类名称 = @b", "戊店" & 标记, "零售" & 标记)
         保存(2, "戊店" & 标记, {新商品("铁丝", 10)}, {1}, {4}, True)
         Assert.Equal("2", 查询("select 用途 from 仓库单表 where 客户或供应商 = @a", "戊店" & 标记))
+    End Sub
+
+    <Fact>
+    Public Sub 利润分析列出进货单据和自费支出及其合计()
+        Dim 商品 As String = 新商品("利润", 50)
+        保存(1, "进一" & 标记, {商品}, {5}, {12.5})
+        保存(1, "进二" & 标记, {商品}, {3}, {30})
+        保存(2, "出一" & 标记, {商品}, {2}, {15})
+        Try
+            应答(Sub()
+                   Using a As New Global.norrivan.Form_自定义费用_添加()
+                       a.Show()
+                       a.TextBox1金额.Text = "100" : a.TextBox1备注.Text = "房租" & 标记 : a.Button1.PerformClick()
+                       a.ComboBox1状态.SelectedIndex = 1
+                       a.TextBox1金额.Text = "60" : a.TextBox1备注.Text = "服务费" & 标记 : a.Button1.PerformClick()
+                   End Using
+               End Sub)
+            Using p As New Global.norrivan.Form_利润分析()
+                应答(Sub() p.Show())
+                Dim 进货 As List(Of DataGridViewRow) = p.DataGridView1进货支出.Rows.Cast(Of DataGridViewRow)().ToList()
+                Assert.Equal({"进一" & 标记, "进二" & 标记}, 进货.Select(Function(r) Convert.ToString(r.Cells("Column1进货_客户名称").Value)).Where(Function(s) s.EndsWith(标记)).OrderBy(Function(s) s))
+                Dim 合计 As DataGridViewRow = 进货.Single(Function(r) Convert.ToString(r.Cells("Column1进货_单据日期").Value).StartsWith("合"))
+                Assert.Equal(Convert.ToDouble(查询("select sum(总额) from 仓库单表 where 用途 = 1 and date(单据日期) = date('now', 'localtime')")), Convert.ToDouble(合计.Cells("Column1进货_数量").Value), 2)
+
+                Dim 费用 As List(Of DataGridViewRow) = p.DataGridView1自定义费用支出.Rows.Cast(Of DataGridViewRow)().ToList()
+                Assert.Equal({"房租" & 标记}, 费用.Select(Function(r) Convert.ToString(r.Cells("Column1自定义费用支出_备注").Value)).Where(Function(s) s.EndsWith(标记)))
+                Dim 费用合计 As DataGridViewRow = 费用.Single(Function(r) Convert.ToString(r.Cells("Column1自定义费用支出_日期").Value).StartsWith("合"))
+                Assert.Equal(Convert.ToDouble(查询("select sum(金额) from 自定义费用 where 状态 = '出账(-)'")), Convert.ToDouble(费用合计.Cells("Column1自定义费用支出_金额").Value), 2)
+            End Using
+        Finally
+            执行("delete from 自定义费用 where 备注 like @a", "%" & 标记)
+        End Try
     End Sub
 
     ' ---- helpers ----

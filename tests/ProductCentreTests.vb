@@ -83,12 +83,7 @@ Public Class ProductCentreTests
     Public Sub 快速添加的规格单位类别出现在下拉框()
         Using f As 产品选择 = 打开中心()
             f.Button1添加新产品.PerformClick()
-            f.TextBox1_快速添加_规格名称.Text = 前缀 & "M8"
-            f.Button1添加规格.PerformClick()
-            f.TextBox1_快速添加_单位名称.Text = 前缀 & "箱"
-            f.Button1添加单位.PerformClick()
-            f.TextBox1_快速添加_类别名称.Text = 前缀 & "五金"
-            f.Button1添加类别.PerformClick()
+            快速添加(f, 前缀 & "M8", 前缀 & "箱", 前缀 & "五金")
             Assert.Equal({前缀 & "M8", 前缀 & "箱", 前缀 & "五金"}, {f.ComboBox1规格.Text, f.ComboBox1单位.Text, f.ComboBox1类别.Text})
             Assert.Contains(前缀 & "M8", f.ComboBox1规格.Items.Cast(Of Object).Select(Function(o) o.ToString))
         End Using
@@ -99,10 +94,7 @@ Public Class ProductCentreTests
         执行("delete from 产品")
         Using f As 产品选择 = 打开中心()
             f.Button1添加新产品.PerformClick()
-            f.TextBox1_快速添加_规格名称.Text = 前缀 & "M8"
-            f.Button1添加规格.PerformClick()
-            f.TextBox1_快速添加_单位名称.Text = 前缀 & "把"
-            f.Button1添加单位.PerformClick()
+            快速添加(f, 前缀 & "M8", 前缀 & "把")
             添加(f, 前缀 & "一", "9600001", "1", "2", "3")
             f.Button1添加新产品.PerformClick()
             Assert.Equal("000002", f.TextBox1编码.Text)
@@ -201,12 +193,7 @@ Public Class ProductCentreTests
         Dim 文件 As String = Path.Combine(Path.GetTempPath(), 前缀 & "全部.xls")
         Using f As 产品选择 = 打开中心()
             f.Button1添加新产品.PerformClick()
-            f.TextBox1_快速添加_规格名称.Text = 前缀 & "M6"
-            f.Button1添加规格.PerformClick()
-            f.TextBox1_快速添加_单位名称.Text = 前缀 & "盒"
-            f.Button1添加单位.PerformClick()
-            f.TextBox1_快速添加_类别名称.Text = 前缀 & "紧固件"
-            f.Button1添加类别.PerformClick()
+            快速添加(f, 前缀 & "M6", 前缀 & "盒", 前缀 & "紧固件")
             添加(f, 前缀 & "螺母", "9600001", "1", "2", "40")
             添加(f, 前缀 & "垫片", "9600002", "1", "2", "50")
             存到(文件)
@@ -252,6 +239,17 @@ Public Class ProductCentreTests
     End Sub
 
     ' ---- helpers ----
+
+    ' Types a spec, a unit and, where given, a category into the add tab's quick-add boxes and adds each.
+    Private Shared Sub 快速添加(f As 产品选择, 规格 As String, 单位 As String, Optional 类别 As String = Nothing)
+        f.TextBox1_快速添加_规格名称.Text = 规格
+        f.Button1添加规格.PerformClick()
+        f.TextBox1_快速添加_单位名称.Text = 单位
+        f.Button1添加单位.PerformClick()
+        If 类别 Is Nothing Then Return
+        f.TextBox1_快速添加_类别名称.Text = 类别
+        f.Button1添加类别.PerformClick()
+    End Sub
 
     ' The next save dialog gets the file name as the user types it.
     Private Sub 存到(文件 As String)
