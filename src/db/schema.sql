@@ -76,8 +76,8 @@ CREATE TRIGGER 商品表_update INSTEAD OF UPDATE ON 商品表 BEGIN
     自定义1 = NEW.自定义1, 自定义2 = NEW.自定义2, 自定义3 = NEW.自定义3, 自定义4 = NEW.自定义4, 自定义5 = NEW.自定义5, 自定义6 = NEW.自定义6 WHERE id = OLD.ID;
 END;
 CREATE TRIGGER 商品表_delete INSTEAD OF DELETE ON 商品表 BEGIN DELETE FROM 产品 WHERE id = OLD.ID; END;
--- 生成编码 (src/____.6.vb) takes the highest product code as a number.
-CREATE VIEW [0产品中心201812345] AS SELECT CAST(编码 AS INTEGER) AS 编号 FROM 产品;
+-- 生成编码 (src/____.6.vb) takes the highest product code as a number; products without a code have none to give.
+CREATE VIEW [0产品中心201812345] AS SELECT CAST(编码 AS INTEGER) AS 编号 FROM 产品 WHERE 编码 <> '';
 CREATE VIEW 产品中心 AS SELECT id AS ID, 商品名称 AS 名称, 编码, 规格, 单位, 库存 FROM 产品;
 CREATE TRIGGER 产品中心_delete INSTEAD OF DELETE ON 产品中心 BEGIN DELETE FROM 产品 WHERE id = OLD.ID; END;
 CREATE VIEW 产品表_import AS SELECT id AS ID, 商品名称 AS 名称, 编码, 条码, 助记码, 规格, 单位, 类别, 单价, 出库价, 库存, 备注, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5, 自定义6 FROM 产品;
