@@ -92,6 +92,8 @@ Public Class ProductCentreTests
     <Fact>
     Public Sub 添加的商品列出规格单位名称_第二个商品编码接着第一个()
         执行("delete from 产品")
+        ' A product without a code (as a statement or an import leaves one) gives no code to go on from.
+        执行("insert into 产品 (商品名称) values (@a)", 前缀 & "无编码")
         Using f As 产品选择 = 打开中心()
             f.Button1添加新产品.PerformClick()
             快速添加(f, 前缀 & "M8", 前缀 & "把")
