@@ -150,10 +150,10 @@ Public Class DocumentJobsTests
     <Fact>
     Public Sub 利润分析列出进货单据和自费支出及其合计()
         Dim 商品 As String = 新商品("利润", 50)
-        保存(1, "进一" & 标记, {商品}, {5}, {12.5})
-        保存(1, "进二" & 标记, {商品}, {3}, {30})
-        保存(2, "出一" & 标记, {商品}, {2}, {15})
         Try
+            保存(1, "进一" & 标记, {商品}, {5}, {12.5})
+            保存(1, "进二" & 标记, {商品}, {3}, {30})
+            保存(2, "出一" & 标记, {商品}, {2}, {15})
             应答(Sub()
                    Using a As New Global.norrivan.Form_自定义费用_添加()
                        a.Show()
@@ -175,7 +175,10 @@ Public Class DocumentJobsTests
                 Assert.Equal(Convert.ToDouble(查询("select sum(金额) from 自定义费用 where 状态 = '出账(-)'")), Convert.ToDouble(费用合计.Cells("Column1自定义费用支出_金额").Value), 2)
             End Using
         Finally
+            执行("delete from 仓库单子表 where 商品ID = @a", 商品)
+            执行("delete from 仓库单表 where 客户或供应商 like @a", "%" & 标记)
             执行("delete from 自定义费用 where 备注 like @a", "%" & 标记)
+            执行("delete from 产品 where id = @a", 商品)
         End Try
     End Sub
 
