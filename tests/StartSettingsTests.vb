@@ -157,7 +157,8 @@ Public Class StartSettingsTests
                 查询(库, "delete from 供应商 where 名称 = '" & 名称 & "'")
                 f.TabControl1.SelectedTab = f.TabPage2恢复
                 f.TextBox1恢复U盘目录.Text = 备份
-                f.Button1开始恢复.PerformClick()
+                ' Clicked as the user clicks it: PerformClick does nothing while the newly selected tab is not yet shown.
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Button1开始恢复, {EventArgs.Empty})
                 等到(Function() f.Button1开始恢复.Enabled)
                 Assert.Equal("1", 查询(库, 计数))
             End Using
