@@ -67,7 +67,7 @@ CREATE TRIGGER T产品_update INSTEAD OF UPDATE ON T产品 BEGIN
     保质期 = NEW.aa_保质期, 保质期单位 = NEW.aa_保质期单位, 过期时间 = NEW.aa_过期日期, 过期提醒 = NEW.aa_过期提醒 WHERE id = OLD.ID;
 END;
 CREATE VIEW T产品_历史入仓纪录 AS SELECT id AS ID, id AS 商品ID, 期初数量, 期初单价 FROM 产品;
-CREATE VIEW product AS SELECT id AS ID, 商品名称 AS 名称, 备注, 供应商 AS 厂商, 编码, 规格, 单位, 类别, 条码, 单价, 出库价, 库存 FROM 产品;
+CREATE VIEW product AS SELECT id AS ID, 商品名称 AS 名称, 备注, 供应商 AS 厂商, 编码, (SELECT 分类名称 FROM 分类表 WHERE ID = 规格) AS 规格, 单位, 类别, 条码, 单价, 出库价, 库存 FROM 产品;
 CREATE VIEW 商品表 AS SELECT id AS ID, 商品名称 AS 名称, 类别, 编码, 条码, 助记码, 规格, 单位, 单价, 出库价, 库存, 库存 AS 数量, 件数, 报警数, 备注, 产品图片 AS 图片内容,
   产品图片地址 AS 图片地址, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5, 自定义6 FROM 产品;
 CREATE TRIGGER 商品表_update INSTEAD OF UPDATE ON 商品表 BEGIN
@@ -76,8 +76,9 @@ CREATE TRIGGER 商品表_update INSTEAD OF UPDATE ON 商品表 BEGIN
     自定义1 = NEW.自定义1, 自定义2 = NEW.自定义2, 自定义3 = NEW.自定义3, 自定义4 = NEW.自定义4, 自定义5 = NEW.自定义5, 自定义6 = NEW.自定义6 WHERE id = OLD.ID;
 END;
 CREATE TRIGGER 商品表_delete INSTEAD OF DELETE ON 商品表 BEGIN DELETE FROM 产品 WHERE id = OLD.ID; END;
--- 生成编码 (src/____.6.vb) takes the highest product code as a number; products without a code have none to give.
-CREATE VIEW [0产品中心201812345] AS SELECT CAST(编码 AS INTEGER) AS 编号 FROM 产品 WHERE 编码 <> '';
+-- 生成编码 (src/____.6.vb) takes the highest product code as a number, the digits at its end after any 编码前缀;
+-- products without a code have none to give.
+CREATE VIEW [0产品中心201812345] AS SELECT CAST(substr(编码, length(rtrim(编码, '0123456789')) + 1) AS INTEGER) AS 编号 FROM 产品 WHERE 编码 <> '';
 CREATE VIEW 产品中心 AS SELECT id AS ID, 商品名称 AS 名称, 编码, 规格, 单位, 库存 FROM 产品;
 CREATE TRIGGER 产品中心_delete INSTEAD OF DELETE ON 产品中心 BEGIN DELETE FROM 产品 WHERE id = OLD.ID; END;
 CREATE VIEW 产品表_import AS SELECT id AS ID, 商品名称 AS 名称, 编码, 条码, 助记码, 规格, 单位, 类别, 单价, 出库价, 库存, 备注, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5, 自定义6 FROM 产品;
