@@ -25,6 +25,8 @@ Partial Public Class 产品选择
             If buildStr.Trim <> "" Then
                 sqlstr = "Z记录编号 in (select 产品ID from (" & buildStr.Trim & "))"
             End If
+            ' 条件接在 T产品 的 where 后面；一条 select（搜索的 product、分类的 商品表）列出的是要显示的商品。
+            If sqlstr.Trim.StartsWith("select", StringComparison.OrdinalIgnoreCase) Then sqlstr = "Z记录编号 in (select ID from (" & sqlstr & "))"
             If sqlstr.Trim = "" Then sqlstr = "1=1"
 
 

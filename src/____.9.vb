@@ -87,8 +87,6 @@ Partial Public Class 产品选择
             ''重新读取产品数据
            
             dSearch = 1
-            ' 读取数据 把条件接在 T产品 的 where 后面：搜索的 product 查询作为商品 ID 的子查询交给它。
-            If Order1.Trim.StartsWith("select", StringComparison.OrdinalIgnoreCase) Then Order1 = "Z记录编号 in (select ID from (" & Order1 & "))"
             SearchOrder = Order1
             PictureBox1进度条.Visible = True
             读取数据(Order1)

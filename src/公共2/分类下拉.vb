@@ -2,7 +2,7 @@ Imports LxteF16QD7ZyjxAJge
 ' 分类下拉框：从分类表（ID, 类型, 上级编号, 分类名称）按类型和上级编号逐级加载，项的值是分类 ID。
 Public Module 分类下拉模块
     Public Sub 加载分类下拉项(ByVal 下拉框 As ComboBox, ByVal 上级 As Integer, ByVal 种类 As String)
-        If 种类 = "分类id" Then 种类 = "产品分类" ' Form1 传的 "分类id" 是 分类 视图（产品分类）的 ID 列
+        If 种类 = "分类id" OrElse 种类 = "" Then 种类 = "产品分类" ' Form1 传的 "分类id" 是 分类 视图（产品分类）的 ID 列；产品选择 传 "" 要的也是商品分类
         添加下级分类(下拉框, 公用函数.获取数据表("select * from 分类表"), 上级, 种类, "")
     End Sub
     Private Sub 添加下级分类(ByVal 下拉框 As ComboBox, ByVal 表 As DataTable, ByVal 上级 As Integer, ByVal 种类 As String, ByVal 缩进 As String)
