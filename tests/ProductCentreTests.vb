@@ -1,5 +1,6 @@
 ' Product centre 产品选择 (issue 18): products added through its add tab show in the list, a search and page 2;
 ' edit, delete, zero stock, quick-add, Excel/csv and stock import, the picker and the exports go through its own buttons.
+' Issue 32: codes with a prefix, the 规格 search, the category filter and the totals row's columns.
 Imports LxteF16QD7ZyjxAJge
 
 Public Class ProductCentreTests
@@ -103,6 +104,74 @@ Public Class ProductCentreTests
             f.Button1产品中心.PerformClick()
             Dim 行 As DataGridViewRow = 找行(f, 前缀 & "一")
             Assert.Equal({"0001", 前缀 & "M8", 前缀 & "把"}, {行.Cells("编号").Value, 行.Cells("规格").Value, 行.Cells("单位").Value}.Select(Function(v) Convert.ToString(v)))
+        End Using
+    End Sub
+
+    ' With a code prefix each new code follows the highest code's number, so three products get three codes.
+    <Fact>
+    Public Sub 带前缀的编码接着最大编码的数字()
+        执行("delete from 产品")
+        Using f As 产品选择 = 打开中心()
+            For i As Integer = 1 To 3
+                f.TextBox1编码前缀.Text = "SP"
+                添加(f, 前缀 & "前缀" & i, "980000" & i, "1", "2", "3")
+            Next
+        End Using
+        Assert.Equal("SP0001,SP000002,SP000003", 查询("select group_concat(编码) from (select 编码 from 产品 order by id)"))
+    End Sub
+
+    ' 搜索字段 规格 finds a product by the spec name the list shows.
+    <Fact>
+    Public Sub 按规格搜索只列出该规格的商品()
+        执行("delete from 产品")
+        Using f As 产品选择 = 打开中心()
+            For Each 规格 As String In {"20cm", "10cm"}
+                f.Button1添加新产品.PerformClick()
+                快速添加(f, 前缀 & 规格, 前缀 & 规格 & "块")
+                添加(f, 前缀 & 规格 & "板", "97000" & 规格, "1", "2", "3")
+            Next
+            f.Button1产品中心.PerformClick()
+            f.ComboBox1搜索字段.Text = "规格"
+            f.TextBox1搜索商品名称.Text = 前缀 & "20cm"
+            f.Button1确定搜索.PerformClick()
+            Assert.Equal({前缀 & "20cm板"}, 名称列(f))
+        End Using
+    End Sub
+
+    ' Closing the import tab's 管理分类 fills the category filter with the product categories; choosing one lists its products.
+    <Fact>
+    Public Sub 分类筛选列出商品分类_选中分类只列出其商品()
+        执行("delete from 产品")
+        For Each 对 As String() In {({"五金", "扳手"}), ({"建材", "水泥"})}
+            执行("insert into 分类表 (类型, 上级编号, 分类名称) values ('产品分类', 0, @a)", 前缀 & 对(0))
+            执行("insert into 产品 (商品名称, 类别) select @a, ID from 分类表 where 分类名称 = @b", 前缀 & 对(1), 前缀 & 对(0))
+        Next
+        Dim 关 As New Timer With {.Interval = 200}
+        AddHandler 关.Tick, Sub() Application.OpenForms.OfType(Of Global.norrivan.产品分类)().FirstOrDefault(Function(x) x.Visible)?.Close()
+        Try
+            Using f As 产品选择 = 打开中心()
+                关.Start()
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Button1批量导入管理分类, {EventArgs.Empty})
+                关.Stop()
+                Dim 框 As ComboBox = f.ComboBox1搜索分类
+                Assert.Contains(前缀 & "五金", 框.Items.Cast(Of Object)().Select(Function(o) o.ToString()))
+                框.SelectedIndex = 框.FindStringExact(前缀 & "建材")
+                等待(Function() 名称列(f).Length = 1)
+                Assert.Equal({前缀 & "水泥"}, 名称列(f))
+            End Using
+        Finally
+            执行("delete from 分类表 where 分类名称 in (@a, @b)", 前缀 & "五金", 前缀 & "建材")
+        End Try
+    End Sub
+
+    ' The totals row has a column under each list column, in its order, and takes over a list column's new width.
+    <Fact>
+    Public Sub 合计行每列在列表同序号列下并随列宽()
+        Using f As 产品选择 = 打开中心()
+            Assert.Equal(f.DataGridView1.Columns.Count, f.DataGridView1合计.Columns.Count)
+            Assert.Equal(f.DataGridView1.Columns("库存").Index, f.DataGridView1合计.Columns("数量").Index)
+            f.DataGridView1.Columns("自定义6").Width = 111
+            Assert.Equal(111, f.DataGridView1合计.Columns(f.DataGridView1.Columns("自定义6").Index).Width)
         End Using
     End Sub
 
