@@ -3,8 +3,8 @@ Partial Public Class Form1
 
     ' 入库信息的表名列名与 SQL 片段（取代码中可见 SQL 的写法；看不到的留空）
     Dim 入库时间 As String = "单据日期"
-    ' 库存盘点的行：盘点读取数据 按 库存盘点 表格各列读 shangpingming 商品id、yuandanliangString2 编号、pici 名称、danwei 分类、xiaoshoudanwei 规格、danjia 库存、shijidanliangString3 报警数、guige 单位、cjj 单价、jijiujia 出库价、jihuoriqi 条码、bumen 备注、位置排序 分类 ID（分类下拉框的条件），取自 产品（库存物品 的商品）
-    Dim m1_strTableName As String = "(select id, id as shangpingming, 编码 as yuandanliangString2, 商品名称 as pici, 类别 as danwei, 规格 as xiaoshoudanwei, isnull(库存,0) as danjia, isnull(报警数,0) as shijidanliangString3, 单位 as guige, 类别 as 位置排序, isnull(单价,0) as cjj, isnull(出库价,0) as jijiujia, 条码 as jihuoriqi, 备注 as bumen, null as systemdatetime from 产品)"
+    ' 库存盘点的行：盘点读取数据 按 库存盘点 表格各列读 shangpingming 商品id、yuandanliangString2 编号、pici 名称、danwei 分类、xiaoshoudanwei 规格（分类、规格、单位是 分类表 的名称）、danjia 库存、shijidanliangString3 报警数、guige 单位、cjj 单价、jijiujia 出库价、jihuoriqi 条码、bumen 备注、位置排序 分类 ID（分类下拉框的条件），取自 产品（库存物品 的商品）
+    Dim m1_strTableName As String = "(select id, id as shangpingming, 编码 as yuandanliangString2, 商品名称 as pici, (select 分类名称 from 分类表 where ID = 类别) as danwei, (select 分类名称 from 分类表 where ID = 规格) as xiaoshoudanwei, isnull(库存,0) as danjia, isnull(报警数,0) as shijidanliangString3, (select 分类名称 from 分类表 where ID = 单位) as guige, 类别 as 位置排序, isnull(单价,0) as cjj, isnull(出库价,0) as jijiujia, 条码 as jihuoriqi, 备注 as bumen, null as systemdatetime from 产品)"
     Dim 单位选择 As String = ""
     Dim 客户 As String = "#"
     Dim 供货 As String = "'"
