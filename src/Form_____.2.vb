@@ -93,13 +93,13 @@ Partial Public Class Form_利润分析
 
             ' With both dates checked, only rows dated on or between the two days are kept.
             If DateTimePicker1入库_查询时间1.Checked And DateTimePicker1入库_查询时间2.Checked Then
-                日期条件 &= (" and DATEDIFF( day,[自定义费用支出].[自定义费用支出_日期]," & 公共模块.日期界定符 & DateTimePicker1入库_查询时间1.Value.Date & 公共模块.日期界定符 & ")<=0 and  DATEDIFF( day,[自定义费用支出].[自定义费用支出_日期]," & 公共模块.日期界定符 & DateTimePicker1入库_查询时间2.Value.Date & ")>=0" & 公共模块.日期界定符)
+                日期条件 &= (" and DATEDIFF( day,[自定义费用支出].[自定义费用支出_日期]," & 公共模块.日期界定符 & DateTimePicker1入库_查询时间1.Value.Date & 公共模块.日期界定符 & ")<=0 and  DATEDIFF( day,[自定义费用支出].[自定义费用支出_日期]," & 公共模块.日期界定符 & DateTimePicker1入库_查询时间2.Value.Date & 公共模块.日期界定符 & ")>=0")
             Else
                 If DateTimePicker1入库_查询时间1.Checked Then
-                    日期条件 &= (" and DATEDIFF( day,[自定义费用支出].[自定义费用支出_日期]," & 公共模块.日期界定符 & DateTimePicker1入库_查询时间1.Value.Date & 公共模块.日期界定符)
+                    日期条件 &= (" and DATEDIFF( day,[自定义费用支出].[自定义费用支出_日期]," & 公共模块.日期界定符 & DateTimePicker1入库_查询时间1.Value.Date & 公共模块.日期界定符 & ")<=0")
                 End If
                 If DateTimePicker1入库_查询时间2.Checked Then
-                    日期条件 &= (" and DATEDIFF( day,[自定义费用支出].[自定义费用支出_日期]," & 公共模块.日期界定符 & DateTimePicker1入库_查询时间2.Value.Date & 公共模块.日期界定符)
+                    日期条件 &= (" and DATEDIFF( day,[自定义费用支出].[自定义费用支出_日期]," & 公共模块.日期界定符 & DateTimePicker1入库_查询时间2.Value.Date & 公共模块.日期界定符 & ")>=0")
                 End If
             End If
             sqlstr_自定义费用 = ("SELECT [自定义费用支出].[自定义费用支出_金额], [自定义费用支出].[自定义费用支出_日期], [自定义费用支出].[自定义费用支出_状态], [自定义费用支出].[自定义费用支出_备注], [自定义费用支出].[自定义费用支出_自定义费用ID] FROM [自定义费用支出]") & " WHERE " & 日期条件 & " order by [自定义费用支出_日期],[自定义费用支出_ID]desc"
