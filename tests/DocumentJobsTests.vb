@@ -2,7 +2,8 @@
 ' stock in or out; Form1's 进出汇总 lists it by document and by product; a listed document opens and is deleted from
 ' the list's context menu; the product picker, the name type-ahead and the keyword batch reach their next step.
 ' Issue 28: the list's filters narrow it, and an outbound document's customer comes from the picker.
-' Issue 27: profit analysis lists the saved inbound documents under 进货支出 and a paid-out fee under 自费支出, with totals.
+' Issue 27: profit analysis lists the saved inbound documents under 进货支出 and a paid-out fee under 自费支出, with totals;
+' issue 33: only the fees dated within the ticked dates.
 Imports LxteF16QD7ZyjxAJge
 
 Public Class DocumentJobsTests
@@ -158,6 +159,9 @@ Public Class DocumentJobsTests
                    Using a As New Global.norrivan.Form_自定义费用_添加()
                        a.Show()
                        a.TextBox1金额.Text = "100" : a.TextBox1备注.Text = "房租" & 标记 : a.Button1.PerformClick()
+                       a.DateTimePicker1日期.Value = Today.AddDays(-60)
+                       a.TextBox1金额.Text = "70" : a.TextBox1备注.Text = "旧账" & 标记 : a.Button1.PerformClick()
+                       a.DateTimePicker1日期.Value = Today
                        a.ComboBox1状态.SelectedIndex = 1
                        a.TextBox1金额.Text = "60" : a.TextBox1备注.Text = "服务费" & 标记 : a.Button1.PerformClick()
                    End Using
@@ -169,10 +173,17 @@ Public Class DocumentJobsTests
                 Dim 合计 As DataGridViewRow = 进货.Single(Function(r) Convert.ToString(r.Cells("Column1进货_单据日期").Value).StartsWith("合"))
                 Assert.Equal(Convert.ToDouble(查询("select sum(总额) from 仓库单表 where 用途 = 1 and date(单据日期) = date('now', 'localtime')")), Convert.ToDouble(合计.Cells("Column1进货_数量").Value), 2)
 
-                Dim 费用 As List(Of DataGridViewRow) = p.DataGridView1自定义费用支出.Rows.Cast(Of DataGridViewRow)().ToList()
-                Assert.Equal({"房租" & 标记}, 费用.Select(Function(r) Convert.ToString(r.Cells("Column1自定义费用支出_备注").Value)).Where(Function(s) s.EndsWith(标记)))
-                Dim 费用合计 As DataGridViewRow = 费用.Single(Function(r) Convert.ToString(r.Cells("Column1自定义费用支出_日期").Value).StartsWith("合"))
-                Assert.Equal(Convert.ToDouble(查询("select sum(金额) from 自定义费用 where 状态 = '出账(-)'")), Convert.ToDouble(费用合计.Cells("Column1自定义费用支出_金额").Value), 2)
+                ' Fees paid out from a week ago: with both date boxes ticked, then with the start box alone.
+                p.DateTimePicker1入库_查询时间1.Value = Today.AddDays(-7) : p.DateTimePicker1入库_查询时间1.Checked = True
+                p.DateTimePicker1入库_查询时间2.Value = Today
+                For Each 两个 As Boolean In {True, False}
+                    p.DateTimePicker1入库_查询时间2.Checked = 两个
+                    应答(Sub() p.Button1入库_开始查询.PerformClick())
+                    Dim 费用 As List(Of DataGridViewRow) = p.DataGridView1自定义费用支出.Rows.Cast(Of DataGridViewRow)().ToList()
+                    Assert.Equal({"房租" & 标记}, 费用.Select(Function(r) Convert.ToString(r.Cells("Column1自定义费用支出_备注").Value)).Where(Function(s) s.EndsWith(标记)))
+                    Dim 费用合计 As DataGridViewRow = 费用.Single(Function(r) Convert.ToString(r.Cells("Column1自定义费用支出_日期").Value).StartsWith("合"))
+                    Assert.Equal(Convert.ToDouble(查询("select sum(金额) from 自定义费用 where 状态 = '出账(-)' and 日期 >= @a", Today.AddDays(-7).ToString("yyyy-MM-dd"))), Convert.ToDouble(费用合计.Cells("Column1自定义费用支出_金额").Value), 2)
+                Next
             End Using
         Finally
             执行("delete from 仓库单子表 where 商品ID = @a", 商品)

@@ -206,22 +206,33 @@ Public Class PrintingTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub 入库单保存后打印该单据的明细()
+    ' A saved document whose party was picked in the picker prints with the shipped template: the party (looked up by
+    ' its id) and the document number in the header, its lines below, and no error logged. 1 inbound with a supplier,
+    ' 2 outbound with a customer.
+    <Theory>
+    <InlineData(1)>
+    <InlineData(2)>
+    Public Sub 入库单选了单位保存后打印单位单号和明细(状态 As Integer)
         执行("insert into 产品 (商品名称, 编码, 单位, 库存) values (@a, 'RD-P21', '个', 0)", "入库单打印P21")
         Dim 商品ID As String = LxteF16QD7ZyjxAJge.公用函数.获取数据表("select id from 产品 where 商品名称='入库单打印P21'").Rows(0)(0).ToString()
-        ' The header's 供应商 box is filled from the supplier list (供应商以及客户表) by the document's supplier name.
-        执行("insert into 供应商 (名称, 标记) values (@a, 0)", "打印供应商P21")
-        Dim 模板 As String = Path.Combine(Application.StartupPath, "产品入库单.xls")
-        File.WriteAllLines(模板, {"GRSTANDIN", "H" & vbTab & "表头" & vbTab & "2", "C" & vbTab & "表头" & vbTab & "1" & vbTab & "供应商" & vbTab & vbTab & "0" & vbTab & "0" & vbTab & "5" & vbTab & "1", "D"})
+        执行("insert into 分类表 (类型, 分类名称) values (@a, '打印分类P21')", If(状态 = 1, "供应商分类", "客户分类"))
+        执行("insert into 供应商 (名称, 标记, 供应商分类) select '打印单位P21', @a, ID from 分类表 where 分类名称 = '打印分类P21'", CStr(状态 - 1))
+        Dim 日志 As String = Path.Combine(Application.StartupPath, "错误日志.txt")
+        Global.norrivan.PermStockIn = "1,1,1,1" : Global.norrivan.PermStockOut = "1,1,1,1"
         Dim 行 As List(Of String) = Nothing, 表头 As List(Of String) = Nothing
         Dim 单据号 As String = ""
         Try
             Using d As New Global.norrivan.入库单()
-                d.状态 = 1
+                d.状态 = 状态
                 Dim 答复 As Func(Of Form, Boolean) =
                     Function(o)
-                        If o.GetType().FullName.Contains("MessageBox") OrElse TypeOf o Is Global.norrivan.Form2_提示窗口 Then o.Close() : Return True
+                                If o.GetType().FullName.Contains("MessageBox") OrElse TypeOf o Is Global.norrivan.Form2_提示窗口 Then o.Close() : Return True
+                        If TypeOf o Is Global.norrivan.选择供应商 Then
+                            Dim g As DataGridView = CType(o, Global.norrivan.选择供应商).DataGridView1
+                            Dim r As DataGridViewRow = g.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(x) Convert.ToString(x.Cells("Column1供应商名称").Value) = "打印单位P21")
+                            If r IsNot Nothing Then g.CurrentCell = r.Cells(0) : g.GetType().GetMethod("OnCellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, r.Index)})
+                            Return True
+                        End If
                         Dim p As Global.norrivan.Form2_打印入库单2 = TryCast(o, Global.norrivan.Form2_打印入库单2)
                         If p Is Nothing Then Return False
                         单据号 = p.单据号
@@ -231,7 +242,12 @@ Public Class PrintingTests
                         Return True
                     End Function
                 应答(Sub() d.Show(), 答复)
-                d.TextBox1供应商.Text = "打印供应商P21"
+                ' A click on the party box opens the picker; the picked name also opens the type-ahead list, closed by its picture.
+                Dim 点击 As Action(Of Control) = Sub(c) GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+                应答(Sub()
+                       点击(d.TextBox1供应商)
+                       点击(d.PictureBox3)
+                   End Sub, 答复)
                 Dim 明细 As DataGridViewRow = d.DataGridView1.Rows(d.DataGridView1.Rows.Add())
                 明细.Cells("商品名称").Value = "入库单打印P21" : 明细.Cells("产品名称").Value = "入库单打印P21"
                 明细.Cells("规格1").Value = "1" : 明细.Cells("编号").Value = "RD-P21" : 明细.Cells("件数").Value = "0"
@@ -239,14 +255,16 @@ Public Class PrintingTests
                 明细.Cells("商品ID").Value = 商品ID : 明细.Cells("退货ID").Value = "0"
                 d.TextBox1数量.Text = "4" : d.TextBox1总额.Text = "10"
                 应答(Sub() d.Button1保存新增.PerformClick(), 答复)
+                Dim 日志长 As Long = If(File.Exists(日志), New FileInfo(日志).Length, 0)
                 应答(Sub() d.Button1打印.PerformClick(), 答复)
+                Assert.Equal(日志长, If(File.Exists(日志), New FileInfo(日志).Length, 0))
                 Assert.Equal(d.TextBox1单据编号.Text, 单据号)
+                Assert.Equal({"打印单位P21", 单据号}, 表头.Take(2))
             End Using
             Assert.Contains(行, Function(x) x.Contains("入库单打印P21") AndAlso x.Contains("RD-P21"))
-            Assert.Contains("打印供应商P21", 表头)
         Finally
-            File.Delete(模板)
-            执行("delete from 供应商 where 名称 = @a", "打印供应商P21")
+            执行("delete from 供应商 where 名称 = '打印单位P21'")
+            执行("delete from 分类表 where 分类名称 = '打印分类P21'")
             执行("delete from 仓库单表 where ID in (select 仓库单ID from 仓库单子表 where 商品名称 = @a)", "入库单打印P21")
             执行("delete from 仓库单子表 where 商品名称 = @a", "入库单打印P21")
             执行("delete from 产品 where 商品名称 = @a", "入库单打印P21")

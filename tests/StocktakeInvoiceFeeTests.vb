@@ -58,8 +58,8 @@ Public Class StocktakeInvoiceFeeTests
 
     <Fact>
     Public Sub 盘点分类下拉列出产品分类_选中分类只列出其商品()
-        执行("insert into 分类表 (类型, 上级编号, 分类名称) values ('产品分类', 0, @a), ('产品分类', 0, @b)", "五金" & 标记, "建材" & 标记)
-        执行("insert into 产品 (商品名称, 库存, 类别) select @a, 1, ID from 分类表 where 分类名称 = @b", "扳手" & 标记, "五金" & 标记)
+        执行("insert into 分类表 (类型, 上级编号, 分类名称) values ('产品分类', 0, @a), ('产品分类', 0, @b), ('产品规格', 0, @c), ('产品单位', 0, @d)", "五金" & 标记, "建材" & 标记, "M8" & 标记, "把" & 标记)
+        执行("insert into 产品 (商品名称, 库存, 类别, 规格, 单位) select @a, 1, ID, (select ID from 分类表 where 分类名称 = @c), (select ID from 分类表 where 分类名称 = @d) from 分类表 where 分类名称 = @b", "扳手" & 标记, "五金" & 标记, "M8" & 标记, "把" & 标记)
         执行("insert into 产品 (商品名称, 库存, 类别) select @a, 1, ID from 分类表 where 分类名称 = @b", "水泥" & 标记, "建材" & 标记)
         Dim 应答 As Timer = 应答计时器(Sub(f)
                                    If TypeOf f Is Global.norrivan.程序登录 Then CType(f, Global.norrivan.程序登录).Button1登录.PerformClick()
@@ -70,6 +70,8 @@ Public Class StocktakeInvoiceFeeTests
             主窗口.ToolStripButton1库存盘点.PerformClick()
             Dim 表格 As DataGridView = 主窗口.DataGridView1库存盘点
             等到(Function() 行(表格, "扳手" & 标记) IsNot Nothing)
+            ' The list (and the export made from it) gives the category, spec and unit by name.
+            Assert.Equal({"五金", "M8", "把"}.Select(Function(n) n & 标记), {"分类关系", "列_型号", "列_单位"}.Select(Function(c) Convert.ToString(行(表格, "扳手" & 标记).Cells(c).Value)))
             Dim 框 As ComboBox = 主窗口.ComboBox1盘点分类
             Assert.Contains("建材" & 标记, 主窗口.ComboBox1库存报警分类.Items.Cast(Of Object)().Select(Function(o) o.ToString()))
             框.GetType().GetMethod("OnEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(框, {EventArgs.Empty})
@@ -80,7 +82,7 @@ Public Class StocktakeInvoiceFeeTests
             主窗口.Close()
             应答.Stop()
             执行("delete from 产品 where 商品名称 in (@a, @b)", "扳手" & 标记, "水泥" & 标记)
-            执行("delete from 分类表 where 分类名称 in (@a, @b)", "五金" & 标记, "建材" & 标记)
+            执行("delete from 分类表 where 分类名称 in (@a, @b, @c, @d)", "五金" & 标记, "建材" & 标记, "M8" & 标记, "把" & 标记)
         End Try
     End Sub
 
