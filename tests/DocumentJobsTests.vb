@@ -38,7 +38,7 @@ Public Class DocumentJobsTests
         Dim f As Form1 = 主窗口()
         Try
             应答(Sub() f.ToolStripButton1进出汇总.PerformClick())
-            Dim 行 As DataGridViewRow = f.DataGridView1入库.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) Convert.ToString(r.Cells("内部单号").Value) = 编号)
+            Dim 行 As DataGridViewRow = 单据行(f, 编号)
             Assert.NotNull(行)
             ' By product: the tab lists the stored inbound lines (file_入库单).
             等到(Function() f.DataGridView1入库商品列表.Rows.Cast(Of DataGridViewRow)().Any(Function(r) 查询("select count(*) from 仓库单子表 where 商品名称 = @a", Convert.ToString(r.Cells("产品品名").Value)) <> "0"))
@@ -52,7 +52,7 @@ Public Class DocumentJobsTests
             f.DataGridView1入库.ClearSelection()
             行.Selected = True
             应答(Sub() f.删除选中订单ToolStripMenuItem.PerformClick())
-            等到(Function() Not f.DataGridView1入库.Rows.Cast(Of DataGridViewRow)().Any(Function(r) Convert.ToString(r.Cells("内部单号").Value) = 编号))
+            等到(Function() 单据行(f, 编号) Is Nothing)
             等到(Function() 查询("select count(*) from 仓库单表 where 编号 = @a", 编号) = "0")
         Finally
             f.Close()
@@ -67,7 +67,8 @@ Public Class DocumentJobsTests
         Dim f As Form1 = 主窗口()
         Try
             应答(Sub() f.ToolStripButton1进出汇总.PerformClick())
-            Dim 行 As DataGridViewRow = f.DataGridView1入库.Rows.Cast(Of DataGridViewRow)().First(Function(r) Convert.ToString(r.Cells("内部单号").Value) = 编号)
+            Dim 行 As DataGridViewRow = 单据行(f, 编号)
+            Assert.NotNull(行)
             f.DataGridView1入库.ClearSelection()
             f.DataGridView1入库.CurrentCell = 行.Cells(0)
             行.Selected = True
@@ -194,6 +195,11 @@ Public Class DocumentJobsTests
     End Sub
 
     ' ---- helpers ----
+
+    ' The row of 进出汇总's document list with this document number, or Nothing.
+    Private Shared Function 单据行(f As Form1, 编号 As String) As DataGridViewRow
+        Return f.DataGridView1入库.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) Convert.ToString(r.Cells("内部单号").Value) = 编号)
+    End Function
 
     Private Function 列出的单位(f As Form1) As String()
         Return f.DataGridView1入库.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells("入库日期列").Value)).Where(Function(x) x.EndsWith(标记)).ToArray()
