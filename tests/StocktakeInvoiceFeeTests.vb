@@ -16,7 +16,6 @@ Public Class StocktakeInvoiceFeeTests
         执行("insert into 产品 (编码, 商品名称, 类别, 库存, 单位) values (@a, @b, '五金', 12, '个')", "PD" & 标记, 名称)
         Dim id As String = 查询("select 商品id from 库存物品 where 商品名称 = @a", 名称)
         Dim 应答 As Timer = 应答计时器(Sub(f)
-                                   If TypeOf f Is Global.norrivan.程序登录 Then CType(f, Global.norrivan.程序登录).Button1登录.PerformClick()
                                    If TypeOf f Is Global.norrivan.Form2_盘点修改库存 Then
                                        Dim d = CType(f, Global.norrivan.Form2_盘点修改库存)
                                        d.TextBox1盘点库存.Text = "5"
@@ -61,9 +60,7 @@ Public Class StocktakeInvoiceFeeTests
         执行("insert into 分类表 (类型, 上级编号, 分类名称) values ('产品分类', 0, @a), ('产品分类', 0, @b), ('产品规格', 0, @c), ('产品单位', 0, @d)", "五金" & 标记, "建材" & 标记, "M8" & 标记, "把" & 标记)
         执行("insert into 产品 (商品名称, 库存, 类别, 规格, 单位) select @a, 1, ID, (select ID from 分类表 where 分类名称 = @c), (select ID from 分类表 where 分类名称 = @d) from 分类表 where 分类名称 = @b", "扳手" & 标记, "五金" & 标记, "M8" & 标记, "把" & 标记)
         执行("insert into 产品 (商品名称, 库存, 类别) select @a, 1, ID from 分类表 where 分类名称 = @b", "水泥" & 标记, "建材" & 标记)
-        Dim 应答 As Timer = 应答计时器(Sub(f)
-                                   If TypeOf f Is Global.norrivan.程序登录 Then CType(f, Global.norrivan.程序登录).Button1登录.PerformClick()
-                               End Sub)
+        Dim 应答 As Timer = 应答计时器(Nothing)
         Dim 主窗口 As Global.norrivan.Form1 = Global.norrivan.My.MyProject.Forms.Form1
         Try
             主窗口.Show()
@@ -92,9 +89,7 @@ Public Class StocktakeInvoiceFeeTests
         Dim 乙 As String = "翻页乙" & 标记
         执行("insert into 产品 (商品名称, 库存) values (@a, 1)", 甲)
         执行("insert into 产品 (商品名称, 库存) values (@a, 2)", 乙)
-        Dim 应答 As Timer = 应答计时器(Sub(f)
-                                   If TypeOf f Is Global.norrivan.程序登录 Then CType(f, Global.norrivan.程序登录).Button1登录.PerformClick()
-                               End Sub)
+        Dim 应答 As Timer = 应答计时器(Nothing)
         Dim 主窗口 As Global.norrivan.Form1 = Global.norrivan.My.MyProject.Forms.Form1
         Try
             主窗口.Show()
@@ -255,8 +250,9 @@ Public Class StocktakeInvoiceFeeTests
         End Try
     End Sub
 
-    ' Answers message boxes with OK and hands every other new modal form to 处理 (or to the Action in the timer's Tag),
-' outside the tick, so a message box it raises is answered too; the form is closed after.
+    ' Answers message boxes with OK, logs in at the login form (Form1 asks for it), and hands every other new modal form
+    ' to 处理 (or to the Action in the timer's Tag), outside the tick, so a message box it raises is answered too; the form
+    ' is closed after.
     Private Function 应答计时器(处理 As Action(Of Form)) As Timer
         Dim 见过 As New HashSet(Of Form)
         Dim t As New Timer With {.Interval = 200, .Tag = 处理}
@@ -270,6 +266,7 @@ Public Class StocktakeInvoiceFeeTests
                                        见过.Add(f)
                                        Dim a As Action(Of Form) = CType(t.Tag, Action(Of Form))
                                        f.BeginInvoke(Sub()
+                                                         If TypeOf f Is Global.norrivan.程序登录 Then CType(f, Global.norrivan.程序登录).Button1登录.PerformClick()
                                                          If a IsNot Nothing Then a(f)
                                                          If f.Visible Then f.Close()
                                                      End Sub)
