@@ -154,6 +154,7 @@ Partial Public Class 产品选择
                             For i16 = 0 To ListBox1批量导入规格.Items.Count - 1
                                 Dim myRowView3 As DataRowView = CType(ListBox1批量导入规格.Items(i16), DataRowView)
                                 If myRowView3(ListBox1批量导入规格.DisplayMember).ToString() = 取值1 Then
+                                    规格Int = myRowView3(ListBox1批量导入规格.ValueMember).ToString()
                                     If 规格列表Int.Trim() = "" Then
                                         规格列表Int = "##" & myRowView3(ListBox1批量导入规格.ValueMember)
                                     Else
@@ -211,7 +212,11 @@ Partial Public Class 产品选择
                     If 取值2.Trim() = "" Then
                         报警数Int = 0
                     Else
-                        报警数Int = CType(取值2, Integer)
+                        Try
+                            报警数Int = CType(取值2, Integer)
+                        Catch ex As Exception
+                            报警数Int = 0
+                        End Try
                     End If
 
 
@@ -278,15 +283,15 @@ Partial Public Class 产品选择
 
                         End If
                         If Me.CheckBox1批量导入判断_编码.Checked = True AndAlso 编码Int.Trim() <> "" Then
-                            检查已存在Int = 检查已存在Int + " or 编码='" + 编码Int + "' "
+                            检查已存在Int = 检查已存在Int + If(检查已存在Int = "", " ", " or ") + "编码='" + 编码Int + "' "
 
                         End If
                         If Me.CheckBox1批量导入判断_条码.Checked = True AndAlso 条码Int.Trim() <> "" Then
-                            检查已存在Int = 检查已存在Int + " or 条码='" + 条码Int + "' "
+                            检查已存在Int = 检查已存在Int + If(检查已存在Int = "", " ", " or ") + "条码='" + 条码Int + "' "
 
                         End If
                         If Me.CheckBox1批量导入判断_助记码.Checked = True AndAlso 助记码Int.Trim() <> "" Then
-                            检查已存在Int = 检查已存在Int + " or 助记码='" + 助记码Int + "' "
+                            检查已存在Int = 检查已存在Int + If(检查已存在Int = "", " ", " or ") + "助记码='" + 助记码Int + "' "
 
                         End If
                         If Me.CheckBox1批量导入判断_商品ID.Checked = True AndAlso 商品IDInt > 0 Then
@@ -303,20 +308,22 @@ Partial Public Class 产品选择
                     End If
                     If 产品保存的位置 = "本地" AndAlso Not 停止批量导入 AndAlso My.Computer.FileSystem.FileExists(filepath + 产品图片地址Int) Then
 
-                        Dim WebClientSub As New System.Data.SqlClient.SqlConnection(sqlConnectionString)
+                        Using WebClientSub As New System.Data.SqlClient.SqlConnection(sqlConnectionString)
 
                         WebClientSub.Open()
                         Dim bytes() As Byte = File.ReadAllBytes(filepath + 产品图片地址Int)
                         Dim 导入文件Int As String = "insert into 产品(类型,报警数,备注,编码,单位,规格,类别,商品名称,条码,助记码,单价,库存,出库价,图片前缀,图片,自定义1,自定义2,自定义3,自定义4,自定义5,自定义6) values('普通商品','" + CType(报警数Int, String) + "','" + 备注Int + "','" + 编码Int + "','" + 单位Int + "','" + 规格Int + "','" + 类别Int + "','" + 商品名称Int + "','" + 条码Int + "','" + 助记码Int + "','" + CType(单价Int, String) + "','" + 库存Int + "','" + CType(出库价Int, String) + "','" + 产品图片地址Int.Replace("'", "''") + "',@file,'" + 自定义1Int + "','" + 自定义2Int + "','" + 自定义3Int + "','" + 自定义4Int + "','" + 自定义5Int + "','" + 自定义6Int + "')"
-                        Dim Write4 As New System.Data.SqlClient.SqlCommand(导入文件Int, WebClientSub)
+                        Using Write4 As New System.Data.SqlClient.SqlCommand(导入文件Int, WebClientSub)
 
                         Write4.Parameters.Add("@file", System.Data.SqlDbType.Image).Value = bytes '利用对象 bytes向数据源（二进制字节组）写入
                         Write4.ExecuteNonQuery()
+                        End Using
                         WebClientSub.Close()
+                        End Using
                     Else
                         If Not 停止批量导入 Then
                             executeSql("insert into 产品(类型,报警数,备注,编码,单位,规格,类别,商品名称,条码,助记码,单价,库存,出库价,图片,自定义1,自定义2,自定义3,自定义4,自定义5,自定义6) values('普通商品','" + CType(报警数Int, String) + "','" + 备注Int + "','" + 编码Int + "','" + 单位Int + "','" + 规格Int + "','" + 类别Int + "','" + 商品名称Int + "','" + 条码Int + "','" + 助记码Int + "','" + CType(单价Int, String) + "','" + 库存Int + "','" + CType(出库价Int, String) + "','" + 产品图片地址Int.Replace("'", "''") + "','" + 自定义1Int + "','" + 自定义2Int + "','" + 自定义3Int + "','" + 自定义4Int + "','" + 自定义5Int + "','" + 自定义6Int + "')")
-                        Else
+                        ElseIf 检查已存在Int.Trim() <> "" Then
                             executeSql("update 产品 set 库存=库存+" + 库存Int + " where " + 检查已存在Int)
                         End If
                     End If
