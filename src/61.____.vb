@@ -30,7 +30,7 @@ Partial Public Class 产品选择
             ' zeros.
             Dim connectionString As String = "provider=microsoft.jet.oledb.4.0;Data Source=" & filePath & ";Extended properties='Excel 8.0;IMEX=1;" & CanShu & "'"
             ' Jet 4.0 cannot open .xlsx, so ACE is used for it.
-            If filePath.Contains(".xlsx") = True Then connectionString = "provider=microsoft.ace.oledb.12.0;Data Source=" & filePath & ";Extended properties='Excel 8.0;IMEX=1;" & CanShu & "'"
+            If filePath.ToLower.Contains(".xlsx") = True Then connectionString = "provider=microsoft.ace.oledb.12.0;Data Source=" & filePath & ";Extended properties='Excel 8.0;IMEX=1;" & CanShu & "'"
             '分析处理路径可用于 WPS
             If filePath.ToLower.Contains(".et") = True Then connectionString = "provider=microsoft.ace.oledb.12.0;Data Source=" & IO.Path.GetDirectoryName(filePath) & ";Extended properties='Excel 8.0;IMEX=1;" & CanShu & "'"
 
@@ -42,7 +42,7 @@ Partial Public Class 产品选择
             Dim connectionSql As String = "select *from [" & SheetName & "$]"
             ' For WPS files the directory is the data source, so the file name serves as the table
             ' name.
-            If filePath.ToLower.Contains(".et") = True Then connectionSql = "select *from [" & IO.Path.GetFileName(filePath)
+            If filePath.ToLower.Contains(".et") = True Then connectionSql = "select *from [" & IO.Path.GetFileName(filePath) & "]"
             Dim oledbda As New OleDbDataAdapter(connectionSql, connectionString)
             oledbda.Fill(ds)  '将查询结果填充到数据集中
             System.Threading.Thread.Sleep(100)
@@ -134,7 +134,7 @@ Partial Public Class 产品选择
             MOa5p5n84s(ComboBox规格, 0, "[默认]")
 
             ComboBox单位.Items.Add("[默认]")
-            MOa5p5n84s(ComboBox规格, 0, "[默认]")
+            MOa5p5n84s(ComboBox单位, 0, "[默认]")
             ComboBox商品名称.SelectedIndex = 0
             ComboBox报警数.SelectedIndex = 0
             ComboBox备注.SelectedIndex = 0
