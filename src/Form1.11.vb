@@ -36,15 +36,15 @@ Partial Public Class Form1
             End If
             '----------查询时间-----------------------------------------
             If DateTimePicker1入库_查询时间1.Checked = True And DateTimePicker1入库_查询时间2.Checked = True Then
-                查询客户 = 查询客户 & " and " & 入库时间 & " between " & 项目 & DateTimePicker1入库_查询时间1.Value.Date.ToString("yyyy-MM-dd") & " 00:00" & 项目 & " and " & 项目 & DateTimePicker1入库_查询时间2.Value.Date.ToString("yyyy-MM-dd") & " 23:59" & 项目
+                查询客户 = 查询客户 & " and " & 入库时间 & " >= " & 项目 & DateTimePicker1入库_查询时间1.Value.Date.ToString("yyyy-MM-dd") & " 00:00" & 项目 & " and " & 入库时间 & " < " & 项目 & DateTimePicker1入库_查询时间2.Value.Date.AddDays(1).ToString("yyyy-MM-dd") & " 00:00" & 项目
             Else
                 ' With one end checked the range stays open on the other side. The end bound is
-                ' 23:59 of the picked day, so picking the same day twice covers that whole day.
+                ' the start of the day after the picked day, so picking the same day twice covers that whole day.
                 If DateTimePicker1入库_查询时间1.Checked = True Then
                     查询客户 = 查询客户 & " and " & 入库时间 & " >= " & 项目 & DateTimePicker1入库_查询时间1.Value.Date.ToString("yyyy-MM-dd") & " 00:00" & 项目
                 End If
                 If DateTimePicker1入库_查询时间2.Checked = True Then
-                    查询客户 = 查询客户 & " and " & 入库时间 & " <= " & 项目 & DateTimePicker1入库_查询时间2.Value.Date.ToString("yyyy-MM-dd") & " 23:59" & 项目
+                    查询客户 = 查询客户 & " and " & 入库时间 & " < " & 项目 & DateTimePicker1入库_查询时间2.Value.Date.AddDays(1).ToString("yyyy-MM-dd") & " 00:00" & 项目
                 End If
             End If
             '----------查询客户-----------------------------------------
