@@ -20,8 +20,8 @@ Partial Public Class Form1
                 时间参数 = "_" & SMtphdQBK6
             End If
             Dim 方式 As String : 方式 = ""
-            ' Any sender whose string form lacks "Month" is treated as the quarter button.
-            If e.ToString.Contains("Month") Then
+            ' Any sender other than the month button is treated as the quarter button.
+            If e Is Button2入库_本月入库 Then
                 方式 = "月"
             Else
                 方式 = "季"
@@ -67,6 +67,7 @@ Partial Public Class Form1
             入库单窗体.状态 = SMtphdQBK6
             入库单窗体.WindowState = Me.WindowState
             Dim e2 As DialogResult = 入库单窗体.ShowDialog()  '窗体分为模态、非模态两类。ShowDialog()方法为模态。小结：初步来说，两者区别在于“A程序能否操作B程序”。
+            入库单窗体.Dispose()
             ' Reload the list only on OK, so a cancelled form leaves the current list unchanged.
             If e2 = Windows.Forms.DialogResult.OK Then
                 入库信息("_" & SMtphdQBK6)
