@@ -54,10 +54,13 @@ Partial Public Class Form1
                                         End If
                                     Next
                                 End If
+                            Else
+                                Continue For
                             End If
                         End If
                     Catch ex As Exception
                         SendNewDebugMsg(ex)
+                        Continue For
                     End Try
                     Dim cunzai9080 = False
                     Try
@@ -70,8 +73,6 @@ Partial Public Class Form1
                                     Dim dt5 = NDBC访问数据库.默认库.查询("" & shuliang9080 & "" & sku9080)
                                     If dt5.Rows.Count > 0 Then
                                         cunzai9080 = True
-                                    Else
-                                        cunzai9080 = False
                                     End If
                                 Next
 
@@ -101,10 +102,14 @@ Partial Public Class Form1
                                             End If
                                         Next
                                     End If
+                                Else
+                                    Continue For
                                 End If
                             Else
                                 If MsgBox("删除选定的入库单吗？不影响库存，因为这个单子下面所有SKU这之后已经发出去了。仅仅把这些入库单子删掉。", vbYesNo, "正在执行") = vbYes Then
                                     NDBC访问数据库.默认库.执行("delete from 入库明细 where 入库单号=" & cz9080)
+                                Else
+                                    Continue For
                                 End If
                             End If
                         End If
@@ -139,6 +144,8 @@ Partial Public Class Form1
                                     End If
                                 Next
                             End If
+                        Else
+                            Exit Sub
                         End If
                     End If
                 Catch ex As Exception
@@ -158,8 +165,6 @@ Partial Public Class Form1
                                 Dim dt5 = NDBC访问数据库.默认库.查询("" & shuliang9080 & "" & sku9080)
                                 If dt5.Rows.Count > 0 Then
                                     cunzai9080 = True
-                                Else
-                                    cunzai9080 = False
                                 End If
                             Next
                         Else
@@ -176,10 +181,14 @@ Partial Public Class Form1
                                         If dt2.Rows.Count > 0 Then NDBC访问数据库.默认库.执行("update 表单明细 set 库存数量=库存数量-" & shuliang9080 & " where 2=2 and [SKU]=" & sku9080)
                                     Next
                                 End If
+                            Else
+                                Exit Sub
                             End If
                         Else
                             If MsgBox("删除选定的入库单吗？不影响库存，因为这个单子下面所有SKU这之后已经发出去了。仅仅把这些入库单子删掉。", vbYesNo, "正在执行") = vbYes Then
                                 NDBC访问数据库.默认库.执行("delete from 入库明细 where 入库单号=" & cz9080)
+                            Else
+                                Exit Sub
                             End If
                         End If
                     End If
