@@ -319,6 +319,10 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub 盘点读取数据()
         Try
+            If Me.InvokeRequired Then
+                Me.Invoke(New MethodInvoker(AddressOf 盘点读取数据))
+                Return
+            End If
             分类读取完毕 = True
             读取分类()
             分类读取完毕 = False
