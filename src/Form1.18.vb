@@ -107,12 +107,12 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' All four period buttons set the same start, today at 00:00:00 with month and day unpadded,
+    ''' Each period button sets the start of its week, month, quarter or year at 00:00:00 with month and day unpadded,
     ''' and load on the UI thread without the progress picture.
     ''' </summary>
     Private Sub Button1本周盘点_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1本周盘点.Click
         Try
-            当前页_开始时间_盘点 = "" & Now.Year & "-" & Now.Month & "-" & Now.Day & " 00:00:00"
+            当前页_开始时间_盘点 = "" & Now.Date.AddDays(-((CInt(Now.DayOfWeek) + 6) Mod 7)).ToString("yyyy-M-d") & " 00:00:00"
             盘点读取数据(sql查询语句_盘点, 当前页_开始时间_盘点)
         Catch ex As Exception
             弹出错误提示(ex)
@@ -121,7 +121,7 @@ Partial Public Class Form1
 
     Private Sub Button1本月盘点_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1本月盘点.Click
         Try
-            当前页_开始时间_盘点 = "" & Now.Year & "-" & Now.Month & "-" & Now.Day & " 00:00:00"
+            当前页_开始时间_盘点 = "" & Now.Year & "-" & Now.Month & "-1 00:00:00"
             盘点读取数据(sql查询语句_盘点, 当前页_开始时间_盘点)
         Catch ex As Exception
             弹出错误提示(ex)
@@ -130,7 +130,7 @@ Partial Public Class Form1
 
     Private Sub Button1本季盘点_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1本季盘点.Click
         Try
-            当前页_开始时间_盘点 = "" & Now.Year & "-" & Now.Month & "-" & Now.Day & " 00:00:00"
+            当前页_开始时间_盘点 = "" & Now.Year & "-" & (((Now.Month - 1) \ 3) * 3 + 1) & "-1 00:00:00"
             盘点读取数据(sql查询语句_盘点, 当前页_开始时间_盘点)
         Catch ex As Exception
             弹出错误提示(ex)
@@ -139,7 +139,7 @@ Partial Public Class Form1
 
     Private Sub Button1本年盘点_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1本年盘点.Click
         Try
-            当前页_开始时间_盘点 = "" & Now.Year & "-" & Now.Month & "-" & Now.Day & " 00:00:00"
+            当前页_开始时间_盘点 = "" & Now.Year & "-1-1 00:00:00"
             盘点读取数据(sql查询语句_盘点, 当前页_开始时间_盘点)
         Catch ex As Exception
             弹出错误提示(ex)
