@@ -97,8 +97,8 @@ Partial Public Class Form1
 
     Private Sub 创建TEST数据库ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
-            Dim conAccess As New OleDb.OleDbConnection(程序连接字符串)
-            Dim cmdAccess As New OleDb.OleDbCommand
+            Using conAccess As New OleDb.OleDbConnection(程序连接字符串)
+            Using cmdAccess As New OleDb.OleDbCommand
             ' Logged before the command runs, so it appears even when creation fails.
             ListBox1产品.Items.Add("添加主要数据表")
             cmdAccess.CommandText = "YOUR_CREATE_TABLE_SQL"
@@ -106,8 +106,11 @@ Partial Public Class Form1
             conAccess.Open()
             cmdAccess.ExecuteNonQuery()
             conAccess.Close()
+            End Using
+            End Using
             MsgBox("数据库完毕")
         Catch ex As Exception
+            showerror(ex)
         End Try
     End Sub
 
