@@ -99,14 +99,14 @@ Partial Public Class Form1
                                     Dim 入库单ID As Integer
 
 
-                                    ' t1 is overwritten on every pass, so only the last 入库单 row
-                                    ' decides it. An empty result leaves it False.
+                                    ' t1 becomes True once any 入库单 row has details and stays
+                                    ' True. An empty result leaves it False.
                                     For Each row In 查询盘点单明细采购表.Rows
                                         产品ID = row("入库单ID").ToString
                                         入库单ID = row("ID").ToString
                                         Dim 查询盘点单明细采购表表2 As System.Data.DataTable
                                         查询盘点单明细采购表表2 = 数据库操作.查询数据表("select * from 入库商品记录 where ID = " & 入库单ID & " and 入库单ID  = " & 产品ID)
-                                        If 查询盘点单明细采购表表2.Rows.Count > 0 Then
+                                        If 查询盘点单明细采购表表2.Rows.Count > 0 OrElse t1 Then
                                             t1 = True
                                         Else
                                             t1 = False
@@ -213,13 +213,13 @@ Partial Public Class Form1
                             Dim row As DataRow
                             Dim 产品ID As Integer
                             Dim 入库单ID As Integer
-                            ' As in the multi-row branch, only the last row's lookup decides t1.
+                            ' As in the multi-row branch, any row's details make t1 True.
                             For Each row In 查询盘点单明细采购表.Rows
                                 产品ID = row("入库单ID").ToString
                                 入库单ID = row("ID").ToString
                                 Dim 查询盘点单明细采购表表2 As System.Data.DataTable
                                 查询盘点单明细采购表表2 = 数据库操作.查询数据表("select * from 入库商品记录 where ID = " & 入库单ID & " and 入库单ID  = " & 产品ID)
-                                If 查询盘点单明细采购表表2.Rows.Count > 0 Then
+                                If 查询盘点单明细采购表表2.Rows.Count > 0 OrElse t1 Then
                                     t1 = True
                                 Else
                                     t1 = False
@@ -263,7 +263,7 @@ Partial Public Class Form1
                 数据库操作.执行SQL("delete from 入库单 where 产品编号 = " & myID_序号)
                 数据库操作.执行SQL("delete from 入库单详细信息备注 where 产品编号 = " & myID_序号)
 
-                DataGridView1入库商品列表.Rows.RemoveAt(DataGridView1入库商品列表.SelectedRows.Item(0).Index)
+                DataGridView1入库商品列表.Rows.RemoveAt(DataGridView1入库商品列表.CurrentRow.Index)
 
             End If
 
@@ -358,7 +358,9 @@ Partial Public Class Form1
         Try
             Dim OriginalImage As Image = 创建个新图片()
             ' Cells(3) is addressed by position, so the picture column must stay fourth.
-            DataGridView1入库商品列表.Rows(DataGridView1入库商品列表.Rows.Count - 1).Cells(3).Value = OriginalImage
+            For r As Integer = e.RowIndex To e.RowIndex + e.RowCount - 1
+                DataGridView1入库商品列表.Rows(r).Cells(3).Value = OriginalImage
+            Next
         Catch ex As Exception
 
         End Try
