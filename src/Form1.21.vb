@@ -68,7 +68,11 @@ Partial Public Class Form1
             If WebBrowser1webtj.ReadyState = WebBrowserReadyState.Complete Then
                 编码 = System.Text.Encoding.GetEncoding(WebBrowser1webtj.Document.Encoding)
                 读取器 = New System.IO.StreamReader(WebBrowser1webtj.DocumentStream, 编码)
-                页面内容 = 读取器.ReadToEnd()
+                Try
+                    页面内容 = 读取器.ReadToEnd()
+                Finally
+                    读取器.Close()
+                End Try
                 ' Blank pages, or pages without the decrypted marker text, are ignored, so 更新 only
                 ' receives expected content.
                 If 页面内容.Trim() = "" Or Not 页面内容.Contains(公共模块.解密字符串("", 公共模块.获取密钥(""))) Then
