@@ -421,6 +421,7 @@ gxsj:
                     Process.Start(Main_Public.应用程序目录 + "EXEnorrivan.exe")
                     Me.Close()
                 End If
+                If gzzs IsNot Nothing Then gzzs.Dispose()
 
                 GoTo fdasds
 dfsadyh:
