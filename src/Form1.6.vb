@@ -119,7 +119,7 @@ Partial Public Class Form1
                                 My.Computer.FileSystem.CopyFile(DataPath & "\Excel.exe", backupDir & "" & backupName)
                             End If
                             Try
-                                Dim oldName As String = Now.Year & "" & Now.Month & "" & Now.AddDays(-7).Day & ""
+                                Dim oldName As String = Now.AddDays(-7).Year & "" & Now.AddDays(-7).Month & "" & Now.AddDays(-7).Day & ""
                                 If My.Computer.FileSystem.FileExists(backupDir & "" & oldName) Then
                                     System.IO.File.Delete(backupDir & "" & oldName)
                                 End If
@@ -367,7 +367,7 @@ Partial Public Class Form1
                 ListBox1产品.Items.Clear()
                 GetTableColumn("tGroups", ListBox1产品)
                 If ListBox1产品.Items.Contains("gitADDPrintList") = False Then
-                    Dim conn As New OleDbConnection(GetConnectionString() & SqlServerConectInfo)
+                    Using conn As New OleDbConnection(GetConnectionString() & SqlServerConectInfo)
                     Dim cmd As New OleDbCommand
                     cmd.CommandText = "CREATE TABLE gitADDPrintList (id int)"
                     If DbType = "SqlServerDb" Then
@@ -377,6 +377,7 @@ Partial Public Class Form1
                     conn.Open()
                     cmd.ExecuteNonQuery()
                     conn.Close()
+                    End Using
                     Try
                         ExecuteSql("ALTER TABLE gitADDPrintList ADD COLUMN 商品编号 Text(50)")
                     Catch ex As Exception
@@ -407,7 +408,7 @@ Partial Public Class Form1
                 ListBox1产品.Items.Clear()
                 GetTableColumn("tGysList", ListBox1产品)
                 If Not ListBox1产品.Items.Contains("tGysMoneyShouZhang") Then
-                    Dim conn As New OleDbConnection(GetConnectionString() & SqlServerConectInfo)
+                    Using conn As New OleDbConnection(GetConnectionString() & SqlServerConectInfo)
                     Dim cmd As New OleDbCommand
                     cmd.CommandText = "CREATE TABLE tGysMoneyShouZhang (id int)"
                     cmd.Connection = conn
@@ -416,14 +417,23 @@ Partial Public Class Form1
                     For i As Integer = 2 To 6
                         cmd.CommandText = "ALTER TABLE tGysMoneyShouZhang ADD COLUMN 自定义" & i & " Text(50)"
                         cmd.Connection = conn
-                        cmd.ExecuteNonQuery()
+                        Try
+                            cmd.ExecuteNonQuery()
+                        Catch ex As Exception
+                            LogError(ex)
+                        End Try
                     Next
                     For u As Integer = 1 To 6
                         cmd.CommandText = "ALTER TABLE tGysMoneyShouZhang ADD COLUMN 第" & u & " Text(50)"
                         cmd.Connection = conn
-                        cmd.ExecuteNonQuery()
+                        Try
+                            cmd.ExecuteNonQuery()
+                        Catch ex As Exception
+                            LogError(ex)
+                        End Try
                     Next
                     conn.Close()
+                    End Using
                 End If
             Catch ex As Exception
             End Try
@@ -558,7 +568,7 @@ Partial Public Class Form1
 
                 Try
                     Dim strSql As New StringBuilder()
-                    Dim connection As New OleDbConnection()
+                    Using connection As New OleDbConnection()
                     If DbType = "SqlServerDb" Then
                         connection.ConnectionString = GetConnectionString() & "Sqldb"
                     Else
@@ -571,6 +581,7 @@ Partial Public Class Form1
                     Dim datable As New DataTable
                     adapter.Fill(datable)
                     connection.Close()
+                    End Using
                 Catch ex As Exception
                     Dim connection As New OleDbConnection()
                     If DbType = "SqlServerDb" Then
