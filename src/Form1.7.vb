@@ -285,10 +285,12 @@ Partial Public Class Form1
     Private Sub DrawTabPage(sender As Object, e As DrawItemEventArgs) Handles TabControl1.DrawItem
         Try
             Dim tabPageRect As Rectangle = TabControl1.GetTabRect(e.Index)
-            e.Graphics.DrawString(Me.TabControl1.TabPages(e.Index).Text,
-                          New Font(e.Font, FontStyle.Bold),
+            Using boldFont As Font = New Font(e.Font, FontStyle.Bold)
+                e.Graphics.DrawString(Me.TabControl1.TabPages(e.Index).Text,
+                          boldFont,
                           SystemBrushes.ControlText,
                           tabPageRect.X + 2, tabPageRect.Y + 6)
+            End Using
             ' The 首页 tab gets no close box, and CloseTab refuses to close it.
             If Me.TabControl1.TabPages(e.Index).Text = "首页" Then
                 Exit Sub
@@ -309,9 +311,10 @@ Partial Public Class Form1
             End Using
 
             Using closePen As Pen = New Pen(Color.Black)
-                Dim aa = New Bitmap(My.Resources.Resources._128)
-                Dim polygonPoints As Point = New Point(tabPageRect.X, 7)
-                e.Graphics.DrawImage(aa, polygonPoints)
+                Using aa = New Bitmap(My.Resources.Resources._128)
+                    Dim polygonPoints As Point = New Point(tabPageRect.X, 7)
+                    e.Graphics.DrawImage(aa, polygonPoints)
+                End Using
             End Using
         Catch ex As Exception
 
