@@ -41,7 +41,7 @@ Public Class Form2_连接SQ
             ' No Initial Catalog, so this only checks that the server accepts the login, not that
             ' the saved database exists.
             Dim connStr As String = "Data Source=" & SQLIP & "," & SQLPort & ";User id=" & SQLUser & ";password=" & SQLPassword
-            Dim conn As New System.Data.SqlClient.SqlConnection(connStr)
+            Using conn As New System.Data.SqlClient.SqlConnection(connStr)
             Try
                 conn.Open()
                 If_重复加载 = False
@@ -52,6 +52,7 @@ Public Class Form2_连接SQ
                 进度条状态 = "Close" '连接不成功就停止这个窗体
                 Me.Invoke(New MethodInvoker(AddressOf 展开窗体))
             End Try
+            End Using
         Catch ex As Exception
         End Try
 
@@ -135,7 +136,7 @@ Public Class Form2_连接SQ
             密码 = TextBox1sql密码.Text.Trim
             Try
                 Label1连接属性.Text = "正在尝试连接数据库,请稍等....."
-                Dim myconn As New System.Data.SqlClient.SqlConnection("Data Source=" & IP & "," & 端口 & ";User ID=" & 用户名 & ";password=" & 密码)
+                Using myconn As New System.Data.SqlClient.SqlConnection("Data Source=" & IP & "," & 端口 & ";User ID=" & 用户名 & ";password=" & 密码)
                 myconn.Open()
                 Dim mydt As New DataTable
                 ' The list is replaced only when the query returns rows, so an empty result leaves
@@ -151,6 +152,7 @@ Public Class Form2_连接SQ
                 Label1连接属性.Text = "测试连接成功,请选择 '保存设置' 或 '退出程序' ....."
                 ' A successful test saves right away, so it also closes the dialog with OK.
                 Button1保存设置_Click(Nothing, Nothing)
+                End Using
             Catch ex As Exception
                 MsgBox("连接SQL数据库时发生了错误,请检查输入的信息是否正确有误，可能也有是因为网络不稳定，再次连接一次试试.....")
             End Try
