@@ -74,10 +74,14 @@ Public Class Form2_领料人
                 If pubkj.数据库处理.更新数据(代码库.数据库.sql_update_ + 表名 + " set " + 字段 + "='" + 要保存的值.Replace("'", "''") + "',排序=" + CStr(pai) + ",加入时间=getdate() where " + 表名 + "ID=" + CStr(ID刚才操作的物品ID)) Then
                     TextBox姓名.Text = ""
 
-                    ' The grid row is updated in place rather than reloaded, so CurrentRow must
-                    ' still be the row whose 修改 was clicked.
-                    DataGridView1.CurrentRow.Cells("Column1姓名").Value = 要保存的值
-                    DataGridView1.CurrentRow.Cells("Column1排序").Value = pai
+                    ' The grid row is updated in place rather than reloaded; the row is found by
+                    ' the ID whose 修改 was clicked.
+                    For Each r As DataGridViewRow In DataGridView1.Rows
+                        If Not r.IsNewRow AndAlso CInt(r.Cells("Column1ID").Value) = ID刚才操作的物品ID Then
+                            r.Cells("Column1姓名").Value = 要保存的值
+                            r.Cells("Column1排序").Value = pai
+                        End If
+                    Next
 
                     panduan = False
                     ID刚才操作的物品ID = 0
@@ -104,8 +108,9 @@ Public Class Form2_领料人
 
             If e.ColumnIndex = 3 AndAlso MsgBox("确定要删除这条记录吗？", MsgBoxStyle.YesNo, "删除提示") = MsgBoxResult.Yes Then
                 Dim idd As Integer = CInt(DataGridView1.CurrentRow.Cells("Column1ID").Value)
-                pubkj.数据库处理.更新数据(代码库.数据库.sql_delete_ + 表名 + " where " + 表名 + "ID=" + CStr(idd))
-                DataGridView1.Rows.RemoveAt(DataGridView1.CurrentRow.Index)
+                If pubkj.数据库处理.更新数据(代码库.数据库.sql_delete_ + 表名 + " where " + 表名 + "ID=" + CStr(idd)) Then
+                    DataGridView1.Rows.RemoveAt(DataGridView1.CurrentRow.Index)
+                End If
             End If
         Catch sss As Exception
             小助手.日志写入.写入(sss)
