@@ -228,8 +228,8 @@ Public Class Form2_打印标签
     Private Sub Button按数量份数打印_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button按数量份数打印.Click
         Try
 
-            If Button按数量份数打印.Text.Trim = "立即停止" Then
-                Button按数量份数打印.Text = "停止中................"
+            If Button按数量份数打印.Text.Trim <> "立即停止" Then
+                Button按数量份数打印.Text = "立即停止"
                 读取配置()
                 ' 按数量打印 holds comma-separated entries of the form name/copies, for example
                 ' "a/3,b/2", which prints 3 copies from a and then 2 from b. Entries with an empty
