@@ -125,7 +125,7 @@ Public Class Form2_订单合并
                     ' row.
                     For Each ro As DataRow In dt.Rows
                         Dim usql2 As String = MyChr(&H9009, &H62E9, &H8868, &H0, 47, 42, &HFF08) + MyChr(&H51853E, &HFF11, &H5404, &H4E2A, &H5355, &H636E, &HFF09) + MyChr(&H7684, &H6240, &H6709, &H6570, &H636E, &HFF0C, &H4F46, &H8FD8, &H6CA1, &H6709) + MyChr(&H5408, &H5E76, &H5230, &H751F, &H4EA7, &H4E2D, &H5FC3) + _
-                    MyChr(32, 91, 24744, 23646, 65039, 21512, 21333, 30340, 35746, 21333, 32534, 58, 93) + "='" & ro(MyChr(&H5355, &H53F7)).ToString.Replace("'", "''")
+                    MyChr(32, 91, 24744, 23646, 65039, 21512, 21333, 30340, 35746, 21333, 32534, 58, 93) + "='" & ro(MyChr(&H5355, &H53F7)).ToString.Replace("'", "''") & "'"
 
                         Dim dt2 As DataTable = DBExcute(usql2)
 
