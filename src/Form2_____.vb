@@ -269,7 +269,7 @@ Public Class Form2_产品组合
             If LxteF16QD7ZyjxAJge.Vu92LrTARHWc40r6Kw.O6884LUiQg = "sqlite" Then
                 sql = " order by instr('" & spbm.Replace("','", "|") & "',ID)"
             End If
-            Dim dt As DataTable = LxteF16QD7ZyjxAJge.Vu92LrTARHWc40r6Kw.pdG8xtC9E4("select ID," & spmc & "," & fzmg & "," & bmm & "," & tmm & "," & spgg & "," & spdw & "," & bjs & "," & rkjg & "," & ckjg & " from spk where ID in ('" & spbm.Replace("','", "|") & "')" & sql)
+            Dim dt As DataTable = LxteF16QD7ZyjxAJge.Vu92LrTARHWc40r6Kw.pdG8xtC9E4("select ID," & spmc & "," & fzmg & "," & bmm & "," & tmm & "," & spgg & "," & spdw & "," & bjs & "," & rkjg & "," & ckjg & " from spk where ID in ('" & spbm & "')" & sql)
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
                     Dim SPID As Integer = 0
@@ -345,8 +345,9 @@ Public Class Form2_产品组合
                                             imagex.Save(fname)
                                             m.Close()
                                         Else
-                                            myImg = Image.FromFile(fname)
-                                            myImg = New Bitmap(myImg, 100, 100)
+                                            Using srcImg As Image = Image.FromFile(fname)
+                                                myImg = New Bitmap(srcImg, 100, 100)
+                                            End Using
                                         End If
                                     Else
                                         ' With no stored name, a file named from the product ID
@@ -364,15 +365,17 @@ Public Class Form2_产品组合
                                 Else
                                     Dim fname As String = sys.zmQTXgbRN7 & MXPIC & dr(scsdtz).ToString
                                     If dr(scsdtz).ToString.Trim <> "" AndAlso My.Computer.FileSystem.FileExists(fname) Then
-                                        myImg = Image.FromFile(fname)
-                                        myImg = New Bitmap(myImg, 100, 100)
+                                        Using srcImg As Image = Image.FromFile(fname)
+                                            myImg = New Bitmap(srcImg, 100, 100)
+                                        End Using
                                     End If
                                 End If
                             Else
                                 Dim fname As String = sys.zmQTXgbRN7 & MXPIC & dr(scsdtz).ToString
                                 If dr(scsdtz).ToString.Trim <> "" AndAlso My.Computer.FileSystem.FileExists(fname) Then
-                                    myImg = New Bitmap(fname)
-                                    myImg = New Bitmap(myImg, 100, 100)
+                                    Using srcImg As Image = New Bitmap(fname)
+                                        myImg = New Bitmap(srcImg, 100, 100)
+                                    End Using
                                 End If
                             End If
                         End If
