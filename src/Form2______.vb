@@ -183,9 +183,10 @@ Public Class Form2_打印入库单
 
     Private Sub Button1编辑设计模板_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1编辑设计模板.Click
         Try
-            Dim f2 As New Form2_报表设计编辑
-            f2.模板路径 = 模板路径
-            f2.ShowDialog()
+            Using f2 As New Form2_报表设计编辑
+                f2.模板路径 = 模板路径
+                f2.ShowDialog()
+            End Using
         Catch ex As Exception
             帮助.处理异常(ex)
             Exit Sub
