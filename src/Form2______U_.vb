@@ -32,6 +32,7 @@ Public Class Form2_备份数据到U盘
                 MsgBox("请先选择U盘(或磁盘)目录")
                 Button1选择目录_Click(Nothing, Nothing)
             End If
+            If TextBox1U盘目录.Text.Trim = "" Then Exit Sub
             ' With nothing ticked, the database is forced on, so every run copies at least the database.
             If Not CheckBox1备份数据库.Checked And Not CheckBox1产品图片文件.Checked And Not CheckBox1打印模板文件.Checked Then
                 CheckBox1备份数据库.Checked = True
@@ -54,7 +55,7 @@ Public Class Form2_备份数据到U盘
     Sub 开始备份()
 
         Try
-            备份目录路径 = TextBox1U盘目录.Text & "\数据备份_" & DateTime.Now.ToString("yyyyMMddHHmmss")
+            备份目录路径 = 界面值(Function() TextBox1U盘目录.Text) & "\数据备份_" & DateTime.Now.ToString("yyyyMMddHHmmss")
 
             ' The "yyyyMMddHHmmss" suffix is 14 digits, so each run gets its own folder unless two
             ' runs start within the same second.
@@ -62,18 +63,18 @@ Public Class Form2_备份数据到U盘
                 My.Computer.FileSystem.CreateDirectory(备份目录路径)
             End If
 
-            If CheckBox1备份数据库.Checked = True Then
+            If 界面值(Function() CheckBox1备份数据库.Checked) = True Then
                 ' CopyFile without overwrite throws if the target exists; the fresh folder keeps
                 ' it from existing.
                 My.Computer.FileSystem.CopyFile(程序目录 & "\Excel.exe", 备份目录路径 & "\Excel.exe")
 
             End If
-            If CheckBox1打印模板文件.Checked = True Then
+            If 界面值(Function() CheckBox1打印模板文件.Checked) = True Then
                 My.Computer.FileSystem.CopyDirectory(程序目录 & "\报表", 备份目录路径 & "\报表")
 
             End If
 
-            If CheckBox1产品图片文件.Checked = True Then
+            If 界面值(Function() CheckBox1产品图片文件.Checked) = True Then
                 My.Computer.FileSystem.CopyDirectory(程序目录 & "\图片", 备份目录路径 & "\图片")
             End If
 
@@ -87,7 +88,7 @@ Public Class Form2_备份数据到U盘
             Catch ex As Exception
 
             End Try
-            Button1开始备份.Enabled = True
+            Me.Invoke(New Action(Sub() Button1开始备份.Enabled = True))
             If MsgBox("操作成功,是否立即打开U盘目录?", vbYesNo, "数据备份成功") = vbYes Then
                 System.Diagnostics.Process.Start(备份目录路径)
             End If
@@ -119,7 +120,7 @@ Public Class Form2_备份数据到U盘
             cmd1.CommandType = CommandType.Text
             cmd1.Connection = conAA
             cmd1.CommandText = "USE master backup database @dbName to disk=@diskFile"
-            cmd1.Parameters.AddWithValue("@dbName", appssID1)
+            cmd1.Parameters.AddWithValue("@dbName", appssName1)
             ' SQL Server writes this file itself, so the path is resolved on the database server's
             ' machine.
             cmd1.Parameters.AddWithValue("@diskFile", 备份目录路径 & "\备份包0001.dmp")
@@ -156,11 +157,11 @@ Public Class Form2_备份数据到U盘
         sqlaa = (读取配置项("t800", "备份包", "", JS密钥)).ToString
 
         Dim conAA As New SqlConnection("server=" & appssServer1 & ";database=" & appssName1 & ";user id=" & appssID1 & ";password=" & appssPasswd1 & ";" & sqlaa & ";")
-        Dim dbName As String = appssID1
+        Dim dbName As String = appssName1
         Dim newDbConfigSql As String
         ' Both values are spliced into the SQL text, so ']' and "'" are doubled. For example, a
         ' path O'Neil becomes O''Neil. WITH REPLACE overwrites the existing database.
-        newDbConfigSql = String.Format("RESTORE DATABASE [{0}] from disk='{2}' WITH REPLACE", dbName.Replace("]", "]]"), dbName.Replace("]", "]]"), dbFile.Replace("'", "''"))
+        newDbConfigSql = String.Format("USE master RESTORE DATABASE [{0}] from disk='{2}' WITH REPLACE", dbName.Replace("]", "]]"), dbName.Replace("]", "]]"), dbFile.Replace("'", "''"))
         Dim cmd As SqlCommand
         cmd = New SqlCommand(newDbConfigSql, conAA)
         cmd.CommandType = CommandType.Text
@@ -224,22 +225,22 @@ Public Class Form2_备份数据到U盘
     Sub 开始恢复()
 
         Try
-            Dim upath As String = TextBox1恢复U盘目录.Text
+            Dim upath As String = 界面值(Function() TextBox1恢复U盘目录.Text)
             ' Pick the 数据备份_ folder itself; Excel.exe, 报表 and 图片 are expected directly inside it.
             If My.Computer.FileSystem.DirectoryExists(upath) = False Then
                 MsgBox("数据备份目录选择错误,请重新选择")
                 Exit Sub
             End If
-            Dim mpaht_nee As String = 程序目录 & "\数据库"
+            Dim mpaht_nee As String = 程序目录
             If My.Computer.FileSystem.DirectoryExists(mpaht_nee) = False Then
                 My.Computer.FileSystem.CreateDirectory(mpaht_nee)
             End If
-            If CheckBox1恢复数据库文件.Checked = True Then
+            If 界面值(Function() CheckBox1恢复数据库文件.Checked) = True Then
 
                 My.Computer.FileSystem.CopyFile(upath & "\Excel.exe", 程序目录 & "\Excel.exe", True)
 
             End If
-            If CheckBox1恢复打印模板报表文件.Checked = True Then
+            If 界面值(Function() CheckBox1恢复打印模板报表文件.Checked) = True Then
                 ' With overwrite on, existing files are replaced, but files present only in the
                 ' destination are kept.
                 My.Computer.FileSystem.CopyDirectory(upath & "\报表", mpaht_nee & "\报表", True)
@@ -247,19 +248,25 @@ Public Class Form2_备份数据到U盘
             End If
 
 
-            If CheckBox1恢复产品图片文件.Checked = True Then
+            If 界面值(Function() CheckBox1恢复产品图片文件.Checked) = True Then
                 My.Computer.FileSystem.CopyDirectory(upath & "\图片", mpaht_nee & "\图片", True)
 
             End If
+            Dim sql恢复成功 As Boolean = True
             Try
                 If 系统参数.运行模式 = "反序列化" Then '恢复数据库
-                    sql恢复1(upath & "\备份包0001.dmp")
+                    sql恢复成功 = sql恢复1(upath & "\备份包0001.dmp")
 
                 End If
             Catch ex As Exception
-
+                writeERRORlog(ex)
+                sql恢复成功 = False
             End Try
-            Button1开始恢复.Enabled = True
+            Me.Invoke(New Action(Sub() Button1开始恢复.Enabled = True))
+            If Not sql恢复成功 Then
+                MsgBox("数据库恢复失败", vbOKOnly, "恢复失败")
+                Exit Sub
+            End If
             ' Restarting makes the program load the restored data.
             If MsgBox("恢复成功,是否应用程式?", vbYesNo, "恢复成功") = vbYes Then Application.Restart()
         Catch ex As Exception
@@ -267,5 +274,9 @@ Public Class Form2_备份数据到U盘
         End Try
 
     End Sub
+
+    Private Function 界面值(Of T)(ByVal 取值 As Func(Of T)) As T
+        Return CType(Me.Invoke(取值), T)
+    End Function
 
 End Class
