@@ -39,7 +39,7 @@ Public Class Form2_即将过期商品
             ' Hidden first so this TopMost pop-up cannot sit over the modal dialog; it closes only
             ' when the dialog returns OK.
             Me.Hide()
-            If newform.ShowDialog = DialogResult.OK Then Me.Close()
+            If newform.ShowDialog = DialogResult.OK Then Me.Close() Else Me.Show()
         Catch ex As Exception
             errorcatch(ex)
         End Try
