@@ -9,7 +9,8 @@ Public Class Form2_报表设计编辑
             ' Reload after LoadFromFile so the designer shows the template just read.
             AxGRDesigner1.Reload()
         Catch ex As Exception
-
+            Button1保存模板.Enabled = False
+            异常(ex)
         End Try
         
     End Sub
