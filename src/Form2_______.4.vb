@@ -7,9 +7,11 @@ Public Class Form2_标签页面设置
         ' If any step throws, for example CDbl on non-numeric text, 加载 stays False and later
         ' paper-type changes do nothing.
         Try
-            ' Defaults to A3, but because 加载 is still False the A3 sizes are not applied; with no
-            ' stored width or height both stay 0.
+            ' Defaults to A3; because 加载 is still False the handler does not apply the A3 sizes, so
+            ' they are set here and any stored width or height replaces them.
             ComboBox纸型.SelectedIndex = 0
+            标签_宽 = 29.7
+            标签_高 = 42
             ' Orientation is read before the sizes because 设置尺寸 decides from RadioButton横向 whether
             ' to swap width and height.
             If 读取配置("标签页面设置", "方向", "", 配置文件路径).ToString <> "" Then
@@ -77,11 +79,11 @@ Public Class Form2_标签页面设置
                 型号文本 = ComboBox纸型.Text
             End If
             写入配置("标签页面设置", "型号", 型号文本, 配置文件路径)
-            If TextBox宽度.Text.Trim = "" AndAlso TextBox宽度.Text.Trim = "0" Then
+            If TextBox宽度.Text.Trim = "" OrElse TextBox宽度.Text.Trim = "0" Then
                 TextBox宽度.Text = "自定义"
             End If
-            If TextBox高度.Text.Trim = "" AndAlso TextBox高度.Text.Trim = "0" Then
-                TextBox宽度.Text = "自定义"
+            If TextBox高度.Text.Trim = "" OrElse TextBox高度.Text.Trim = "0" Then
+                TextBox高度.Text = "自定义"
             End If
             写入配置("标签页面设置", "宽度", CStr(标签_宽), 配置文件路径)
             写入配置("标签页面设置", "高度", CStr(标签_高), 配置文件路径)
