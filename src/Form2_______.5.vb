@@ -62,9 +62,10 @@ Public Class Form2_盘点修改库存
                 If Me.TextBox1盘点库存.Text.Trim = "" Then
                     Me.TextBox1盘点库存.Text = "0"
                 End If
-                ' An untouched note still holds the placeholder text, and that text is what gets
-                ' logged.
+                ' An untouched note still holds the placeholder text, so that text is logged as an
+                ' empty note.
                 Dim BZ As String = Me.TextBox1盘点备注.Text.Trim
+                If BZ = "50个字以内" Then BZ = ""
                 Dim SL1 As String = Me.Label1当前库存.Text.Trim
                 Dim SL2 As String = Me.TextBox1盘点库存.Text.Trim
                 写日志("盘点备注：" & BZ & "，" & 商品id & " 盘点[" & SL1 & "] " & 当前用户 & "，" & 自定义换行 & Now.ToString("yyyy-MM-dd HH:mm:ss") & 自定义换行 & " 盘点[" & SL2 & "]")
