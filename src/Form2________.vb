@@ -15,7 +15,7 @@ Public Class Form2_产品组合_添加
                 If TextBox1编号.Text.Trim <> "" Then
                     ' Single quotes are doubled so the code can sit inside the SQL literal; for
                     ' example, A'1 becomes A''1.
-                    Dim dt As DataTable = GetDataTable("select * from tb2_Products_Compound where Code ='" & Me.TextBox1编号.Text.Replace("'", "''") & "'")
+                    Dim dt As DataTable = GetDataTable("select * from tb2_Products_Compound where CodeName ='" & Me.TextBox1编号.Text.Replace("'", "''") & "'")
                     If dt.Rows.Count > 0 Then
                         MsgBox("已存在的组合产品编号，请更换！")
                         ' Focus goes back to the code box, so Leave fires again the next time the
@@ -115,6 +115,7 @@ Public Class Form2_产品组合_添加
             ' was thrown above.
             Me.DialogResult = Windows.Forms.DialogResult.OK
         Catch ex As Exception
+            If cn IsNot Nothing Then cn.Close()
             WriteErrorLog(ex)
         End Try
     End Sub
@@ -226,17 +227,17 @@ Public Class Form2_产品组合_添加
             If 修改 AndAlso 修改ID > 0 Then
                 dt = GetDataTable("select * from tb2_Products_Compound where ID=" & 修改ID)
                 If dt.Rows.Count > 0 Then
-                    Me.TextBox1编号.Text = dt.Rows(0).Item("Code")
+                    Me.TextBox1编号.Text = dt.Rows(0).Item("CodeName")
                     Me.TextBox1备注.Text = dt.Rows(0).Item("Title")
                     Me.TextBox1排序.Text = dt.Rows(0).Item("Sort")
 
-                    ' Stored items are separated by "|". Each item is split on "=" into a product
+                    ' Stored items are separated by "|". Each item is split on ":" into a product
                     ' ID and a quantity.
                     sArray = dt.Rows(0).Item("Names").ToString.Split("|")
                     For i = 0 To sArray.Length - 1
                         If sArray(i).Trim <> "" Then
 
-                            sCode = sArray(i).Trim.Split("=")
+                            sCode = sArray(i).Trim.Split(":"c)
                             If sCode(0).Trim <> "" Then
 
                                 cdt = GetDataTable("select * from tb_Products where ID =" & Integer.Parse(sCode(0).Trim))
