@@ -37,11 +37,12 @@ Public Class Form2_打印出入库客户方式
 
     Private Sub Button1编辑设计模板_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1编辑设计模板.Click
         Try
-            Dim frmDesign As New Form2_报表设计编辑
+            Using frmDesign As New Form2_报表设计编辑
             frmDesign.模板路径 = 模板路径
             ' The preview keeps the template loaded at startup, so designer edits appear only when
             ' this window is reopened.
             frmDesign.ShowDialog()
+            End Using
         Catch ex As Exception
             配置参数.错误报告(ex)
         End Try
