@@ -85,7 +85,7 @@ Public Class Form2_出入库商品详细列表
                 End If
 
                 If DateTimePicker1入库商品方式搜索日期2.Checked Then
-                    条件 &= " AND 时间<=" & 单引号 & DateTimePicker1入库商品方式搜索日期2.Value.Date.ToString("yyyy-MM-dd") & 单引号
+                    条件 &= " AND 时间<=" & 单引号 & DateTimePicker1入库商品方式搜索日期2.Value.Date.ToString("yyyy-MM-dd") & " 23:59:59" & 单引号
                 End If
             End If
 
@@ -105,7 +105,7 @@ Public Class Form2_出入库商品详细列表
                 For Each drs As DataRow In dt.Rows
                     ' Joins the fuid values into an IN list. For example, fuids 7, 9 and 12 become
                     ' "where ID in (7,9,12)". With no matching rows the grid stays cleared and
-                    ' neither the totals row nor 查询语句 is touched.
+                    ' the totals row and 查询语句 are reset.
                     If id = "" Then
                         id = drs(tbl_入库商品_基础表_fuid)
                     Else
@@ -114,6 +114,12 @@ Public Class Form2_出入库商品详细列表
                 Next
                 strSql = "where ID in (" & id & ")"
                 读取数据(strSql)
+            Else
+                查询语句 = ""
+                Dim Newrow As DataGridViewRow = DataGridView1入库商品列表_合计.Rows(0)
+                Newrow.Cells(DataGridViewTextBoxColumn1入库按商品方式查看数量.Name).Value = 0
+                Newrow.Cells(DataGridViewTextBoxColumn1入库商品方式价格.Name).Value = 0
+                Newrow.Cells(DataGridViewTextBoxColumn1入库商品方式金额.Name).Value = "0"
             End If
         Catch ex As Exception
             异常处理(ex)
@@ -133,7 +139,7 @@ Public Class Form2_出入库商品详细列表
                 strr = "可使用表名"
             Else
                 strr = "view_入库商品"
-                ccc = ".dbo"
+                ccc = "dbo."
             End If
             查询语句 = "SELECT  *  FROM " & ccc & strr & " " & sql & ""
             dt = SQLHelper.Read(查询语句)
@@ -184,6 +190,7 @@ Public Class Form2_出入库商品详细列表
 
                                             Dim a As Bitmap = New Bitmap(path)
                                             Dim b As Bitmap = New Bitmap(CType(a, Image), 100, 100)
+                                            a.Dispose()
                                             loadingImage = b
                                         End If
 
@@ -196,6 +203,7 @@ Public Class Form2_出入库商品详细列表
                                 If drs(view_入库商品_商品编码).ToString.Trim <> "" AndAlso My.Computer.FileSystem.FileExists(文件地址) Then
                                     Dim a As Bitmap = New Bitmap(文件地址)
                                     Dim b As Bitmap = New Bitmap(CType(a, Image), 100, 100)
+                                    a.Dispose()
                                     loadingImage = b
                                 End If
                             End If
