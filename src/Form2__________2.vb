@@ -43,6 +43,7 @@ Public Class Form2_打印出入库客户方式2
             ' The form starts in preview, which matches the flag's initial value.
             AxGRDesigner1.ViewMode = grdesLib.GRDesignerViewMode.gvPreview
         Catch ex As Exception
+            ShowError(ex)
         End Try
 
     End Sub
