@@ -134,6 +134,8 @@ Public Class Form2_发票记录_添加新记录
 
 
         Catch ex As Exception
+            FM.T异常处理(ex)
+            If Me.修改 Then Button1确定添加.Enabled = False
         End Try
     End Sub
 
@@ -145,6 +147,7 @@ Public Class Form2_发票记录_添加新记录
             DateTimePicker1开票日期.Value = (System.DateTime.Now.ToString("yyyy-MM-dd"))
             TextBox1开票金额.Text = "0"
             TextBox1备注.Text = ""
+            CheckBox1是否开票.Checked = False
         Catch ex As Exception
             FM.T异常处理(ex)
         End Try
