@@ -100,13 +100,13 @@ Public Class Form2_批量导入出入库商品信息
 
                 Dim connectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & excelFileName & ";Extended Properties=""Excel 8.0;HDR=" & biaoti & """" '2003版本的excel  
                 '新2007版本的连接字符串  连接字符串中，HDR=NO表示没有标题列，即Excel表的第一行就是要导入的数据；HDR=YES表示有标题行，导入时不包括标题行
-                If excelFileName.Contains(".xlsx") Then
+                If excelFileName.ToLower.Contains(".xlsx") Then
                     connectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & excelFileName & ";Extended Properties=""Excel 12.0 Xml;HDR=" & biaoti & """"
                 End If
 
                 ' A CSV has no sheets. This placeholder keeps index 0 valid, and its text is never
                 ' used, because 914 queries by file name.
-                If excelFileName.Contains(".csv") Then
+                If excelFileName.ToLower.Contains(".csv") Then
                     ComboBox1表名.Items.Add("CSV格式不支持选择表名")
                 Else
                     '最后提取工作薄名称 GetOleDbSchemaTable函数为在外部数据源中得到元数据集合信息，比如表名，视图名,index等信息，
@@ -147,9 +147,12 @@ Public Class Form2_批量导入出入库商品信息
     End Sub
     Public Sub 导入数据1()
         Try
-            EcxelToDataGridView(TextBox1Excel地址.Text, DataGridView2批量导入)
+            EcxelToDataGridView(CStr(Invoke(New Func(Of String)(Function() TextBox1Excel地址.Text))), DataGridView2批量导入)
 
-            PictureBox1雷达效果.Visible = False
+            Invoke(New Action(Sub()
+                                  PictureBox1雷达效果.Visible = False
+                                  ComboBox1表名.Enabled = True
+                              End Sub))
             ' Checked before the 0 test, so one call moves the counter only one step.
             If 第几次 = 1 Then
                 第几次 = 2
@@ -175,7 +178,7 @@ Public Class Form2_批量导入出入库商品信息
 
             Dim connectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & filePath & ";Extended Properties=""Excel 8.0;HDR=" & biaoti & """" '2003版本的excel  
             '新2007版本的连接字符串  连接字符串中，HDR=NO表示没有标题列，即Excel表的第一行就是要导入的数据；HDR=YES表示有标题行，导入时不包括标题行
-            If filePath.Contains(".xlsx") Then
+            If filePath.ToLower.Contains(".xlsx") Then
                 connectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & filePath & ";Extended Properties=""Excel 12.0 Xml;HDR=" & biaoti & """"
             End If
 
@@ -192,7 +195,7 @@ Public Class Form2_批量导入出入库商品信息
             Dim sql_F As String = "SELECT * FROM [" & SheetILBMing & "]"
 
             If filePath.ToLower.Contains(".csv") Then
-                sql_F = "SELECT * FROM " & System.IO.Path.GetFileName(filePath)
+                sql_F = "SELECT * FROM [" & System.IO.Path.GetFileName(filePath) & "]"
             End If
             Dim adapter As New OleDbDataAdapter(sql_F, connectionString) '打开连接并读取表内内容
             adapter.Fill(ds) '填充 DataSet。
@@ -202,6 +205,7 @@ Public Class Form2_批量导入出入库商品信息
             ' Invoke marshals the binding onto the UI thread.
             Invoke(New 邦定数据委托(AddressOf 邦定数据), ds.Tables(0))
 
+            Invoke(New Action(Sub()
             Dim 空 As String = ""
 
             ComboBox1商品ID.Items.Clear()
@@ -233,6 +237,7 @@ Public Class Form2_批量导入出入库商品信息
             ComboBox1数量.SelectedIndex = 0
 
             ComboBox1表名.Enabled = True
+                              End Sub))
         Catch ex As Exception
             捕获异常(ex)
         End Try
