@@ -70,6 +70,7 @@ Partial Public Class Form2_出入库客户方式付加详细数据
 
 
     Private Sub Button1开始导出_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1开始导出.Click
+        Dim exportPrepared As Boolean = False
         Try
 
 
@@ -102,6 +103,7 @@ Partial Public Class Form2_出入库客户方式付加详细数据
             ' The option object exists only between PrepareExport and UnprepareExport, so every
             ' option is set after this call.
             Dim option1 As IGRExportOption = Me.grReport.PrepareExport(Me.GetExportType())
+            exportPrepared = True
 
             option1.FileName = exportFileName
 
@@ -113,6 +115,7 @@ Partial Public Class Form2_出入库客户方式付加详细数据
 
             ' Pairs with PrepareExport above.
             Me.grReport.UnprepareExport()
+            exportPrepared = False
 
 
             If MsgBox("导出成功,打开文件?", MsgBoxStyle.YesNo, "导出报表到Excel") = MsgBoxResult.Yes Then
@@ -121,7 +124,11 @@ Partial Public Class Form2_出入库客户方式付加详细数据
             End If
 
         Catch ex As Exception
-
+            If exportPrepared Then
+                Me.grReport.UnprepareExport()
+            End If
+            错误写入文件(ex)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "导出报表到Excel")
         End Try
 
     End Sub
