@@ -144,6 +144,7 @@ Public Class Form2_出入库客户方式付加详细数据2
                 Process.Start(Me.reportFileName)
             End If
         Catch ex As Exception
+            my.my_WriteErr(ex)
         End Try
     End Sub
 
@@ -171,8 +172,8 @@ Public Class Form2_出入库客户方式付加详细数据2
 
     ' 获取用户选置的导出类型 
     Private Function GetExportType() As grproLib.GRExportType
-        ' Throws if the combo box has no ExportInfo selected; the caller's empty Catch then ends
-        ' the export silently.
+        ' Throws if the combo box has no ExportInfo selected; the caller's Catch then logs the
+        ' error and ends the export.
         Return DirectCast(cmbExportType.SelectedItem, ExportInfo).ExportType
     End Function
     ''' <summary>
