@@ -54,6 +54,8 @@ Public Class Form2_合并订单_add
                 End If
                 If DataAccess.DbHelper.ExecuteSql(sql) Then
                     MsgBox("保存成功!")
+                Else
+                    Exit Sub
                 End If
             Else
 
@@ -63,6 +65,8 @@ Public Class Form2_合并订单_add
                 End If
                 If DataAccess.DbHelper.ExecuteSql(sql) Then
                     MsgBox("新建订单组成功!")
+                Else
+                    Exit Sub
                 End If
             End If
 
