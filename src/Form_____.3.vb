@@ -82,6 +82,7 @@ Partial Public Class Form_利润分析
                 Form1.查看详细 = True
                 Form1.查看详细ID = sid
                 Form1.ShowDialog()
+                Form1.Dispose()
             End If
         Catch ex As Exception
         End Try
@@ -96,6 +97,7 @@ Partial Public Class Form_利润分析
                 Form1.查看详细 = True
                 Form1.查看详细ID = sid
                 Form1.ShowDialog()
+                Form1.Dispose()
             End If
         Catch ex As Exception
 
