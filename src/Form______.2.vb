@@ -154,8 +154,9 @@ Public Class Form_自定义费用
         Try
             Dim id As String = Me.DataGridView1.CurrentRow.Cells("Column1自定义费用ID").Value.ToString
             数据库操作.运行("delete from 自定义费用 where 自定义费用ID=" & id)
-            Me.DataGridView1.Rows.RemoveAt(Me.DataGridView1.SelectedRows(0).Index)
+            Me.DataGridView1.Rows.RemoveAt(Me.DataGridView1.CurrentRow.Index)
         Catch ex As Exception
+            Fun22.错误捕获(ex)
         End Try
     End Sub
 
