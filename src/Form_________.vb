@@ -50,7 +50,7 @@ Public Class Form_自定义费用_添加
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
