@@ -39,7 +39,6 @@ Public Class Form_出入库单_批量导入产品
                     Dim th As New Threading.Thread(AddressOf 批量添加线程)
                     th.IsBackground = True
                     th.Start()
-                    Button1开始导入.Enabled = False
                     Button1开始导入.Text = "停止(&S)"
                 Else
                     MsgBox("请输入所要搜索的关键字!")
@@ -58,7 +57,8 @@ Public Class Form_出入库单_批量导入产品
             Dim values() As String = TextBox1.Text.Split(ControlChars.Cr)
             For i As Integer = 0 To values.Length - 1
                 Try
-                    ProgressBar1.Value = i
+                    Dim 当前进度 As Integer = i
+                    Invoke(Sub() ProgressBar1.Value = 当前进度)
                 Catch : End Try
                 Dim tmp As String = values(i).Trim
                 If tmp <> "" Then
@@ -88,7 +88,7 @@ Public Class Form_出入库单_批量导入产品
                             选择商品ID &= "," & da.Rows(0)("ID")
                         End If
                     Else
-                        ListBox2.Items.Add(tmp)
+                        Invoke(Sub() ListBox2.Items.Add(tmp))
                     End If
                 End If
                 If Not j_stop Then
@@ -113,10 +113,18 @@ Public Class Form_出入库单_批量导入产品
 
             End If
             Invoke(Sub()
+                       j_stop = False
                        Button1开始导入.Enabled = True
                    End Sub)
         Catch ex As Exception
             显示错误信息(ex)
+            Try
+                Invoke(Sub()
+                           j_stop = False
+                           Button1开始导入.Enabled = True
+                           Button1开始导入.Text = "开始导入(&S)"
+                       End Sub)
+            Catch : End Try
         End Try
     End Sub
 
