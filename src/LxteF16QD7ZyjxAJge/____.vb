@@ -60,13 +60,16 @@ Module 公用函数
                 cn = New OleDbConnection
                 cn.ConnectionString = 获取连接字符串()
                 cn.Open()
+                Try
                 postBld.Append(strSql)
                 cmd = New OleDbCommand(postBld.ToString, cn)
                 aptCands = New OleDbDataAdapter(cmd)
                 dtGetSave = New DataTable
                 aptCands.Fill(dtGetSave)
-                cn.Close()
                 Return dtGetSave
+                Finally
+                    cn.Close()
+                End Try
             Else
                 Dim dt As New DataTable
                 Dim aptCands As New SqlDataAdapter(strSql, 获取Sql连接)
@@ -100,12 +103,15 @@ Module 公用函数
                 cn = New OleDbConnection
                 cn.ConnectionString = 获取连接字符串()
                 cn.Open()
+                Try
                 Dim postBld1 As New StringBuilder
                 postBld1.Append(strSql)
                 cmd = New OleDbCommand(postBld1.ToString, cn)
                 int1 = cmd.ExecuteNonQuery
-                cn.Close()
                 Return True
+                Finally
+                    cn.Close()
+                End Try
             Else
                 Dim int1 As Integer
                 Dim cmd As SqlCommand
@@ -132,6 +138,7 @@ Module 公用函数
                 Dim result As Integer
 
                 conn.Open()
+                Try
                 cmd.Connection = conn
 
                 ' When no row is affected, no identity is read, so 0 means nothing was inserted or
@@ -151,6 +158,9 @@ Module 公用函数
                     conn.Close()
                     Return 0
                 End If
+                Finally
+                    conn.Close()
+                End Try
 
             Else
                 ' The identity query is sent in the same batch on the shared connection, so
