@@ -12,7 +12,8 @@ Public Class UserBT
             Me.Visible = False
             RaiseEvent Click3(Me, e)
         Catch ex As Exception
-
+            Me.Visible = True
+            写入错误日志(ex)
         End Try
 
     End Sub
