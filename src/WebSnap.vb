@@ -1,8 +1,12 @@
 Public Class WebSnap
     Public Function StartSnap(ByVal Url As String) As Bitmap
         Dim m_oBrowser As WebBrowser = Me.LoadPage(Url)
-        Dim m_bmp As Bitmap = Me.DoSnap(m_oBrowser)
-        m_oBrowser.Dispose()
+        Dim m_bmp As Bitmap
+        Try
+            m_bmp = Me.DoSnap(m_oBrowser)
+        Finally
+            m_oBrowser.Dispose()
+        End Try
         Return m_bmp
 
     End Function
