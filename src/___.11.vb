@@ -49,7 +49,7 @@ Partial Public Class 入库单
                 扫描条码 = TextBox1扫描枪条码.Text.Trim
                 '验证是否已存在
                 dt1 =
-                    ClsDatabase.连接并返回数据("select cpbh,cplbid, jslv,chckjle,scbh, cpmch,gg from shangpsj where tm='" & 扫描条码.Replace("'", "''") & _
+                    ClsDatabase.连接并返回数据("select cpbh,cplbid, jslv,chckjle,scbh, cpmch,gg,ysjia,xh,tm,yzmjbh from shangpsj where tm='" & 扫描条码.Replace("'", "''") & _
                         "' or zjbm='" & 扫描条码.Replace("'", "''") & "' collate Chinese_PRC_CI_AS")
                 ' With no match, nothing changes and the scanned text stays in the box.
                 If dt1.Rows.Count > 0 Then
@@ -96,8 +96,9 @@ Partial Public Class 入库单
                     ' shrunk to 100x100 to match the 100-pixel rows set when pictures are shown.
                     ' Otherwise the picture from 添加图片 is kept.
                     If dt1.Rows(0).Item("yzmjbh").ToString.Trim <> "" AndAlso My.Computer.FileSystem.FileExists(图片路径 & "\" & dt1.Rows(0).Item("yzmjbh").ToString.Trim) Then
-                        原图 = Image.FromFile(图片路径 & "\" & dt1.Rows(0).Item("yzmjbh").ToString)
-                        原图 = New Bitmap(原图, 100, 100)
+                        Using 源图 As Image = Image.FromFile(图片路径 & "\" & dt1.Rows(0).Item("yzmjbh").ToString)
+                            原图 = New Bitmap(源图, 100, 100)
+                        End Using
                     End If
 
                     已存在 = False
@@ -112,11 +113,12 @@ Partial Public Class 入库单
                                 ' Example: 列扫描次数 5 and 列数量 now 3 give 列数量1 = 8.
                                 DataGridView1.Rows(i).Cells("列数量1").Value = 已添加数 + CInt(DataGridView1.Rows(i).Cells("列数量").Value)
                             Else
-                                ' This compares 列扫描次数 with one unit (入库量), not with the new 列数量.
+                                ' This compares 列扫描次数 with the new 列数量.
                                 ' Example: 5 and 3 pass and give 列数量1 = 2.
-                                If 已添加数 - CDbl(入库量) >= 0 Then
+                                If 已添加数 - CInt(DataGridView1.Rows(i).Cells("列数量").Value) >= 0 Then
                                     DataGridView1.Rows(i).Cells("列数量1").Value = 已添加数 - CInt(DataGridView1.Rows(i).Cells("列数量").Value)
                                 Else
+                                    DataGridView1.Rows(i).Cells("列数量").Value = CInt(DataGridView1.Rows(i).Cells("列数量").Value) - 1
                                     TextBox1扫描枪条码.SelectAll()
                                     MsgBox("库存不足且未在设置里启用允许强制出库，请入库后再出库")
                                     Return
@@ -177,8 +179,8 @@ Partial Public Class 入库单
                                 DataGridView1.Rows(m).Cells(列_产品编号).Value = 产品编号
                                 DataGridView1.Rows(m).Cells("列物资编码").Value = 物资编码
                                 DataGridView1.Rows(m).Cells("列扫描次数").Value = 库存量
-                                ' On the outgoing path, 列数量1 starts at -1.
-                                DataGridView1.Rows(m).Cells("列数量1").Value = -1
+                                ' On the outgoing path, 列数量1 starts at stock minus one unit.
+                                DataGridView1.Rows(m).Cells("列数量1").Value = CDbl(库存量) - CDbl(入库量)
                                 DataGridView1.Rows(m).Cells("列图片文件").Value = 图片文件
                                 DataGridView1.Rows(m).Cells("列库存数量").Value =
                                     售价.ToString(金额格式)
