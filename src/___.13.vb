@@ -34,19 +34,19 @@ Partial Public Class 入库单
                     DataGridView1.CurrentRow.Cells(列_楼层).Value = dt先读物品.Rows(0)("楼层").ToString
                     DataGridView1.CurrentRow.Cells(列_仓库).Value = dt先读物品.Rows(0)("仓库").ToString
 
-                    Dim dt读供应商 As DataTable = 读表("where 供应商编号='" + dt先读物品.Rows(0)("供应商编号").ToString)
+                    Dim dt读供应商 As DataTable = 读表("where 供应商编号='" + dt先读物品.Rows(0)("供应商编号").ToString.Replace("'", "''") + "'")
                     If dt读供应商.Rows.Count > 0 Then
                         DataGridView1.CurrentRow.Cells(列_供应商名称).Value = dt读供应商.Rows(0)("供应商名称").ToString
 
                     End If
 
-                    Dim dt读运费 As DataTable = 读表("where 供应商编号='" + dt先读物品.Rows(0)("供应商运费").ToString)
+                    Dim dt读运费 As DataTable = 读表("where 供应商编号='" + dt先读物品.Rows(0)("供应商编号").ToString.Replace("'", "''") + "'")
                     If dt读运费.Rows.Count > 0 Then
-                        DataGridView1.CurrentRow.Cells(列_运费).Value = dt读运费.Rows(0)("供应商名称").ToString
+                        DataGridView1.CurrentRow.Cells(列_运费).Value = dt读运费.Rows(0)("供应商运费").ToString
                     End If
 
 
-                    Dim 零售价 As Double = dt先读物品.Rows(0)("客户名称").ToString
+                    Dim 零售价 As Double = dt先读物品.Rows(0)("零售价").ToString
                     If 状态 = 1 Then
                         零售价 = dt先读物品.Rows(0)("产品型号").ToString
 
