@@ -21,7 +21,10 @@ Partial Public Class 入库单
             ' MeasureString returns a float width and CInt rounds half to even. 37.5 becomes
             ' 38 and 36.5 becomes 36, so the label can end up one pixel narrower than its
             ' text.
-            Dim ceshi As SizeF = Label1备注1.CreateGraphics().MeasureString(Label1备注1.Text, Label1备注1.Font)
+            Dim ceshi As SizeF
+            Using g As Graphics = Label1备注1.CreateGraphics()
+                ceshi = g.MeasureString(Label1备注1.Text, Label1备注1.Font)
+            End Using
             Label1备注1.Width = CInt(ceshi.Width)
             ' When the width setting is empty, the box keeps its designer position and width.
             If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "6ybNG49VH/A=", "", qvgZ9SWIBS).ToString() <> "" Then
@@ -38,7 +41,10 @@ Partial Public Class 入库单
             Else
                 Label1备注2.Text = "备注2"
             End If
-            Dim ceshi2 As SizeF = Label1备注2.CreateGraphics().MeasureString(Label1备注2.Text, Label1备注2.Font)
+            Dim ceshi2 As SizeF
+            Using g As Graphics = Label1备注2.CreateGraphics()
+                ceshi2 = g.MeasureString(Label1备注2.Text, Label1备注2.Font)
+            End Using
             Label1备注2.Width = CInt(ceshi2.Width)
             If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "9Y5g3NKIkBw=", "", qvgZ9SWIBS).ToString() <> "" Then
                 TextBox1备注2.Location = New Point(Label1备注2.Location.X + Label1备注2.Width, TextBox1备注2.Location.Y)
@@ -50,7 +56,10 @@ Partial Public Class 入库单
             Else
                 Label1备注3.Text = "备注3"
             End If
-            Dim ceshi3 As SizeF = Label1备注3.CreateGraphics().MeasureString(Label1备注3.Text, Label1备注3.Font)
+            Dim ceshi3 As SizeF
+            Using g As Graphics = Label1备注3.CreateGraphics()
+                ceshi3 = g.MeasureString(Label1备注3.Text, Label1备注3.Font)
+            End Using
             Label1备注3.Width = CInt(ceshi3.Width)
             If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "xn+58f0D7VU=", "", qvgZ9SWIBS).ToString() <> "" Then
                 TextBox1备注3.Location = New Point(Label1备注3.Location.X + Label1备注3.Width, TextBox1备注3.Location.Y)
@@ -61,7 +70,10 @@ Partial Public Class 入库单
             Else
                 Label1备注4.Text = "备注4"
             End If
-            Dim ceshi4 As SizeF = Label1备注4.CreateGraphics().MeasureString(Label1备注4.Text, Label1备注4.Font)
+            Dim ceshi4 As SizeF
+            Using g As Graphics = Label1备注4.CreateGraphics()
+                ceshi4 = g.MeasureString(Label1备注4.Text, Label1备注4.Font)
+            End Using
             Label1备注4.Width = CInt(ceshi4.Width)
             If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "32D2uqf16CI=", "", qvgZ9SWIBS).ToString() <> "" Then
                 TextBox1备注4.Location = New Point(Label1备注4.Location.X + Label1备注4.Width, TextBox1备注4.Location.Y)
@@ -73,7 +85,10 @@ Partial Public Class 入库单
             Else
                 Label1备注5.Text = "备注5"
             End If
-            Dim ceshi5 As SizeF = Label1备注5.CreateGraphics().MeasureString(Label1备注5.Text, Label1备注5.Font)
+            Dim ceshi5 As SizeF
+            Using g As Graphics = Label1备注5.CreateGraphics()
+                ceshi5 = g.MeasureString(Label1备注5.Text, Label1备注5.Font)
+            End Using
             Label1备注5.Width = CInt(ceshi5.Width)
             If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "QgUIhGlsLx4=", "", qvgZ9SWIBS).ToString() <> "" Then
                 TextBox1备注5.Location = New Point(Label1备注5.Location.X + Label1备注5.Width, TextBox1备注5.Location.Y)
@@ -85,7 +100,10 @@ Partial Public Class 入库单
             Else
                 Label1备注6.Text = "备注6"
             End If
-            Dim ceshi6 As SizeF = Label1备注6.CreateGraphics().MeasureString(Label1备注6.Text, Label1备注6.Font)
+            Dim ceshi6 As SizeF
+            Using g As Graphics = Label1备注6.CreateGraphics()
+                ceshi6 = g.MeasureString(Label1备注6.Text, Label1备注6.Font)
+            End Using
             Label1备注6.Width = CInt(ceshi6.Width)
             If FGSBO78MqSjO6qYrQI.Ekv5u2FXxV("XrwG8cd1vOs=", "16K2lQXxuFI=", "", qvgZ9SWIBS).ToString() <> "" Then
                 TextBox1备注6.Location = New Point(Label1备注6.Location.X + Label1备注6.Width, TextBox1备注6.Location.Y)
