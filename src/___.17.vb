@@ -10,7 +10,7 @@ Partial Public Class 入库单
             Dim _form_ As New Form2_批量导入出入库商品信息()
             If _form_.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Try
-                    If DataGridView1.Rows(0).Cells("商品编号").Value IsNot Nothing Then
+                    If DataGridView1.Rows(0).Cells("商品编号").Value Is Nothing Then
                         DataGridView1.Rows.RemoveAt(0)
                     End If
                 Catch ex As Exception
@@ -27,7 +27,7 @@ Partial Public Class 入库单
                             sql1 = "where 商品自定义编号 LIKE '" + 编号 + "%"
                         End If
                         If _form_.ComboBox1条件前.Text = "结尾" Then
-                            sql1 = "where 商品自定义编号 LIKE '%" + 编号 + "%"
+                            sql1 = "where 商品自定义编号 LIKE '%" + 编号
                         End If
                         If _form_.ComboBox1条件前.Text = "包含" Then
                             sql1 = "where 商品自定义编号 LIKE '%" + 编号 + "%"
