@@ -319,7 +319,9 @@ Partial Public Class 入库单
                                         ' A missing file or empty name leaves the default image in
                                         ' place.
                                         If dt3.Rows(0).Item(StringTable.GetStr(41558)).ToString.Trim <> "" AndAlso My.Computer.FileSystem.FileExists(SQPath & dt3.Rows(0).Item(StringTable.GetStr(41558)).ToString) Then
-                                            Image1 = Image.FromFile(SQPath & dt3.Rows(0).Item(StringTable.GetStr(41558)).ToString)
+                                            Using 原图 As Image = Image.FromFile(SQPath & dt3.Rows(0).Item(StringTable.GetStr(41558)).ToString)
+                                                Image1 = New Bitmap(原图, 100, 100)
+                                            End Using
                                         End If
 
                                     End If
