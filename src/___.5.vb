@@ -83,6 +83,7 @@ Partial Public Class 入库单
 
             ' A form showing an existing receipt never opens the product lookup.
             If 查看详细 = True And 查看详细ID > 0 Then Exit Sub
+            If e.ColumnIndex < 0 Then Exit Sub
 
             If DataGridView1.Columns(e.ColumnIndex).Name = "商品信息" Then
                 读取商品信息("")
