@@ -38,6 +38,7 @@ Partial Public Class 入库单
                 If tue = DialogResult.OK Then
 
                 Else
+                    Myxuanze.Dispose()
                     Return
                 End If
                 商品ID串 = ""
@@ -71,6 +72,7 @@ Partial Public Class 入库单
                 商品ID串 = sql
             Else
                 商品ID串 = Myxuanze.选择商品ID
+                Myxuanze.Dispose()
             End If
             Dim dtUUU As DataTable = 数据库.查询(字符串表.取字符串(124388) & 商品ID串.Replace(字符串表.取字符串(53130), 字符串表.取字符串(23214)) & 字符串表.取字符串(124464))
             If dtUUU.Rows.Count > 0 Then
@@ -108,13 +110,15 @@ Partial Public Class 入库单
                     End If
 
                     Dim aaaaaa As Image = 图片资源.默认图片()
+                    Dim 文件图片 As Image = Nothing
                     If Me.CheckBox1显示产品图片.Checked = True Then
 
                         If 数据库.图片存储方式 = 字符串表.取字符串(322) AndAlso dtUUU.Rows(0)(字符串表.取字符串(36262)).ToString() <> "" Then
                             aaaaaa = 公共函数.字节转图片(dtUUU.Rows(0)(字符串表.取字符串(36262)))
                         Else
                             If dtUUU.Rows(0)(字符串表.取字符串(41558)).ToString().Trim() <> "" AndAlso My.Computer.FileSystem.FileExists(公共函数.图片目录 & dtUUU.Rows(0)(字符串表.取字符串(41558)).ToString().Trim()) Then
-                                aaaaaa = Image.FromFile(公共函数.图片目录 & dtUUU.Rows(0)(字符串表.取字符串(41558)).ToString())
+                                文件图片 = Image.FromFile(公共函数.图片目录 & dtUUU.Rows(0)(字符串表.取字符串(41558)).ToString())
+                                aaaaaa = 文件图片
                             End If
                         End If
                         Try
@@ -122,6 +126,7 @@ Partial Public Class 入库单
                         Catch ex As Exception
 
                         End Try
+                        If 文件图片 IsNot Nothing AndAlso aaaaaa IsNot 文件图片 Then 文件图片.Dispose()
                     End If
                     DataGridView1.CurrentRow.Cells(字符串表.取字符串(122124)).Value = aaaaaa
 
@@ -143,7 +148,7 @@ Partial Public Class 入库单
 
                     If K09T = True Then
                         For iiijk As Integer = 0 To JJHG.Length - 1
-                            If JJHG(iiijk).Contains(dtUUU.Rows(0)(字符串表.取字符串(11952)).ToString() & 字符串表.取字符串(38128)) Then
+                            If 公共函数.取中间文本(字符串表.取字符串(87682), 字符串表.取字符串(38128), 字符串表.取字符串(87682) & JJHG(iiijk)).Trim() = dtUUU.Rows(0)(字符串表.取字符串(11952)).ToString() Then
                                 '输入的值
                                 DataGridView1.CurrentRow.Cells(字符串表.取字符串(54590)).Value = 公共函数.取中间文本(字符串表.取字符串(38128), 字符串表.取字符串(88454), JJHG(iiijk) & 字符串表.取字符串(88454))
 
@@ -193,7 +198,7 @@ Partial Public Class 入库单
                         Dim KConet As String = 0
                         If K09T = True Then
                             For iiijk As Integer = 0 To JJHG.Length - 1
-                                If JJHG(iiijk).Contains(dr(字符串表.取字符串(11952)).ToString() & 字符串表.取字符串(38128)) Then
+                                If 公共函数.取中间文本(字符串表.取字符串(87682), 字符串表.取字符串(38128), 字符串表.取字符串(87682) & JJHG(iiijk)).Trim() = dr(字符串表.取字符串(11952)).ToString() Then
                                     KConet = 公共函数.取中间文本(字符串表.取字符串(38128), 字符串表.取字符串(88454), JJHG(iiijk) & 字符串表.取字符串(88454))
                                     Exit For
                                 End If
@@ -228,6 +233,7 @@ Partial Public Class 入库单
                         Dim dtCCCDDD As String = dr(字符串表.取字符串(11952)).ToString()
 
                         Dim aaaaaaII As Image = 图片资源.默认图片()
+                        Dim 文件图片II As Image = Nothing
                         DJJJJJJ = System.Convert.ToDouble(DJJJJJJ)
                         If Me.CheckBox1显示产品图片.Checked = True Then
 
@@ -240,7 +246,8 @@ Partial Public Class 入库单
                             Else
                                 If dtUUU.Rows(jj)(字符串表.取字符串(41558)).ToString().Trim() <> "" AndAlso My.Computer.FileSystem.FileExists(公共函数.图片目录 & dtUUU.Rows(jj)(字符串表.取字符串(41558)).ToString().Trim()) Then
                                     Try
-                                        aaaaaaII = Image.FromFile(公共函数.图片目录 & dtUUU.Rows(jj)(字符串表.取字符串(41558)).ToString())
+                                        文件图片II = Image.FromFile(公共函数.图片目录 & dtUUU.Rows(jj)(字符串表.取字符串(41558)).ToString())
+                                        aaaaaaII = 文件图片II
                                     Catch ex As Exception
 
                                         aaaaaaII = 图片资源.默认图片()
@@ -260,6 +267,7 @@ Partial Public Class 入库单
                         Catch ex As Exception
 
                         End Try
+                        If 文件图片II IsNot Nothing AndAlso aaaaaaII IsNot 文件图片II Then 文件图片II.Dispose()
                         Dim dtCCCAA1 As String = ""
                         Dim dtCCCAA2 As String = ""
                         Dim dtCCCAA3 As String = ""
