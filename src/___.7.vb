@@ -144,6 +144,7 @@ Partial Public Class 入库单
                                     MsgBox("缺少量")
                                     Exit Sub
                                 End If
+                                l2聚 = l2聚.Replace("转", "")
                             End If
                             DataGridView1.CurrentRow.Cells("y7YYY6").Value = kchno_old + l2聚
                         End If
@@ -163,13 +164,13 @@ Partial Public Class 入库单
 
                 If y3FZpCQ37D = False Then
                     ' Totals are rebuilt from every row that has a product code and a non-blank
-                    ' quantity.
+                    ' quantity that is not the "自动入库" placeholder.
                     If (DataGridView1.Columns(o.ColumnIndex).Name = "y846") = False Then
                         Dim shuliangzong As Double = 0
                         Dim jine As Double = 0
                         For i = 0 To DataGridView1.RowCount - 1
                             If DataGridView1.Rows(i).Cells("y846").Value Is Nothing = False AndAlso DataGridView1.Rows(i).Cells("y846").Value.ToString <> "" Then
-                                If DataGridView1.Rows(i).Cells("y7七e8").Value.ToString.Trim() = "" = False Then
+                                If DataGridView1.Rows(i).Cells("y7七e8").Value.ToString.Trim() = "" = False AndAlso DataGridView1.Rows(i).Cells("y7七e8").Value.ToString.Trim() <> "自动入库" Then
                                     shuliangzong = shuliangzong + DataGridView1.Rows(i).Cells("y7七e8").Value.ToString
                                     ' Each row amount goes through the format string before it is
                                     ' added, so the total is the sum of the displayed amounts.
