@@ -35,7 +35,7 @@ Partial Public Class 入库单
                         If MsgBox(netstrings, MsgBoxStyle.YesNo, "确认更改保存？") = MsgBoxResult.Yes Then
                             For i As Integer = 0 To DataGridView1.RowCount - 2
                                 Dim 商品ID As Integer = DataGridView1.Rows(i).Cells("ID").Value.ToString()
-                                Dim 调整数量 As Integer = DataGridView1.Rows(i).Cells("数量").Value.ToString()
+                                Dim 调整数量 As String = CDbl(DataGridView1.Rows(i).Cells("数量").Value.ToString()).ToString(System.Globalization.CultureInfo.InvariantCulture)
                                 Dim 商品数据 As DataTable = 查询数据("select * from 商品表 where ID=" & 商品ID)
                                 If 商品数据.Rows.Count > 0 Then
                                     Execute("update 商品表 set 数量=数量+" & 调整数量 & " where ID=" & 商品ID)
@@ -60,10 +60,13 @@ Partial Public Class 入库单
                                     Execute(日报插入)
                                 End If
                             Next
+                        Else
+                            Exit Sub
                         End If
                     End If
                 Catch ex As Exception
                     写文件日志(ex)
+                    Exit Sub
                 End Try
                 Dim 库存充足 As Boolean = False
                 Try
@@ -72,19 +75,20 @@ Partial Public Class 入库单
                         If DataGridView1.RowCount = 1 AndAlso DataGridView1.Rows(0).Cells("商品名称").Value Is Nothing Then 库存充足 = True
                         For i As Integer = 0 To DataGridView1.RowCount - 2
                             Dim 商品ID As Integer = DataGridView1.Rows(i).Cells("ID").Value.ToString()
-                            Dim 调整数量 As Integer = DataGridView1.Rows(i).Cells("数量").Value.ToString()
+                            Dim 调整数量 As String = CDbl(DataGridView1.Rows(i).Cells("数量").Value.ToString()).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             Dim 库存查询 As DataTable = 查询数据("select * from 商品表 where 数量>=" & 调整数量 & " and ID=" & 商品ID)
                             If 库存查询.Rows.Count > 0 Then
                                 库存充足 = True
                             Else
                                 库存充足 = False
+                                Exit For
                             End If
                         Next
                         If 库存充足 Then
                             If MsgBox(netstrings, MsgBoxStyle.YesNo, "确认更改保存？") = MsgBoxResult.Yes Then
                                 For i As Integer = 0 To DataGridView1.RowCount - 2
                                     Dim 商品ID As Integer = DataGridView1.Rows(i).Cells("ID").Value.ToString()
-                                    Dim 调整数量 As Integer = DataGridView1.Rows(i).Cells("数量").Value.ToString()
+                                    Dim 调整数量 As String = CDbl(DataGridView1.Rows(i).Cells("数量").Value.ToString()).ToString(System.Globalization.CultureInfo.InvariantCulture)
                                     Dim 库存查询 As DataTable = 查询数据("select * from 商品表 where 数量>=" & 调整数量 & " and ID=" & 商品ID)
                                     If 库存查询.Rows.Count > 0 Then
                                         Execute("update 商品表 set 数量=数量-" & 调整数量 & " where ID=" & 商品ID)
@@ -109,10 +113,13 @@ Partial Public Class 入库单
                                         Execute(日报插入)
                                     End If
                                 Next
+                            Else
+                                Exit Sub
                             End If
                         Else
                             If MsgBox("库存数量不足，无法还原库存，确定要直接删除该单据吗？", MsgBoxStyle.YesNo, "确认更改保存？") = MsgBoxResult.Yes Then
                                 Execute("delete from 仓库单子表 where 仓库单ID=" & 查看详细ID)
+                                Execute("delete from 仓库单表 where ID=" & 查看详细ID)
                                 数据已更改 = True
                                 Me.Close()
                             End If
@@ -121,6 +128,7 @@ Partial Public Class 入库单
                     End If
                 Catch ex As Exception
                     写文件日志(ex)
+                    Exit Sub
                 End Try
                 Execute("delete from 仓库单子表 where 仓库单ID=" & 查看详细ID)
                 Execute("delete from 仓库单表 where ID=" & 查看详细ID)
@@ -178,7 +186,6 @@ Partial Public Class 入库单
                 Exit Sub
             End If
 
-            Button1保存关闭.Enabled = False
             Dim 单据日期 As String = DateTimePicker1单据日期.Value.ToString("d") '单据日期
             Dim 仓管员 As String = TextBox1仓管员.Text.Trim()
             仓管员 = 仓管员.Trim()
@@ -267,6 +274,7 @@ Partial Public Class 入库单
             WriteIni("service", "ServiceName", TextBox1备注4.Text.Trim(), 配置文件路径) 'Ini
             WriteIni("service", "flag", TextBox1备注5.Text.Trim(), 配置文件路径) 'Ini
             WriteIni("service", "SQLType", TextBox1备注6.Text.Trim(), 配置文件路径) 'Ini
+            Button1保存关闭.Enabled = False
             Dim 单据ID As Integer = 0
 
             If 查看详细 = True And 查看详细ID > 0 Then
@@ -355,6 +363,9 @@ Partial Public Class 入库单
                             Dim 子表ID As String = DataGridView1.Rows(i4).Cells("子表ID").Value.ToString()
                             查询数据("update 仓库单子表 set 规格1='" & SQL文本(规格1) & "',编号='" & SQL文本(商品编号) & "',颜色='" & SQL文本(颜色) & "',位置='" & SQL文本(位置) & "',用途=" & 用途 & ",进出人='" & SQL文本(进出人) & "',合同编号='" & SQL文本(合同编号) & "',项目名称='" & SQL文本(项目名称) & "',生产日期='" & SQL文本(生产日期) & "',有效日期='" & SQL文本(有效日期) & "',仓管员='" & SQL文本(仓管员) & "',备注1='" & SQL文本(子备注1) & "',备注2='" & SQL文本(子备注2) & "',备注3='" & SQL文本(子备注3) & "',备注4='" & SQL文本(子备注4) & "',备注5='" & SQL文本(子备注5) & "',备注6='" & SQL文本(子备注6) & "' where ID=" & 子表ID)
                         Else
+                            件数 = CDbl(件数).ToString(System.Globalization.CultureInfo.InvariantCulture)
+                            换算率 = CDbl(换算率).ToString(System.Globalization.CultureInfo.InvariantCulture)
+                            退货ID = CDbl(退货ID).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             Execute("insert into 仓库单子表 (规格1,编号,件数,颜色,仓库单ID,位置,退货ID,商品名称,数量,商品ID,用途,单据日期,进出人,合同编号,项目名称,换算率,生产日期,有效日期,价格,仓管员,备注1,备注2,备注3,备注4,备注5,备注6) values ('" & SQL文本(规格1) & "','" & SQL文本(商品编号) & "'," & 件数 & ",'" & SQL文本(颜色) & "','" & 单据ID & "','" & SQL文本(位置) & "'," & 退货ID & ",'" & SQL文本(商品名称1) & "'," & 数量1 & "," & 商品ID & "," & 用途 & "," & 引号 & 单据日期 & 引号 & ",'" & SQL文本(进出人) & "','" & SQL文本(合同编号) & "','" & SQL文本(项目名称) & "'," & 换算率 & ",'" & SQL文本(生产日期) & "','" & SQL文本(有效日期) & "'," & 价格 & ",'" & SQL文本(仓管员) & "','" & SQL文本(子备注1) & "','" & SQL文本(子备注2) & "','" & SQL文本(子备注3) & "','" & SQL文本(子备注4) & "','" & SQL文本(子备注5) & "','" & SQL文本(子备注6) & "')")
                             If CheckBox不减库存.Checked = False Then
                                 If 状态 = 1 Then
@@ -384,7 +395,8 @@ Partial Public Class 入库单
                             Execute(日报插入)
                         End If
                         If 程序注册成功 Then
-                            If 状态 = 1 Then
+                            If 修改明细模式 Then
+                            ElseIf 状态 = 1 Then
                                 Execute("update 商品表 set 件数=件数+" & 件数 & " where ID=" & 商品ID)
                             Else
                                 Execute("update 商品表 set 件数=件数-" & 件数 & " where ID=" & 商品ID)
