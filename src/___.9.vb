@@ -107,6 +107,7 @@ Partial Public Class 入库单
             ID = If(生成单据号 > 0, 生成单据号, 查看详细ID) 'the saved document, or the one opened for viewing
             窗口入库单.sql语句 = "select * from 产品入库单 where 单据ID=" & ID & "  order by ID asc"
             窗口入库单.ShowDialog()
+            窗口入库单.Dispose()
         Catch ex As Exception
             错误日志记录(ex)
         End Try
@@ -200,9 +201,10 @@ Partial Public Class 入库单
             ID = If(生成单据号 > 0, 生成单据号, 查看详细ID) 'the saved document, or the one opened for viewing
             窗口入库单.sql语句 = "select * from 产品入库单 where 单据ID=" & ID & "  order by ID asc"
             窗口入库单.ShowDialog()
+            窗口入库单.Dispose()
 
         Catch ex As Exception
-
+            错误日志记录(ex)
         End Try
     End Sub
 
