@@ -120,17 +120,17 @@ Partial Public Class 产品选择
                 ComboBox1_导入_自定义5.Items.Clear()
                 ComboBox1_导入_自定义6.Items.Clear()
 
-                Dim i_AsString字段标题 = "字段标题"
+                Dim i_AsString字段标题 = "Yes"
                 If Not CheckBox1第一行为标题.Checked Then
-                    i_AsString字段标题 = "没有标题名称"
+                    i_AsString字段标题 = "No"
                 End If
                 ' IMEX=1 makes the provider read mixed-type columns as text. The HDR value follows
                 ' the first-row-is-title check box.
                 Dim connectionString As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & excelFileName & ";Extended Properties='Excel 12.0;HDR=" & i_AsString字段标题 & ";IMEX=1';"
 
-                ' Any name containing ".xls" anywhere switches to the Jet 4.0 / Excel 8.0
+                ' A name ending in ".xls" switches to the Jet 4.0 / Excel 8.0
                 ' connection string.
-                If excelFileName.Contains(".xls") Then
+                If excelFileName.EndsWith(".xls") Then
                     connectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & excelFileName & ";Extended Properties='Excel 8.0;HDR=" & i_AsString字段标题 & ";IMEX=1';"
                 End If
 
