@@ -57,9 +57,9 @@ Partial Public Class 产品选择
         Try
             Dim 选中数 As Integer = DataGridView1.SelectedRows.Count
 
-            ' When every data row is selected (Rows.Count counts the new-row placeholder), this
-            ' branch is skipped and only the current row is queued below.
-            If 选中数 <> DataGridView1.Rows.Count - 1 Then
+            ' When exactly one data row exists and it is selected (Rows.Count counts the new-row
+            ' placeholder), this branch is skipped and only the current row is queued below.
+            If 选中数 <> DataGridView1.Rows.Count - 1 OrElse 选中数 > 1 Then
 
                 Dim 新增ID As String = ""
                 For i As Integer = 0 To 选中数 - 1
@@ -352,8 +352,9 @@ Partial Public Class 产品选择
                 End If
 
                 Try
-                    Dim 批量处理方法 As Image = ReduceImage(对话框.FileName, 100, 100)
-                    批量处理方法.Save(目标)
+                    Using 批量处理方法 As Image = ReduceImage(对话框.FileName, 100, 100)
+                        批量处理方法.Save(目标)
+                    End Using
                 Catch ex As Exception
                     ' If resizing or saving fails, the original file is copied unresized.
                     My.Computer.FileSystem.CopyFile(对话框.FileName, 目标)
@@ -365,6 +366,8 @@ Partial Public Class 产品选择
             End If
 
         Catch ex As Exception
+            记录异常(ex)
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub CheckBox1显示产品图片_Click(sender As Object, e As EventArgs) Handles CheckBox1显示产品图片.Click
