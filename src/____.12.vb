@@ -127,7 +127,7 @@ Partial Public Class 产品选择
                             Threading.Thread.Sleep(50)
                         Next
                     Else
-                        Dim b As Integer = DataGridView1.CurrentRow.Cells("条码").Value.ToString
+                        Dim b As String = DataGridView1.CurrentRow.Cells("条码").Value.ToString
                         Call norrivan.模块.数据库.Form1_按钮_录入出货("确认出货，出货条码：" & b)
                         DataGridView1.CurrentRow.Cells("库存").Value = 0
                     End If
@@ -147,18 +147,19 @@ Partial Public Class 产品选择
     Private Sub 所有产品归零ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 所有产品归零ToolStripMenuItem.Click
         Try
             If InputBox("您是否要确定所有产品库存归零，请再次输入数字 0 ，然后点击确定：", "录入产品数字", "") = "0" Then
+                ' One database call zeroes all products. The loop below only changes the shown
+                ' values.
+                Call norrivan.模块.数据库.Form1_按钮_录入出货("所有产品库存归零")
                 ' The last grid row is not touched. In a grid that allows adding rows, that row is
                 ' the empty new-row placeholder.
                 For i As Integer = 0 To DataGridView1.Rows.Count - 2 Step 1
                     DataGridView1.Rows(i).Cells("库存").Value = 0
                     Threading.Thread.Sleep(10)
                 Next
-                ' One database call zeroes all products. The loop above only changes the shown
-                ' values.
-                Call norrivan.模块.数据库.Form1_按钮_录入出货("所有产品库存归零")
                 MsgBox("操作成功")
             End If
         Catch ex As Exception
+            l_msgbox(ex)
         End Try
     End Sub
 
