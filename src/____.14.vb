@@ -26,10 +26,13 @@ Public Class 公司资料
                 ' order: fax, phone, address, e-mail, contact, name, pinyin, QQ, mobile, website.
                 GPT1sql语句操作("insert into gongsi values('" & 转义(传真1) & "','" & 转义(电话1) & "','" & 转义(地址1) & "','" & 转义(邮箱1) & "','" & 转义(联系人1) & "','" & 转义(公司名称1) & "','" & 转义(公司拼音1) & "','" & 转义(QQ1) & "','" & 转义(手机1) & "','" & 转义(网址1) & "')")
             Catch ex As Exception
+                sk(ex)
+                Exit Sub
             End Try
-            Dim 窗口 As New Form2_提示窗口
-            窗口.Label1title.Text = "添加成功！"
-            窗口.ShowDialog()
+            Using 窗口 As New Form2_提示窗口
+                窗口.Label1title.Text = "添加成功！"
+                窗口.ShowDialog()
+            End Using
             Close()
         Catch ex As Exception
             sk(ex)
