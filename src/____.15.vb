@@ -43,12 +43,13 @@ Public Class 员工信息
             If DataUse.QX控制(1, DataUse.操作员权限) = False Then
                 Exit Sub
             End If
-            Dim d As New 添加操作员vb
+            Using d As New 添加操作员vb
             Dim dresult As DialogResult = d.ShowDialog
             ' The list reloads only when the dialog returns OK.
             If dresult = Windows.Forms.DialogResult.OK Then
                 读取员工信息()
             End If
+            End Using
         Catch ex As Exception
             DataUse.错误处理(ex)
         End Try
@@ -95,7 +96,7 @@ Public Class 员工信息
                 Exit Sub
             End If
             Dim ID As Integer = CInt(DataGridView1.CurrentRow.Cells("norrivanID131330").Value.ToString)
-            Dim d As New 添加操作员vb
+            Using d As New 添加操作员vb
             ' Edit mode and ID are set before ShowDialog so the dialog sees them when it loads.
             d.员工是否修改 = True
             d.员工修改id = ID
@@ -103,6 +104,7 @@ Public Class 员工信息
             If dresult = Windows.Forms.DialogResult.OK Then
                 读取员工信息()
             End If
+            End Using
         Catch ex As Exception
             DataUse.错误处理(ex)
         End Try
