@@ -275,17 +275,19 @@ Public Class 程序设置
                 Else
                     Exit Sub
                 End If
-                Dim 链接数据库 As New SqlClient.SqlConnection("server=" & 主机 & "," & 端口 & ";User ID=" & 用户名 & ";pwd=" & 密码)
+                Using 链接数据库 As New SqlClient.SqlConnection("server=" & 主机 & "," & 端口 & ";User ID=" & 用户名 & ";pwd=" & 密码)
                 链接数据库.Open()
                 Dim dt As DataTable = New DataTable()
-                Dim da As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter("select name from sysdatabases", 链接数据库)
+                Using da As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter("select name from sysdatabases", 链接数据库)
                 da.Fill(dt)
+                End Using
                 If dt.Rows.Count > 0 Then
                     Me.ComboBox1sql数据库.Items.Clear()
                     For Each r As DataRow In dt.Rows
                         Me.ComboBox1sql数据库.Items.Add(r("name"))
                     Next
                 End If
+                End Using
                 MsgBox("连接成功！")
             Catch ex As Exception
                 MsgBox("连接失败！")

@@ -157,6 +157,8 @@ Namespace Global.System.Data.SqlClient
     End Class
 
     Public Class SqlDataAdapter
+        Implements IDisposable
+
         Private ReadOnly command As SqlCommand
 
         Public Sub New(selectCommandText As String, selectConnection As SqlConnection)
@@ -166,5 +168,8 @@ Namespace Global.System.Data.SqlClient
         Public Function Fill(dataTable As DataTable) As Integer
             Return command.Fill(dataTable)
         End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 End Namespace
