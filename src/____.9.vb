@@ -63,8 +63,8 @@ Partial Public Class 产品选择
                     Case "全部"
 
 
-                        Order1 = "select * from product Where (名称 like '%" + name2 + "%') OR (备注 like '%" + name2 + "%') OR " + _
-                        "(厂商 like '%" + name2 + "%') OR (编码 like '%" + name2 + "%')"
+                        Order1 = "select * from product Where ((名称 like '%" + name2 + "%') OR (备注 like '%" + name2 + "%') OR " + _
+                        "(厂商 like '%" + name2 + "%') OR (编码 like '%" + name2 + "%'))"
                     Case "编码"
 
                         Order1 = "select * from product Where (编码 like '%" + name2 + "%')"
@@ -82,7 +82,11 @@ Partial Public Class 产品选择
             End If
 
             If Count62 > 0 Then
-                Order1 = Order1 + " And 库存 <= " & Count62
+                If Order1 = "" Then
+                    Order1 = "select * from product Where 库存 <= " & Count62
+                Else
+                    Order1 = Order1 + " And 库存 <= " & Count62
+                End If
             End If
             ''重新读取产品数据
            
@@ -200,6 +204,10 @@ Partial Public Class 产品选择
 
 
     Public Sub 导入数据1()
+        If Me.InvokeRequired Then
+            Me.Invoke(New MethodInvoker(AddressOf 导入数据1))
+            Exit Sub
+        End If
         Try
 
             ' The path is taken from the textbox filled by the dialog.
