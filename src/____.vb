@@ -62,6 +62,7 @@ Public Class 产品分类
             Call addAllTreeNode(0, TreeView1产品分类.Nodes, tmpdt)
             TreeView1产品分类.ExpandAll()
         Catch ex As Exception
+            测试输出错误信息(ex)
         End Try
     End Sub
 
@@ -201,7 +202,7 @@ Public Class 产品分类
                         测试报错(mzymc + " 已加入列表。", True, 1, 1)
                     End If
                 Catch ex As Exception
-
+                    Throw
                 End Try
             Else
                 执行SQL命令("UPDATE 分类表 SET 类型 = '" + systr + "', 上级编号 = " + CType(FL_ID, String) + " , 分类名称 ='" + mzymc.Replace("'", "''") + "' WHERE ID= " + CType(ObjId, String))
@@ -249,6 +250,7 @@ Public Class 产品分类
             Dim i32 As Integer
             Dim i33 As Integer = 0
             For i32 = 1 To ComboBox1产品分类属于.Items.Count - 1
+                If CType(ComboBox1产品分类属于.Items(i32), sOpTiOnItEm).Value.ToString().Trim() = "" Then Continue For
                 i33 = CType(CType(ComboBox1产品分类属于.Items(i32), sOpTiOnItEm).Value, Integer)
                 If i33 = strArray(1) Then
                     ComboBox1产品分类属于.Text = CType(ComboBox1产品分类属于.Items(i32), sOpTiOnItEm).Text
@@ -272,6 +274,7 @@ Public Class 产品分类
             Dim obstr As String = TreeView1产品分类.SelectedNode.Tag.ToString()
             Dim strArray As String()
             strArray = obstr.Split(CType("/", Char))
+            删除子节点(TreeView1产品分类.SelectedNode)
             执行SQL命令("DELETE FROM 分类表 WHERE ID = " + strArray(0))
             ' Removes the node, and the children shown under it, from the tree directly instead of
             ' reloading from the table.
@@ -279,6 +282,13 @@ Public Class 产品分类
         Catch ex As Exception
             测试输出错误信息(ex)
         End Try
+    End Sub
+
+    Private Sub 删除子节点(ByVal node As TreeNode)
+        For Each child As TreeNode In node.Nodes
+            删除子节点(child)
+            执行SQL命令("DELETE FROM 分类表 WHERE ID = " + child.Tag.ToString().Split(CType("/", Char))(0))
+        Next
     End Sub
 
     Private Sub 删除全部ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 删除全部ToolStripMenuItem.Click
