@@ -44,7 +44,7 @@ Public Class 添加供应商
             Dim 传真 As String = TextBox1传真.Text.Trim
             Dim 电话 As String = TextBox1电话.Text.Trim
             Dim 邮箱 As String = TextBox1邮箱.Text.Trim
-            Dim 供应商分类 As String = "无"
+            Dim 供应商分类 As String = "0"
             If (ComboBox1分类.SelectedItem IsNot Nothing) AndAlso (ComboBox1分类.Items.Count > 0) Then
                 供应商分类 = CType(ComboBox1分类.SelectedItem, 下拉项).Value.ToString.Trim
             End If
@@ -168,6 +168,8 @@ Public Class 添加供应商
             Me.Refresh()
         Catch ex As Exception
             SQL异常报告(ex)
+        Finally
+            api_LockWindowUpdate(IntPtr.Zero)
         End Try
     End Sub
 
