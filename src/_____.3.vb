@@ -352,6 +352,11 @@ Partial Public Class 添加操作员vb
             ' few fields. Boxes already ticked stay ticked; later ones stay unticked.
             api_pck.SSq.SKt(ex)
 
+        Finally
+
+            api_pck.jglw.SendMessageA(Me.Handle, 11, True, 0)
+            Me.Refresh()
+
         End Try
 
     End Sub
