@@ -60,7 +60,7 @@ Partial Public Class 添加操作员vb
         '初始化
         初始化添加操作员()
 
-        TextBox1姓名.Focus()
+        Me.ActiveControl = TextBox1姓名
     End Sub
 
     'Form 重写 Dispose，以清理组件列表。
