@@ -50,8 +50,8 @@ Public Class Form2_导入本地产品图片
 
     Public Sub 保存图片()
         Dim conn As New SqlClient.SqlConnection(SQL_1.Connect)
-        conn.Open()
         Try
+            conn.Open()
             ' Walk the rows from last to first so that RemoveAt(i) never shifts a row that has not
             ' been visited yet.
             For i = DataGridView1.RowCount - 1 To 0 Step -1
@@ -68,18 +68,19 @@ Public Class Form2_导入本地产品图片
                     cmd.ExecuteNonQuery()
                     ' Only rows whose file was found are removed, so rows with missing files stay
                     ' listed and are counted as remaining.
-                    DataGridView1.Rows.RemoveAt(i)
+                    Me.Invoke(New MethodInvoker(Sub() DataGridView1.Rows.RemoveAt(i)))
                 End If
-                Label1标题.Text = i & "导入完成，剩余" & DataGridView1.Rows.Count & "条产品图片未导入"
+                Me.Invoke(New MethodInvoker(Sub() Label1标题.Text = i & "导入完成，剩余" & DataGridView1.Rows.Count & "条产品图片未导入"))
                 Threading.Thread.Sleep(100)
             Next
         Catch ex As Exception
             ' Rows already updated stay saved, because no transaction is used.
-            Me.Close()
             全局参数.错误记录(ex)
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
+        Finally
+            conn.Close()
         End Try
 
-        conn.Close()
     End Sub
 
 
