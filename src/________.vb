@@ -122,11 +122,11 @@ Public Class 供应商_批量导入
                 End If
 
                 StrCon = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & excelFileName & ";Extended Properties='Excel 8.0;HDR=" & tmpTxt & "'"
-                If excelFileName.Contains(".xlsx") Then
+                If excelFileName.ToLower.Contains(".xlsx") Then
                     StrCon = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & excelFileName & ";Extended Properties='Excel 12.0;HDR=" & tmpTxt & "'"
                 End If
 
-                If excelFileName.Contains(".csv") Then
+                If excelFileName.ToLower.Contains(".csv") Then
                     Me.ComboBox1表名.Items.Add("sheet1")
                 Else
                     connToExcel = New OleDbConnection(StrCon)
