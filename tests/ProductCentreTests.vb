@@ -197,7 +197,7 @@ Public Class ProductCentreTests
     End Sub
 
     <Fact>
-    Public Sub 库存导入按商品ID增加库存()
+    Public Sub 库存导入按商品ID或编码增加库存()
         Using f As 产品选择 = 打开中心()
             添加(f, 前缀 & "库存", "9300001", "1", "2", "7")
             Dim id As String = 查询("select id from 产品 where 条码='9300001'")
@@ -210,11 +210,20 @@ Public Class ProductCentreTests
                             f.ComboBox库存.Text = "数量"
                         End Sub)
             Assert.Equal("12", 查询("select 库存 from 产品 where id=" & id))
+            Dim 按编码 As String = 表格文件("csv", {"编码,名称,数量", 查询("select 编码 from 产品 where id=" & id) & "," & 前缀 & "库存,3"})
+            f.CheckBox1批量导入判断_商品ID.Checked = False
+            f.CheckBox1批量导入判断_编码.Checked = True
+            导入(f, 按编码, Sub()
+                             f.ComboBox编码.Text = "编码"
+                             f.ComboBox商品名称.Text = "名称"
+                             f.ComboBox库存.Text = "数量"
+                         End Sub)
+            Assert.Equal("15", 查询("select 库存 from 产品 where id=" & id))
         End Using
     End Sub
 
     <Fact>
-    Public Sub 选择器把选中的商品交给组合()
+    Public Sub 选择器把选中的商品交给组合_保存后再开仍列出()
         执行("delete from 产品")
         Using f As 产品选择 = 打开中心()
             添加(f, 前缀 & "组一", "9400001", "1", "2", "5")
@@ -238,10 +247,20 @@ Public Class ProductCentreTests
                                End Sub
             选.Start()
             组合.Button1添加选中的商品.PerformClick()
-            Dim 名称们 As IEnumerable(Of String) = 组合.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Convert.ToString(r.Cells(0).Value))
-            Assert.Equal({前缀 & "组一", 前缀 & "组二"}, 名称们)
+            Assert.Equal({前缀 & "组一", 前缀 & "组二"}, 组合名称(组合))
+            组合.TextBox1编号.Text = 前缀 & "组合"
+            组合.Button1确定保存.PerformClick()
+        End Using
+        Using 再开 As New Global.norrivan.Form2_产品组合_添加() With {.修改 = True, .修改ID = CInt(查询("select max(ID) from tb2_Products_Compound"))}
+            再开.Show()
+            Assert.Equal(前缀 & "组合", 再开.TextBox1编号.Text)
+            Assert.Equal({前缀 & "组一", 前缀 & "组二"}, 组合名称(再开))
         End Using
     End Sub
+
+    Private Function 组合名称(组合 As Global.norrivan.Form2_产品组合_添加) As IEnumerable(Of String)
+        Return 组合.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Convert.ToString(r.Cells(0).Value))
+    End Function
 
     <Fact>
     Public Sub 导出把列表各列写进文件()

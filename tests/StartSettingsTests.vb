@@ -129,7 +129,7 @@ Public Class StartSettingsTests
 
     ' 数据备份到U盘（默认勾选）：备份目录里有程序的数据库（公用函数 打开的文件）和 报表；之后删掉的行，恢复后又回来。
     <Fact>
-    Public Sub U盘备份带走数据库恢复时带回()
+    Public Sub U盘备份带走数据库和模板恢复时带回原处()
         Dim 库 As String = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(公用函数.获取连接字符串())("Data Source"))
         If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
         Dim U盘 As String = Path.Combine(Path.GetTempPath(), "U盘" & Guid.NewGuid().ToString("N"))
@@ -153,6 +153,7 @@ Public Class StartSettingsTests
                 Dim 备份 As String = Directory.GetDirectories(U盘).Single()
                 Assert.Equal("1", 查询(Path.Combine(备份, "Excel.exe"), 计数))
                 Assert.True(Directory.Exists(Path.Combine(备份, "报表")))
+                File.WriteAllText(Path.Combine(备份, "报表", 名称 & ".grf"), 名称)
 
                 查询(库, "delete from 供应商 where 名称 = '" & 名称 & "'")
                 f.TabControl1.SelectedTab = f.TabPage2恢复
@@ -161,9 +162,11 @@ Public Class StartSettingsTests
                 GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Button1开始恢复, {EventArgs.Empty})
                 等到(Function() f.Button1开始恢复.Enabled)
                 Assert.Equal("1", 查询(库, 计数))
+                Assert.True(File.Exists(Path.Combine(Application.StartupPath, "报表", 名称 & ".grf")))
             End Using
         Finally
             答复.Stop()
+            File.Delete(Path.Combine(Application.StartupPath, "报表", 名称 & ".grf"))
             查询(库, "delete from 供应商 where 名称 = '" & 名称 & "'")
             Directory.Delete(U盘, True)
         End Try
