@@ -210,7 +210,8 @@ Public Class ProductCentreTests
                             f.ComboBox库存.Text = "数量"
                         End Sub)
             Assert.Equal("12", 查询("select 库存 from 产品 where id=" & id))
-            Dim 按编码 As String = 表格文件("csv", {"编码,名称,数量", 查询("select 编码 from 产品 where id=" & id) & "," & 前缀 & "库存,3"})
+            Dim 按编码 As String = 表格文件("xls", {"编码,名称,数量", 查询("select 编码 from 产品 where id=" & id) & "," & 前缀 & "库存,3"})
+            f.Button1EXCEL批量导入库存.PerformClick()
             f.CheckBox1批量导入判断_商品ID.Checked = False
             f.CheckBox1批量导入判断_编码.Checked = True
             导入(f, 按编码, Sub()
