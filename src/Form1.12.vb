@@ -14,10 +14,10 @@ Partial Public Class Form1
             Dim 时间参数 As String
             时间参数 = ""
             ' Mode 0 adds no suffix; otherwise the mode is appended, e.g. mode 2 gives "_2".
-            If SMtphdQBK6 = 0 Then
+            If 出入库模式 = 0 Then
                 时间参数 = ""
             Else
-                时间参数 = "_" & SMtphdQBK6
+                时间参数 = "_" & 出入库模式
             End If
             Dim 方式 As String : 方式 = ""
             ' Any sender other than the month button is treated as the quarter button.
@@ -54,23 +54,23 @@ Partial Public Class Form1
     Private Sub Button2入库_新增入库_Click(ByVal e As Object, ByVal o As EventArgs) Handles Button2入库_新增入库.Click
         Try
             ' Only modes 1 and 2 are checked here. In mode 0 the summary view hides this button.
-            If SMtphdQBK6 = 1 Then
+            If 出入库模式 = 1 Then
                 If 检查权限(1, 入库单权限) = False Then Exit Sub
             End If
-            If SMtphdQBK6 = 2 Then
+            If 出入库模式 = 2 Then
                 If 检查权限(1, 出库单权限) = False Then Exit Sub
             End If
             ' The new form takes this window's size, window state and mode.
             Dim 入库单窗体 As New 入库单
             入库单窗体.Width = Width
             入库单窗体.Height = Height
-            入库单窗体.状态 = SMtphdQBK6
+            入库单窗体.状态 = 出入库模式
             入库单窗体.WindowState = Me.WindowState
             Dim e2 As DialogResult = 入库单窗体.ShowDialog()  '窗体分为模态、非模态两类。ShowDialog()方法为模态。小结：初步来说，两者区别在于“A程序能否操作B程序”。
             入库单窗体.Dispose()
             ' Reload the list only on OK, so a cancelled form leaves the current list unchanged.
             If e2 = Windows.Forms.DialogResult.OK Then
-                入库信息("_" & SMtphdQBK6)
+                入库信息("_" & 出入库模式)
             End If
 
         Catch ex As Exception
@@ -235,7 +235,7 @@ Partial Public Class Form1
             End Try
             出入库搜索分类()
             ' Set mode 0 before loading, so 入库信息 gets an empty suffix.
-            SMtphdQBK6 = 0
+            出入库模式 = 0
             PictureBox1进度条.Parent = TabPage1商品入库信息
             PictureBox1进度条.Visible = True
             PictureBox1进度条.BringToFront()
@@ -266,17 +266,17 @@ Partial Public Class Form1
     Private Sub 删除选中订单ToolStripMenuItem_Click(ByVal e As Object, ByVal o As EventArgs) Handles 删除选中订单ToolStripMenuItem.Click
         Try
             ' In mode 0 no permission is checked.
-            If SMtphdQBK6 = 1 Then
+            If 出入库模式 = 1 Then
                 If 检查权限(3, 入库单权限) = False Then Exit Sub
             End If
-            If SMtphdQBK6 = 2 Then
+            If 出入库模式 = 2 Then
                 If 检查权限(3, 出库单权限) = False Then Exit Sub
             End If
             Dim 状态 As String = ""
-            If SMtphdQBK6 = 1 Then
+            If 出入库模式 = 1 Then
                 状态 = "入库"
             End If
-            If SMtphdQBK6 = 2 Then
+            If 出入库模式 = 2 Then
                 状态 = "出库"
             End If
             If MsgBox("请问确定要删除选中的订单记录吗?", MsgBoxStyle.YesNo, "问题") = MsgBoxResult.Yes Then

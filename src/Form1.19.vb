@@ -179,12 +179,12 @@ Partial Public Class Form1
             Dim id As Integer = DataGridView1入库商品列表.CurrentRow.Cells("SN").Value.ToString
             If id > 0 Then
                 Dim f As New 入库单
-                f.状态 = SMtphdQBK6
+                f.状态 = 出入库模式
                 f.查看详细 = True
                 f.查看详细ID = id
                 Dim cc As DialogResult = f.ShowDialog()
                 If cc = Windows.Forms.DialogResult.OK Then
-                    入库信息("点击入库，跳转入库完毕" & SMtphdQBK6)
+                    入库信息("点击入库，跳转入库完毕" & 出入库模式)
                 End If
             End If
         Catch ex As Exception
@@ -220,10 +220,10 @@ Partial Public Class Form1
 
             ' The mode picks which operator permission is checked; values other than 1 and 2 go
             ' straight to the confirmation.
-            If SMtphdQBK6 = 1 Then
+            If 出入库模式 = 1 Then
                 If Not 有权限(3, 入库操作员) Then Exit Sub
             End If
-            If SMtphdQBK6 = 2 Then
+            If 出入库模式 = 2 Then
                 If Not 有权限(3, 出库操作员) Then Exit Sub
             End If
             If MsgBox("批量删除其所有数据包括订单号，如不再使用推荐删除，误删不还。", MsgBoxStyle.YesNo, "确定删除选项？") = MsgBoxResult.Yes Then

@@ -73,7 +73,7 @@ Partial Public Class Form1
     ''选择序列号
     Dim y7opjk3LSR As String = ""
 
-    Dim SMtphdQBK6 As Integer = 0
+    Dim 出入库模式 As Integer = 0
     '添加商品明细时转换为大写的序列号
     Dim lXrpMG0Umw As String = ""
     '仪器

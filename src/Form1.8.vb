@@ -3,13 +3,13 @@ Partial Public Class Form1
 
     Private 出仓_初始加载 As Boolean
     Private 菜单按钮前一天 As String
-    ' The in/out mode is SMtphdQBK6 (src/Form1.2.vb), which 新增入库, delete and the lists read.
+    ' The in/out mode field 出入库模式 (src/Form1.2.vb), which 新增入库, delete and the lists read.
     Private Property 出入库类型 As Integer
         Get
-            Return SMtphdQBK6
+            Return 出入库模式
         End Get
         Set(value As Integer)
-            SMtphdQBK6 = value
+            出入库模式 = value
         End Set
     End Property
 
