@@ -189,7 +189,7 @@ Public Class Form2_产品组合
             ElseIf ComboBox1排序.Text = "已有排序" Then
                 guolv = yybxp
             End If
-            Dim dtpc As DataTable = LxteF16QD7ZyjxAJge.Vu92LrTARHWc40r6Kw.pdG8xtC9E4(ttlsq + sql + guolv)
+            Dim dtpc As DataTable = 数据库访问.数据库命令.取数据表(ttlsq + sql + guolv)
             Column组合备注.DataPropertyName = "备注"
             Column1组合商品.DataPropertyName = dfxwtwd
             Column1组合ID.DataPropertyName = FJKCXDLJTP
@@ -216,7 +216,7 @@ Public Class Form2_产品组合
                 If editx.ShowDialog() = DialogResult.OK Then
                     ' Only the edited row's three cells are refreshed, so the list keeps its
                     ' position and sort.
-                    Dim L数据组 As DataTable = LxteF16QD7ZyjxAJge.Vu92LrTARHWc40r6Kw.pdG8xtC9E4(VQ162YxuVimSBKG2uX & i组合ID)
+                    Dim L数据组 As DataTable = 数据库访问.数据库命令.取数据表(VQ162YxuVimSBKG2uX & i组合ID)
                     If L数据组.Rows.Count > 0 Then
                         DataGridView1.CurrentRow.Cells(Column1组合编号.Name()).Value = L数据组.Rows(0)("组合编号")
                         DataGridView1.CurrentRow.Cells(Column组合备注.Name()).Value = L数据组.Rows(0)("备注")
@@ -226,7 +226,7 @@ Public Class Form2_产品组合
             End If
             If e.ColumnIndex = 7 Then
                 If MsgBox(qdyscgzzdzl, MsgBoxStyle.YesNo, cstsq) = MsgBoxResult.Yes Then
-                    LxteF16QD7ZyjxAJge.Vu92LrTARHWc40r6Kw.FMK8FUmKEP(sql_dzdtzzh_del & i组合ID)
+                    数据库访问.数据库命令.运行语句(sql_dzdtzzh_del & i组合ID)
                     ' With FullRowSelect, the clicked row is the selected row, so it is removed
                     ' locally without a reload.
                     DataGridView1.Rows.RemoveAt(DataGridView1.SelectedRows(0).Index)
@@ -266,17 +266,17 @@ Public Class Form2_产品组合
             ' Sorts by where each ID's text first occurs in the joined list, e.g. in "12|7", 12 is
             ' at 1 and 7 at 4. SQLite has no LOCATE, so INSTR is used with the arguments swapped.
             Dim sql As String = " order by locate(ID,'" & spbm.Replace("','", "|") & "')"
-            If LxteF16QD7ZyjxAJge.Vu92LrTARHWc40r6Kw.O6884LUiQg = "sqlite" Then
+            If 数据库访问.数据库命令.数据库种类 = "sqlite" Then
                 sql = " order by instr('" & spbm.Replace("','", "|") & "',ID)"
             End If
-            Dim dt As DataTable = LxteF16QD7ZyjxAJge.Vu92LrTARHWc40r6Kw.pdG8xtC9E4("select ID," & spmc & "," & fzmg & "," & bmm & "," & tmm & "," & spgg & "," & spdw & "," & bjs & "," & rkjg & "," & ckjg & " from spk where ID in ('" & spbm & "')" & sql)
+            Dim dt As DataTable = 数据库访问.数据库命令.取数据表("select ID," & spmc & "," & fzmg & "," & bmm & "," & tmm & "," & spgg & "," & spdw & "," & bjs & "," & rkjg & "," & ckjg & " from spk where ID in ('" & spbm & "')" & sql)
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
                     Dim SPID As Integer = 0
                     Dim strGG As String = "" '规格
                     Dim strDW As String = "" '单位
                     Dim str分类 As String = "" '分类
-                    If LxteF16QD7ZyjxAJge.Vu92LrTARHWc40r6Kw.O6884LUiQg = "sqlite" Then
+                    If 数据库访问.数据库命令.数据库种类 = "sqlite" Then
                         SPID = CInt(dr("ID").ToString)
                         strGG = dr(xurmsl).ToString
                         strDW = dr(kdth55).ToString
@@ -325,7 +325,7 @@ Public Class Form2_产品组合
                     Try
                         If Me.显示图片 Then
 
-                            If LxteF16QD7ZyjxAJge.Vu92LrTARHWc40r6Kw.O6884LUiQg = "sqlite" Then
+                            If 数据库访问.数据库命令.数据库种类 = "sqlite" Then
 
                                 If dr(y75rCqCfDb).ToString() <> "" Then
                                     Dim fname As String = sys.zmQTXgbRN7 & MXPIC & dr(scsdtz).ToString
@@ -360,7 +360,7 @@ Public Class Form2_产品组合
                                         Dim imagex As Image = Image.FromStream(m)
                                         imagex.Save(新文件名)
                                         m.Close()
-                                        LxteF16QD7ZyjxAJge.Vu92LrTARHWc40r6Kw.FMK8FUmKEP("update spk set " & scsdtz & "='" & 新文件名 & "' where ID=" & SPID)
+                                        数据库访问.数据库命令.运行语句("update spk set " & scsdtz & "='" & 新文件名 & "' where ID=" & SPID)
                                     End If
                                 Else
                                     Dim fname As String = sys.zmQTXgbRN7 & MXPIC & dr(scsdtz).ToString

@@ -70,7 +70,7 @@ Public Class Form2_盘点修改库存
                 Dim SL2 As String = Me.TextBox1盘点库存.Text.Trim
                 写日志("盘点备注：" & BZ & "，" & 商品id & " 盘点[" & SL1 & "] " & 当前用户 & "，" & 自定义换行 & Now.ToString("yyyy-MM-dd HH:mm:ss") & 自定义换行 & " 盘点[" & SL2 & "]")
                 ' 盘点库存记入 产品_盘点_修正（盘点详细 以 盘点修正记录表 读它），并成为该商品在 产品 的库存
-                Using cn As New OleDb.OleDbConnection(LxteF16QD7ZyjxAJge.公用函数.获取连接字符串())
+                Using cn As New OleDb.OleDbConnection(数据库访问.公用函数.获取连接字符串())
                     cn.Open()
                     Dim cmd As New OleDb.OleDbCommand("insert into 产品_盘点_修正(fu产品ID,fu时间,fu修正前库存,fu库存,fu操作员,备注) values(?,?,?,?,?,?)", cn)
                     cmd.Parameters.AddWithValue("@商品id", 商品id)

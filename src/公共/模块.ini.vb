@@ -21,7 +21,7 @@ Partial Public Class 数据库
     ' 产品选择 的归零菜单：“确认出货，出货条码：X” 把条码 X 的商品库存出到 0，“所有产品库存归零” 把全部商品的库存归零。
     Public Shared Sub Form1_按钮_录入出货(ByVal ex As Object)
         Dim 指令 As String = ex.ToString
-        Using 连接 As New System.Data.OleDb.OleDbConnection(LxteF16QD7ZyjxAJge.公用函数.获取连接字符串())
+        Using 连接 As New System.Data.OleDb.OleDbConnection(数据库访问.公用函数.获取连接字符串())
             Dim 命令 As New System.Data.OleDb.OleDbCommand("update 商品表 set 库存=0", 连接)
             If 指令.StartsWith("确认出货，出货条码：") Then
                 命令.CommandText &= " where 条码=?"

@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' 分类下拉框：从分类表（ID, 类型, 上级编号, 分类名称）按类型和上级编号逐级加载，项的值是分类 ID。
 Public Module 分类下拉模块
     Public Sub 加载分类下拉项(ByVal 下拉框 As ComboBox, ByVal 上级 As Integer, ByVal 种类 As String)

@@ -60,15 +60,15 @@ Namespace Global.tdO7ErHYSpuJpUUZbN
     End Module
 End Namespace
 
-Namespace Global.LxteF16QD7ZyjxAJge
-    Friend Module Vu92LrTARHWc40r6Kw
-        Public Function pdG8xtC9E4(ByVal sql As String) As DataTable
+Namespace Global.数据库访问
+    Friend Module 数据库命令
+        Public Function 取数据表(ByVal sql As String) As DataTable
             Return 公用函数.获取数据表(sql)
         End Function
-        Public Function FMK8FUmKEP(ByVal sql As String) As Boolean
+        Public Function 运行语句(ByVal sql As String) As Boolean
             Return 公用函数.执行Sql(sql)
         End Function
-        Public ReadOnly Property O6884LUiQg As String
+        Public ReadOnly Property 数据库种类 As String
             Get
                 Return 公用函数.数据库类型
             End Get

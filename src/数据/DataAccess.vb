@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' SqliteHelper (入库单, src/___.4.vb) and DataAccess.SqliteHelper / DataAccess.DbHelper
 ' (添加操作员, src/_____.4.vb; 订单组, src/Form2______add.vb): query and execute hand on to 公用函数.
 Public Class SqliteHelper

@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' Db: 产品选择's product save (src/____.7.vb).
 Public Class Db
 

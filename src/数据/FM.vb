@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' FM: the data part of FM (its error log is in another file).
 Partial Public Class FM
 

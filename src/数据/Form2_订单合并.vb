@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' Form2_订单合并's names for the data helpers; each hands on to 公用函数.
 Partial Public Class Form2_订单合并
 

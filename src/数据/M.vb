@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' M.数据库: the data part of M (its error log is in another file).
 Partial Public Class M
     Public Class 数据库

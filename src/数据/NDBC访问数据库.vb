@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' NDBC访问数据库.默认库: the default database of Form1's production sync (src/Form1.13.vb).
 Public Class NDBC访问数据库
     Public Class 默认库

@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' SQL / Sql (src/Form2_______.vb, src/___.2.vb). A class in namespace norrivan wins over the
 ' namespace System.Data.Sql that the project's Imports System.Data brings in.
 Partial Public Class SQL

@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' SQLHelper (src/Form2__________.vb, src/Form_________.vb) and API_SQL.SQLHelper.SDtr (src/_____.3.vb).
 Public Class SQLHelper
 

@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' SqlMgr: Form1's inventory pages (src/Form1.16.vb).
 Public Class SqlMgr
 

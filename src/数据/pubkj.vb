@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' pubkj.数据库处理 and 代码库.数据库: Form2_领料人's list tables (src/Form2____.vb).
 Public Class pubkj
     Public Class 数据库处理

@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' 公司资料's names for the data helpers; each hands on to 公用函数.
 Partial Public Class 公司资料
 

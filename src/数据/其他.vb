@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' Single-caller data roots: ClsDatabase (src/___.11.vb), clsworkTable (src/_______.vb),
 ' HQ信息数据管理 (src/____.15.vb), 值 (src/____.17.vb), 数据库类 (src/____.6.vb), pub (src/Form2______2.vb),
 ' SQL_1 and SQL语句 (src/csp.vb), SQL语言 and 模块.数据库 (src/____.12.vb). Each hands on to 公用函数.

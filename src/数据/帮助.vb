@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' 帮助.数据库: the data part of 帮助 (its error log is in another file).
 Partial Public Class 帮助
     Public Class 数据库

@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' 数据库: query names used by Form_利润分析, 入库单 and Form1; also 数据访问.数据库 and M.数据库.
 Partial Public Class 数据库
 

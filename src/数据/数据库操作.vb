@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' 数据库操作: its query and execute part (the format and log members are in another file).
 Partial Public Class 数据库操作
 

@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' 数据库模块: the expiry check's query (src/Form1.21.vb).
 Partial Public Class 数据库模块
 

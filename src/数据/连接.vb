@@ -1,6 +1,6 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' Database type and connection strings shared by the forms. The program's own data module 公用函数
-' (src/LxteF16QD7ZyjxAJge/____.vb) holds the connection; these names hand on to it.
+' (src/数据库访问/____.vb) holds the connection; these names hand on to it.
 Public Module 数据连接
 
     ' The code compares it with "SqlServerDb" (Form1) and "Access" (产品选择); Form1_Load sets it in

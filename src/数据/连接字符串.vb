@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ' Other names of the database type and the connection string, read by GetTableColumn (src/Form1.3.vb)
 ' and by the report forms; they lead to 公用函数's connection.
 Public Class Global1

@@ -1,4 +1,4 @@
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ''' <summary>
 ''' 登录窗体的另一个名字；报表窗体（Form_利润分析打印）从它读数据库类型和连接字符串
 ''' （conString、GetConStr 在 src/数据/连接字符串.vb）。

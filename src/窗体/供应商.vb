@@ -1,5 +1,5 @@
 Imports System.Data.OleDb
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ''' <summary>
 ''' 供应商中心；标记 = 1 时为客户中心（Form1.客户中心_Click）。列出 供应商 表中该 标记 的未停用记录，
 ''' 按名称搜索，经 添加供应商 添加和修改，删除选中的记录。

@@ -1,5 +1,5 @@
 Imports System.Data.OleDb
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 ''' <summary>
 ''' 启动时的登录（Form1_Load 的登录循环）：用户名和密码与 tUsers 比对，通过时给出当前用户和权限，
 ''' 取消或关闭窗口时让程序退出。

@@ -4,7 +4,7 @@ Imports System.Drawing.Printing
 Imports System.Data.SqlClient
 Imports System.Data.OleDb
 Imports System.Text
-Namespace Global.LxteF16QD7ZyjxAJge
+Namespace Global.数据库访问
 Module 公用函数
 
    ''' <summary>
