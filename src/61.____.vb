@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Threading
 Imports System.Data.OleDb
-Imports tdO7ErHYSpuJpUUZbN
+Imports 公用
 
 Partial Public Class 产品选择
     Inherits System.Windows.Forms.Form
@@ -127,7 +127,7 @@ Partial Public Class 产品选择
                 Next
 
             Catch ex As Exception
-                SKt5lv8By2(ex)
+                记录错误(ex)
             End Try
             ' "[默认]" is appended after all column names, so it is the last item.
             ComboBox规格.Items.Add("[默认]")
@@ -161,7 +161,7 @@ Partial Public Class 产品选择
             ' state.
             ComboBox1表名.Enabled = True
         Catch ex As Exception
-            SKt5lv8By2(ex)
+            记录错误(ex)
         End Try
     End Sub
 
@@ -181,7 +181,7 @@ Partial Public Class 产品选择
             TabControl1.SelectedTab = TabPage3
 
         Catch ex As Exception
-            SKt5lv8By2(ex)
+            记录错误(ex)
         End Try
     End Sub
 
@@ -201,7 +201,7 @@ Partial Public Class 产品选择
             TabControl1.SelectedTab = TabPage3
 
         Catch ex As Exception
-            SKt5lv8By2(ex)
+            记录错误(ex)
         End Try
     End Sub
 
@@ -250,7 +250,7 @@ Partial Public Class 产品选择
             End If
 
         Catch ex As Exception
-            SKt5lv8By2(ex)
+            记录错误(ex)
         End Try
     End Sub
 

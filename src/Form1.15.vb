@@ -1,5 +1,4 @@
-Imports tdO7ErHYSpuJpUUZbN.FGSBO78MqSjO6qYrQI
-Imports P9mPbYsVsWg9ngFqFm.kNido50F9gcEuiO1oF
+Imports 公用.公用模块
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
     '改变库存报警列宽时同时改变合计的列宽
@@ -9,7 +8,7 @@ Partial Public Class Form1
             ' a missing index throws and is reported instead of resizing.
             DataGridView1库存报警合计.Columns(CType(e.Column, DataGridViewTextBoxColumn).Index).Width = CType(e.Column, DataGridViewTextBoxColumn).Width
         Catch ex As Exception
-            SKt5lv8By2(ex)
+            记录错误(ex)
         End Try
     End Sub
     Private Sub ky4HjuBijs(ByVal 序号 As Integer, ByVal 编号 As String, ByVal 商品条码 As String, ByVal 商品名称 As String, ByVal 仓库 As String, ByVal 规格 As String, ByVal 型号 As String, ByVal 产地 As String, ByVal 单位 As String, ByVal 销售价 As Double, ByVal 安全库存 As Double, ByVal 供应商 As String, ByVal 备注 As String)
@@ -18,7 +17,7 @@ Partial Public Class Form1
             ' have gaps.
             If 商品条码.Trim <> "" Then DataGridView1库存报警.Rows.Add(序号, 编号, 商品条码, 商品名称, 仓库, 规格, 型号, 产地, 单位, 销售价, 安全库存, 供应商, 备注)
         Catch ex As Exception
-            SKt5lv8By2(ex)
+            记录错误(ex)
         End Try
     End Sub
     Private Sub 页码文本框_KeyPress(ByVal o As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1报警_跳转.KeyPress, TextBox1报警_每页商品数.KeyPress, TextBox1盘点_跳转.KeyPress, TextBox1盘点_每页商品数.KeyPress
@@ -27,7 +26,7 @@ Partial Public Class Form1
             ' replaced; every other key passes through unchanged.
             If e.KeyChar >= ChrW(65296) AndAlso e.KeyChar <= ChrW(65305) Then e.KeyChar = hGs5Dh1Ls0(e.KeyChar)
         Catch ex As Exception
-            SKt5lv8By2(ex)
+            记录错误(ex)
         End Try
     End Sub
     Private Sub TextBox1报警_每页商品数_Leave(ByVal o As Object, ByVal e As System.EventArgs) Handles TextBox1报警_每页商品数.Leave
@@ -36,7 +35,7 @@ Partial Public Class Form1
             ' typed.
             g4f5Ifkvbo(nN8BiLtU2S(18632), nN8BiLtU2S(36644), TextBox1报警_每页商品数.Text, ODLTy0Thr5)
         Catch ex As Exception
-            SKt5lv8By2(ex)
+            记录错误(ex)
         End Try
     End Sub
     Private Sub Button1报警_头页_Click(ByVal o As Object, ByVal e As System.EventArgs) Handles Button1报警_头页.Click
@@ -44,7 +43,7 @@ Partial Public Class Form1
             mZupgywoyY = 1
             Me.读取数据(JLFpFulqkB)
         Catch ex As Exception
-            SKt5lv8By2(ex)
+            记录错误(ex)
         End Try
     End Sub
     Private Sub Button1报警_上一页_Click(ByVal o As Object, ByVal e As System.EventArgs) Handles Button1报警_上一页.Click
@@ -53,7 +52,7 @@ Partial Public Class Form1
             If mZupgywoyY < 1 Then mZupgywoyY = 1
             Me.读取数据(JLFpFulqkB)
         Catch ex As Exception
-            SKt5lv8By2(ex)
+            记录错误(ex)
         End Try
     End Sub
     Private Sub Button1报警_下一页_Click(ByVal o As Object, ByVal e As System.EventArgs) Handles Button1报警_下一页.Click
@@ -63,7 +62,7 @@ Partial Public Class Form1
             If mZupgywoyY > QI7pKJWRe2 Then mZupgywoyY = QI7pKJWRe2
             Me.读取数据(JLFpFulqkB)
         Catch ex As Exception
-            SKt5lv8By2(ex)
+            记录错误(ex)
         End Try
     End Sub
     Private Sub Button1报警_尾页_Click(ByVal o As Object, ByVal e As System.EventArgs) Handles Button1报警_尾页.Click
@@ -71,7 +70,7 @@ Partial Public Class Form1
             mZupgywoyY = QI7pKJWRe2
             Me.读取数据(JLFpFulqkB)
         Catch ex As Exception
-            SKt5lv8By2(ex)
+            记录错误(ex)
         End Try
     End Sub
     Private Sub Button1报警_跳转_Click(ByVal o As Object, ByVal e As System.EventArgs) Handles Button1报警_跳转.Click
@@ -80,7 +79,7 @@ Partial Public Class Form1
             mZupgywoyY = CInt(TextBox1报警_跳转.Text.Trim)
             Me.读取数据(JLFpFulqkB)
         Catch ex As Exception
-            SKt5lv8By2(ex)
+            记录错误(ex)
         End Try
     End Sub
 End Class

@@ -17,7 +17,7 @@ Public Class Form2_产品组合
                 读取数据("")
             End If
         Catch ex As Exception
-            sys.SKt5lv8By2(ex)
+            sys.记录错误(ex)
         End Try
     End Sub
     Private Sub Form2_产品组合_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -82,7 +82,7 @@ Public Class Form2_产品组合
 
                 End If
             Catch ex As Exception
-                sys.SKt5lv8By2(ex)
+                sys.记录错误(ex)
             End Try
             If My.Computer.FileSystem.FileExists(列宽文件) Then
                 Try
@@ -94,14 +94,14 @@ Public Class Form2_产品组合
                         End If
                     Next
                 Catch ex As Exception
-                    sys.SKt5lv8By2(ex)
+                    sys.记录错误(ex)
                 End Try
 
             End If
 
             加载排序 = True
         Catch ex As Exception
-            sys.SKt5lv8By2(ex)
+            sys.记录错误(ex)
         End Try
 
     End Sub
@@ -120,7 +120,7 @@ Public Class Form2_产品组合
                 End Try
             Next
         Catch ex As Exception
-            sys.SKt5lv8By2(ex)
+            sys.记录错误(ex)
         End Try
     End Sub
     Sub 列事件(sender As Object, e As EventArgs)
@@ -141,7 +141,7 @@ Public Class Form2_产品组合
             End If
 
         Catch ex As Exception
-            sys.SKt5lv8By2(ex)
+            sys.记录错误(ex)
         End Try
 
 
@@ -198,7 +198,7 @@ Public Class Form2_产品组合
             Column1排序.DataPropertyName = LhJ7fDCO9o0OJMX7Wp
             DataGridView1.DataSource = dtpc
         Catch ex As Exception
-            sys.SKt5lv8By2(ex)
+            sys.记录错误(ex)
         End Try
     End Sub
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
@@ -233,7 +233,7 @@ Public Class Form2_产品组合
                 End If
             End If
         Catch ex As Exception
-            sys.SKt5lv8By2(ex)
+            sys.记录错误(ex)
         End Try
     End Sub
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
@@ -393,7 +393,7 @@ Public Class Form2_产品组合
                 Next
             End If
         Catch ex As Exception
-            sys.SKt5lv8By2(ex)
+            sys.记录错误(ex)
         End Try
     End Sub
 

@@ -41,7 +41,7 @@ Module 公用函数
             End If
 
         Catch ex As Exception
-            tdO7ErHYSpuJpUUZbN.错误处理.记录异常(ex)
+            公用.错误处理.记录异常(ex)
             Return ""
         End Try
         Return ""
@@ -81,8 +81,8 @@ Module 公用函数
         Catch ex As Exception
             ' Errors are logged with the statement and give an empty table, so callers cannot tell
             ' a failure from no rows.
-            tdO7ErHYSpuJpUUZbN.错误处理.记录Sql(strSql)
-            tdO7ErHYSpuJpUUZbN.错误处理.记录异常(ex)
+            公用.错误处理.记录Sql(strSql)
+            公用.错误处理.记录异常(ex)
             Return New DataTable
         End Try
     End Function
@@ -123,8 +123,8 @@ Module 公用函数
 
 
         Catch ex As Exception
-            tdO7ErHYSpuJpUUZbN.错误处理.记录Sql(strSql)
-            tdO7ErHYSpuJpUUZbN.错误处理.记录异常(ex)
+            公用.错误处理.记录Sql(strSql)
+            公用.错误处理.记录异常(ex)
             Return False
         End Try
     End Function
@@ -169,8 +169,8 @@ Module 公用函数
                 Return Convert.ToInt32(cmd.ExecuteScalar)
             End If
         Catch ex As Exception
-            tdO7ErHYSpuJpUUZbN.错误处理.记录Sql(Sql语句)
-            tdO7ErHYSpuJpUUZbN.错误处理.记录异常(ex)
+            公用.错误处理.记录Sql(Sql语句)
+            公用.错误处理.记录异常(ex)
             Return 0
         End Try
     End Function

@@ -1,7 +1,7 @@
-' 混淆命名空间里的模块：这里只放权限、下拉框、字符串表、图片、文本和网址部分，
-' 每个成员一行转交给对应概念的实现（错误日志、设置、路径、格式部分在 公共/tdO7ErHYSpuJpUUZbN.ini.vb）。
-Namespace Global.tdO7ErHYSpuJpUUZbN
-    Partial Public Module FGSBO78MqSjO6qYrQI
+' 公用 命名空间里的 公用模块：这里只放权限、下拉框、字符串表、图片、文本和网址部分，
+' 每个成员一行转交给对应概念的实现（错误日志、设置、路径、格式部分在 公共/公用模块.错误日志与设置.vb）。
+Namespace Global.公用
+    Partial Public Module 公用模块
         Public Function q0w5HoSETJ(ByVal 级别 As Object, ByVal 权限 As Object) As Boolean
             Return norrivan.检查权限(级别, 权限)
         End Function
@@ -73,10 +73,5 @@ Namespace Global.数据库访问
                 Return 公用函数.数据库类型
             End Get
         End Property
-    End Module
-End Namespace
-
-Namespace Global.P9mPbYsVsWg9ngFqFm
-    Friend Module kNido50F9gcEuiO1oF
     End Module
 End Namespace

@@ -1,5 +1,5 @@
-' tdO7ErHYSpuJpUUZbN：错误处理 和 FGSBO78MqSjO6qYrQI 的错误日志、设置文件、路径和格式部分（其他成员在别的文件）。
-Namespace Global.tdO7ErHYSpuJpUUZbN
+' 公用：错误处理 和 公用模块 的错误日志、设置文件、路径和格式部分（其他成员在别的文件）。
+Namespace Global.公用
     Public Module 错误处理
         Public Sub 记录异常(ByVal ex As Object)
             norrivan.写入错误日志(ex)
@@ -9,8 +9,8 @@ Namespace Global.tdO7ErHYSpuJpUUZbN
         End Sub
     End Module
 
-    Partial Public Module FGSBO78MqSjO6qYrQI
-        Public Sub SKt5lv8By2(ByVal ex As Object)
+    Partial Public Module 公用模块
+        Public Sub 记录错误(ByVal ex As Object)
             norrivan.写入错误日志(ex)
         End Sub
         Public Function Ekv5u2FXxV(ByVal 节 As String, ByVal 键 As String, ByVal 默认值 As String, ByVal 文件 As String) As String
