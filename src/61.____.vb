@@ -131,10 +131,10 @@ Partial Public Class 产品选择
             End Try
             ' "[默认]" is appended after all column names, so it is the last item.
             ComboBox规格.Items.Add("[默认]")
-            MOa5p5n84s(ComboBox规格, 0, "[默认]")
+            载入分类下拉(ComboBox规格, 0, "[默认]")
 
             ComboBox单位.Items.Add("[默认]")
-            MOa5p5n84s(ComboBox单位, 0, "[默认]")
+            载入分类下拉(ComboBox单位, 0, "[默认]")
             ComboBox商品名称.SelectedIndex = 0
             ComboBox报警数.SelectedIndex = 0
             ComboBox备注.SelectedIndex = 0
@@ -168,7 +168,7 @@ Partial Public Class 产品选择
 
     Private Sub Button1EXCEL批量导入商品_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1EXCEL批量导入商品.Click
         Try
-            If Not q0w5HoSETJ(1, Jk07AmTy3A) Then Exit Sub
+            If Not 检查权限级别(1, 商品权限码) Then Exit Sub
             设置按钮背景()
             Button1EXCEL批量导入商品.BackgroundImage = Global.norrivan.My.Resources.Resources.bg5
 
@@ -190,7 +190,7 @@ Partial Public Class 产品选择
         Try
 
 
-            If Not q0w5HoSETJ(1, Jk07AmTy3A) Then Exit Sub
+            If Not 检查权限级别(1, 商品权限码) Then Exit Sub
             设置按钮背景()
             Button1EXCEL批量导入库存.BackgroundImage = Global.norrivan.My.Resources.Resources.bg5
 

@@ -24,7 +24,7 @@ Partial Public Class Form1
         Try
             ' U+FF10 to U+FF19 are the full-width digits ０ to ９. Only these ten characters are
             ' replaced; every other key passes through unchanged.
-            If e.KeyChar >= ChrW(65296) AndAlso e.KeyChar <= ChrW(65305) Then e.KeyChar = hGs5Dh1Ls0(e.KeyChar)
+            If e.KeyChar >= ChrW(65296) AndAlso e.KeyChar <= ChrW(65305) Then e.KeyChar = 转半角(e.KeyChar)
         Catch ex As Exception
             记录错误(ex)
         End Try
@@ -33,7 +33,7 @@ Partial Public Class Form1
         Try
             ' The page size is saved each time the box loses focus, using the text exactly as
             ' typed.
-            g4f5Ifkvbo(nN8BiLtU2S(18632), nN8BiLtU2S(36644), TextBox1报警_每页商品数.Text, ODLTy0Thr5)
+            写INI项(取表文本(18632), 取表文本(36644), TextBox1报警_每页商品数.Text, 配置文件位置)
         Catch ex As Exception
             记录错误(ex)
         End Try

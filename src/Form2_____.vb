@@ -7,7 +7,7 @@ Public Class Form2_产品组合
     ''' </summary>
     Dim 加载排序 As Boolean = False
     Dim 显示图片 As Boolean = False
-    Dim 列宽文件 As String = sys.zmQTXgbRN7 & xmyz
+    Dim 列宽文件 As String = sys.启动目录 & xmyz
     Dim 列显示文件 As String = Application.StartupPath & xlxswbwjs
     Dim 列排序文件 As String = Application.StartupPath & xlpxwbwjs
     Private Sub Button1添加新组合_Click(sender As Object, e As EventArgs) Handles Button1添加新组合.Click
@@ -29,17 +29,17 @@ Public Class Form2_产品组合
             ComboBox1排序.SelectedIndex = 0
             ' When pictures are off, the image column is hidden and rows drop from the designer's
             ' 100 px to 23.
-            If sys.Ekv5u2FXxV(xtsjkdz, scsdtz, "", sys.ODLTy0Thr5).ToString <> "" AndAlso sys.Ekv5u2FXxV(xtsjkdz, scsdtz, "", sys.ODLTy0Thr5).ToString = "False" Then
+            If sys.读INI项(xtsjkdz, scsdtz, "", sys.配置文件位置).ToString <> "" AndAlso sys.读INI项(xtsjkdz, scsdtz, "", sys.配置文件位置).ToString = "False" Then
                 DataGridView2.Columns(Column1图片.Name()).Visible = False
                 DataGridView2.RowTemplate.Height = 23
             End If
             ' Text that is not a Boolean throws to the outer catch, which skips the rest of Load.
             ' 加载排序 then stays False, and sort changes are never saved.
-            If sys.Ekv5u2FXxV(xtsjkdz, scsdtz, "", sys.ODLTy0Thr5).ToString <> "" Then
-                显示图片 = CBool(sys.Ekv5u2FXxV(xtsjkdz, scsdtz, "", sys.ODLTy0Thr5).ToString)
+            If sys.读INI项(xtsjkdz, scsdtz, "", sys.配置文件位置).ToString <> "" Then
+                显示图片 = CBool(sys.读INI项(xtsjkdz, scsdtz, "", sys.配置文件位置).ToString)
             End If
-            If sys.Ekv5u2FXxV(xtsjkdz, ywdtcxs, "", sys.ODLTy0Thr5).ToString <> "" Then
-                ComboBox1排序.Text = sys.Ekv5u2FXxV(xtsjkdz, ywdtcxs, "", sys.ODLTy0Thr5).ToString
+            If sys.读INI项(xtsjkdz, ywdtcxs, "", sys.配置文件位置).ToString <> "" Then
+                ComboBox1排序.Text = sys.读INI项(xtsjkdz, ywdtcxs, "", sys.配置文件位置).ToString
             End If
 
             读取数据("")
@@ -56,9 +56,9 @@ Public Class Form2_产品组合
                 ' These columns are left out of the saved visibility. The picture column follows
                 ' the picture setting instead. A column with no saved value is shown.
                 If Not 列标题.Contains(自定义命名) And Not 列标题.Contains(计量) And Not 列标题.Contains("图片") And Not 列标题.Contains(温度单位) And Not 列标题.ToString = btnch Then
-                    If sys.Ekv5u2FXxV(xtsjkdz, 列标题, "", 列显示文件).ToString <> "" Then
+                    If sys.读INI项(xtsjkdz, 列标题, "", 列显示文件).ToString <> "" Then
 
-                        If CBool(sys.Ekv5u2FXxV(xtsjkdz, 列标题, "", 列显示文件).ToString) Then
+                        If CBool(sys.读INI项(xtsjkdz, 列标题, "", 列显示文件).ToString) Then
                             显示隐藏列(列标题, True)
                         Else
                             显示隐藏列(列标题, False)
@@ -75,8 +75,8 @@ Public Class Form2_产品组合
                         ' Order and width are keyed by column Name, so they survive header
                         ' renames. Visibility is keyed by header text and is lost when a header is
                         ' renamed.
-                        If sys.Ekv5u2FXxV(xtsjkdz, DataGridView2.Columns.Item(i).Name, "", 列排序文件).ToString <> "" Then
-                            DataGridView2.Columns.Item(i).DisplayIndex = CInt(sys.Ekv5u2FXxV(xtsjkdz, DataGridView2.Columns.Item(i).Name, "", 列排序文件).ToString)
+                        If sys.读INI项(xtsjkdz, DataGridView2.Columns.Item(i).Name, "", 列排序文件).ToString <> "" Then
+                            DataGridView2.Columns.Item(i).DisplayIndex = CInt(sys.读INI项(xtsjkdz, DataGridView2.Columns.Item(i).Name, "", 列排序文件).ToString)
                         End If
                     Next
 
@@ -89,8 +89,8 @@ Public Class Form2_产品组合
 
                     For i As Integer = 0 To DataGridView2.ColumnCount - 1
                         Dim N As String = DataGridView2.Columns.Item(i).Name
-                        If sys.Ekv5u2FXxV(xtsjkdz, N, "", 列宽文件).ToString <> "" Then
-                            DataGridView2.Columns.Item(i).Width = CInt(sys.Ekv5u2FXxV(xtsjkdz, N, "", 列宽文件).ToString)
+                        If sys.读INI项(xtsjkdz, N, "", 列宽文件).ToString <> "" Then
+                            DataGridView2.Columns.Item(i).Width = CInt(sys.读INI项(xtsjkdz, N, "", 列宽文件).ToString)
                         End If
                     Next
                 Catch ex As Exception
@@ -130,12 +130,12 @@ Public Class Form2_产品组合
             Dim l列名 As String = sender.ToString()
             If sender.ToString.Contains("√") Then
                 l列名 = l列名.Replace("√", "")
-                sys.g4f5Ifkvbo(xtsjkdz, l列名, False, 列显示文件)
+                sys.写INI项(xtsjkdz, l列名, False, 列显示文件)
                 '如果选中要隐藏列
                 显示隐藏列(l列名, False)
                 CType(sender, ToolStripMenuItem).Text = l列名
             Else
-                sys.g4f5Ifkvbo(xtsjkdz, l列名, True, 列显示文件)
+                sys.写INI项(xtsjkdz, l列名, True, 列显示文件)
                 显示隐藏列(l列名, True)
                 CType(sender, ToolStripMenuItem).Text = l列名 + "√"
             End If
@@ -148,8 +148,8 @@ Public Class Form2_产品组合
     End Sub
     Sub 重命名列()
         Try
-            If My.Computer.FileSystem.FileExists(sys.Ob3T9vrXdT) Then
-                Dim str As String = My.Computer.FileSystem.ReadAllText(sys.Ob3T9vrXdT)
+            If My.Computer.FileSystem.FileExists(sys.列重命名文件) Then
+                Dim str As String = My.Computer.FileSystem.ReadAllText(sys.列重命名文件)
                 Dim xxname As String
                 Dim xxvalue As String
                 For i As Integer = 0 To DataGridView2.ColumnCount - 1
@@ -157,7 +157,7 @@ Public Class Form2_产品组合
                     If str.Contains(xxname) Then
                         ' A blank lookup keeps the designer header. Any error leaves all headers
                         ' unchanged.
-                        xxvalue = sys.J1e5oyg43e(xxname & xbwhtpkyz, flNTXYZGoK, str)
+                        xxvalue = sys.截取中间文本(xxname & xbwhtpkyz, flNTXYZGoK, str)
                         If xxvalue.Trim <> "" Then
                             DataGridView2.Columns(i).HeaderText = xxvalue.Trim
                         End If
@@ -296,7 +296,7 @@ Public Class Form2_产品组合
                         ' Integer stock is shown only when this setting is off. CInt rounds half
                         ' to even ("2.5" becomes 2, "3.5" becomes 4), and the totals use the
                         ' rounded stock. Text that cannot convert is kept as it was.
-                        If Not sys.Gb9T6itcRQ Then
+                        If Not sys.库存用小数 Then
                             num库存 = CStr(CInt(num库存))
                         End If
                     Catch ex As Exception
@@ -328,13 +328,13 @@ Public Class Form2_产品组合
                             If 数据库访问.数据库命令.数据库种类 = "sqlite" Then
 
                                 If dr(y75rCqCfDb).ToString() <> "" Then
-                                    Dim fname As String = sys.zmQTXgbRN7 & MXPIC & dr(scsdtz).ToString
+                                    Dim fname As String = sys.启动目录 & MXPIC & dr(scsdtz).ToString
                                     If dr(scsdtz).ToString.Trim <> "" Then
                                         ' On a cache miss, the blob is decoded for display and its
                                         ' original bytes are written to the file, so the next load
                                         ' reads the file.
                                         If Not My.Computer.FileSystem.FileExists(fname) Then
-                                            myImg = sys.g0n58hkVJR(CType(dr(y75rCqCfDb), Byte()))
+                                            myImg = sys.字节成图片(CType(dr(y75rCqCfDb), Byte()))
 
                                             ' Images are scaled to 100×100 to fill the 100 px row
                                             ' template.
@@ -353,8 +353,8 @@ Public Class Form2_产品组合
                                         ' With no stored name, a file named from the product ID
                                         ' and a timestamp is written and recorded in spk for that
                                         ' product.
-                                        Dim 新文件名 As String = sys.zmQTXgbRN7 & MXPIC & SPID & "_" & DateTime.Now.ToString("yyyyMMddHHmmss") & TPKZK
-                                        myImg = sys.g0n58hkVJR(CType(dr(y75rCqCfDb), Byte()))
+                                        Dim 新文件名 As String = sys.启动目录 & MXPIC & SPID & "_" & DateTime.Now.ToString("yyyyMMddHHmmss") & TPKZK
+                                        myImg = sys.字节成图片(CType(dr(y75rCqCfDb), Byte()))
                                         Dim bytes As Byte() = CType(dr(y75rCqCfDb), Byte())
                                         Dim m As MemoryStream = New MemoryStream(bytes)
                                         Dim imagex As Image = Image.FromStream(m)
@@ -363,7 +363,7 @@ Public Class Form2_产品组合
                                         数据库访问.数据库命令.运行语句("update spk set " & scsdtz & "='" & 新文件名 & "' where ID=" & SPID)
                                     End If
                                 Else
-                                    Dim fname As String = sys.zmQTXgbRN7 & MXPIC & dr(scsdtz).ToString
+                                    Dim fname As String = sys.启动目录 & MXPIC & dr(scsdtz).ToString
                                     If dr(scsdtz).ToString.Trim <> "" AndAlso My.Computer.FileSystem.FileExists(fname) Then
                                         Using srcImg As Image = Image.FromFile(fname)
                                             myImg = New Bitmap(srcImg, 100, 100)
@@ -371,7 +371,7 @@ Public Class Form2_产品组合
                                     End If
                                 End If
                             Else
-                                Dim fname As String = sys.zmQTXgbRN7 & MXPIC & dr(scsdtz).ToString
+                                Dim fname As String = sys.启动目录 & MXPIC & dr(scsdtz).ToString
                                 If dr(scsdtz).ToString.Trim <> "" AndAlso My.Computer.FileSystem.FileExists(fname) Then
                                     Using srcImg As Image = New Bitmap(fname)
                                         myImg = New Bitmap(srcImg, 100, 100)
@@ -388,7 +388,7 @@ Public Class Form2_产品组合
                     ' total is formatted with the shared format string and parsed back, so it is
                     ' rounded as that format shows. A stock text that is not numeric makes the
                     ' multiplication throw, and filling stops at that row.
-                    DataGridView2.Rows.Add(SPID, strBM, myImg, strMC, STR助记码, str分类, strGG, strDW, num库存, num入库价, Convert.ToDouble(Convert.ToDouble(num库存 * num入库价).ToString(sys.zvmTSYtMvH)), num出库价, Convert.ToDouble(Convert.ToDouble(num库存 * num出库价).ToString(sys.zvmTSYtMvH)), strTM, num报警数, Str备注)
+                    DataGridView2.Rows.Add(SPID, strBM, myImg, strMC, STR助记码, str分类, strGG, strDW, num库存, num入库价, Convert.ToDouble(Convert.ToDouble(num库存 * num入库价).ToString(sys.金额格式串)), num出库价, Convert.ToDouble(Convert.ToDouble(num库存 * num出库价).ToString(sys.金额格式串)), strTM, num报警数, Str备注)
 
                 Next
             End If
@@ -425,7 +425,7 @@ Public Class Form2_产品组合
     Private Sub ComboBox1排序_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1排序.SelectedIndexChanged
         Try
             If Me.加载排序 Then
-                sys.g4f5Ifkvbo(xtsjkdz, ywdtcxs, ComboBox1排序.Text, sys.ODLTy0Thr5)
+                sys.写INI项(xtsjkdz, ywdtcxs, ComboBox1排序.Text, sys.配置文件位置)
                 读取数据("")
             End If
         Catch ex As Exception

@@ -2,7 +2,7 @@
 ' 列名、SQL 片段、提示文字），代码别处也没有给出，所以保持为空。
 Partial Public Class Form2_产品组合
 
-    ' 设置节与键（sys.Ekv5u2FXxV / sys.g4f5Ifkvbo）
+    ' 设置节与键（sys.读INI项 / sys.写INI项）
     Const xtsjkdz As String = "", scsdtz As String = "", ywdtcxs As String = ""
     ' 列宽、列显示、列排序文件名和图片扩展名
     Const xmyz As String = "", xlxswbwjs As String = "", xlpxwbwjs As String = "", TPKZK As String = ""

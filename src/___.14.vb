@@ -4,7 +4,7 @@ Imports 公用
 Partial Public Class 入库单
     Inherits System.Windows.Forms.Form
 
-    Private qvgZ9SWIBS As String = 公用模块.ODLTy0Thr5
+    Private qvgZ9SWIBS As String = 公用模块.配置文件位置
 
     ''' <summary>
     ''' Applies saved settings to six remark label/box pairs. Each label shows its saved text,
@@ -13,8 +13,8 @@ Partial Public Class 入库单
     ''' </summary>
     Sub 设置大小()
         Try
-            If 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "d7y3jvPs3Z3ntHWl", "", qvgZ9SWIBS).ToString() <> "" Then
-                Label1备注1.Text = 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "d7y3jvPs3Z3ntHWl", "", qvgZ9SWIBS).ToString()
+            If 公用模块.读INI项("XrwG8cd1vOs=", "d7y3jvPs3Z3ntHWl", "", qvgZ9SWIBS).ToString() <> "" Then
+                Label1备注1.Text = 公用模块.读INI项("XrwG8cd1vOs=", "d7y3jvPs3Z3ntHWl", "", qvgZ9SWIBS).ToString()
             Else
                 Label1备注1.Text = "备注1"
             End If
@@ -27,17 +27,17 @@ Partial Public Class 入库单
             End Using
             Label1备注1.Width = CInt(ceshi.Width)
             ' When the width setting is empty, the box keeps its designer position and width.
-            If 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "6ybNG49VH/A=", "", qvgZ9SWIBS).ToString() <> "" Then
+            If 公用模块.读INI项("XrwG8cd1vOs=", "6ybNG49VH/A=", "", qvgZ9SWIBS).ToString() <> "" Then
                 ' This uses the label width set just above, so the box starts flush at the
                 ' label's new right edge. Sizing the label first is required.
                 TextBox1备注1.Location = New Point(Label1备注1.Location.X + Label1备注1.Width, TextBox1备注1.Location.Y)
                 ' CInt throws on non-numeric text, which ends 设置大小 for all later pairs. A
                 ' value of "120" gives a 120-pixel box.
-                TextBox1备注1.Width = CInt(公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "6ybNG49VH/A=", "", qvgZ9SWIBS).ToString())
+                TextBox1备注1.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "6ybNG49VH/A=", "", qvgZ9SWIBS).ToString())
             End If
 
-            If 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "JSzo79OTcRw=", "", qvgZ9SWIBS).ToString() <> "" Then
-                Label1备注2.Text = 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "JSzo79OTcRw=", "", qvgZ9SWIBS).ToString()
+            If 公用模块.读INI项("XrwG8cd1vOs=", "JSzo79OTcRw=", "", qvgZ9SWIBS).ToString() <> "" Then
+                Label1备注2.Text = 公用模块.读INI项("XrwG8cd1vOs=", "JSzo79OTcRw=", "", qvgZ9SWIBS).ToString()
             Else
                 Label1备注2.Text = "备注2"
             End If
@@ -46,13 +46,13 @@ Partial Public Class 入库单
                 ceshi2 = g.MeasureString(Label1备注2.Text, Label1备注2.Font)
             End Using
             Label1备注2.Width = CInt(ceshi2.Width)
-            If 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "9Y5g3NKIkBw=", "", qvgZ9SWIBS).ToString() <> "" Then
+            If 公用模块.读INI项("XrwG8cd1vOs=", "9Y5g3NKIkBw=", "", qvgZ9SWIBS).ToString() <> "" Then
                 TextBox1备注2.Location = New Point(Label1备注2.Location.X + Label1备注2.Width, TextBox1备注2.Location.Y)
-                TextBox1备注2.Width = CInt(公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "9Y5g3NKIkBw=", "", qvgZ9SWIBS).ToString())
+                TextBox1备注2.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "9Y5g3NKIkBw=", "", qvgZ9SWIBS).ToString())
             End If
 
-            If 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "Nd2Y7mZoKcQ=", "", qvgZ9SWIBS).ToString() <> "" Then
-                Label1备注3.Text = 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "Nd2Y7mZoKcQ=", "", qvgZ9SWIBS).ToString()
+            If 公用模块.读INI项("XrwG8cd1vOs=", "Nd2Y7mZoKcQ=", "", qvgZ9SWIBS).ToString() <> "" Then
+                Label1备注3.Text = 公用模块.读INI项("XrwG8cd1vOs=", "Nd2Y7mZoKcQ=", "", qvgZ9SWIBS).ToString()
             Else
                 Label1备注3.Text = "备注3"
             End If
@@ -61,12 +61,12 @@ Partial Public Class 入库单
                 ceshi3 = g.MeasureString(Label1备注3.Text, Label1备注3.Font)
             End Using
             Label1备注3.Width = CInt(ceshi3.Width)
-            If 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "xn+58f0D7VU=", "", qvgZ9SWIBS).ToString() <> "" Then
+            If 公用模块.读INI项("XrwG8cd1vOs=", "xn+58f0D7VU=", "", qvgZ9SWIBS).ToString() <> "" Then
                 TextBox1备注3.Location = New Point(Label1备注3.Location.X + Label1备注3.Width, TextBox1备注3.Location.Y)
-                TextBox1备注3.Width = CInt(公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "xn+58f0D7VU=", "", qvgZ9SWIBS).ToString())
+                TextBox1备注3.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "xn+58f0D7VU=", "", qvgZ9SWIBS).ToString())
             End If
-            If 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "6QsdcUMBn2o=", "", qvgZ9SWIBS).ToString() <> "" Then
-                Label1备注4.Text = 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "6QsdcUMBn2o=", "", qvgZ9SWIBS).ToString()
+            If 公用模块.读INI项("XrwG8cd1vOs=", "6QsdcUMBn2o=", "", qvgZ9SWIBS).ToString() <> "" Then
+                Label1备注4.Text = 公用模块.读INI项("XrwG8cd1vOs=", "6QsdcUMBn2o=", "", qvgZ9SWIBS).ToString()
             Else
                 Label1备注4.Text = "备注4"
             End If
@@ -75,13 +75,13 @@ Partial Public Class 入库单
                 ceshi4 = g.MeasureString(Label1备注4.Text, Label1备注4.Font)
             End Using
             Label1备注4.Width = CInt(ceshi4.Width)
-            If 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "32D2uqf16CI=", "", qvgZ9SWIBS).ToString() <> "" Then
+            If 公用模块.读INI项("XrwG8cd1vOs=", "32D2uqf16CI=", "", qvgZ9SWIBS).ToString() <> "" Then
                 TextBox1备注4.Location = New Point(Label1备注4.Location.X + Label1备注4.Width, TextBox1备注4.Location.Y)
-                TextBox1备注4.Width = CInt(公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "32D2uqf16CI=", "", qvgZ9SWIBS).ToString())
+                TextBox1备注4.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "32D2uqf16CI=", "", qvgZ9SWIBS).ToString())
             End If
 
-            If 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "BAu/c4SnoYU=", "", qvgZ9SWIBS).ToString() <> "" Then
-                Label1备注5.Text = 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "BAu/c4SnoYU=", "", qvgZ9SWIBS).ToString()
+            If 公用模块.读INI项("XrwG8cd1vOs=", "BAu/c4SnoYU=", "", qvgZ9SWIBS).ToString() <> "" Then
+                Label1备注5.Text = 公用模块.读INI项("XrwG8cd1vOs=", "BAu/c4SnoYU=", "", qvgZ9SWIBS).ToString()
             Else
                 Label1备注5.Text = "备注5"
             End If
@@ -90,13 +90,13 @@ Partial Public Class 入库单
                 ceshi5 = g.MeasureString(Label1备注5.Text, Label1备注5.Font)
             End Using
             Label1备注5.Width = CInt(ceshi5.Width)
-            If 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "QgUIhGlsLx4=", "", qvgZ9SWIBS).ToString() <> "" Then
+            If 公用模块.读INI项("XrwG8cd1vOs=", "QgUIhGlsLx4=", "", qvgZ9SWIBS).ToString() <> "" Then
                 TextBox1备注5.Location = New Point(Label1备注5.Location.X + Label1备注5.Width, TextBox1备注5.Location.Y)
-                TextBox1备注5.Width = CInt(公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "QgUIhGlsLx4=", "", qvgZ9SWIBS).ToString())
+                TextBox1备注5.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "QgUIhGlsLx4=", "", qvgZ9SWIBS).ToString())
             End If
 
-            If 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "AhBmWFGEm2U=", "", qvgZ9SWIBS).ToString() <> "" Then
-                Label1备注6.Text = 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "AhBmWFGEm2U=", "", qvgZ9SWIBS).ToString()
+            If 公用模块.读INI项("XrwG8cd1vOs=", "AhBmWFGEm2U=", "", qvgZ9SWIBS).ToString() <> "" Then
+                Label1备注6.Text = 公用模块.读INI项("XrwG8cd1vOs=", "AhBmWFGEm2U=", "", qvgZ9SWIBS).ToString()
             Else
                 Label1备注6.Text = "备注6"
             End If
@@ -105,9 +105,9 @@ Partial Public Class 入库单
                 ceshi6 = g.MeasureString(Label1备注6.Text, Label1备注6.Font)
             End Using
             Label1备注6.Width = CInt(ceshi6.Width)
-            If 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "16K2lQXxuFI=", "", qvgZ9SWIBS).ToString() <> "" Then
+            If 公用模块.读INI项("XrwG8cd1vOs=", "16K2lQXxuFI=", "", qvgZ9SWIBS).ToString() <> "" Then
                 TextBox1备注6.Location = New Point(Label1备注6.Location.X + Label1备注6.Width, TextBox1备注6.Location.Y)
-                TextBox1备注6.Width = CInt(公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", "16K2lQXxuFI=", "", qvgZ9SWIBS).ToString())
+                TextBox1备注6.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "16K2lQXxuFI=", "", qvgZ9SWIBS).ToString())
             End If
 
         Catch ex As Exception
@@ -122,7 +122,7 @@ Partial Public Class 入库单
             If 状态 = 2 Then
                 ' The check runs before the form is created. A False result returns without
                 ' opening anything.
-                If Not 公用模块.q0w5HoSETJ(0, 公用模块.nYn7UF1d5j) Then Exit Sub
+                If Not 公用模块.检查权限级别(0, 公用模块.供应商权限码) Then Exit Sub
                 Dim form As New 供应商
                 form.Text = "添加供应商"
                 form.标记文字 = "64aek5MzRd8="
@@ -133,7 +133,7 @@ Partial Public Class 入库单
                 form.标记 = 1
                 form.ShowDialog()
             Else
-                If Not 公用模块.q0w5HoSETJ(0, 公用模块.nYn7UF1d5j) Then Exit Sub
+                If Not 公用模块.检查权限级别(0, 公用模块.供应商权限码) Then Exit Sub
                 Dim form As New 供应商
                 form.ShowDialog()
                 Exit Sub
@@ -148,7 +148,7 @@ Partial Public Class 入库单
         Try
             ' The column list file is written only when it does not exist yet, so an existing
             ' file is never overwritten here.
-            If Not FileIO.FileSystem.FileExists(公用模块.Ob3T9vrXdT) Then
+            If Not FileIO.FileSystem.FileExists(公用模块.列重命名文件) Then
                 Dim ss As String = ""
                 For i As Integer = 0 To DataGridView1.ColumnCount - 1
                     Dim name As String = DataGridView1.Columns(i).Name.Replace("nrTrmpy4GcwHxK7jZkscR93JN+h1od93", "")
@@ -159,7 +159,7 @@ Partial Public Class 入库单
                     ' one.
                     ss += name & "pU64hkSKCGs="
                 Next
-                FileIO.FileSystem.WriteAllText(公用模块.Ob3T9vrXdT, ss, False)
+                FileIO.FileSystem.WriteAllText(公用模块.列重命名文件, ss, False)
             End If
 
             ' The renamed columns are applied only when the dialog returns OK.
@@ -177,7 +177,7 @@ Partial Public Class 入库单
         Try
             ' Process.Start hands the path to the shell, which opens it with the associated
             ' program.
-            Process.Start(公用模块.aa4TG4yjr1 & "0D1Cibw5Bd4=")
+            Process.Start(公用模块.程序文件夹 & "0D1Cibw5Bd4=")
         Catch ex As Exception
         End Try
     End Sub
@@ -185,8 +185,8 @@ Partial Public Class 入库单
     Private Sub Button下载模板_Click(sender As Object, e As EventArgs) Handles Button下载模板.Click
         Try
             ' A blank or whitespace-only value skips the download.
-            If 公用模块.oLOTRgbaAF.Trim <> "" Then
-                公用模块.jP75EllFxX(公用模块.oLOTRgbaAF)
+            If 公用模块.模板下载地址.Trim <> "" Then
+                公用模块.打开网页(公用模块.模板下载地址)
             End If
         Catch ex As Exception
         End Try

@@ -88,16 +88,16 @@ Partial Public Class 入库单
                     ' product, or when the quantity is blank or still the "自动入库" placeholder.
                     If Not (DataGridView1.Columns(o.ColumnIndex).Name = "y846" OrElse DataGridView1.CurrentRow.Cells("y846").Value Is Nothing OrElse DataGridView1.CurrentRow.Cells("y846").Value.ToString = "" OrElse DataGridView1.CurrentRow.Cells("y7七e8").Value.ToString = "" OrElse DataGridView1.CurrentRow.Cells("y7七e8").Value.ToString = "自动入库") Then
                         Dim l2聚 As String = DataGridView1.CurrentRow.Cells("y7七e8").Value.ToString
-                        If 公用.公用模块.L19lz5pfoh(l2聚) = True Then
+                        If 公用.公用模块.是数字(l2聚) = True Then
                             Dim aaa As Double = l2聚
-                            l2聚 = aaa.ToString(公用.公用模块.xlpTANSPKe)
+                            l2聚 = aaa.ToString(公用.公用模块.合计金额格式串)
                             DataGridView1.CurrentRow.Cells("y7七e8").Value = l2聚
                         End If
                         ' A trailing "元" is removed before conversion: "12.5元" becomes 12.5.
                         Dim dj As Double = DataGridView1.CurrentRow.Cells("y3济1").Value.ToString.Replace("元", "")
                         ' The price goes through the format string and back to Double, so the line
                         ' amount uses the price as it is displayed.
-                        dj = dj.ToString(公用.公用模块.zvmTSYtMvH)
+                        dj = dj.ToString(公用.公用模块.金额格式串)
                         Dim kchno_old As Double = 0
                         If (DataGridView1.CurrentRow.Cells("y24原kc").Value Is Nothing) = False AndAlso DataGridView1.CurrentRow.Cells("y24原kc").Value.ToString <> "" Then
                             kchno_old = DataGridView1.CurrentRow.Cells("y24原kc").Value.ToString
@@ -116,7 +116,7 @@ Partial Public Class 入库单
                             ' When this flag is set, outbound stock may go negative. Otherwise a
                             ' shortage shows the current stock, blanks the quantity cell and
                             ' reopens it for editing.
-                            If 公用.公用模块.Tl2T1K9Z3K Then
+                            If 公用.公用模块.允许负库存 Then
                                 DataGridView1.CurrentRow.Cells("y7YYY6").Value = kchno_old - l2聚
                             Else
 
@@ -151,7 +151,7 @@ Partial Public Class 入库单
 
                         ' Line amount is quantity times price: 3 × 12.5 = 37.5.
                         Dim totalje As Double = l2聚 * dj
-                        DataGridView1.CurrentRow.Cells("xje但总额").Value = totalje.ToString(公用.公用模块.zvmTSYtMvH)
+                        DataGridView1.CurrentRow.Cells("xje但总额").Value = totalje.ToString(公用.公用模块.金额格式串)
 
                     End If
                 End If
@@ -174,12 +174,12 @@ Partial Public Class 入库单
                                     shuliangzong = shuliangzong + DataGridView1.Rows(i).Cells("y7七e8").Value.ToString
                                     ' Each row amount goes through the format string before it is
                                     ' added, so the total is the sum of the displayed amounts.
-                                    jine += Convert.ToDouble(DataGridView1.Rows(i).Cells("xje但总额").Value.ToString).ToString(公用.公用模块.zvmTSYtMvH)
+                                    jine += Convert.ToDouble(DataGridView1.Rows(i).Cells("xje但总额").Value.ToString).ToString(公用.公用模块.金额格式串)
                                 End If
                             End If
                         Next
                         TextBox1数量.Text = shuliangzong
-                        TextBox1总额.Text = 公用.公用模块.via5RNDgsr(jine)
+                        TextBox1总额.Text = 公用.公用模块.金额文本(jine)
                     End If
                 End If
             Catch ex As Exception

@@ -18,7 +18,7 @@ Partial Public Class 产品选择
     Public 查询即将过期商品 As Boolean = False
     Dim 初始化完成 As Boolean = False
     Dim 首次加载 As Boolean = True
-    Dim 数据路径 As String = 公用.公用模块.zmQTXgbRN7 & ""
+    Dim 数据路径 As String = 公用.公用模块.启动目录 & ""
     Dim 配置文件路径 As String = Application.StartupPath & ""
     Dim 正在刷新 As Boolean = False
     Public 出库 As Boolean = False

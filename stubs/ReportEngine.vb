@@ -188,7 +188,7 @@ Namespace Global.grproLib
             Dim 结果 As New List(Of String())
             If 明细网格 Is Nothing Then Return 结果
             Dim 表 As DataTable = 明细网格.Recordset.表
-            If 明细网格.Recordset.QuerySQL <> "" Then 表 = LxteF16QD7ZyjxAJge.公用函数.获取数据表(明细网格.Recordset.QuerySQL)
+            If 明细网格.Recordset.QuerySQL <> "" Then 表 = 数据库访问.公用函数.获取数据表(明细网格.Recordset.QuerySQL)
             Dim 字段 As List(Of String) = 明细网格.Columns.Select(Function(c) c.DataField).ToList()
             Dim 标题 As List(Of String) = 明细网格.Columns.Select(Function(c) c.Title).ToList()
             If 字段.Count = 0 Then

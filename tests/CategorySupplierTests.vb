@@ -1,7 +1,7 @@
 ' Categories, supplier classes, remark labels and supplier import (issue 22): 产品分类 edits and deletes a child,
 ' a customer class made there is offered and kept in the customer centre, 入库单's remark labels come from the
 ' dialog, and contacts from an .xls and a .csv are imported from the supplier centre, a repeated one refused.
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 
 Public Class CategorySupplierTests
 

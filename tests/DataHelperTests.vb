@@ -1,7 +1,7 @@
 ' Data helpers (issue 4): 公司资料's own save and load of gongsi (src/____.14.vb), through its own helper
 ' names GPT1sql语句操作 and GPT1sql数据表, change and read rows in the program's database.
 Imports System.Reflection
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 
 Public Class DataHelperTests
 

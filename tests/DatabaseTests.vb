@@ -1,6 +1,6 @@
 ' Database (issue 3): SQL sent by the program's own data module (公用函数) runs through the OleDb stand-in on a
 ' database made from the shipped schema, where the module looks for it (its Data Source).
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 
 Public Class DatabaseTests
 

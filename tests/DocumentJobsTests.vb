@@ -4,7 +4,7 @@
 ' Issue 28: the list's filters narrow it, and an outbound document's customer comes from the picker.
 ' Issue 27: profit analysis lists the saved inbound documents under 进货支出 and a paid-out fee under 自费支出, with totals;
 ' issue 33: only the fees dated within the ticked dates.
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 
 Public Class DocumentJobsTests
 

@@ -6,7 +6,7 @@ Public Class DocumentTests
     <Fact>
     Public Sub 新入库单显示单号日期和空明细()
         ' The largest stored document number, in the program's database.
-        Dim 库 As String = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(LxteF16QD7ZyjxAJge.公用函数.获取连接字符串())("Data Source"))
+        Dim 库 As String = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(数据库访问.公用函数.获取连接字符串())("Data Source"))
         If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
         执行(库, "insert into 入库单 (单据编号) values (@no)", "899998")
         Try

@@ -1,7 +1,7 @@
 ' Excel (issue 11): a workbook the test makes (.xls and .xlsx) goes through 产品选择's batch import as the form runs it
 ' (sheet list, sheet into the grid through the OleDb Excel source, 开始导出数据) into the 产品 table; a grid exported by
 ' 程序模块.MyDataGridView2Excel, the helper behind every export button, reads back with the same cells.
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 Imports NPOI.SS.UserModel
 
 Public Class ExcelTests

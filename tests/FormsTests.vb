@@ -1,6 +1,6 @@
 ' Forms (issue 10): the login checks the user and password against tUsers; the supplier centre lists a supplier
 ' saved through 添加供应商's own save.
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 
 Public Class FormsTests
 

@@ -1,7 +1,7 @@
 ' One database (issue 17): each thing is stored once and the code's other names for it are views. A fee added
 ' through Form_自定义费用_添加 (it writes 自定义默认费用) shows in Form_自定义费用's list (it reads 自定义费用); a
 ' product added under one name has the stock that the document form's statements move under another.
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 
 Public Class OneDatabaseTests
 

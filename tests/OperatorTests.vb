@@ -1,6 +1,6 @@
 ' Operators (issue 14): 员工信息.修改操作员_Click (src/____.15.vb:90-110) opens 添加操作员vb with 员工是否修改 and
 ' 员工修改id set; its Load reads that operator's row from 11操作员信息 (a view of tUsers) and ticks the rights the row grants.
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 
 Public Class OperatorTests
 

@@ -154,7 +154,7 @@ Public Class PrintingTests
     ' A document with two lines, as 入库单's save stores it.
     Private Function 存单据(编号 As String) As Integer
         执行("insert into 仓库单表 (编号,单据日期,客户或供应商,用途,数量,总额,状态) values (@a, date('now'), '打印供应商', 1, 7, 9.1, 0)", 编号)
-        Dim id As Integer = CInt(LxteF16QD7ZyjxAJge.公用函数.获取数据表("select ID from 仓库单表 where 编号='" & 编号 & "'").Rows(0)(0))
+        Dim id As Integer = CInt(数据库访问.公用函数.获取数据表("select ID from 仓库单表 where 编号='" & 编号 & "'").Rows(0)(0))
         执行("insert into 仓库单子表 (仓库单ID,商品名称,编号,数量,价格) values (" & id & ", @a || '螺栓', 'LS-M8', 5, 1.5), (" & id & ", @a || '垫圈', 'DQ-M8', 2, 0.8)", 编号)
         Return id
     End Function
@@ -214,7 +214,7 @@ Public Class PrintingTests
     <InlineData(2)>
     Public Sub 入库单选了单位保存后打印单位单号和明细(状态 As Integer)
         执行("insert into 产品 (商品名称, 编码, 单位, 库存) values (@a, 'RD-P21', '个', 0)", "入库单打印P21")
-        Dim 商品ID As String = LxteF16QD7ZyjxAJge.公用函数.获取数据表("select id from 产品 where 商品名称='入库单打印P21'").Rows(0)(0).ToString()
+        Dim 商品ID As String = 数据库访问.公用函数.获取数据表("select id from 产品 where 商品名称='入库单打印P21'").Rows(0)(0).ToString()
         执行("insert into 分类表 (类型, 分类名称) values (@a, '打印分类P21')", If(状态 = 1, "供应商分类", "客户分类"))
         执行("insert into 供应商 (名称, 标记, 供应商分类) select '打印单位P21', @a, ID from 分类表 where 分类名称 = '打印分类P21'", CStr(状态 - 1))
         Dim 日志 As String = Path.Combine(Application.StartupPath, "错误日志.txt")

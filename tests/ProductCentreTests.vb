@@ -1,7 +1,7 @@
 ' Product centre 产品选择 (issue 18): products added through its add tab show in the list, a search and page 2;
 ' edit, delete, zero stock, quick-add, Excel/csv and stock import, the picker and the exports go through its own buttons.
 ' Issue 32: codes with a prefix, the 规格 search, the category filter and the totals row's columns.
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 
 Public Class ProductCentreTests
 

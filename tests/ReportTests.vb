@@ -6,7 +6,7 @@ Public Class ReportTests
     <Fact>
     Public Sub 快递单预览显示数据库中的明细和参数()
         ' The program's database, made from the schema when this machine has none yet.
-        Dim 库 As String = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(LxteF16QD7ZyjxAJge.公用函数.获取连接字符串())("Data Source"))
+        Dim 库 As String = StandIn.SqliteEngine.LocalPath(StandIn.SqliteEngine.ConnectionValues(数据库访问.公用函数.获取连接字符串())("Data Source"))
         If Not File.Exists(库) Then StandIn.DatabaseTemplate.CreateDatabase(库)
         Using db As Microsoft.Data.Sqlite.SqliteConnection = StandIn.SqliteEngine.OpenFile(库)
             For Each sql As String In {"delete from 产品入库单 where 单据ID = @id", "insert into 产品入库单 (单据ID) values (@id)", "insert into 产品入库单 (单据ID) values (@id)"}

@@ -1,5 +1,5 @@
 ' Start and settings (issue 23): a second start, the SQL Server choice, renamed columns, USB backup.
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 
 Public Class StartSettingsTests
 

@@ -1,6 +1,6 @@
 ' Stocktake, invoices, custom fees, order merge and profit analysis (issue 20): each job through its own forms,
 ' message boxes and dialogs answered by a timer as the user would, rows checked in the program's database.
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 
 Public Class StocktakeInvoiceFeeTests
 

@@ -1,6 +1,6 @@
 ' The program's database as the tests reach it directly: the file the data module (公用函数) opens, made from the
 ' schema when no test has made it yet, and statements run on it with their values as @a, @b, … in order.
-Imports LxteF16QD7ZyjxAJge
+Imports 数据库访问
 
 Friend Module 测试数据库
 

@@ -2,57 +2,57 @@
 ' 每个成员一行转交给对应概念的实现（错误日志、设置、路径、格式部分在 公共/公用模块.错误日志与设置.vb）。
 Namespace Global.公用
     Partial Public Module 公用模块
-        Public Function q0w5HoSETJ(ByVal 级别 As Object, ByVal 权限 As Object) As Boolean
+        Public Function 检查权限级别(ByVal 级别 As Object, ByVal 权限 As Object) As Boolean
             Return norrivan.检查权限(级别, 权限)
         End Function
-        Public ReadOnly Property nYn7UF1d5j As String
+        Public ReadOnly Property 供应商权限码 As String
             Get
                 Return norrivan.PermSupplier
             End Get
         End Property
-        Public ReadOnly Property Jk07AmTy3A As String
+        Public ReadOnly Property 商品权限码 As String
             Get
                 Return norrivan.PermGoods
             End Get
         End Property
-        Public Sub MOa5p5n84s(ByVal 下拉框 As ComboBox, ByVal 上级 As Integer, ByVal 种类 As String)
+        Public Sub 载入分类下拉(ByVal 下拉框 As ComboBox, ByVal 上级 As Integer, ByVal 种类 As String)
             norrivan.加载分类下拉项(下拉框, 上级, 种类)
         End Sub
-        Public Function nN8BiLtU2S(ByVal 编号 As Integer) As String
+        Public Function 取表文本(ByVal 编号 As Integer) As String
             Return norrivan.表文本(编号)
         End Function
-        Public Function hGs5Dh1Ls0(ByVal 字符 As Char) As Char
+        Public Function 转半角(ByVal 字符 As Char) As Char
             Return norrivan.全角转半角(字符)
         End Function
-        Public Function J1e5oyg43e(ByVal 左 As String, ByVal 右 As String, ByVal 文本 As String) As String
+        Public Function 截取中间文本(ByVal 左 As String, ByVal 右 As String, ByVal 文本 As String) As String
             Return norrivan.取中间文本(左, 右, 文本)
         End Function
-        Public Function L19lz5pfoh(ByVal 文本 As Object) As Boolean
+        Public Function 是数字(ByVal 文本 As Object) As Boolean
             Return norrivan.是否数字(文本)
         End Function
-        Public Function g0n58hkVJR(ByVal 字节 As Object) As Image
+        Public Function 字节成图片(ByVal 字节 As Object) As Image
             Return norrivan.字节转图片(字节)
         End Function
-        Public Sub jP75EllFxX(ByVal 网址 As String)
+        Public Sub 打开网页(ByVal 网址 As String)
             norrivan.打开链接(网址)
         End Sub
         ' 模板下载网址（隐藏，未给出）。
-        Public ReadOnly Property oLOTRgbaAF As String
+        Public ReadOnly Property 模板下载地址 As String
             Get
                 Return ""
             End Get
         End Property
-        Public ReadOnly Property aa4TG4yjr1 As String
+        Public ReadOnly Property 程序文件夹 As String
             Get
                 Return norrivan.程序文件("")
             End Get
         End Property
-        Public ReadOnly Property Tl2T1K9Z3K As Boolean
+        Public ReadOnly Property 允许负库存 As Boolean
             Get
                 Return norrivan.API.允许产品库存为负数出库
             End Get
         End Property
-        Public ReadOnly Property Gb9T6itcRQ As Boolean
+        Public ReadOnly Property 库存用小数 As Boolean
             Get
                 Return norrivan.API.库存小数
             End Get

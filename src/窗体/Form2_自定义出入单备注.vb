@@ -17,8 +17,8 @@ Public Class Form2_自定义出入单备注
     Private Sub Form2_自定义出入单备注_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             For i As Integer = 0 To 5
-                名称框(i).Text = 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", 名称键(i), "", 公用模块.ODLTy0Thr5).ToString()
-                宽度框(i).Text = 公用模块.Ekv5u2FXxV("XrwG8cd1vOs=", 宽度键(i), "", 公用模块.ODLTy0Thr5).ToString()
+                名称框(i).Text = 公用模块.读INI项("XrwG8cd1vOs=", 名称键(i), "", 公用模块.配置文件位置).ToString()
+                宽度框(i).Text = 公用模块.读INI项("XrwG8cd1vOs=", 宽度键(i), "", 公用模块.配置文件位置).ToString()
             Next
         Catch ex As Exception
             出错(ex)
@@ -28,8 +28,8 @@ Public Class Form2_自定义出入单备注
     Private Sub Button1保存_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1保存.Click
         Try
             For i As Integer = 0 To 5
-                公用模块.g4f5Ifkvbo("XrwG8cd1vOs=", 名称键(i), 名称框(i).Text.Trim, 公用模块.ODLTy0Thr5)
-                公用模块.g4f5Ifkvbo("XrwG8cd1vOs=", 宽度键(i), 宽度框(i).Text.Trim, 公用模块.ODLTy0Thr5)
+                公用模块.写INI项("XrwG8cd1vOs=", 名称键(i), 名称框(i).Text.Trim, 公用模块.配置文件位置)
+                公用模块.写INI项("XrwG8cd1vOs=", 宽度键(i), 宽度框(i).Text.Trim, 公用模块.配置文件位置)
             Next
             Me.Close()
         Catch ex As Exception
