@@ -298,7 +298,7 @@ Partial Public Class 产品选择
                             检查已存在Int = " 商品ID=" + CType(商品IDInt, String)
 
                         End If
-                        If 检查已存在Int.Trim() <> "" AndAlso Not 停止批量导入 Then
+                        If 检查已存在Int.Trim() <> "" AndAlso Not 按库存导入 Then
                             Dim mydata2Int As DataTable = query("select id from 产品 where " + 检查已存在Int)
                             If mydata2Int.Rows.Count > 0 Then
                                 状态窗口1.Label1状态.Text = "数据库已经存在 " & 商品名称Int.Trim()
@@ -306,7 +306,7 @@ Partial Public Class 产品选择
                             End If
                         End If
                     End If
-                    If 产品保存的位置 = "本地" AndAlso Not 停止批量导入 AndAlso My.Computer.FileSystem.FileExists(filepath + 产品图片地址Int) Then
+                    If 产品保存的位置 = "本地" AndAlso Not 按库存导入 AndAlso My.Computer.FileSystem.FileExists(filepath + 产品图片地址Int) Then
 
                         Using WebClientSub As New System.Data.SqlClient.SqlConnection(sqlConnectionString)
 
@@ -321,14 +321,14 @@ Partial Public Class 产品选择
                         WebClientSub.Close()
                         End Using
                     Else
-                        If Not 停止批量导入 Then
+                        If Not 按库存导入 Then
                             executeSql("insert into 产品(类型,报警数,备注,编码,单位,规格,类别,商品名称,条码,助记码,单价,库存,出库价,图片,自定义1,自定义2,自定义3,自定义4,自定义5,自定义6) values('普通商品','" + CType(报警数Int, String) + "','" + 备注Int + "','" + 编码Int + "','" + 单位Int + "','" + 规格Int + "','" + 类别Int + "','" + 商品名称Int + "','" + 条码Int + "','" + 助记码Int + "','" + CType(单价Int, String) + "','" + 库存Int + "','" + CType(出库价Int, String) + "','" + 产品图片地址Int.Replace("'", "''") + "','" + 自定义1Int + "','" + 自定义2Int + "','" + 自定义3Int + "','" + 自定义4Int + "','" + 自定义5Int + "','" + 自定义6Int + "')")
                         ElseIf 检查已存在Int.Trim() <> "" Then
                             executeSql("update 产品 set 库存=库存+" + 库存Int + " where " + 检查已存在Int)
                         End If
                     End If
                     Try
-                        If Not 停止批量导入 Then
+                        If Not 按库存导入 Then
 
 
                             状态窗口1.Label1状态.Text = "导入成功 " & 商品名称Int.Trim()

@@ -10,11 +10,11 @@ Partial Public Class 产品选择
     ''' Stop flag: set to False when an import thread is started and to True when the user clicks
     ''' stop.
     ''' </summary>
-    Private QJUPMMQ2If As Boolean     '停止与开始键
+    Private 停止导入标志 As Boolean     '停止与开始键
     ''' <summary>
     ''' True in stock-update mode, False in product-import mode; chosen by the two mode buttons.
     ''' </summary>
-    Dim CjpPYIwPHv As Boolean   '库存
+    Dim 库存导入模式 As Boolean   '库存
 
     ''' <summary>
     ''' Loads one sheet into the grid, then refills every column-mapping list from the grid's column
@@ -174,7 +174,7 @@ Partial Public Class 产品选择
 
             ' Product mode judges duplicates by name, code, barcode and mnemonic code, so the 商品ID
             ' option is hidden.
-            CjpPYIwPHv = False
+            库存导入模式 = False
             GroupBox1判断重复条件.Text = "此判断条件是用商品名称、编码、条码、助记码来判断的"
             CheckBox1批量导入判断_商品ID.Visible = False
             Panel2批量修改库存商品ID.Visible = False
@@ -194,7 +194,7 @@ Partial Public Class 产品选择
             设置按钮背景()
             Button1EXCEL批量导入库存.BackgroundImage = Global.norrivan.My.Resources.Resources.bg5
 
-            CjpPYIwPHv = True
+            库存导入模式 = True
             GroupBox1判断重复条件.Text = "此判断条件是用商品ID来判断的"
             CheckBox1批量导入判断_商品ID.Visible = True
             Panel2批量修改库存商品ID.Visible = True
@@ -224,7 +224,7 @@ Partial Public Class 产品选择
                 ' caught below and no import starts.
                 ProgressBar1.Maximum = DataGridView2批量导入.RowCount - 1
                 '检测操作栏是否设置
-                If CjpPYIwPHv = True Then
+                If 库存导入模式 = True Then
                     ' In stock mode at least one duplicate criterion must be checked before the
                     ' thread starts.
                     If CheckBox1批量导入判断_商品名称.Checked = True Or CheckBox1批量导入判断_编码.Checked = True Or CheckBox1批量导入判断_条码.Checked = True Or CheckBox1批量导入判断_助记码.Checked = True Or CheckBox1批量导入判断_商品ID.Checked = True Then
@@ -239,13 +239,13 @@ Partial Public Class 产品选择
                 t1.IsBackground = True
                 t1.Start()
                 Button1确定开始批量导入.Text = "停止导入"
-                QJUPMMQ2If = False
+                停止导入标志 = False
 
             Else
                 Button1确定开始批量导入.Text = "确定开始导入"
                 ' Stopping only raises the flag and resets the caption; the thread is neither
                 ' aborted nor joined here.
-                QJUPMMQ2If = True
+                停止导入标志 = True
 
             End If
 
@@ -256,6 +256,6 @@ Partial Public Class 产品选择
 
     Public Sub 开始导出线程()
         ' Runs the import on the UI thread, and Invoke blocks the caller until it finishes.
-        Me.Invoke(New QEdhmtCE5QlpbF4GvS(AddressOf 开始导出数据))
+        Me.Invoke(New 无参委托(AddressOf 开始导出数据))
     End Sub
 End Class

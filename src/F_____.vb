@@ -16,8 +16,8 @@ Partial Public Class Form_利润分析
             ElseIf ComboBox付款状态.Text = "未结清" Then
                 sqlstr = sqlstr + " AND 未付金额<>0 "
             End If
-            eEbEW4FZU6 = "SELECT * FROM 出货单主 WHERE 单据编号<>'期初入库单' " + sqlstr + " ORDER BY 单据日期 DESC,单据编号 DESC"
-            Dim 出货表 As DataTable = 数据库.查询数据表(eEbEW4FZU6)
+            出货查询语句 = "SELECT * FROM 出货单主 WHERE 单据编号<>'期初入库单' " + sqlstr + " ORDER BY 单据日期 DESC,单据编号 DESC"
+            Dim 出货表 As DataTable = 数据库.查询数据表(出货查询语句)
 
             Me.Column1出货_单据日期.DataPropertyName = "单据日期"
             Me.Column1出货_客户名称.DataPropertyName = "客户名称"
@@ -36,7 +36,7 @@ Partial Public Class Form_利润分析
 
             Dim 出货合计表 As DataTable = 数据库.查询数据表("SELECT SUM(总额) AS 总额 FROM 出货单主 WHERE 单据编号<>'期初入库单'" + sqlstr)
 
-            XTcEs1vS0U = 0
+            出货总额 = 0
             If 出货合计表.Rows.Count > 0 Then
                 Dim 合计行 As DataGridViewRow = 加合计行(Me.DataGridView1出货收入)
                 合计行.Cells("Column1出货_编号").Value = "合计"
@@ -47,9 +47,9 @@ Partial Public Class Form_利润分析
                     合计行.Cells("Column1出货_数量").Value = (Convert.ToDouble(出货合计表.Rows(0)("总额"))).ToString(公共模块.金额格式)
                 End If
                 Try
-                    XTcEs1vS0U = (Convert.ToDouble(出货合计表.Rows(0)("总额"))).ToString(公共模块.金额格式)
+                    出货总额 = (Convert.ToDouble(出货合计表.Rows(0)("总额"))).ToString(公共模块.金额格式)
                 Catch ex As Exception
-                    XTcEs1vS0U = 0
+                    出货总额 = 0
                 End Try
                 合计行.DefaultCellStyle.BackColor = Color.FromArgb(227, 244, 255)
                 合计行.DefaultCellStyle.Font = New Font("微软雅黑", 9, FontStyle.Bold)
@@ -71,8 +71,8 @@ Partial Public Class Form_利润分析
             ElseIf Me.DateTimePicker1入库_查询时间2.Checked Then
                 费用条件 = 费用条件 + " AND 发生日期 <" & 公共模块.日期分隔符 & Me.DateTimePicker1入库_查询时间2.Value.Date & 公共模块.日期分隔符
             End If
-            TRSEqlTaA6 = "SELECT * FROM 自定义费用收取 WHERE 1>0 " + 费用条件 + " ORDER BY 发生日期 DESC"
-            Dim 费用表 As DataTable = 数据库.查询数据表(TRSEqlTaA6)
+            费用查询语句 = "SELECT * FROM 自定义费用收取 WHERE 1>0 " + 费用条件 + " ORDER BY 发生日期 DESC"
+            Dim 费用表 As DataTable = 数据库.查询数据表(费用查询语句)
             Me.Column1自定义费用收入_备注.DataPropertyName = "备注"
             Me.Column1自定义费用收入_日期.DataPropertyName = "发生日期"
             Me.Column1自定义费用收入_状态.DataPropertyName = "付款状态"
@@ -89,7 +89,7 @@ Partial Public Class Form_利润分析
                 Else
                     费用合计行.Cells("Column1自定义费用收入_金额").Value = (Convert.ToDouble(费用合计表.Rows(0)("总额"))).ToString(公共模块.金额格式)
                     If CheckBox1同时使用自定义费用.Checked Then
-                        XTcEs1vS0U = XTcEs1vS0U + (Convert.ToDouble(费用合计表.Rows(0)("总额"))).ToString(公共模块.金额格式)
+                        出货总额 = 出货总额 + (Convert.ToDouble(费用合计表.Rows(0)("总额"))).ToString(公共模块.金额格式)
                     End If
                 End If
                 费用合计行.DefaultCellStyle.BackColor = Color.FromArgb(227, 244, 255)
@@ -97,14 +97,14 @@ Partial Public Class Form_利润分析
                 费用合计行.DefaultCellStyle.ForeColor = Color.DodgerBlue
 
             End If
-            Me.Label收入计算.Text = "一、销售收入(元)：" & XTcEs1vS0U & "元"
+            Me.Label收入计算.Text = "一、销售收入(元)：" & 出货总额 & "元"
         Catch ex As Exception
             公共模块.显示错误(ex)
         End Try
     End Sub
-    Dim eEbEW4FZU6 As String
-    Dim TRSEqlTaA6 As String
-    Dim XTcEs1vS0U As Double
+    Dim 出货查询语句 As String
+    Dim 费用查询语句 As String
+    Dim 出货总额 As Double
     Dim P1REmF53e5 As String
     Private Sub Button1入库_开始查询_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1入库_开始查询.Click
         Try
@@ -178,7 +178,7 @@ Partial Public Class Form_利润分析
 
             进货信息(今日条件 + " ORDER BY 单据日期 DESC,单据编号 DESC")
             出货信息(今日条件)
-            Me.Label利润计算.Text = "一、销售收入(元)：" & (XTcEs1vS0U - IN1EkRAQQ8) & "元"
+            Me.Label利润计算.Text = "一、销售收入(元)：" & (出货总额 - IN1EkRAQQ8) & "元"
 
         Catch ex As Exception
 

@@ -40,7 +40,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Button1报警_头页_Click(ByVal o As Object, ByVal e As System.EventArgs) Handles Button1报警_头页.Click
         Try
-            mZupgywoyY = 1
+            入库当前页 = 1
             Me.读取数据(JLFpFulqkB)
         Catch ex As Exception
             记录错误(ex)
@@ -48,8 +48,8 @@ Partial Public Class Form1
     End Sub
     Private Sub Button1报警_上一页_Click(ByVal o As Object, ByVal e As System.EventArgs) Handles Button1报警_上一页.Click
         Try
-            mZupgywoyY -= 1
-            If mZupgywoyY < 1 Then mZupgywoyY = 1
+            入库当前页 -= 1
+            If 入库当前页 < 1 Then 入库当前页 = 1
             Me.读取数据(JLFpFulqkB)
         Catch ex As Exception
             记录错误(ex)
@@ -57,9 +57,9 @@ Partial Public Class Form1
     End Sub
     Private Sub Button1报警_下一页_Click(ByVal o As Object, ByVal e As System.EventArgs) Handles Button1报警_下一页.Click
         Try
-            mZupgywoyY += 1
+            入库当前页 += 1
             ' The last-page button uses this same upper bound.
-            If mZupgywoyY > QI7pKJWRe2 Then mZupgywoyY = QI7pKJWRe2
+            If 入库当前页 > 入库总页数 Then 入库当前页 = 入库总页数
             Me.读取数据(JLFpFulqkB)
         Catch ex As Exception
             记录错误(ex)
@@ -67,7 +67,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Button1报警_尾页_Click(ByVal o As Object, ByVal e As System.EventArgs) Handles Button1报警_尾页.Click
         Try
-            mZupgywoyY = QI7pKJWRe2
+            入库当前页 = 入库总页数
             Me.读取数据(JLFpFulqkB)
         Catch ex As Exception
             记录错误(ex)
@@ -76,7 +76,7 @@ Partial Public Class Form1
     Private Sub Button1报警_跳转_Click(ByVal o As Object, ByVal e As System.EventArgs) Handles Button1报警_跳转.Click
         Try
             ' Empty or non-numeric text throws before the assignment, so the current page is kept.
-            mZupgywoyY = CInt(TextBox1报警_跳转.Text.Trim)
+            入库当前页 = CInt(TextBox1报警_跳转.Text.Trim)
             Me.读取数据(JLFpFulqkB)
         Catch ex As Exception
             记录错误(ex)

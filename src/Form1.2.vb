@@ -10,7 +10,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     'Windows 窗体设计器所必需的
-    Private AgX9iMBwcu As System.ComponentModel.IContainer
+    Private 组件容器 As System.ComponentModel.IContainer
 
     Dim ECypAHVaEm As Boolean = False
 
@@ -84,8 +84,8 @@ Partial Public Class Form1
     Dim pffpcl7XBF As Boolean = True '判断开发商
     '手动打印后往文本写入单据生成规则
     Dim Gmapvvbvln As String = ""
-    Dim mZupgywoyY As Integer = 1
-    Dim QI7pKJWRe2 As Integer = 0
+    Dim 入库当前页 As Integer = 1
+    Dim 入库总页数 As Integer = 0
     Dim HIOpPYKZCC As Boolean = True
     '跨库
     Dim aaspxDGA5d As String = ""
@@ -120,8 +120,8 @@ Partial Public Class Form1
         Try
             ' Components are released only on an explicit Dispose, not from the finalizer, and the
             ' container stays Nothing on a form that never created one.
-            If disposing AndAlso AgX9iMBwcu IsNot Nothing Then
-                AgX9iMBwcu.Dispose()
+            If disposing AndAlso 组件容器 IsNot Nothing Then
+                组件容器.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)

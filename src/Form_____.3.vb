@@ -131,9 +131,9 @@ Partial Public Class Form_利润分析
         Try
             Dim Form1 As New Form_利润分析打印
             Form1.进货支出sql语句 = sqlstr_进货支出
-            Form1.出货收入sql语句2 = eEbEW4FZU6
+            Form1.出货收入sql语句2 = 出货查询语句
             Form1.自费支出sql语句 = sqlstr_自定义费用
-            Form1.自费收入sql语句2 = TRSEqlTaA6
+            Form1.自费收入sql语句2 = 费用查询语句
             Form1.ShowDialog()
         Catch ex As Exception
             自定义消息框.出错处理(ex)

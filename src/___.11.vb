@@ -10,7 +10,7 @@ Partial Public Class 入库单
 
     Private LUpZRRaaOR As String
     Private FoaZiejilP As Boolean
-    Private eYGZoIkaKN As Boolean
+    Private 找到扫描商品 As Boolean
 
     Private Sub TextBox1扫描枪条码_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox1扫描枪条码.TextChanged
         Dim dt1 As DataTable
@@ -53,7 +53,7 @@ Partial Public Class 入库单
                         "' or zjbm='" & 扫描条码.Replace("'", "''") & "' collate Chinese_PRC_CI_AS")
                 ' With no match, nothing changes and the scanned text stays in the box.
                 If dt1.Rows.Count > 0 Then
-                    eYGZoIkaKN = True
+                    找到扫描商品 = True
                     物资编码 = CInt(dt1.Rows(0).Item("cpbh").ToString())
                     图片文件 = dt1.Rows(0).Item("cplbid").ToString()
                     库位 = dt1.Rows(0).Item("jslv").ToString()
@@ -216,7 +216,7 @@ Partial Public Class 入库单
         Catch ex As Exception
             报错(ex)
         End Try
-        eYGZoIkaKN = False
+        找到扫描商品 = False
     End Sub
 
 

@@ -4,7 +4,7 @@ Imports 公用
 Partial Public Class 入库单
     Inherits System.Windows.Forms.Form
 
-    Private qvgZ9SWIBS As String = 公用模块.配置文件位置
+    Private 配置文件名 As String = 公用模块.配置文件位置
 
     ''' <summary>
     ''' Applies saved settings to six remark label/box pairs. Each label shows its saved text,
@@ -13,8 +13,8 @@ Partial Public Class 入库单
     ''' </summary>
     Sub 设置大小()
         Try
-            If 公用模块.读INI项("XrwG8cd1vOs=", "d7y3jvPs3Z3ntHWl", "", qvgZ9SWIBS).ToString() <> "" Then
-                Label1备注1.Text = 公用模块.读INI项("XrwG8cd1vOs=", "d7y3jvPs3Z3ntHWl", "", qvgZ9SWIBS).ToString()
+            If 公用模块.读INI项("XrwG8cd1vOs=", "d7y3jvPs3Z3ntHWl", "", 配置文件名).ToString() <> "" Then
+                Label1备注1.Text = 公用模块.读INI项("XrwG8cd1vOs=", "d7y3jvPs3Z3ntHWl", "", 配置文件名).ToString()
             Else
                 Label1备注1.Text = "备注1"
             End If
@@ -27,17 +27,17 @@ Partial Public Class 入库单
             End Using
             Label1备注1.Width = CInt(ceshi.Width)
             ' When the width setting is empty, the box keeps its designer position and width.
-            If 公用模块.读INI项("XrwG8cd1vOs=", "6ybNG49VH/A=", "", qvgZ9SWIBS).ToString() <> "" Then
+            If 公用模块.读INI项("XrwG8cd1vOs=", "6ybNG49VH/A=", "", 配置文件名).ToString() <> "" Then
                 ' This uses the label width set just above, so the box starts flush at the
                 ' label's new right edge. Sizing the label first is required.
                 TextBox1备注1.Location = New Point(Label1备注1.Location.X + Label1备注1.Width, TextBox1备注1.Location.Y)
                 ' CInt throws on non-numeric text, which ends 设置大小 for all later pairs. A
                 ' value of "120" gives a 120-pixel box.
-                TextBox1备注1.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "6ybNG49VH/A=", "", qvgZ9SWIBS).ToString())
+                TextBox1备注1.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "6ybNG49VH/A=", "", 配置文件名).ToString())
             End If
 
-            If 公用模块.读INI项("XrwG8cd1vOs=", "JSzo79OTcRw=", "", qvgZ9SWIBS).ToString() <> "" Then
-                Label1备注2.Text = 公用模块.读INI项("XrwG8cd1vOs=", "JSzo79OTcRw=", "", qvgZ9SWIBS).ToString()
+            If 公用模块.读INI项("XrwG8cd1vOs=", "JSzo79OTcRw=", "", 配置文件名).ToString() <> "" Then
+                Label1备注2.Text = 公用模块.读INI项("XrwG8cd1vOs=", "JSzo79OTcRw=", "", 配置文件名).ToString()
             Else
                 Label1备注2.Text = "备注2"
             End If
@@ -46,13 +46,13 @@ Partial Public Class 入库单
                 ceshi2 = g.MeasureString(Label1备注2.Text, Label1备注2.Font)
             End Using
             Label1备注2.Width = CInt(ceshi2.Width)
-            If 公用模块.读INI项("XrwG8cd1vOs=", "9Y5g3NKIkBw=", "", qvgZ9SWIBS).ToString() <> "" Then
+            If 公用模块.读INI项("XrwG8cd1vOs=", "9Y5g3NKIkBw=", "", 配置文件名).ToString() <> "" Then
                 TextBox1备注2.Location = New Point(Label1备注2.Location.X + Label1备注2.Width, TextBox1备注2.Location.Y)
-                TextBox1备注2.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "9Y5g3NKIkBw=", "", qvgZ9SWIBS).ToString())
+                TextBox1备注2.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "9Y5g3NKIkBw=", "", 配置文件名).ToString())
             End If
 
-            If 公用模块.读INI项("XrwG8cd1vOs=", "Nd2Y7mZoKcQ=", "", qvgZ9SWIBS).ToString() <> "" Then
-                Label1备注3.Text = 公用模块.读INI项("XrwG8cd1vOs=", "Nd2Y7mZoKcQ=", "", qvgZ9SWIBS).ToString()
+            If 公用模块.读INI项("XrwG8cd1vOs=", "Nd2Y7mZoKcQ=", "", 配置文件名).ToString() <> "" Then
+                Label1备注3.Text = 公用模块.读INI项("XrwG8cd1vOs=", "Nd2Y7mZoKcQ=", "", 配置文件名).ToString()
             Else
                 Label1备注3.Text = "备注3"
             End If
@@ -61,12 +61,12 @@ Partial Public Class 入库单
                 ceshi3 = g.MeasureString(Label1备注3.Text, Label1备注3.Font)
             End Using
             Label1备注3.Width = CInt(ceshi3.Width)
-            If 公用模块.读INI项("XrwG8cd1vOs=", "xn+58f0D7VU=", "", qvgZ9SWIBS).ToString() <> "" Then
+            If 公用模块.读INI项("XrwG8cd1vOs=", "xn+58f0D7VU=", "", 配置文件名).ToString() <> "" Then
                 TextBox1备注3.Location = New Point(Label1备注3.Location.X + Label1备注3.Width, TextBox1备注3.Location.Y)
-                TextBox1备注3.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "xn+58f0D7VU=", "", qvgZ9SWIBS).ToString())
+                TextBox1备注3.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "xn+58f0D7VU=", "", 配置文件名).ToString())
             End If
-            If 公用模块.读INI项("XrwG8cd1vOs=", "6QsdcUMBn2o=", "", qvgZ9SWIBS).ToString() <> "" Then
-                Label1备注4.Text = 公用模块.读INI项("XrwG8cd1vOs=", "6QsdcUMBn2o=", "", qvgZ9SWIBS).ToString()
+            If 公用模块.读INI项("XrwG8cd1vOs=", "6QsdcUMBn2o=", "", 配置文件名).ToString() <> "" Then
+                Label1备注4.Text = 公用模块.读INI项("XrwG8cd1vOs=", "6QsdcUMBn2o=", "", 配置文件名).ToString()
             Else
                 Label1备注4.Text = "备注4"
             End If
@@ -75,13 +75,13 @@ Partial Public Class 入库单
                 ceshi4 = g.MeasureString(Label1备注4.Text, Label1备注4.Font)
             End Using
             Label1备注4.Width = CInt(ceshi4.Width)
-            If 公用模块.读INI项("XrwG8cd1vOs=", "32D2uqf16CI=", "", qvgZ9SWIBS).ToString() <> "" Then
+            If 公用模块.读INI项("XrwG8cd1vOs=", "32D2uqf16CI=", "", 配置文件名).ToString() <> "" Then
                 TextBox1备注4.Location = New Point(Label1备注4.Location.X + Label1备注4.Width, TextBox1备注4.Location.Y)
-                TextBox1备注4.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "32D2uqf16CI=", "", qvgZ9SWIBS).ToString())
+                TextBox1备注4.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "32D2uqf16CI=", "", 配置文件名).ToString())
             End If
 
-            If 公用模块.读INI项("XrwG8cd1vOs=", "BAu/c4SnoYU=", "", qvgZ9SWIBS).ToString() <> "" Then
-                Label1备注5.Text = 公用模块.读INI项("XrwG8cd1vOs=", "BAu/c4SnoYU=", "", qvgZ9SWIBS).ToString()
+            If 公用模块.读INI项("XrwG8cd1vOs=", "BAu/c4SnoYU=", "", 配置文件名).ToString() <> "" Then
+                Label1备注5.Text = 公用模块.读INI项("XrwG8cd1vOs=", "BAu/c4SnoYU=", "", 配置文件名).ToString()
             Else
                 Label1备注5.Text = "备注5"
             End If
@@ -90,13 +90,13 @@ Partial Public Class 入库单
                 ceshi5 = g.MeasureString(Label1备注5.Text, Label1备注5.Font)
             End Using
             Label1备注5.Width = CInt(ceshi5.Width)
-            If 公用模块.读INI项("XrwG8cd1vOs=", "QgUIhGlsLx4=", "", qvgZ9SWIBS).ToString() <> "" Then
+            If 公用模块.读INI项("XrwG8cd1vOs=", "QgUIhGlsLx4=", "", 配置文件名).ToString() <> "" Then
                 TextBox1备注5.Location = New Point(Label1备注5.Location.X + Label1备注5.Width, TextBox1备注5.Location.Y)
-                TextBox1备注5.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "QgUIhGlsLx4=", "", qvgZ9SWIBS).ToString())
+                TextBox1备注5.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "QgUIhGlsLx4=", "", 配置文件名).ToString())
             End If
 
-            If 公用模块.读INI项("XrwG8cd1vOs=", "AhBmWFGEm2U=", "", qvgZ9SWIBS).ToString() <> "" Then
-                Label1备注6.Text = 公用模块.读INI项("XrwG8cd1vOs=", "AhBmWFGEm2U=", "", qvgZ9SWIBS).ToString()
+            If 公用模块.读INI项("XrwG8cd1vOs=", "AhBmWFGEm2U=", "", 配置文件名).ToString() <> "" Then
+                Label1备注6.Text = 公用模块.读INI项("XrwG8cd1vOs=", "AhBmWFGEm2U=", "", 配置文件名).ToString()
             Else
                 Label1备注6.Text = "备注6"
             End If
@@ -105,9 +105,9 @@ Partial Public Class 入库单
                 ceshi6 = g.MeasureString(Label1备注6.Text, Label1备注6.Font)
             End Using
             Label1备注6.Width = CInt(ceshi6.Width)
-            If 公用模块.读INI项("XrwG8cd1vOs=", "16K2lQXxuFI=", "", qvgZ9SWIBS).ToString() <> "" Then
+            If 公用模块.读INI项("XrwG8cd1vOs=", "16K2lQXxuFI=", "", 配置文件名).ToString() <> "" Then
                 TextBox1备注6.Location = New Point(Label1备注6.Location.X + Label1备注6.Width, TextBox1备注6.Location.Y)
-                TextBox1备注6.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "16K2lQXxuFI=", "", qvgZ9SWIBS).ToString())
+                TextBox1备注6.Width = CInt(公用模块.读INI项("XrwG8cd1vOs=", "16K2lQXxuFI=", "", 配置文件名).ToString())
             End If
 
         Catch ex As Exception

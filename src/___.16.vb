@@ -104,8 +104,8 @@ Partial Public Class 入库单
     Private Sub TextBox1套数_TextChanged(ByVal e As Object, ByVal o As EventArgs) Handles TextBox1套数.TextChanged
 
         Try
-            ' While y3FZpCQ37D is True, edits to 套数 change no row or total.
-            If Not y3FZpCQ37D Then
+            ' While 暂停计算 is True, edits to 套数 change no row or total.
+            If Not 暂停计算 Then
                 Dim 总数量, 总额 As Double
                 总数量 = 0
                 总额 = 0

@@ -2,8 +2,8 @@ Partial Public Class 入库单
     Inherits System.Windows.Forms.Form
 
     Dim juBZb2vCtn As Boolean
-    Dim QfpZ3FhOZF As String '保存修改前
-    Dim y3FZpCQ37D As Boolean
+    Dim 修改前的值 As String '保存修改前
+    Dim 暂停计算 As Boolean
     '===查看详细
 
 #Region "改单元格内容 ==========产品代码"
@@ -16,10 +16,10 @@ Partial Public Class 入库单
             If Not (DataGridView1.Columns(e.ColumnIndex).Name = "y846") Then
                 Panel1自动查询产品.Visible = False
             End If
-            QfpZ3FhOZF = ""
+            修改前的值 = ""
             If 查看详细 = False Then
                 If DataGridView1.Columns(e.ColumnIndex).Name = "y7七e8" Or DataGridView1.Columns(e.ColumnIndex).Name = "y3济1" Then
-                    QfpZ3FhOZF = DataGridView1.CurrentCell.Value
+                    修改前的值 = DataGridView1.CurrentCell.Value
                     DataGridView1.CurrentCell.Selected = True
                     DataGridView1.BeginEdit(True)
                 End If
@@ -45,7 +45,7 @@ Partial Public Class 入库单
                             ' A blank edit gets back the value saved on CellEnter. That value was
                             ' cleared first, so it never comes from another cell.
                             If DataGridView1.CurrentCell.Value.ToString.Trim = "" Then
-                                DataGridView1.CurrentCell.Value = QfpZ3FhOZF
+                                DataGridView1.CurrentCell.Value = 修改前的值
                             End If
                             If DataGridView1.CurrentRow.Cells("y7七e8").Value.ToString.Trim = "" Then
                                 DataGridView1.CurrentRow.Cells("y7七e8").Value = "自动入库"
@@ -82,8 +82,8 @@ Partial Public Class 入库单
 
             Try
 
-                ' While y3FZpCQ37D is True, both the line and total recalculations are skipped.
-                If y3FZpCQ37D = False Then
+                ' While 暂停计算 is True, both the line and total recalculations are skipped.
+                If 暂停计算 = False Then
                     ' Recalculation is skipped when y846 itself was edited, when the row has no
                     ' product, or when the quantity is blank or still the "自动入库" placeholder.
                     If Not (DataGridView1.Columns(o.ColumnIndex).Name = "y846" OrElse DataGridView1.CurrentRow.Cells("y846").Value Is Nothing OrElse DataGridView1.CurrentRow.Cells("y846").Value.ToString = "" OrElse DataGridView1.CurrentRow.Cells("y7七e8").Value.ToString = "" OrElse DataGridView1.CurrentRow.Cells("y7七e8").Value.ToString = "自动入库") Then
@@ -162,7 +162,7 @@ Partial Public Class 入库单
 
             Try
 
-                If y3FZpCQ37D = False Then
+                If 暂停计算 = False Then
                     ' Totals are rebuilt from every row that has a product code and a non-blank
                     ' quantity that is not the "自动入库" placeholder.
                     If (DataGridView1.Columns(o.ColumnIndex).Name = "y846") = False Then

@@ -16,7 +16,7 @@ Partial Public Class 产品选择
 
     End Sub
     Dim X4KPOhrmWg As Boolean
-    Dim tDqP7X199N As Boolean
+    Dim 表名读取完毕 As Boolean
     Private Sub Button1重新读取_Click(sender As Object, e As EventArgs) Handles Button1重新读取.Click
         Try
 
@@ -28,9 +28,9 @@ Partial Public Class 产品选择
                 记录异常(ex)
             End Try
 
-            ' tDqP7X199N stays False while the sheet names are being read and is set True only
+            ' 表名读取完毕 stays False while the sheet names are being read and is set True only
             ' after GetExcelTableNames returns or fails.
-            Me.tDqP7X199N = False
+            Me.表名读取完毕 = False
             ComboBox1表名.Enabled = False
             PictureBox1雷达效果.Visible = True
             Try
@@ -43,7 +43,7 @@ Partial Public Class 产品选择
             Catch ex As Exception
                 记录异常(ex)
             End Try
-            Me.tDqP7X199N = True
+            Me.表名读取完毕 = True
             ' Runs 线程读取2 on the UI thread. That method starts the import on a separate thread and
             ' returns at once.
             Me.Invoke(New delegate无参数(AddressOf 线程读取2))
@@ -135,12 +135,12 @@ Partial Public Class 产品选择
             记录异常(ex)
         End Try
     End Sub
-    Dim HXHPuOssDQ As Integer   '表示当前第几页
-    Dim QYPPIV33mL As Integer   '表示总页数
+    Dim 当前页号 As Integer   '表示当前第几页
+    Dim 总页数值 As Integer   '表示总页数
 
     Private Sub Button1头页_Click(sender As Object, e As EventArgs) Handles Button1头页.Click
         Try
-            HXHPuOssDQ = 1
+            当前页号 = 1
             PictureBox1进度条.Visible = True
             Dim thread5 As New Threading.Thread(AddressOf 读取分页数据)
             ' Background threads end with the form's process instead of keeping it alive.
@@ -154,8 +154,8 @@ Partial Public Class 产品选择
     Private Sub Button1上一页_Click(sender As Object, e As EventArgs) Handles Button1上一页.Click
 
         Try
-            HXHPuOssDQ = HXHPuOssDQ - 1
-            If HXHPuOssDQ < 1 Then HXHPuOssDQ = 1
+            当前页号 = 当前页号 - 1
+            If 当前页号 < 1 Then 当前页号 = 1
             PictureBox1进度条.Visible = True
 
             Dim thread5 As New Threading.Thread(AddressOf 读取分页数据)
@@ -169,10 +169,10 @@ Partial Public Class 产品选择
     Private Sub Button1下一页_Click(sender As Object, e As EventArgs) Handles Button1下一页.Click
 
         Try
-            HXHPuOssDQ = HXHPuOssDQ + 1
+            当前页号 = 当前页号 + 1
             ' Clamps to the total page count. If that count is still 0, the current page becomes
             ' 0.
-            If HXHPuOssDQ > QYPPIV33mL Then HXHPuOssDQ = QYPPIV33mL
+            If 当前页号 > 总页数值 Then 当前页号 = 总页数值
             PictureBox1进度条.Visible = True
             Dim thread5 As New Threading.Thread(AddressOf 读取分页数据)
             thread5.IsBackground = True
@@ -184,7 +184,7 @@ Partial Public Class 产品选择
 
     Private Sub Button1尾页_Click(sender As Object, e As EventArgs) Handles Button1尾页.Click
         Try
-            HXHPuOssDQ = QYPPIV33mL
+            当前页号 = 总页数值
             PictureBox1进度条.Visible = True
 
             Dim thread5 As New Threading.Thread(AddressOf 读取分页数据)
@@ -199,7 +199,7 @@ Partial Public Class 产品选择
         Try
             ' A non-numeric entry throws in CInt, and the catch skips the load. The number is not
             ' clamped to 1..total here.
-            HXHPuOssDQ = CInt(Me.TextBox1跳转.Text.Trim)
+            当前页号 = CInt(Me.TextBox1跳转.Text.Trim)
             PictureBox1进度条.Visible = True
 
             Dim thread5 As New Threading.Thread(AddressOf 读取分页数据)

@@ -35,16 +35,16 @@ Partial Public Class 产品选择
         End Get
     End Property
 
-    ' 批量导入：库存模式（CjpPYIwPHv）时按 ID 增加库存；用户点“停止导入”（QJUPMMQ2If）时结束。
-    Private ReadOnly Property 停止批量导入 As Boolean
+    ' 批量导入：库存模式（库存导入模式）时按 ID 增加库存；用户点“停止导入”（停止导入标志）时结束。
+    Private ReadOnly Property 按库存导入 As Boolean
         Get
-            Return CjpPYIwPHv
+            Return 库存导入模式
         End Get
     End Property
 
     Private ReadOnly Property bStopCollectData As Boolean
         Get
-            Return QJUPMMQ2If
+            Return 停止导入标志
         End Get
     End Property
 
@@ -71,11 +71,11 @@ Partial Public Class 产品选择
         End Try
     End Sub
 
-    ' 翻页按钮的线程：读 HXHPuOssDQ 那一页（还没有搜索时读全部），记下总页数；别的读取（搜索、刷新）从第一页开始。
+    ' 翻页按钮的线程：读 当前页号 那一页（还没有搜索时读全部），记下总页数；别的读取（搜索、刷新）从第一页开始。
     Public Sub 读取分页数据()
-        CurrentPage = HXHPuOssDQ
+        CurrentPage = 当前页号
         读取数据(If(SearchOrder, ""))
-        QYPPIV33mL = TotalPages
+        总页数值 = TotalPages
         CurrentPage = 0
     End Sub
 

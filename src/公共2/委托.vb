@@ -2,7 +2,7 @@
 Partial Public Class 产品选择
     Private Delegate Sub 添加行委托(ByVal ID As String, ByVal 编码 As String, ByVal 产品图片 As Image, ByVal 名称 As String, ByVal 助记码 As String, ByVal 分类 As String, ByVal 过期时间 As String, ByVal 规格 As String, ByVal 库存 As String, ByVal 单位 As String, ByVal 单价 As Double, ByVal 出库价 As Double, ByVal 条码 As String, ByVal 报警数 As String, ByVal 备注 As String, ByVal 自定义1 As String, ByVal 自定义2 As String, ByVal 自定义3 As String, ByVal 自定义4 As String, ByVal 自定义5 As String, ByVal 自定义6 As String)
     Private Delegate Sub delegate无参数()
-    Private Delegate Sub QEdhmtCE5QlpbF4GvS()
+    Private Delegate Sub 无参委托()
     Private Delegate Sub A1C67wyqSsscmGNG2v(ByVal dt As DataTable)
 End Class
 
