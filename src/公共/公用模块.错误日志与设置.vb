@@ -26,7 +26,7 @@ Namespace Global.公用
         End Property
         Public ReadOnly Property 启动目录 As String
             Get
-                Return Application.StartupPath
+                Return norrivan.程序目录
             End Get
         End Property
         Public ReadOnly Property 列重命名文件 As String
