@@ -314,8 +314,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Thread entry point. 分类读取完毕 is True only while 读取分类 runs. Each full load restarts at page 1
-    ''' with the current search (sql查询语句_盘点), run on the UI thread.
+    ''' Thread entry point; the whole load is passed to the UI thread. 分类读取完毕 is True only while
+    ''' 读取分类 runs. Each full load restarts at page 1 with the current search (sql查询语句_盘点).
     ''' </summary>
     Public Sub 盘点读取数据()
         Try
@@ -327,7 +327,7 @@ Partial Public Class Form1
             读取分类()
             分类读取完毕 = False
             库存盘点_页码 = 1
-            Me.Invoke(New Action(Of String, String)(AddressOf 盘点读取数据), sql查询语句_盘点, 当前页_开始时间_盘点)
+            盘点读取数据(sql查询语句_盘点, 当前页_开始时间_盘点)
             ' Hiding the progress image has its own handler, so a failure there is reported
             ' separately from the load.
             Try
