@@ -68,9 +68,9 @@ Partial Public Class Form1
                 入库单1.查看详细 = True
                 入库单1.查看详细ID = 商品编号
                 Dim 结果 As DialogResult = 入库单1.ShowDialog()
-                ' Only an OK result reloads the list, using the current 状态选择.
+                ' Only an OK result reloads the list, using the current 状态选择; 0 adds no status condition.
                 If 结果 = DialogResult.OK Then
-                    入库信息(" and " & "状态= " & 状态选择)
+                    入库信息(If(状态选择 = 0, "", " and " & "状态= " & 状态选择))
                 End If
             End If
         Catch ex As Exception
@@ -189,11 +189,16 @@ Partial Public Class Form1
     End Sub
     Dim 库存报警状态_正在读取分类_首次 As Boolean
     ''' <summary>
-    ''' Categories are loaded before page 1 is read with an empty filter. The progress bar is hidden
-    ''' only after every row has been added.
+    ''' Thread entry point; the whole load is passed to the UI thread. Categories are loaded before
+    ''' page 1 is read with an empty filter. The progress bar is hidden only after every row has been
+    ''' added.
     ''' </summary>
     Public Sub 库存报警ss()
         Try
+            If Me.InvokeRequired Then
+                Me.Invoke(New MethodInvoker(AddressOf 库存报警ss))
+                Return
+            End If
             库存报警状态_正在读取分类_首次 = True
             读取分类()
             库存报警状态_正在读取分类_首次 = False
@@ -271,15 +276,15 @@ Partial Public Class Form1
             ' The count runs only while 库存报警分页总数 is 0. Once it is set, later pages reuse it.
             If 库存报警分页总数 = 0 Then
                 dt = 查询表("Select Count(*) from 库存报警  " & sqlstr & "")
-                库存报警分页总数 = dt.Rows.Count \ 每页数量
-                If dt.Rows.Count > 每页数量 Then
+                计数总数 = CInt(dt.Rows(0)(0))
+                库存报警分页总数 = 计数总数 \ 每页数量
+                If 计数总数 > 每页数量 Then
                     Dim 余数 As Integer = 0
-                    余数 = dt.Rows.Count Mod 每页数量
+                    余数 = 计数总数 Mod 每页数量
                     If 余数 > 0 Then
                         库存报警分页总数 += 1
                     End If
                 End If
-                计数总数 = dt.Rows.Count
             End If
 
             ' Both values are kept at 1 or more, so the label never shows page 0.

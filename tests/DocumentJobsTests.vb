@@ -1,6 +1,7 @@
 ' 入库单 and Form1's document lists (issue 19): a document typed into 入库单 is saved with its lines and moves the
 ' stock in or out; Form1's 进出汇总 lists it by document and by product; a listed document opens and is deleted from
-' the list's context menu; the product picker, the name type-ahead and the keyword batch reach their next step.
+' the list's context menu (a detail dialog that ends with OK reloads the list, which still lists it); the product
+' picker, the name type-ahead and the keyword batch reach their next step.
 ' Issue 28: the list's filters narrow it, and an outbound document's customer comes from the picker.
 ' Issue 27: profit analysis lists the saved inbound documents under 进货支出 and a paid-out fee under 自费支出, with totals;
 ' issue 33: only the fees dated within the ticked dates.
@@ -44,11 +45,16 @@ Public Class DocumentJobsTests
             等到(Function() f.DataGridView1入库商品列表.Rows.Cast(Of DataGridViewRow)().Any(Function(r) 查询("select count(*) from 仓库单子表 where 商品名称 = @a", Convert.ToString(r.Cells("产品品名").Value)) <> "0"))
 
             f.DataGridView1入库.CurrentCell = 行.Cells(0)
+            查看后确定 = True
             应答(Sub() f.查看订单详细ToolStripMenuItem.PerformClick())
+            查看后确定 = False
             Dim 单据 As Global.norrivan.入库单 = 见到.OfType(Of Global.norrivan.入库单)().LastOrDefault()
             Assert.NotNull(单据)
             Assert.Equal(查询("select ID from 仓库单表 where 编号 = @a", 编号), CStr(单据.查看详细ID))
+            行 = 单据行(f, 编号)
+            Assert.NotNull(行)
 
+            f.DataGridView1入库.CurrentCell = 行.Cells(0)
             f.DataGridView1入库.ClearSelection()
             行.Selected = True
             应答(Sub() f.删除选中订单ToolStripMenuItem.PerformClick())
@@ -207,6 +213,7 @@ Public Class DocumentJobsTests
 
     Private 批量关键字 As String = ""
     Private 选择单位 As String = ""
+    Private 查看后确定 As Boolean
 
     Private Function 新商品(名称 As String, 库存 As Integer) As String
         执行("insert into 产品 (商品名称, 编码, 规格, 单位, 单价, 出库价, 库存) values (@a, @b, '1', '个', 1, 1, @c)", 名称 & 标记, "T" & 标记, CStr(库存))
@@ -259,7 +266,7 @@ Public Class DocumentJobsTests
 
     ' Runs the action while a timer answers what it opens: the login is logged in, the keyword batch is
     ' started with 批量关键字, 选择单位 is double-clicked in the unit picker, message boxes get Yes, and every
-    ' other new form is noted and closed.
+    ' other new form is noted and closed (入库单 ends with OK while 查看后确定 is set).
     Private Sub 应答(动作 As Action)
         Dim t As New Timer With {.Interval = 150}
         AddHandler t.Tick, Sub()
@@ -284,7 +291,11 @@ Public Class DocumentJobsTests
                                                                               End Sub)
                                    ElseIf o.Modal Then
                                        If Not 见到.Contains(o) Then 见到.Add(o)
-                                       If o.Visible Then o.Close()
+                                       If o.Visible AndAlso 查看后确定 AndAlso TypeOf o Is Global.norrivan.入库单 Then
+                                           o.DialogResult = DialogResult.OK
+                                       ElseIf o.Visible Then
+                                           o.Close()
+                                       End If
                                    End If
                                Next
                            End Sub

@@ -83,6 +83,24 @@ Public Class StocktakeInvoiceFeeTests
         End Try
     End Sub
 
+    ' The stock alarm page's label gives the number of products at or under their alarm count.
+    <Fact>
+    Public Sub 库存报警页显示报警商品的条数()
+        执行("insert into 产品 (商品名称, 库存, 报警数) values (@a, 0, 5), (@b, 1, 5)", "报警甲" & 标记, "报警乙" & 标记)
+        Dim 应答 As Timer = 应答计时器(Nothing)
+        Dim 主窗口 As Global.norrivan.Form1 = Global.norrivan.My.MyProject.Forms.Form1
+        Try
+            主窗口.Show()
+            主窗口.ToolStripButton1库存报警.PerformClick()
+            Dim 条数 As String = 查询("select count(*) from 库存报警")
+            等到(Function() 主窗口.Label1报警_页数统计.Text.EndsWith("\" & 条数 & "条"))
+        Finally
+            主窗口.Close()
+            应答.Stop()
+            执行("delete from 产品 where 商品名称 in (@a, @b)", "报警甲" & 标记, "报警乙" & 标记)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub 盘点翻页显示下一页的商品()
         Dim 甲 As String = "翻页甲" & 标记
