@@ -295,7 +295,7 @@ Partial Public Class 产品选择
 
                         End If
                         If Me.CheckBox1批量导入判断_商品ID.Checked = True AndAlso 商品IDInt > 0 Then
-                            检查已存在Int = " 商品ID=" + CType(商品IDInt, String)
+                            检查已存在Int = 检查已存在Int + If(检查已存在Int = "", " ", " or ") + "商品ID=" + CType(商品IDInt, String)
 
                         End If
                         If 检查已存在Int.Trim() <> "" AndAlso Not 按库存导入 Then

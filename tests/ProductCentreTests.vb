@@ -196,6 +196,24 @@ Public Class ProductCentreTests
         End Using
     End Sub
 
+    ' With the name and ID checks both ticked, a row whose name is already there is not imported, whatever its ID.
+    <Fact>
+    Public Sub 商品导入按名称和ID查重_名称已有的不再导入()
+        Using f As 产品选择 = 打开中心()
+            添加(f, 前缀 & "查重", "9500001", "1", "2", "7")
+            Dim 文件 As String = 表格文件("xls", {"ID,名称,单价", "999999," & 前缀 & "查重,1.5"})
+            f.Button1EXCEL批量导入商品.PerformClick()
+            f.CheckBox1批量导入判断_商品名称.Checked = True
+            f.CheckBox1批量导入判断_商品ID.Checked = True
+            导入(f, 文件, Sub()
+                            f.ComboBox1商品ID.Text = "ID"
+                            f.ComboBox商品名称.Text = "名称"
+                            f.ComboBox单价.Text = "单价"
+                        End Sub)
+            Assert.Equal("1", 查询("select count(*) from 产品 where 商品名称 = @a", 前缀 & "查重"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub 库存导入按商品ID或编码增加库存()
         Using f As 产品选择 = 打开中心()
