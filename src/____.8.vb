@@ -227,7 +227,7 @@ Partial Public Class 产品选择
                     End If
                 End If
                 Dim ID = DataGridView1.CurrentRow.Cells("id").Value.ToString
-                If TextBox1等待添加产品ID.Text.Contains(ID) = False Then
+                If ("," & TextBox1等待添加产品ID.Text & ",").Contains("," & ID & ",") = False Then
                     ' The pending IDs are kept as one comma-separated string with no leading
                     ' comma.
                     If TextBox1等待添加产品ID.Text.Trim = "" Then
