@@ -23,10 +23,9 @@ Public Class 备份数据库
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
             If My.Computer.FileSystem.DirectoryExists(返回单位文件目录 & "备份\") = False Then My.Computer.FileSystem.CreateDirectory(返回单位文件目录 & "备份\")
-            ' Month, day, hour and minute are not zero-padded, and day, hour and minute run
-            ' together: the 5th at 9:07 gives "-5" followed by "97分.mdb". Two backups in the same
-            ' minute get the same name.
-            Dim name As String = Now.Year() & "-" & Now.Month & "-" & Now.Day & Now.Hour & Now.Minute & "分.mdb"
+            ' Every part is zero-padded and the seconds are included, so the 5th at 9:07:03 gives
+            ' "-05 0907分03.mdb". Only two backups in the same second get the same name.
+            Dim name As String = Now.ToString("yyyy-MM-dd HHmm分ss") & ".mdb"
             ' Without an overwrite flag, CopyFile throws if that name already exists; the error is
             ' only logged and the list is left unchanged.
             My.Computer.FileSystem.CopyFile(返回单位文件目录 & "数据" & "\" & "data.mdb", 返回单位文件目录 & "\备份\" & name)

@@ -1,4 +1,4 @@
-' Start and settings (issue 23): a second start, the SQL Server choice, renamed columns, USB backup.
+' Start and settings (issue 23): a second start, the SQL Server choice, renamed columns, USB backup, database backup.
 Imports 数据库访问
 
 Public Class StartSettingsTests
@@ -169,6 +169,29 @@ Public Class StartSettingsTests
             File.Delete(Path.Combine(Application.StartupPath, "报表", 名称 & ".grf"))
             查询(库, "delete from 供应商 where 名称 = '" & 名称 & "'")
             Directory.Delete(U盘, True)
+        End Try
+    End Sub
+
+    ' 数据库备份（菜单在注册之后，这里直接打开备份窗体）：一秒后再备份一次，两份都留下并列出。
+    <Fact>
+    Public Sub 数据库备份一秒后再备份两份都留下()
+        Dim 数据 As String = Path.Combine(Application.StartupPath, "数据")
+        Dim 目录 As String = Path.Combine(Application.StartupPath, "备份")
+        Directory.CreateDirectory(数据)
+        File.WriteAllText(Path.Combine(数据, "data.mdb"), "库")
+        Try
+            Using f As New 备份数据库()
+                f.Show()
+                Dim 之前 As Integer = f.ListBox1.Items.Count
+                f.Button1.PerformClick()
+                Threading.Thread.Sleep(1100)
+                f.Button1.PerformClick()
+                Assert.Equal(之前 + 2, f.ListBox1.Items.Count)
+                Assert.Equal(之前 + 2, Directory.GetFiles(目录, "*.mdb").Length)
+            End Using
+        Finally
+            Directory.Delete(数据, True)
+            If Directory.Exists(目录) Then Directory.Delete(目录, True)
         End Try
     End Sub
 
