@@ -68,11 +68,11 @@ Public Class Form2_打印入库单2
             If 供应商或客户ID > 0 Then
                 ' When an ID is known the lookup goes by row id; the ID is an Integer, so it is
                 ' appended without quoting.
-                sqlbb = "select 供应商  from 供应商以及客户表  where  id=" & 供应商或客户ID
+                sqlbb = "select *  from 供应商以及客户表  where  id=" & 供应商或客户ID
             Else
                 ' Without an ID the lookup matches the name against the id column chosen above.
                 ' Quotes are doubled so a name containing ' stays one SQL string literal.
-                sqlbb = "select 供应商  from 供应商以及客户表  where  '" + Replace(zdmg2, "'", "''") + "'=" + zdmg
+                sqlbb = "select *  from 供应商以及客户表  where  '" + Replace(zdmg2, "'", "''") + "'=" + zdmg
             End If
             档()
 

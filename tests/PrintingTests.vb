@@ -207,8 +207,8 @@ Public Class PrintingTests
     End Sub
 
     ' A saved document whose party was picked in the picker prints with the shipped template: the party (looked up by
-    ' its id) and the document number in the header, its lines below, and no error logged. 1 inbound with a supplier,
-    ' 2 outbound with a customer.
+    ' its id), its address in a 送货地址 box added to the template, and the document number in the header, its lines
+    ' below, and no error logged. 1 inbound with a supplier, 2 outbound with a customer.
     <Theory>
     <InlineData(1)>
     <InlineData(2)>
@@ -216,8 +216,11 @@ Public Class PrintingTests
         执行("insert into 产品 (商品名称, 编码, 单位, 库存) values (@a, 'RD-P21', '个', 0)", "入库单打印P21")
         Dim 商品ID As String = 数据库访问.公用函数.获取数据表("select id from 产品 where 商品名称='入库单打印P21'").Rows(0)(0).ToString()
         执行("insert into 分类表 (类型, 分类名称) values (@a, '打印分类P21')", If(状态 = 1, "供应商分类", "客户分类"))
-        执行("insert into 供应商 (名称, 标记, 供应商分类) select '打印单位P21', @a, ID from 分类表 where 分类名称 = '打印分类P21'", CStr(状态 - 1))
+        执行("insert into 供应商 (名称, 标记, 供应商分类, 门市地址) select '打印单位P21', @a, ID, '北街1号P21' from 分类表 where 分类名称 = '打印分类P21'", CStr(状态 - 1))
         Dim 日志 As String = Path.Combine(Application.StartupPath, "错误日志.txt")
+        Dim 模板 As String = Path.Combine(Application.StartupPath, If(状态 = 1, "产品入库单.xls", "产品退货单.xls"))
+        Dim 原模板 As String = File.ReadAllText(模板)
+        File.AppendAllText(模板, String.Join(vbTab, "C", "表头", "1", "送货地址", "", "0", "3", "17", "1") & vbLf)
         Global.norrivan.PermStockIn = "1,1,1,1" : Global.norrivan.PermStockOut = "1,1,1,1"
         Dim 行 As List(Of String) = Nothing, 表头 As List(Of String) = Nothing
         Dim 单据号 As String = ""
@@ -260,9 +263,11 @@ Public Class PrintingTests
                 Assert.Equal(日志长, If(File.Exists(日志), New FileInfo(日志).Length, 0))
                 Assert.Equal(d.TextBox1单据编号.Text, 单据号)
                 Assert.Equal({"打印单位P21", 单据号}, 表头.Take(2))
+                Assert.Contains("北街1号P21", 表头)
             End Using
             Assert.Contains(行, Function(x) x.Contains("入库单打印P21") AndAlso x.Contains("RD-P21"))
         Finally
+            File.WriteAllText(模板, 原模板)
             执行("delete from 供应商 where 名称 = '打印单位P21'")
             执行("delete from 分类表 where 分类名称 = '打印分类P21'")
             执行("delete from 仓库单表 where ID in (select 仓库单ID from 仓库单子表 where 商品名称 = @a)", "入库单打印P21")
