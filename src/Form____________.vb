@@ -102,14 +102,15 @@ Public Class Form_出入库单_批量导入产品
                 Invoke(Sub()
                            Label未成功添加产品.Visible = True
                        End Sub)
-                TextBox1.Width -= ListBox2.Width
+                Invoke(Sub() TextBox1.Width -= ListBox2.Width)
 
             End If
             MsgBox("共成功搜索并添加『" & j_sucess & "』条商品信息.")
-            Button1开始导入.Text = "开始导入(&S)"
-            ' OK only when every non-blank keyword matched and at least one did.
+            Invoke(Sub() Button1开始导入.Text = "开始导入(&S)")
+            ' OK only when every non-blank keyword matched and at least one did; the form is closed on
+            ' the UI thread.
             If ListBox2.Items.Count = 0 And j_sucess > 0 Then
-                Me.DialogResult = Windows.Forms.DialogResult.OK
+                Invoke(Sub() Me.DialogResult = Windows.Forms.DialogResult.OK)
 
             End If
             Invoke(Sub()

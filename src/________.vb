@@ -372,11 +372,14 @@ Public Class 供应商_批量导入
 
     Public Sub 导入数据1()
         Try
-            Me.EcxelToDataGridView(Me.TextBox1EXCEL文件地址.Text, Me.DataGridView2批量导入)
-            Me.PictureBox1雷达效果.Visible = False
-            If Me.DataGridView2批量导入.RowCount > 0 Then
-                读取列记录()
-            End If
+            ' The grid and the column lists belong to the UI thread, so the reading runs there.
+            Me.Invoke(Sub()
+                          Me.EcxelToDataGridView(Me.TextBox1EXCEL文件地址.Text, Me.DataGridView2批量导入)
+                          Me.PictureBox1雷达效果.Visible = False
+                          If Me.DataGridView2批量导入.RowCount > 0 Then
+                              读取列记录()
+                          End If
+                      End Sub)
         Catch ex As Exception
             wDebug.Say(ex)
         End Try
@@ -449,11 +452,14 @@ Public Class 供应商_批量导入
             Dim 总行数 As Integer = Me.DataGridView2批量导入.RowCount - 1
             状态窗口1.Label1状态.Text = ""
             状态窗口1.Label122222.Text = ""
-            状态窗口1.Show()
+            ' The status window and this form's controls belong to the UI thread, so they are shown and
+            ' changed through Invoke.
+            Me.Invoke(Sub() 状态窗口1.Show())
             状态窗口1.ProgressBar1.Maximum = 总行数
             For i As Integer = 0 To 总行数
                 Try
-                    Me.ProgressBar1.Value = i
+                    Dim 行号 As Integer = i
+                    Me.Invoke(Sub() Me.ProgressBar1.Value = 行号)
                 Catch ex As Exception
 
                 End Try
@@ -531,13 +537,17 @@ Public Class 供应商_批量导入
                     End If
                     Dim dtSearch As DataTable = Search("select * from 供应商_联系人 where 分类=" & Me.标记 & sFiled)
                     If dtSearch.Rows.Count > 0 Then
-                        状态窗口1.Label1状态.Text = "以下联系人已经存在：" & 姓名.Trim
-                        Me.Label25导入状态.Text = "以下联系人已经存在：" & 姓名.Trim
+                        Me.Invoke(Sub()
+                                      状态窗口1.Label1状态.Text = "以下联系人已经存在：" & 姓名.Trim
+                                      Me.Label25导入状态.Text = "以下联系人已经存在：" & 姓名.Trim
+                                  End Sub)
                     Else
                         '进行导入：
                         If ExecuteSQL("insert into 供应商_联系人(传真,电话,邮箱,物品分类,工厂地址,网址,姓名,门市地址,公司名称,QQ,手机,分类) values('" & 传真 & "','" & 电话 & "','" & 邮箱 & "'," & 分类的值 & ",'" & 工厂地址 & "','" & 网址 & "','" & 姓名 & "','" & 门市地址 & "','" & 公司名称 & "','" & QQ & "','" & 手机 & "'," & Me.标记 & ")") Then
-                            状态窗口1.Label1状态.Text = "联系人已导入：" & 姓名.Trim
-                            Me.Label25导入状态.Text = "联系人已导入：" & 姓名.Trim
+                            Me.Invoke(Sub()
+                                          状态窗口1.Label1状态.Text = "联系人已导入：" & 姓名.Trim
+                                          Me.Label25导入状态.Text = "联系人已导入：" & 姓名.Trim
+                                      End Sub)
                             已导入的数量 += 1
                             Me.导入标记 = True
                         End If
@@ -545,9 +555,12 @@ Public Class 供应商_批量导入
                     End If
 
                     Try
-                        状态窗口1.ProgressBar1.Value = i
-                        状态窗口1.Label122222.Text = 已导入的数量 & "条/共" & (总行数 + 1)
-                        状态窗口1.Refresh()
+                        Dim 行号 As Integer = i, 已导入 As Integer = 已导入的数量
+                        Me.Invoke(Sub()
+                                      状态窗口1.ProgressBar1.Value = 行号
+                                      状态窗口1.Label122222.Text = 已导入 & "条/共" & (总行数 + 1)
+                                      状态窗口1.Refresh()
+                                  End Sub)
                     Catch ex As Exception
 
                     End Try
@@ -556,15 +569,17 @@ Public Class 供应商_批量导入
                 If Me.暂停 = True Then Exit For
                 System.Threading.Thread.Sleep(200)
             Next
-            If Me.暂停 = False Then
-                Me.Button1确定开始导入.Text = "确定开始导入"
-                MsgBox("成功导入了" & 已导入的数量 & "个供应商资料.", MsgBoxStyle.OkOnly) : Me.Close()
-            End If
-            Me.PictureBox1雷达效果.Visible = False
+            Me.Invoke(Sub()
+                          If Me.暂停 = False Then
+                              Me.Button1确定开始导入.Text = "确定开始导入"
+                              MsgBox("成功导入了" & 已导入的数量 & "个供应商资料.", MsgBoxStyle.OkOnly) : Me.Close()
+                          End If
+                          Me.PictureBox1雷达效果.Visible = False
+                      End Sub)
         Catch ex As Exception
             wDebug.Say(ex)
         End Try
-        状态窗口1.Close()
+        If 状态窗口1.IsHandleCreated Then 状态窗口1.Invoke(Sub() 状态窗口1.Close())
     End Sub
     Private Sub Button1重新导入上次文件_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1重新导入上次文件.Click
         Try
