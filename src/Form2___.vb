@@ -104,7 +104,7 @@ Public Class Form2_发票记录
         Try
             Dim span As String = "'"
             If (M.数据库.数据库类型 = "MYSQL") Then
-                span = "\"""
+                span = """"
             End If
             Dim sql As String = ""
             If (TextBox1搜索.Text.Trim <> "ES" AndAlso TextBox1搜索.Text.Trim <> "") Then
