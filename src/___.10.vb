@@ -57,8 +57,9 @@ Partial Public Class 入库单
             '星期几
             模板内容 = 模板内容.Replace("创建时间星期", CStr(CInt(Now.DayOfWeek)))
             '单据总额
-            模板内容 = 模板内容.Replace("总金额", 格式化金额(CDec(TextBox1总额.Text.Trim)))
+            ' The longer tag goes first, so "总金额" does not break "总金额大写".
             模板内容 = 模板内容.Replace("总金额大写", 金额转大写(CDbl(TextBox1总额.Text.Trim)))
+            模板内容 = 模板内容.Replace("总金额", 格式化金额(CDec(TextBox1总额.Text.Trim)))
             模板内容 = 模板内容.Replace("总数量", TextBox1数量.Text.Trim)
 
             ' String.Replace changes every occurrence, so only the first product row's values
