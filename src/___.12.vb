@@ -211,7 +211,9 @@ Partial Public Class 入库单
                                     If 数据库类型 = "无数据库" Then
 
                                         If r("产品图片").ToString <> "" Then
-                                            Dim 图片路径 As String = 配置.ApplicationDirectory & "\Image\" & r("产品图片").ToString
+                                            ' The column holds the picture's bytes, so the file under Image is named by
+                                            ' the product's 编号.
+                                            Dim 图片路径 As String = 配置.ApplicationDirectory & "\Image\" & CStr(编号) & ".JPG"
 
                                             If r("产品图片").ToString.Trim <> "" Then
                                                 ' When the file under Image is missing, the picture
