@@ -65,11 +65,11 @@ Partial Public Class Form1
                     Dim cunzai9080 = False
                     Try
                         If Lx9080 = 1 Then
-                            Dim dt1 = NDBC访问数据库.默认库.查询("select * from 出库明细 where 出库单号=" & cz9080)
+                            Dim dt1 = NDBC访问数据库.默认库.查询("select * from 入库明细 where 入库单号=" & cz9080)
                             If dt1.Rows.Count > 0 Then
                                 For Each r As DataRow In dt1.Rows
                                     Dim sku9080 = CInt(r("SKU").ToString)
-                                    Dim shuliang9080 = CInt(r("出库数量").ToString)
+                                    Dim shuliang9080 = CInt(r("入库数量").ToString)
                                     Dim dt5 = NDBC访问数据库.默认库.查询("" & shuliang9080 & "" & sku9080)
                                     If dt5.Rows.Count > 0 Then
                                         cunzai9080 = True
@@ -82,7 +82,7 @@ Partial Public Class Form1
                                     If dt1.Rows.Count > 0 Then
                                         For Each r As DataRow In dt1.Rows
                                             Dim sku9080 = CInt(r("SKU").ToString)
-                                            Dim shuliang9080 = CInt(r("出库数量").ToString)
+                                            Dim shuliang9080 = CInt(r("入库数量").ToString)
                                             Dim dt2 = NDBC访问数据库.默认库.查询("" & shuliang9080 & "" & sku9080)
                                             If dt2.Rows.Count > 0 Then NDBC访问数据库.默认库.执行("update 表单明细 set 库存数量=库存数量-" & shuliang9080 & " where 2=2 and [SKU]=" & sku9080)
                                             Dim youxiao_sql9080 = "select 生产数量,制单时间 from 生产表 where 生产数量>0 and SKU=" & sku9080 & " and 制单时间<#" & shijian9080.ToString("yyyy-MM-dd HH:mm:ss") & "# order by 制单时间 desc"
@@ -156,12 +156,12 @@ Partial Public Class Form1
                 Dim cunzai9080 = False
                 Try
                     If Lx9080 = 1 Then
-                        Dim dt1 = NDBC访问数据库.默认库.查询("select * from 出库明细 where 出库单号=" & cz9080)
+                        Dim dt1 = NDBC访问数据库.默认库.查询("select * from 入库明细 where 入库单号=" & cz9080)
 
                         If dt1.Rows.Count > 0 Then
                             For Each r As DataRow In dt1.Rows
                                 Dim sku9080 = CInt(r("SKU").ToString)
-                                Dim shuliang9080 = CInt(r("出库数量").ToString)
+                                Dim shuliang9080 = CInt(r("入库数量").ToString)
                                 Dim dt5 = NDBC访问数据库.默认库.查询("" & shuliang9080 & "" & sku9080)
                                 If dt5.Rows.Count > 0 Then
                                     cunzai9080 = True
@@ -176,7 +176,7 @@ Partial Public Class Form1
                                 If dt1.Rows.Count > 0 Then
                                     For Each r As DataRow In dt1.Rows
                                         Dim sku9080 = CInt(r("SKU").ToString)
-                                        Dim shuliang9080 = CInt(r("出库数量").ToString)
+                                        Dim shuliang9080 = CInt(r("入库数量").ToString)
                                         Dim dt2 = NDBC访问数据库.默认库.查询("" & shuliang9080 & "" & sku9080)
                                         If dt2.Rows.Count > 0 Then NDBC访问数据库.默认库.执行("update 表单明细 set 库存数量=库存数量-" & shuliang9080 & " where 2=2 and [SKU]=" & sku9080)
                                     Next
