@@ -63,7 +63,7 @@ Partial Public Class Form_利润分析
 
             End Try
 
-            Dim 费用条件 As String = P1REmF53e5
+            Dim 费用条件 As String = If(Me.DateTimePicker1入库_查询时间1.Checked Or Me.DateTimePicker1入库_查询时间2.Checked, "", P1REmF53e5)
             If Me.DateTimePicker1入库_查询时间1.Checked And Me.DateTimePicker1入库_查询时间2.Checked Then
                 费用条件 = 费用条件 + " AND 发生日期 BETWEEN " & 公共模块.日期分隔符 & Me.DateTimePicker1入库_查询时间1.Value.Date & 公共模块.日期分隔符 & " AND " & 公共模块.日期分隔符 & Me.DateTimePicker1入库_查询时间2.Value.Date & " 23:59:59" & 公共模块.日期分隔符
             ElseIf Me.DateTimePicker1入库_查询时间1.Checked Then

@@ -4,7 +4,7 @@
 ' picker, the name type-ahead and the keyword batch reach their next step.
 ' Issue 28: the list's filters narrow it, and an outbound document's customer comes from the picker.
 ' Issue 27: profit analysis lists the saved inbound documents under 进货支出 and a paid-out fee under 自费支出, with totals;
-' issue 33: only the fees dated within the ticked dates.
+' issue 33: only the fees dated within the ticked dates; issue 40: a received fee within them under 自费收入.
 Imports 数据库访问
 
 Public Class DocumentJobsTests
@@ -168,7 +168,7 @@ Public Class DocumentJobsTests
                        a.TextBox1金额.Text = "100" : a.TextBox1备注.Text = "房租" & 标记 : a.Button1.PerformClick()
                        a.DateTimePicker1日期.Value = Today.AddDays(-60)
                        a.TextBox1金额.Text = "70" : a.TextBox1备注.Text = "旧账" & 标记 : a.Button1.PerformClick()
-                       a.DateTimePicker1日期.Value = Today
+                       a.DateTimePicker1日期.Value = Today.AddDays(-3)
                        a.ComboBox1状态.SelectedIndex = 1
                        a.TextBox1金额.Text = "60" : a.TextBox1备注.Text = "服务费" & 标记 : a.Button1.PerformClick()
                    End Using
@@ -190,6 +190,8 @@ Public Class DocumentJobsTests
                     Assert.Equal({"房租" & 标记}, 费用.Select(Function(r) Convert.ToString(r.Cells("Column1自定义费用支出_备注").Value)).Where(Function(s) s.EndsWith(标记)))
                     Dim 费用合计 As DataGridViewRow = 费用.Single(Function(r) Convert.ToString(r.Cells("Column1自定义费用支出_日期").Value).StartsWith("合"))
                     Assert.Equal(Convert.ToDouble(查询("select sum(金额) from 自定义费用 where 状态 = '出账(-)' and 日期 >= @a", Today.AddDays(-7).ToString("yyyy-MM-dd"))), Convert.ToDouble(费用合计.Cells("Column1自定义费用支出_金额").Value), 2)
+                    ' The fee received three days ago is listed under 自费收入.
+                    Assert.Contains("服务费" & 标记, p.DataGridView1自定义费用收入.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells("Column1自定义费用收入_备注").Value)))
                 Next
             End Using
         Finally
