@@ -78,8 +78,8 @@ Partial Public Class Form1
 
 
                 Dim row As DataRow
-                Dim LinNum As Integer = 0
-                Dim LinNum2 As Integer = 0
+                Dim LinNum As Double = 0
+                Dim LinNum2 As Double = 0
 
                 Dim shangpingming_is_Cancellation As Integer = 0
                 Dim bianma_is_Cancellation As String = ""
@@ -182,10 +182,10 @@ Partial Public Class Form1
                         query_time_string = " and " & jihuo_is & " >= " & 库存表库存日期字符 & Me.DateTimePicker1盘点开始时间.Value.Date.ToString(日期格式字符) & 库存表库存日期字符 & " "
 
                     ElseIf DateTimePicker1盘点结束时间.Checked Then
-                        query_time_string = " and " & jihuo_is & " >= " & 库存表库存日期字符 & Me.DateTimePicker1盘点结束时间.Value.Date.ToString(日期格式字符) & 库存表库存日期字符 & " "
+                        query_time_string = " and " & jihuo_is & " <= " & 库存表库存日期字符 & Me.DateTimePicker1盘点结束时间.Value.Date.ToString(日期格式字符) & 库存表库存日期字符 & " "
 
                     Else
-                        query_time_string = " and systemdatetime Between " & 库存表库存日期字符 & Now.Year & "年" & Now.Month & "月" & 库存表库存日期字符 & " and " & 库存表库存日期字符 & Convert.ToDateTime(Now.AddMonths(1)).AddDays(-1).ToString(日期格式字符) & 库存表库存日期字符
+                        query_time_string = " and systemdatetime Between " & 库存表库存日期字符 & New Date(Now.Year, Now.Month, 1).ToString(日期格式字符) & " 00:00:00" & 库存表库存日期字符 & " and " & 库存表库存日期字符 & New Date(Now.Year, Now.Month, 1).AddMonths(1).AddDays(-1).ToString(日期格式字符) & " 23:59:59" & 库存表库存日期字符
 
                     End If
 
@@ -240,8 +240,8 @@ Partial Public Class Form1
                                      , strRepertoryNumber3 _
                                      , strRepertoryNumber _
                                      , strRepertoryNumber2 _
-                                     , CDbl(RepertoryNumber_two).ToString(数量小数总位数字符) _
-                                     , CDbl(RepertoryNumber_String_is).ToString(数量小数总位数字符) _
+                                     , Val(RepertoryNumber_two).ToString(数量小数总位数字符) _
+                                     , Val(RepertoryNumber_String_is).ToString(数量小数总位数字符) _
                                      , guige_is_Cancellation _
                                      , UnitPrice _
                                      , sum2 _

@@ -125,6 +125,27 @@ Public Class StocktakeInvoiceFeeTests
         End Try
     End Sub
 
+    ' The totals row adds the listed stock with its fractions; a product whose alarm count is empty is listed too.
+    <Fact>
+    Public Sub 盘点合计行加总带小数的库存_报警数为空的也列出()
+        Dim 名称 As String = "盘点小数" & 标记
+        执行("insert into 产品 (商品名称, 库存, 报警数) values (@a, 1.4, 2), (@b, 1.4, '')", 名称 & "甲", 名称 & "乙")
+        Dim 应答 As Timer = 应答计时器(Nothing)
+        Dim 主窗口 As Global.norrivan.Form1 = Global.norrivan.My.MyProject.Forms.Form1
+        Try
+            主窗口.Show()
+            主窗口.ToolStripButton1库存盘点.PerformClick()
+            主窗口.TextBox1盘点商品名称.Text = 名称
+            主窗口.Button1开始盘点搜索.PerformClick()
+            等到(Function() 主窗口.DataGridView1库存盘点.Rows.Count = 2)
+            等到(Function() Convert.ToString(主窗口.DataGridView1库存盘点合计.Rows(0).Cells("jichushuliang").Value) = "2.80")
+        Finally
+            主窗口.Close()
+            应答.Stop()
+            执行("delete from 产品 where 商品名称 like @a", 名称 & "%")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub 发票记录显示供应商可搜索修改删除()
         Dim 供应商 As String = "发票供应商" & 标记
