@@ -103,6 +103,7 @@ Public Class Form2_批量导入出入库商品信息
                 If excelFileName.ToLower.Contains(".xlsx") Then
                     connectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & excelFileName & ";Extended Properties=""Excel 12.0 Xml;HDR=" & biaoti & """"
                 End If
+                If excelFileName.ToLower.Contains(".xlsm") Then connectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & excelFileName & ";Extended Properties=""Excel 12.0 Macro;HDR=" & biaoti & """"
 
                 ' A CSV has no sheets. This placeholder keeps index 0 valid, and its text is never
                 ' used, because 914 queries by file name.
@@ -181,6 +182,7 @@ Public Class Form2_批量导入出入库商品信息
             If filePath.ToLower.Contains(".xlsx") Then
                 connectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & filePath & ";Extended Properties=""Excel 12.0 Xml;HDR=" & biaoti & """"
             End If
+            If filePath.ToLower.Contains(".xlsm") Then connectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & filePath & ";Extended Properties=""Excel 12.0 Macro;HDR=" & biaoti & """"
 
 
             If filePath.ToLower.Contains(".csv") Then
