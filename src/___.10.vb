@@ -50,8 +50,8 @@ Partial Public Class 入库单
             模板内容 = 模板内容.Replace("供应商", TextBox1供应商.Text.Trim)
             '仓管员
             模板内容 = 模板内容.Replace("仓管员", TextBox1仓管员.Text.Trim)
-            '备注
-            模板内容 = 模板内容.Replace("备注", TextBox1备注.Text.Trim)
+            '备注 (the product remark tag 产品备注 is left for the rows)
+            模板内容 = Regex.Replace(模板内容, "(?<!产品)备注", Function(m As Match) TextBox1备注.Text.Trim)
 
 
             '星期几
@@ -91,16 +91,15 @@ Partial Public Class 入库单
             ' the template keeps its list placeholders.
             For i As Int32 = 0 To DataGridView1.RowCount - 2
 
-                ' A cell whose Value is Nothing throws here, and the outer Catch ends the whole
-                ' fill.
-                Dim xqnumber As String = DataGridView1.Rows(i).Cells("产品编号").Value.ToString
-                Dim xqname As String = DataGridView1.Rows(i).Cells("产品名称").Value.ToString()
-                Dim xqxinghao As String = DataGridView1.Rows(i).Cells("品牌").Value.ToString()
-                Dim xqkucun As String = DataGridView1.Rows(i).Cells("数量").Value.ToString()
-                Dim xqguige As String = DataGridView1.Rows(i).Cells("规格").Value.ToString()
-                Dim xqdanwei As String = DataGridView1.Rows(i).Cells("单位").Value.ToString()
-                Dim xmjiage As String = DataGridView1.Rows(i).Cells("售价").Value.ToString()
-                Dim xqbeizhu As String = DataGridView1.Rows(i).Cells("备注").Value.ToString()
+                ' An empty cell (Nothing) reads as "".
+                Dim xqnumber As String = Convert.ToString(DataGridView1.Rows(i).Cells("产品编号").Value)
+                Dim xqname As String = Convert.ToString(DataGridView1.Rows(i).Cells("产品名称").Value)
+                Dim xqxinghao As String = Convert.ToString(DataGridView1.Rows(i).Cells("品牌").Value)
+                Dim xqkucun As String = Convert.ToString(DataGridView1.Rows(i).Cells("数量").Value)
+                Dim xqguige As String = Convert.ToString(DataGridView1.Rows(i).Cells("规格").Value)
+                Dim xqdanwei As String = Convert.ToString(DataGridView1.Rows(i).Cells("单位").Value)
+                Dim xmjiage As String = Convert.ToString(DataGridView1.Rows(i).Cells("售价").Value)
+                Dim xqbeizhu As String = Convert.ToString(DataGridView1.Rows(i).Cells("备注").Value)
 
                 ' Rows with a blank product name add nothing to the page.
                 If Not xqname.Trim = "" Then
@@ -111,7 +110,7 @@ Partial Public Class 入库单
                     模板内容 = 模板内容.Replace("产品数量", xqkucun.Trim())
                     模板内容 = 模板内容.Replace("数量单位", xqdanwei.Trim())
                     模板内容 = 模板内容.Replace("产品售价", xmjiage.Trim())
-                    模板内容 = 模板内容.Replace("备注", xqbeizhu.Trim())
+                    模板内容 = 模板内容.Replace("产品备注", xqbeizhu.Trim())
                     ' Each matched text is both the tag key and the rule passed to the price
                     ' calculation. CSng throws if the price cell is not numeric.
                     Dim mt01 As MatchCollection = 匹配中间文本("<四级模板开始>", "<四级模板结束>", 模板内容)
@@ -122,7 +121,7 @@ Partial Public Class 入库单
 
                         Next
                     End If
-                    Dim mt2 As MatchCollection = 匹配中间文本("<三级模板开始>", "<四级模板结束>", 模板内容)
+                    Dim mt2 As MatchCollection = 匹配中间文本("<三级模板开始>", "<三级模板结束>", 模板内容)
                     If mt2.Count > 0 Then
                         For im As Int32 = 0 To mt2.Count - 1
                             Dim tk02 = mt2(im).Value.ToString()
@@ -246,6 +245,7 @@ Partial Public Class 入库单
             End If
 
 
+            Me.PictureBox1打印.Image = Nothing
             img.Dispose()
 
         Catch ex As Exception
