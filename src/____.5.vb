@@ -97,15 +97,15 @@ Partial Public Class 产品选择
                     Dim 产品ID As String = ""
                     Dim 名称 As String = ""
                     If DBtype = "Access" Then
-                        行ID = row.Item("单品库存").ToString
-                        单品库存 = row.Item("产品ID").ToString
-                        产品ID = row.Item("名称").ToString
-                        名称 = row.Item("颜色").ToString
+                        行ID = row.Item("产品ID").ToString
+                        单品库存 = row.Item("单品库存").ToString
+                        产品ID = row.Item("产品ID").ToString
+                        名称 = row.Item("名称").ToString
                     Else
-                        行ID = row.Item("ID").ToString
-                        单品库存 = row.Item("产品ID").ToString
-                        产品ID = row.Item("名称").ToString
-                        名称 = row.Item("颜色").ToString
+                        行ID = row.Item("产品ID").ToString
+                        单品库存 = row.Item("单品库存").ToString
+                        产品ID = row.Item("产品ID").ToString
+                        名称 = row.Item("名称").ToString
                     End If
                     Dim 规格 As String = row.Item("大小尺寸").ToString
                     Dim 单位 As String = row.Item("单位").ToString

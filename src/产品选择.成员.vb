@@ -84,7 +84,7 @@ Partial Public Class 产品选择
     End Sub
 
     ' 读取数据 每读到一行，按它传参的顺序（src/____.5.vb:207）收下，按表格的列顺序加一行。
-    Public Sub 添加行(ByVal 库存 As String, ByVal 单位 As String, ByVal 产品图片 As Image, ByVal 规格 As String, ByVal 编码 As String, ByVal 颜色 As String, ByVal 入库时间 As String, ByVal ID As String, ByVal 单价 As String, ByVal 名称 As String, ByVal 期初数量 As Double, ByVal 期初单价 As Double, ByVal 保质期 As String, ByVal 保质期单位 As String, ByVal 过期日期 As String, ByVal 总库存 As String, ByVal 条码 As String, ByVal 产地 As String, ByVal 品牌 As String, ByVal 供应商 As String, ByVal 出库价 As String)
+    Public Sub 添加行(ByVal ID As String, ByVal 单位 As String, ByVal 产品图片 As Image, ByVal 规格 As String, ByVal 编码 As String, ByVal 名称 As String, ByVal 入库时间 As String, ByVal 库存 As String, ByVal 单价 As String, ByVal 产品ID As String, ByVal 期初数量 As Double, ByVal 期初单价 As Double, ByVal 保质期 As String, ByVal 保质期单位 As String, ByVal 过期日期 As String, ByVal 总库存 As String, ByVal 条码 As String, ByVal 产地 As String, ByVal 品牌 As String, ByVal 供应商 As String, ByVal 出库价 As String)
         DataGridView1.Rows.Add(ID, 编码, 产品图片, 名称, "", "", 过期日期, 规格, 单位, 库存, 单价, Val(库存) * Val(单价), 出库价, Val(库存) * Val(出库价), 条码, "", "", "", "", "", "", "", "")
     End Sub
 
