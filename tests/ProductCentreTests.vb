@@ -58,8 +58,9 @@ Public Class ProductCentreTests
             f.DataGridView1.CurrentCell = 找行(f, 前缀 & "甲").Cells("名称")
             f.修改选中商品ToolStripMenuItem.PerformClick()
             f.TextBox1商品名称.Text = 前缀 & "甲改"
+            f.NumericUpDown1报警数.Value = 7
             应答("", AddressOf f.Button1确定添加.PerformClick)
-            Assert.Equal("1", 查询("select count(*) from 产品 where 商品名称='" & 前缀 & "甲改'"))
+            Assert.Equal("1", 查询("select count(*) from 产品 where 商品名称='" & 前缀 & "甲改' and 报警数=7"))
             ' The edited row is written back into the list.
             Assert.Equal(前缀 & "甲改", f.DataGridView1.CurrentRow.Cells("名称").Value)
 
