@@ -364,7 +364,7 @@ Partial Public Class 入库单
                             查询数据("update 仓库单子表 set 规格1='" & SQL文本(规格1) & "',编号='" & SQL文本(商品编号) & "',颜色='" & SQL文本(颜色) & "',位置='" & SQL文本(位置) & "',用途=" & 用途 & ",进出人='" & SQL文本(进出人) & "',合同编号='" & SQL文本(合同编号) & "',项目名称='" & SQL文本(项目名称) & "',生产日期='" & SQL文本(生产日期) & "',有效日期='" & SQL文本(有效日期) & "',仓管员='" & SQL文本(仓管员) & "',备注1='" & SQL文本(子备注1) & "',备注2='" & SQL文本(子备注2) & "',备注3='" & SQL文本(子备注3) & "',备注4='" & SQL文本(子备注4) & "',备注5='" & SQL文本(子备注5) & "',备注6='" & SQL文本(子备注6) & "' where ID=" & 子表ID)
                         Else
                             件数 = CDbl(件数).ToString(System.Globalization.CultureInfo.InvariantCulture)
-                            换算率 = CDbl(换算率).ToString(System.Globalization.CultureInfo.InvariantCulture)
+                            换算率 = If(换算率.Trim = "", "NULL", CDbl(换算率).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             退货ID = CDbl(退货ID).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             Execute("insert into 仓库单子表 (规格1,编号,件数,颜色,仓库单ID,位置,退货ID,商品名称,数量,商品ID,用途,单据日期,进出人,合同编号,项目名称,换算率,生产日期,有效日期,价格,仓管员,备注1,备注2,备注3,备注4,备注5,备注6) values ('" & SQL文本(规格1) & "','" & SQL文本(商品编号) & "'," & 件数 & ",'" & SQL文本(颜色) & "','" & 单据ID & "','" & SQL文本(位置) & "'," & 退货ID & ",'" & SQL文本(商品名称1) & "'," & 数量1 & "," & 商品ID & "," & 用途 & "," & 引号 & 单据日期 & 引号 & ",'" & SQL文本(进出人) & "','" & SQL文本(合同编号) & "','" & SQL文本(项目名称) & "'," & 换算率 & ",'" & SQL文本(生产日期) & "','" & SQL文本(有效日期) & "'," & 价格 & ",'" & SQL文本(仓管员) & "','" & SQL文本(子备注1) & "','" & SQL文本(子备注2) & "','" & SQL文本(子备注3) & "','" & SQL文本(子备注4) & "','" & SQL文本(子备注5) & "','" & SQL文本(子备注6) & "')")
                             If CheckBox不减库存.Checked = False Then
@@ -431,7 +431,7 @@ Partial Public Class 入库单
                 Button1保存关闭.Enabled = True
             End If
         Catch ex As Exception
-            写文件日志(ex)
+            显示错误信息(ex)
         End Try
     End Sub
 

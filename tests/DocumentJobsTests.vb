@@ -29,6 +29,9 @@ Public Class DocumentJobsTests
         Assert.Equal("1", 查询("select count(*) from 仓库单子表 s join 仓库单表 h on h.ID = s.仓库单ID where h.用途 = 2 and h.客户或供应商 = @a", "南方客户" & 标记))
         Assert.Equal("13", 查询("select 数量 from 商品表 where ID = @a", a))
         Assert.Equal("23", 查询("select 数量 from 商品表 where ID = @a", b))
+        ' A line whose 件数 cell is empty fails its insert: the error is shown, not only logged.
+        保存(1, "空件数" & 标记, {a}, {1}, {1}, 件数:=Nothing)
+        Assert.Contains(见到.Where(Function(o) o.GetType().FullName.Contains("MessageBox")), Function(o) 对话框文字(o).StartsWith(New NullReferenceException().Message.TrimEnd("."c)))
     End Sub
 
     <Fact>
@@ -224,7 +227,7 @@ Public Class DocumentJobsTests
 
     ' Opens 入库单 as Form1's 新增 does and types the lines and totals into it, then 保存并关闭; with 选 the unit is
     ' picked in the window a click on its box opens.
-    Private Sub 保存(状态 As Integer, 单位 As String, 商品() As String, 数量() As Double, 价格() As Double, Optional 选 As Boolean = False)
+    Private Sub 保存(状态 As Integer, 单位 As String, 商品() As String, 数量() As Double, 价格() As Double, Optional 选 As Boolean = False, Optional 件数 As String = "0")
         Using d As Global.norrivan.入库单 = 打开(状态)
             If 选 Then
                 选择单位 = 单位
@@ -239,8 +242,9 @@ Public Class DocumentJobsTests
             For i As Integer = 0 To 商品.Length - 1
                 Dim r As DataGridViewRow = d.DataGridView1.Rows(d.DataGridView1.Rows.Add())
                 r.Cells("商品名称").Value = 查询("select 名称 from 商品表 where ID = @a", 商品(i))
-                r.Cells("规格1").Value = "1" : r.Cells("编号").Value = "T" & 标记 : r.Cells("件数").Value = "0"
-                r.Cells("数量").Value = CStr(数量(i)) : r.Cells("价格").Value = CStr(价格(i)) : r.Cells("换算率").Value = "1"
+                ' 换算率 is a hidden column that nothing fills, so it stays empty.
+                r.Cells("规格1").Value = "1" : r.Cells("编号").Value = "T" & 标记 : r.Cells("件数").Value = 件数
+                r.Cells("数量").Value = CStr(数量(i)) : r.Cells("价格").Value = CStr(价格(i))
                 r.Cells("商品ID").Value = 商品(i) : r.Cells("退货ID").Value = "0"
             Next
             d.TextBox1数量.Text = CStr(数量.Sum())
@@ -283,6 +287,7 @@ Public Class DocumentJobsTests
                                        Dim r As DataGridViewRow = g.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(x) Convert.ToString(x.Cells("Column1供应商名称").Value) = 选择单位)
                                        If r IsNot Nothing Then g.CurrentCell = r.Cells("Column1供应商名称") : g.GetType().GetMethod("OnCellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, New Object() {New DataGridViewCellEventArgs(0, r.Index)})
                                    ElseIf o.GetType().FullName.Contains("MessageBox") Then
+                                       If Not 见到.Contains(o) Then 见到.Add(o)
                                        ' Answered on the box's own thread (the keyword batch shows one from its worker).
                                        If o.IsHandleCreated Then o.BeginInvoke(Sub()
                                                                                   Try
@@ -309,6 +314,11 @@ Public Class DocumentJobsTests
         Next
         t.Stop()
     End Sub
+
+    ' Mono's message box keeps its text in a private field.
+    Private Shared Function 对话框文字(o As Form) As String
+        Return o.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String) AndAlso x.Name.ToLower.Contains("text")).Select(Function(x) CStr(x.GetValue(o))).FirstOrDefault()
+    End Function
 
     Private Sub 等到(条件 As Func(Of Boolean))
         For i As Integer = 1 To 100
