@@ -14,9 +14,9 @@ Public Class ProductPickerTests
             Application.DoEvents()
 
             ' Two rows as the form's loader adds them (读取数据 → 添加行).
-            f.添加行("100", "个", Nothing, "M3", "0011", "", "", "11", "0.5", "螺丝", 0, 0, "", "", "", "", "6900011", "", "", "", "0.8")
-            f.添加行("80", "个", Nothing, "M3", "0012", "", "", "12", "0.3", "螺母", 0, 0, "", "", "", "", "6900012", "", "", "", "0.6")
-            f.添加行("60", "个", Nothing, "M3", "0001", "", "", "1", "0.2", "垫片", 0, 0, "", "", "", "", "6900001", "", "", "", "0.4")
+            f.添加行("11", "个", Nothing, "M3", "0011", "螺丝", "", "100", "0.5", "11", 0, 0, "", "", "", "", "6900011", "", "", "", "0.8")
+            f.添加行("12", "个", Nothing, "M3", "0012", "螺母", "", "80", "0.3", "12", 0, 0, "", "", "", "", "6900012", "", "", "", "0.6")
+            f.添加行("1", "个", Nothing, "M3", "0001", "垫片", "", "60", "0.2", "1", 0, 0, "", "", "", "", "6900001", "", "", "", "0.4")
 
             Dim 双击 As Reflection.MethodInfo = GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             For Each 行 As Integer In {f.DataGridView1.Rows.Count - 4, f.DataGridView1.Rows.Count - 3, f.DataGridView1.Rows.Count - 2}
