@@ -31,7 +31,7 @@ Public Class DocumentJobsTests
         Assert.Equal("23", 查询("select 数量 from 商品表 where ID = @a", b))
         ' A line whose 件数 cell is empty fails its insert: the error is shown, not only logged.
         保存(1, "空件数" & 标记, {a}, {1}, {1}, 件数:=Nothing)
-        Assert.Contains(见到.Where(Function(o) o.GetType().FullName.Contains("MessageBox")), Function(o) 对话框文字(o).StartsWith(New NullReferenceException().Message.TrimEnd("."c)))
+        Assert.Contains(见到.Where(Function(o) o.GetType().FullName.Contains("MessageBox")), Function(o) ProductCentreTests.对话框文字(o).StartsWith(New NullReferenceException().Message.TrimEnd("."c)))
     End Sub
 
     <Fact>
@@ -314,11 +314,6 @@ Public Class DocumentJobsTests
         Next
         t.Stop()
     End Sub
-
-    ' Mono's message box keeps its text in a private field.
-    Private Shared Function 对话框文字(o As Form) As String
-        Return o.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String) AndAlso x.Name.ToLower.Contains("text")).Select(Function(x) CStr(x.GetValue(o))).FirstOrDefault()
-    End Function
 
     Private Sub 等到(条件 As Func(Of Boolean))
         For i As Integer = 1 To 100

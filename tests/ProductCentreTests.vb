@@ -436,7 +436,7 @@ Public Class ProductCentreTests
         t.Stop()
     End Sub
 
-    Private Shared Function 对话框文字(o As Form) As String
+    Friend Shared Function 对话框文字(o As Form) As String
         For Each fi In o.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             If fi.FieldType Is GetType(String) AndAlso fi.Name.ToLower.Contains("text") Then Return CStr(fi.GetValue(o))
         Next
